@@ -1,0 +1,50 @@
+Partial Class frm0_menu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pTop As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblFooter As System.Windows.Forms.Label
+    Friend WithEvents pLeft As System.Windows.Forms.Panel
+    Friend WithEvents p0 As System.Windows.Forms.Panel
+    Friend WithEvents p0Top As System.Windows.Forms.Panel
+    Friend WithEvents p0Mid As System.Windows.Forms.Panel
+    Friend WithEvents pLeft1 As System.Windows.Forms.Panel
+    Friend WithEvents lbl11 As System.Windows.Forms.Label
+    Friend WithEvents pLeft1Top As System.Windows.Forms.Panel
+    Friend WithEvents lbl13 As System.Windows.Forms.Label
+    Friend WithEvents lbl12 As System.Windows.Forms.Label
+    Friend WithEvents picLeft10 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl10 As System.Windows.Forms.Label
+    Friend WithEvents picLeft11 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtLeft0 As System.Windows.Forms.TextBox
+    Friend WithEvents pLeft2 As System.Windows.Forms.Panel
+    Friend WithEvents lbl26 As System.Windows.Forms.Label
+    Friend WithEvents lbl25 As System.Windows.Forms.Label
+    Friend WithEvents lbl24 As System.Windows.Forms.Label
+    Friend WithEvents lbl23 As System.Windows.Forms.Label
+    Friend WithEvents lbl22 As System.Windows.Forms.Label
+    Friend WithEvents lbl21 As System.Windows.Forms.Label
+    Friend WithEvents pLeft2Top As System.Windows.Forms.Panel
+    Friend WithEvents PicLeft21 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicLeft20 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl20 As System.Windows.Forms.Label
+    Friend WithEvents pChat As System.Windows.Forms.Panel
+    Friend WithEvents grdChat As System.Windows.Forms.DataGridView
+    Friend WithEvents pChatObrol As System.Windows.Forms.Panel
+    Friend WithEvents txt1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtIsi As System.Windows.Forms.TextBox
+    Friend WithEvents txt0 As System.Windows.Forms.TextBox
+    Friend WithEvents btnBls As System.Windows.Forms.Button
+    Friend WithEvents btnRefresh As System.Windows.Forms.Button
+    Friend WithEvents btnKirim As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents p0Midgrd As System.Windows.Forms.Panel
+    Friend WithEvents DGV As System.Windows.Forms.DataGridView
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents gol1 As System.Windows.Forms.TextBox
+    Friend WithEvents Gol4 As System.Windows.Forms.TextBox
+    Friend WithEvents Gol3 As System.Windows.Forms.TextBox
+    Friend WithEvents Gol2 As System.Windows.Forms.TextBox
+    Friend WithEvents Gol6 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frm0_menu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents sidak_pic_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents sidak_pic_7 As System.Windows.Forms.PictureBox
+    Friend WithEvents sidak_pic_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents sidak_pic_9 As System.Windows.Forms.PictureBox
+    Friend WithEvents sidak_pic_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents sidak_pic_8 As System.Windows.Forms.PictureBox
+    Friend WithEvents sidak_pic_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl16 As System.Windows.Forms.Label
+    Friend WithEvents pPan As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents lbl3 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pKetUsul As System.Windows.Forms.Panel
+    Friend WithEvents lbl0 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTot As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtNam As System.Windows.Forms.TextBox
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents picSirepa As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents pIPP0 As System.Windows.Forms.Panel
+    Friend WithEvents lblIPP0 As System.Windows.Forms.Label
+    Friend WithEvents lblIPP1 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents picSimanja As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents pIPP As System.Windows.Forms.Panel
+    Friend WithEvents Chart2 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents lblIPP2 As System.Windows.Forms.Label
+    Friend WithEvents lbIPP1 As System.Windows.Forms.Label
+    Friend WithEvents lbIPP5 As System.Windows.Forms.Label
+    Friend WithEvents lbIPP4 As System.Windows.Forms.Label
+End Class

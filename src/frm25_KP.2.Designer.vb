@@ -1,0 +1,56 @@
+Partial Class frm25_KP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pTop As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicX As System.Windows.Forms.PictureBox
+    Friend WithEvents pUtama As System.Windows.Forms.Panel
+    Friend WithEvents pRight As System.Windows.Forms.Panel
+    Friend WithEvents pBot As System.Windows.Forms.Panel
+    Friend WithEvents grdDetil As System.Windows.Forms.DataGridView
+    Friend WithEvents pMid As System.Windows.Forms.Panel
+    Friend WithEvents pTopRight As System.Windows.Forms.Panel
+    Friend WithEvents txtU7 As System.Windows.Forms.TextBox
+    Friend WithEvents txTipe As System.Windows.Forms.TextBox
+    Friend WithEvents dtU0 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnTampil As System.Windows.Forms.Button
+    Friend WithEvents txtU8 As System.Windows.Forms.TextBox
+    Friend WithEvents btnUu As System.Windows.Forms.Button
+    Friend WithEvents btnUh As System.Windows.Forms.Button
+    Friend WithEvents btnUb As System.Windows.Forms.Button
+    Friend WithEvents btnUs As System.Windows.Forms.Button
+    Friend WithEvents btnUt As System.Windows.Forms.Button
+    Friend WithEvents pAdmin As System.Windows.Forms.Panel
+    Friend WithEvents btnDownload As System.Windows.Forms.Button
+    Friend WithEvents btnSimpeg As System.Windows.Forms.Button
+    Friend WithEvents btnSelesai As System.Windows.Forms.Button
+    Friend WithEvents btnTolak As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtFnam As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cbStat As System.Windows.Forms.ComboBox
+    Friend WithEvents sa7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Prev6 As System.Windows.Forms.Button
+    Friend WithEvents Prev5 As System.Windows.Forms.Button
+    Friend WithEvents Prev4 As System.Windows.Forms.Button
+    Friend WithEvents Prev3 As System.Windows.Forms.Button
+    Friend WithEvents Prev2 As System.Windows.Forms.Button
+    Friend WithEvents Prev1 As System.Windows.Forms.Button
+    Friend WithEvents Prev0 As System.Windows.Forms.Button
+    Friend WithEvents Up6 As System.Windows.Forms.Button
+    Friend WithEvents Bro6 As System.Windows.Forms.Button
+    Friend WithEvents Up5 As System.Windows.Forms.Button
+    Friend WithEvents Bro5 As System.Windows.Forms.Button
+    Friend WithEvents Up4 As System.Windows.Forms.Button
+    Friend WithEvents Bro4 As System.Windows.Forms.Button
+    Friend WithEvents Up3 As System.Windows.Forms.Button
+    Friend WithEvents Bro3 As System.Windows.Forms.Button
+    Friend WithEvents Up2 As System.Windows.Forms.Button
+    Friend WithEvents Bro2 As System.Windows.Forms.Button
+    Friend WithEvents Up1 As System.Windows.Forms.Button
+    Friend WithEvents Bro1 As System.Windows.Forms.Button
+    Friend WithEvents Chk6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk5 As System.Windows.Forms.CheckBox
+End Class

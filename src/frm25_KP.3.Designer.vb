@@ -1,0 +1,66 @@
+Partial Class frm25_KP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Chk4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Up0 As System.Windows.Forms.Button
+    Friend WithEvents Chk2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblFile As System.Windows.Forms.Label
+    Friend WithEvents Chk0 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bro0 As System.Windows.Forms.Button
+    Friend WithEvents btnUr As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtKdUnor As System.Windows.Forms.TextBox
+    Friend WithEvents txtUY As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtU0 As System.Windows.Forms.TextBox
+    Friend WithEvents sa6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtU1 As System.Windows.Forms.TextBox
+    Friend WithEvents sa5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtU2 As System.Windows.Forms.TextBox
+    Friend WithEvents sa4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtU3 As System.Windows.Forms.TextBox
+    Friend WithEvents sa3 As System.Windows.Forms.TextBox
+    Friend WithEvents sa2 As System.Windows.Forms.TextBox
+    Friend WithEvents sa0 As System.Windows.Forms.TextBox
+    Friend WithEvents sa1 As System.Windows.Forms.TextBox
+    Friend WithEvents txStat As System.Windows.Forms.TextBox
+    Friend WithEvents pLeft As System.Windows.Forms.Panel
+    Friend WithEvents cb0 As System.Windows.Forms.ComboBox
+    Friend WithEvents BtnT As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents dt0 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BtnU As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblJml As System.Windows.Forms.Label
+    Friend WithEvents txt1 As System.Windows.Forms.TextBox
+    Friend WithEvents grdUsul As System.Windows.Forms.DataGridView
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents BtnK As System.Windows.Forms.Button
+    Friend WithEvents BtnS As System.Windows.Forms.Button
+    Friend WithEvents BtnC As System.Windows.Forms.Button
+    Friend WithEvents BtnH As System.Windows.Forms.Button
+    Friend WithEvents txt0 As System.Windows.Forms.TextBox
+    Friend WithEvents statU As System.Windows.Forms.TextBox
+    Friend WithEvents BtnB As System.Windows.Forms.Button
+    Friend WithEvents txt2 As System.Windows.Forms.TextBox
+    Friend WithEvents cb1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents txPeriod As System.Windows.Forms.TextBox
+    Friend WithEvents txtU6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtU5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtU4 As System.Windows.Forms.TextBox
+    Friend WithEvents grpLama As System.Windows.Forms.GroupBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtU10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtU9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtU11 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frm43_Editor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btPer0 As System.Windows.Forms.Button
+    Friend WithEvents btPer3 As System.Windows.Forms.Button
+    Friend WithEvents btPer2 As System.Windows.Forms.Button
+    Friend WithEvents btPer1 As System.Windows.Forms.Button
+    Friend WithEvents btnSpeg0 As System.Windows.Forms.Button
+    Friend WithEvents btnSpeg2 As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents tx13 As System.Windows.Forms.TextBox
+    Friend WithEvents tx12 As System.Windows.Forms.TextBox
+    Friend WithEvents tx10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents btnSpeg4 As System.Windows.Forms.Button
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents tx28 As System.Windows.Forms.TextBox
+    Friend WithEvents tx27 As System.Windows.Forms.TextBox
+    Friend WithEvents tx15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents dt07 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents tx17 As System.Windows.Forms.TextBox
+    Friend WithEvents btnSpeg1 As System.Windows.Forms.Button
+    Friend WithEvents tx05 As System.Windows.Forms.TextBox
+    Friend WithEvents tx06 As System.Windows.Forms.TextBox
+    Friend WithEvents tx08 As System.Windows.Forms.TextBox
+    Friend WithEvents tx19 As System.Windows.Forms.TextBox
+    Friend WithEvents tx09 As System.Windows.Forms.TextBox
+    Friend WithEvents tx11 As System.Windows.Forms.TextBox
+    Friend WithEvents tx23 As System.Windows.Forms.TextBox
+    Friend WithEvents btnSpeg3 As System.Windows.Forms.Button
+    Friend WithEvents tx24 As System.Windows.Forms.TextBox
+    Friend WithEvents txkdjab As System.Windows.Forms.TextBox
+    Friend WithEvents tx30 As System.Windows.Forms.TextBox
+    Friend WithEvents btnTampil0 As System.Windows.Forms.Button
+    Friend WithEvents tC0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents btnC0 As System.Windows.Forms.Button
+    Friend WithEvents tC1 As System.Windows.Forms.TextBox
+    Friend WithEvents tC2 As System.Windows.Forms.TextBox
+    Friend WithEvents TC3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents tKey As System.Windows.Forms.TextBox
+    Friend WithEvents PicL0 As System.Windows.Forms.PictureBox
+    Friend WithEvents p0Riwayat As System.Windows.Forms.Panel
+    Friend WithEvents tabRW As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents pDik1 As Panel
+    Friend WithEvents DGVdik As DataGridView
+    Friend WithEvents pDik0 As Panel
+    Friend WithEvents lblDik0 As Label
+    Friend WithEvents lblDik As Label
+End Class
