@@ -3,8 +3,6 @@ Imports System.Net
 Partial Public Class frm23_Penghargaan
     Inherits System.Windows.Forms.Form
 
-    Dim y As Boolean
-
     ''' <summary>
     ''' Doubles single quotes so the text can sit inside a SQL string literal. Nothing becomes "".
     ''' </summary>

@@ -347,8 +347,4 @@ Partial Public Class frm25_KP
         End If
     End Sub
 
-    Private Function Kutip(ByVal nilai As Object) As String
-        Return Replace(CStr(nilai), "'", "''")
-    End Function
-
 End Class

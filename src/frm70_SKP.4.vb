@@ -4,15 +4,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frm70_SKP
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Escapes a string for use inside a single-quoted SQL literal. Every text value concatenated
-    ''' into the statements below goes through here, while numeric IDs go through Int instead. A
-    ''' non-numeric ID makes Int throw, which lands in the Catch.
-    ''' </summary>
-    Private Shared Function SqlTeks(nilai As String) As String
-        Return MySqlHelper.EscapeString(nilai)
-    End Function
-
     Private Sub SimpanSKP()
         Dim strSQL As String
 
