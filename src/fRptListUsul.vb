@@ -1,0 +1,16 @@
+Public Class fRptListUsul
+
+    ' The attachment list of ListPrint, with the signatory in a, j and k.
+    Private Sub fRptListUsul_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim dt1 As DataTable = New DataTable
+        BukaTabel(dt1, "SELECT a,b,c,d,e,f,g,h,i,j,k FROM temp2")
+
+        With ReportViewer1.LocalReport
+            .DataSources.Clear()
+            .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", dt1))
+        End With
+
+        ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
+        ReportViewer1.RefreshReport()
+    End Sub
+End Class

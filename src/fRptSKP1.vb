@@ -1,0 +1,16 @@
+Public Class fRptSKP1
+
+    ' One row per task of the SKP target form.
+    Private Sub fRptSKP1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim dt1 As DataTable = New DataTable
+        BukaTabel(dt1, "SELECT a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u FROM temp")
+
+        With ReportViewer1.LocalReport
+            .DataSources.Clear()
+            .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", dt1))
+        End With
+
+        ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
+        ReportViewer1.RefreshReport()
+    End Sub
+End Class

@@ -1,0 +1,16 @@
+Public Class frmRptDUK
+
+    ' One row per employee of the DUK grid, numbered in column a in grid order.
+    Private Sub frmRptDUK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim dt1 As DataTable = New DataTable
+        BukaTabel(dt1, "SELECT a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q FROM temp")
+
+        With ReportViewer1.LocalReport
+            .DataSources.Clear()
+            .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", dt1))
+        End With
+
+        ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
+        ReportViewer1.RefreshReport()
+    End Sub
+End Class
