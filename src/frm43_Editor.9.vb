@@ -418,7 +418,7 @@ Partial Public Class frm43_Editor
     ''' Bindings are dropped so typing no longer writes into the table row shown in the grid.
     ''' LoadLatPim binds them again.
     ''' </summary>
-    Private Sub SetIsiPim(ByVal kunci As Boolean, ByVal baru As Boolean)
+    Private Sub SetIsiPim(ByVal kunci As Boolean, Optional ByVal baru As Boolean = False)
         For x = 0 To 5
             txLatPim(x).ReadOnly = kunci
             txLatPim(x).DataBindings.Clear()

@@ -69,7 +69,7 @@ Public Class frm72_SKPPrilaku
         grdUser.DataSource = tKriteria : MyHeader(grdUser)
     End Sub
     Private Sub Kosong()
-        For x = 0 To 4
+        For x As Integer = 0 To 4
             myT(x).Text = ""
         Next : cb1.Text = ""
     End Sub
