@@ -22,7 +22,7 @@ Partial Public Class frm11_Personal
             Else
                 tMon = tMon - 1
             End If
-            Dim testKoneksi As String = ConnMySql("203.0.113.10", "db_user", "<password_presensi>", "5118", "daerah_absensi", True)
+            Dim testKoneksi As String = ConnMySql(My.Settings.PresensiHost, "db_user", "<password_presensi>", My.Settings.PresensiPort, "daerah_absensi", True)
             ' Success is detected only by this exact return text from ConnMySql; any other text
             ' skips the chart and the label.
             If testKoneksi = "Koneksi berhasil" Then
@@ -81,7 +81,7 @@ Partial Public Class frm11_Personal
             End If
             ' ConnMySql is called again with the second settings whether or not the first
             ' connection succeeded, but an exception above skips this call.
-            ConnMySql("203.0.113.20", "db_user", "<password_admin>", "5018", "daerah_absensi", True)
+            ConnMySql(My.Settings.PresensiAdminHost, "db_user", "<password_admin>", My.Settings.PresensiAdminPort, "daerah_absensi", True)
         Catch ex As Exception
             tAbsen = Nothing
         End Try

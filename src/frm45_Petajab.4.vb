@@ -33,7 +33,7 @@ Partial Public Class frm45_Petajab
             Else
                 bln = bln - 1
             End If
-            If ConnMySql("203.0.113.28", "db_user", "db_password", "5018", "kabupaten_absensi", True) = "Koneksi berhasil" Then
+            If ConnMySql(My.Settings.PetaJabHost, "db_user", "db_password", My.Settings.PetaJabPort, "kabupaten_absensi", True) = "Koneksi berhasil" Then
                 Dim strsk As String
                 ' A null nip becomes an empty string before escaping. The 31 day columns are
                 ' selected in order, so index i reads status_(i+1).
@@ -101,7 +101,7 @@ Partial Public Class frm45_Petajab
                 tbPresensi = Nothing
                 lblPresensi.Text = "Rekap Presensi Elektronik Bulan " & NamaBulan(bln)
             End If
-            ConnMySql("203.0.113.28", "db_user", "db_password", "5018", "kabupaten_absensi", True)
+            ConnMySql(My.Settings.PetaJabHost, "db_user", "db_password", My.Settings.PetaJabPort, "kabupaten_absensi", True)
         Catch ex As Exception
             tb = Nothing
 

@@ -6,7 +6,7 @@ export MONO_IOMAP=all
 dotnet build tests/SIPINTER.Tests/SIPINTER.Tests.vbproj -nologo -v q || exit 1
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 log=$(mktemp)
-xvfb-run -a mono "$runner" tests/SIPINTER.Tests/bin/Debug/net48/SIPINTER.Tests.dll -parallel none -noshadow 2>&1 | tee "$log"
+timeout 3600 xvfb-run -a mono "$runner" tests/SIPINTER.Tests/bin/Debug/net48/SIPINTER.Tests.dll -parallel none -noshadow 2>&1 | tee "$log"
 sum=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+' "$log" | tail -1)
 total=$(echo "$sum" | sed -E 's/Total: ([0-9]+).*/\1/'); errors=$(echo "$sum" | sed -E 's/.*Errors: ([0-9]+).*/\1/'); failed=$(echo "$sum" | sed -E 's/.*Failed: ([0-9]+)/\1/')
 [ -n "$sum" ] || { echo "0 passed, 1 failed"; exit 1; }
