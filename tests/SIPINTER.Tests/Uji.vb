@@ -73,6 +73,12 @@ Public Module Uji
         If Not Masuk(id, "rahasia") Then Throw New Exception("login failed for " & id)
     End Sub
 
+    ''' <summary>Clicks a control as the user does: its Click event runs whether or not it is a button or shown.</summary>
+    Public Sub Klik(ByVal c As Control)
+        c.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>
     ''' Answers every message box that opens while it lives with the given button, and keeps the
     ''' texts shown. Use: Using j As New Jawab(DialogResult.Yes) ... End Using.
