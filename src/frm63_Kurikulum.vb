@@ -55,22 +55,6 @@ Public Class frm63_Kurikulum
         frm60_Sirepa.Focus()
     End Sub
 
-    ''' <summary>
-    ''' Runs one statement on PostgreSQL with its values as parameters @p0, @p1, ... in order.
-    ''' Errors are thrown to the caller.
-    ''' </summary>
-    Private Sub EksekusiParam(ByVal sql As String, ByVal ParamArray nilai() As Object)
-        Using cn As New NpgsqlConnection(My.Settings.PgConnection)
-            cn.Open()
-            Using cmd As New NpgsqlCommand(sql, cn)
-                For i As Integer = 0 To nilai.Length - 1
-                    cmd.Parameters.AddWithValue("p" & i, If(nilai(i), DBNull.Value))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Function SD() As Boolean
         Return cmbJenjang.SelectedIndex <> 1
     End Function
@@ -187,15 +171,15 @@ Public Class frm63_Kurikulum
         Try
             If SD() Then
                 If statKur = 1 Then
-                    EksekusiParam("INSERT INTO kursd (sd_idmapel,sd_mapel,sd_kur) VALUES (@p0,@p1,@p2)", txt0.Text, txt1.Text, Desimal(txt2.Text))
+                    Eksekusi("INSERT INTO kursd (sd_idmapel,sd_mapel,sd_kur) VALUES (@p0,@p1,@p2)", txt0.Text, txt1.Text, Desimal(txt2.Text))
                 Else
-                    EksekusiParam("UPDATE kursd SET sd_mapel = @p1, sd_kur = @p2 WHERE sd_idmapel = @p0", txt0.Text, txt1.Text, Desimal(txt2.Text))
+                    Eksekusi("UPDATE kursd SET sd_mapel = @p1, sd_kur = @p2 WHERE sd_idmapel = @p0", txt0.Text, txt1.Text, Desimal(txt2.Text))
                 End If
             Else
                 If statKur = 1 Then
-                    EksekusiParam("INSERT INTO kursmp (smp_idmapel,smp_mapel,smp_1,smp_2,smp_3) VALUES (@p0,@p1,@p2,@p3,@p4)", txt0.Text, txt1.Text, Desimal(txt2.Text), Desimal(txt3.Text), Desimal(txt4.Text))
+                    Eksekusi("INSERT INTO kursmp (smp_idmapel,smp_mapel,smp_1,smp_2,smp_3) VALUES (@p0,@p1,@p2,@p3,@p4)", txt0.Text, txt1.Text, Desimal(txt2.Text), Desimal(txt3.Text), Desimal(txt4.Text))
                 Else
-                    EksekusiParam("UPDATE kursmp SET smp_mapel = @p1, smp_1 = @p2, smp_2 = @p3, smp_3 = @p4 WHERE smp_idmapel = @p0", txt0.Text, txt1.Text, Desimal(txt2.Text), Desimal(txt3.Text), Desimal(txt4.Text))
+                    Eksekusi("UPDATE kursmp SET smp_mapel = @p1, smp_1 = @p2, smp_2 = @p3, smp_3 = @p4 WHERE smp_idmapel = @p0", txt0.Text, txt1.Text, Desimal(txt2.Text), Desimal(txt3.Text), Desimal(txt4.Text))
                 End If
             End If
             MsgBox("Data berhasil disimpan!!!", MsgBoxStyle.Information, "BERHASIL")
@@ -217,9 +201,9 @@ Public Class frm63_Kurikulum
         If MsgBox("Yakin anda akan menghapus " & txt1.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
                 If SD() Then
-                    EksekusiParam("DELETE FROM kursd WHERE sd_idmapel = @p0", txt0.Text)
+                    Eksekusi("DELETE FROM kursd WHERE sd_idmapel = @p0", txt0.Text)
                 Else
-                    EksekusiParam("DELETE FROM kursmp WHERE smp_idmapel = @p0", txt0.Text)
+                    Eksekusi("DELETE FROM kursmp WHERE smp_idmapel = @p0", txt0.Text)
                 End If
             Catch ex As Exception
                 MsgBox("Data tidak dapat dihapus !", MsgBoxStyle.Critical)

@@ -10,7 +10,7 @@ Partial Public Module mSIPINTER
         Dim isi(8) As String
         For i As Integer = 0 To 8 : isi(i) = "" : Next
 
-        Dim tUnit As DataTable = BacaPGCetak("SELECT nminsduk as a,nmunker as b FROM refunkerdetil WHERE kdunker = @p0", kodeUnit)
+        Dim tUnit As DataTable = TabelRef("SELECT nminsduk as a,nmunker as b FROM refunkerdetil WHERE kdunker = @p0", kodeUnit)
         If tUnit.Rows.Count <> 0 Then
             isi(0) = tUnit.Rows(0)("a").ToString
             isi(1) = tUnit.Rows(0)("b").ToString
@@ -19,7 +19,7 @@ Partial Public Module mSIPINTER
         isi(3) = jumlah & " berkas"
         ' The first employee names the batch; "dkk." stands for the others.
         isi(4) = perihal & " a.n. " & namaPertama & If(jumlah > 1, " dkk.", "")
-        Dim tKepala As DataTable = BacaPGCetak("SELECT d as a,c as b,b as c FROM kepala_pd_plt WHERE a = @p0", KunciPD(kodeUnit))
+        Dim tKepala As DataTable = TabelRef("SELECT d as a,c as b,b as c FROM kepala_pd_plt WHERE a = @p0", KunciPD(kodeUnit))
         If tKepala.Rows.Count <> 0 Then
             isi(5) = tKepala.Rows(0)("a").ToString
             isi(6) = tKepala.Rows(0)("b").ToString
@@ -28,7 +28,7 @@ Partial Public Module mSIPINTER
         isi(8) = SebutTanggal(tanggal)
 
         EntryData("DELETE FROM temp")
-        EntryData("INSERT INTO temp(a,b,c,d,e,f,g,h,i) VALUES(" & NilaiCetak(isi) & ")")
+        EntryData("INSERT INTO temp(a,b,c,d,e,f,g,h,i) VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8)", isi)
     End Sub
 
     ''' <summary>
@@ -48,7 +48,7 @@ Partial Public Module mSIPINTER
                 isi(k + 1) = Convert.ToString(baris.Cells(k).FormattedValue)
             Next
             isi(7) = judul
-            EntryData("INSERT INTO temp(a,b,c,d,e,f,g,h) VALUES(" & NilaiCetak(isi) & ")")
+            EntryData("INSERT INTO temp(a,b,c,d,e,f,g,h) VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7)", isi)
         Next
     End Sub
 
@@ -81,37 +81,14 @@ Partial Public Module mSIPINTER
     Private Function KepalaCetak(ByVal unit As String, ByVal pd As Boolean) As String
         Dim t As DataTable
         If pd Then
-            t = BacaPGCetak("SELECT jabatan FROM kepala_unor WHERE kode = @p0", KunciPD(unit))
+            t = TabelRef("SELECT jabatan FROM kepala_unor WHERE kode = @p0", KunciPD(unit))
         Else
-            t = BacaPGCetak("SELECT jabatan FROM kepala_unor WHERE kode IN (@p0, substring(@p0 from 1 for 1), " &
+            t = TabelRef("SELECT jabatan FROM kepala_unor WHERE kode IN (@p0, substring(@p0 from 1 for 1), " &
                             "substring(@p0 from 1 for 3), substring(@p0 from 1 for 5), substring(@p0 from 1 for 7), " &
                             "substring(@p0 from 1 for 8), substring(@p0 from 1 for 11)) ORDER BY kode DESC LIMIT 1", If(unit, ""))
         End If
         If t.Rows.Count = 0 Then Return ""
         Return t.Rows(0)(0).ToString
-    End Function
-
-    ' Runs a SELECT on the main database with its values as parameters @p0, @p1 ...; like
-    ' SetTabelPG it leaves the table empty when the query fails.
-    Private Function BacaPGCetak(ByVal sql As String, ByVal ParamArray nilai() As Object) As DataTable
-        Dim t As New DataTable
-        Try
-            Using conn As New NpgsqlConnection(My.Settings.PgConnection), cmd As New NpgsqlCommand(sql, conn)
-                For i As Integer = 0 To nilai.Length - 1
-                    cmd.Parameters.AddWithValue("p" & i, If(nilai(i), ""))
-                Next
-                Using da As New NpgsqlDataAdapter(cmd)
-                    da.Fill(t)
-                End Using
-            End Using
-        Catch ex As Exception
-        End Try
-        Return t
-    End Function
-
-    ' The values list of an INSERT into the local store: each text quoted, quotes doubled.
-    Private Function NilaiCetak(ByVal isi() As String) As String
-        Return String.Join(",", isi.Select(Function(s) "'" & Replace(If(s, ""), "'", "''") & "'"))
     End Function
 
 End Module

@@ -195,34 +195,17 @@ Partial Public Module mSIPINTER
 #End Region
 
 #Region "Query"
-    ''' <summary>
-    ''' Runs a SELECT with values bound as @p0, @p1 ... on the main database. The values go as
-    ''' untyped text, as quoted literals do, so the server fits them to the column. A failure
-    ''' gives an empty table.
-    ''' </summary>
-    Private Function TabelRef(ByVal sql As String, ByVal ParamArray nilai() As String) As DataTable
+    ''' <summary>A SELECT on the main database with values bound as @p0, @p1 ...; a failure gives an empty table.</summary>
+    Private Function TabelRef(ByVal sql As String, ByVal ParamArray nilai() As Object) As DataTable
         Dim t As New DataTable
-        Try
-            Using cn As New NpgsqlConnection(My.Settings.PgConnection)
-                Using cmd As New NpgsqlCommand(sql, cn)
-                    For i As Integer = 0 To nilai.Length - 1
-                        cmd.Parameters.Add("p" & i, NpgsqlTypes.NpgsqlDbType.Unknown).Value = nilai(i) & ""
-                    Next
-                    Using da As New NpgsqlDataAdapter(cmd)
-                        da.Fill(t)
-                    End Using
-                End Using
-            End Using
-        Catch ex As Exception
-            t = New DataTable
-        End Try
+        SetTabelPG(t, sql, nilai)
         Return t
     End Function
 
     ''' <summary>
     ''' The first column of the first row as text, "" when there is none.
     ''' </summary>
-    Private Function NilaiRef(ByVal sql As String, ByVal ParamArray nilai() As String) As String
+    Private Function NilaiRef(ByVal sql As String, ByVal ParamArray nilai() As Object) As String
         Dim t As DataTable = TabelRef(sql, nilai)
         If t.Rows.Count = 0 Then Return ""
         Return t.Rows(0).Item(0).ToString

@@ -59,13 +59,28 @@ Partial Public Module mSIPINTER
     End Function
 
     ''' <summary>
-    ''' Fills table with the result of a SELECT on the main database, replacing its rows. A failure
-    ''' leaves it empty.
+    ''' Binds values as the parameters @p0, @p1 ... of cmd. Text goes untyped, as a quoted literal
+    ''' does, so the server fits it to the column; Nothing goes as NULL.
     ''' </summary>
-    Public Sub SetTabelPG(ByRef table As DataTable, ByVal sql As String)
+    Private Sub Parameter(ByVal cmd As NpgsqlCommand, ByVal nilai() As Object)
+        For i As Integer = 0 To nilai.Length - 1
+            If TypeOf nilai(i) Is String Then
+                cmd.Parameters.Add("p" & i, NpgsqlTypes.NpgsqlDbType.Unknown).Value = nilai(i)
+            Else
+                cmd.Parameters.AddWithValue("p" & i, If(nilai(i), DBNull.Value))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Fills table with the result of a SELECT on the main database, replacing its rows. A failure
+    ''' leaves it empty. values, when given, are the query's parameters @p0, @p1 ...
+    ''' </summary>
+    Public Sub SetTabelPG(ByRef table As DataTable, ByVal sql As String, ByVal ParamArray nilai() As Object)
         table.Clear()
         Try
-            Using da As New NpgsqlDataAdapter(sql, KoneksiPG)
+            Using cmd As New NpgsqlCommand(sql, KoneksiPG), da As New NpgsqlDataAdapter(cmd)
+                Parameter(cmd, nilai)
                 da.Fill(table)
             End Using
         Catch ex As Exception
@@ -78,9 +93,13 @@ Partial Public Module mSIPINTER
         SetTabelPG(table, sql)
     End Sub
 
-    ''' <summary>Runs a statement on the main database; a failure is thrown to the caller.</summary>
-    Public Sub Eksekusi(ByVal sql As String)
+    ''' <summary>
+    ''' Runs a statement on the main database, with values as its parameters @p0, @p1 ... when
+    ''' given; a failure is thrown to the caller.
+    ''' </summary>
+    Public Sub Eksekusi(ByVal sql As String, ByVal ParamArray nilai() As Object)
         Using cmd As New NpgsqlCommand(sql, KoneksiPG)
+            Parameter(cmd, nilai)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -154,11 +173,15 @@ Partial Public Module mSIPINTER
 
     ''' <summary>
     ''' Runs a statement on the local report store; Access' "DELETE * FROM" is taken as
-    ''' "DELETE FROM". A failure is thrown to the caller.
+    ''' "DELETE FROM". values, when given, are the statement's parameters @p0, @p1 ... A failure
+    ''' is thrown to the caller.
     ''' </summary>
-    Public Sub EntryData(ByVal sql As String)
+    Public Sub EntryData(ByVal sql As String, ByVal ParamArray nilai() As Object)
         sql = System.Text.RegularExpressions.Regex.Replace(sql, "^\s*DELETE\s+\*\s+FROM\s", "DELETE FROM ", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         Using cn As SqliteConnection = KoneksiLokal(), cmd As New SqliteCommand(sql, cn)
+            For i As Integer = 0 To nilai.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(nilai(i), DBNull.Value))
+            Next
             cmd.ExecuteNonQuery()
         End Using
     End Sub
