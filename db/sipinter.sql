@@ -274,7 +274,7 @@ CREATE TABLE dbpns (
   pns_tgstam text,
   pns_tmttgstam date,
   pns_stswin text,
-  pns_jmlank integer,
+  pns_jmlank text,
   pns_goldar text,
   pns_alamat text,
   pns_kodalm text,
@@ -334,7 +334,7 @@ CREATE TABLE rwjabatan (
   jab_nmunor text,
   jab_kodesl text,
   jab_tunjab numeric,
-  jab_kredit numeric,
+  jab_kredit text,
   jab_pejabat text,
   jab_noskep text,
   jab_tgskep text,
@@ -511,7 +511,7 @@ CREATE TABLE istri (
   si_karis text,
   si_iznnkk text,
   si_job text,
-  si_iznrai text,
+  si_iznrai text DEFAULT '',
   si_tglrai date,
   si_kablhr text,
   si_tgllhr date,
@@ -559,7 +559,8 @@ CREATE TABLE efile_log_file (
   iduser text,
   pns_pnsnip text,
   idjendok text,
-  creadt timestamp
+  creadt timestamp,
+  tgfile date
 );
 -- service requests (usul) and their details
 CREATE TABLE mts_stat (
@@ -975,7 +976,7 @@ CREATE TABLE layanan_lay (
   laylay_no text,
   laylay_laydet_id text,
   laylay_date timestamp,
-  laylay_menit text
+  laylay_menit integer
 );
 CREATE TABLE layanan_papan (
   l1 text,
@@ -1085,6 +1086,12 @@ INSERT INTO jhukum VALUES ('1','Teguran Lisan','Ringan'),('2','Teguran Tertulis'
  ('6','Pemotongan Tunjangan Kinerja 25% selama 12 Bulan','Sedang'),('7','Penurunan Jabatan Setingkat Lebih Rendah selama 12 Bulan','Berat'),
  ('8','Pembebasan dari Jabatan menjadi Jabatan Pelaksana selama 12 Bulan','Berat'),('9','Pemberhentian dengan Hormat Tidak atas Permintaan Sendiri','Berat');
 INSERT INTO phargaan VALUES ('21','Satyalancana Karya Satya X Tahun'),('22','Satyalancana Karya Satya XX Tahun'),('23','Satyalancana Karya Satya XXX Tahun');
+-- basic salary by grade and years of service, every year from 2019 to 2040 (frm25_KP opens only with this year's rows)
+INSERT INTO tabelgaji (gol, mk, pns, cpns, tahun)
+  SELECT g.kd_gol, m, p, round(p * 0.8), y::text
+  FROM golru g, generate_series(0, 33) m, generate_series(2019, 2040) y,
+       LATERAL (SELECT round((CASE substring(g.kd_gol FROM 1 FOR 1) WHEN '1' THEN 1560800 WHEN '2' THEN 2022200 WHEN '3' THEN 2579400 ELSE 3044300 END)
+                             * (1 + 0.04 * (substring(g.kd_gol FROM 2 FOR 1)::integer - 1)) * (1 + 0.015 * m), -2) AS p) b;
 INSERT INTO anak_stat VALUES ('1','Anak Kandung'),('2','Anak Tiri'),('3','Anak Angkat');
 INSERT INTO tgsguru (guru_idtgs, guru_nmtgs) VALUES ('21','Guru Kelas'),('22','Guru Pendidikan Agama'),('23','Guru PJOK'),('31','Guru Mata Pelajaran'),('32','Guru BP/BK');
 INSERT INTO mts_stat VALUES (1,'Usul'),(2,'Diterima BKD'),(3,'Proses'),(4,'TMS'),(5,'Selesai'),(6,'Diambil');

@@ -95,7 +95,7 @@ Partial Public Class frm43_Editor
         ' Deletion requires permission code 010902 for the current user.
         If CekOtoritas(Pengguna(1), "010902") Then
             If MsgBox("Apakah anda akan menghapus Diklat " & tLatPim1.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = vbYes Then
-                Eksekusi("DELETE FROM rwdiklatpim WHERE lat_id = " & Desimal(tLatPim0.Text))
+                Eksekusi("DELETE FROM rwdiklat WHERE lat_id = " & Desimal(tLatPim0.Text))
                 LoadLatPim(tKey.Text)
             End If
         Else
@@ -331,8 +331,8 @@ Partial Public Class frm43_Editor
             txKGB(1).DataBindings.Add(New Binding("Text", bsKGB, "c", True))
             txKGB(2).DataBindings.Add(New Binding("Text", bsKGB, "d", True))
             txKGB(3).DataBindings.Add(New Binding("Text", bsKGB, "e", True))
-            dtKGB(0).DataBindings.Add(New Binding("Text", bsKGB, "f", True))
-            dtKGB(1).DataBindings.Add(New Binding("Text", bsKGB, "g", True))
+            dtKGB(0).DataBindings.Add(New Binding("Value", bsKGB, "f", True, DataSourceUpdateMode.OnValidation, Today))
+            dtKGB(1).DataBindings.Add(New Binding("Value", bsKGB, "g", True, DataSourceUpdateMode.OnValidation, Today))
             txKGB(4).DataBindings.Add(New Binding("Text", bsKGB, "h", True))
             txKGB(5).DataBindings.Add(New Binding("Text", bsKGB, "i", True))
             txKGB(6).DataBindings.Add(New Binding("Text", bsKGB, "j", True))

@@ -146,12 +146,12 @@ Partial Public Class frm43_Editor
 
             ' The date pickers are bound through Text with formatting on, so stored dates are
             ' converted for display.
-            dtTGSTAM(0).DataBindings.Add(New Binding("Text", bsTGSTAM, "k", True))
-            dtTGSTAM(1).DataBindings.Add(New Binding("Text", bsTGSTAM, "l", True))
-            dtTGSTAM(2).DataBindings.Add(New Binding("Text", bsTGSTAM, "m", True))
-            dtTGSTAM(3).DataBindings.Add(New Binding("Text", bsTGSTAM, "n", True))
-            dtTGSTAM(4).DataBindings.Add(New Binding("Text", bsTGSTAM, "o", True))
-            dtTGSTAM(5).DataBindings.Add(New Binding("Text", bsTGSTAM, "p", True))
+            dtTGSTAM(0).DataBindings.Add(New Binding("Value", bsTGSTAM, "k", True, DataSourceUpdateMode.OnValidation, Today))
+            dtTGSTAM(1).DataBindings.Add(New Binding("Value", bsTGSTAM, "l", True, DataSourceUpdateMode.OnValidation, Today))
+            dtTGSTAM(2).DataBindings.Add(New Binding("Value", bsTGSTAM, "m", True, DataSourceUpdateMode.OnValidation, Today))
+            dtTGSTAM(3).DataBindings.Add(New Binding("Value", bsTGSTAM, "n", True, DataSourceUpdateMode.OnValidation, Today))
+            dtTGSTAM(4).DataBindings.Add(New Binding("Value", bsTGSTAM, "o", True, DataSourceUpdateMode.OnValidation, Today))
+            dtTGSTAM(5).DataBindings.Add(New Binding("Value", bsTGSTAM, "p", True, DataSourceUpdateMode.OnValidation, Today))
         End If
     End Sub
 

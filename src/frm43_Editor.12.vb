@@ -237,8 +237,8 @@ Partial Public Class frm43_Editor
             txRWKERJA(4).DataBindings.Add(New Binding("Text", bsRWKERJA, "f", True))
             txRWKERJA(5).DataBindings.Add(New Binding("Text", bsRWKERJA, "g", True))
             ' The date pickers are bound through Text rather than Value.
-            dtRWKERJA(0).DataBindings.Add(New Binding("Text", bsRWKERJA, "h", True))
-            dtRWKERJA(1).DataBindings.Add(New Binding("Text", bsRWKERJA, "i", True))
+            dtRWKERJA(0).DataBindings.Add(New Binding("Value", bsRWKERJA, "h", True, DataSourceUpdateMode.OnValidation, Today))
+            dtRWKERJA(1).DataBindings.Add(New Binding("Value", bsRWKERJA, "i", True, DataSourceUpdateMode.OnValidation, Today))
 
         End If
     End Sub

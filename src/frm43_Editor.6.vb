@@ -159,7 +159,7 @@ Partial Public Class frm43_Editor
             txDik(8).DataBindings.Add(New Binding("Text", bsDik, "i", True))
             txDik(9).DataBindings.Add(New Binding("Text", bsDik, "j", True))
             txDik(10).DataBindings.Add(New Binding("Text", bsDik, "k", True))
-            dtDik0.DataBindings.Add(New Binding("Text", bsDik, "l", True))
+            dtDik0.DataBindings.Add(New Binding("Value", bsDik, "l", True, DataSourceUpdateMode.OnValidation, Today))
 
         End If
 

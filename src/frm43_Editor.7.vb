@@ -135,11 +135,11 @@ Partial Public Class frm43_Editor
             txJab(8).DataBindings.Add(New Binding("Text", bsJab, "l", True))
             txJab(9).DataBindings.Add(New Binding("Text", bsJab, "m", True))
             txJab(10).DataBindings.Add(New Binding("Text", bsJab, "n", True))
-            dtJab(0).DataBindings.Add(New Binding("Text", bsJab, "o", True))
-            dtJab(1).DataBindings.Add(New Binding("Text", bsJab, "p", True))
-            dtJab(2).DataBindings.Add(New Binding("Text", bsJab, "q", True))
-            dtJab(3).DataBindings.Add(New Binding("Text", bsJab, "r", True))
-            dtJab(4).DataBindings.Add(New Binding("Text", bsJab, "s", True))
+            dtJab(0).DataBindings.Add(New Binding("Value", bsJab, "o", True, DataSourceUpdateMode.OnValidation, Today))
+            dtJab(1).DataBindings.Add(New Binding("Value", bsJab, "p", True, DataSourceUpdateMode.OnValidation, Today))
+            dtJab(2).DataBindings.Add(New Binding("Value", bsJab, "q", True, DataSourceUpdateMode.OnValidation, Today))
+            dtJab(3).DataBindings.Add(New Binding("Value", bsJab, "r", True, DataSourceUpdateMode.OnValidation, Today))
+            dtJab(4).DataBindings.Add(New Binding("Value", bsJab, "s", True, DataSourceUpdateMode.OnValidation, Today))
         End If
     End Sub
     Private Sub SetDGVJab()

@@ -84,9 +84,9 @@ Partial Public Class frm43_Editor
             txLatTek(3).DataBindings.Add(New Binding("Text", bsLatTek, "e", True))
             txLatTek(4).DataBindings.Add(New Binding("Text", bsLatTek, "f", True))
             txLatTek(5).DataBindings.Add(New Binding("Text", bsLatTek, "g", True))
-            dtLatTek0.DataBindings.Add(New Binding("Text", bsLatTek, "h", True))
-            dtLatTek1.DataBindings.Add(New Binding("Text", bsLatTek, "i", True))
-            dtLatTek2.DataBindings.Add(New Binding("Text", bsLatTek, "j", True))
+            dtLatTek0.DataBindings.Add(New Binding("Value", bsLatTek, "h", True, DataSourceUpdateMode.OnValidation, Today))
+            dtLatTek1.DataBindings.Add(New Binding("Value", bsLatTek, "i", True, DataSourceUpdateMode.OnValidation, Today))
+            dtLatTek2.DataBindings.Add(New Binding("Value", bsLatTek, "j", True, DataSourceUpdateMode.OnValidation, Today))
         End If
     End Sub
 
@@ -378,9 +378,9 @@ Partial Public Class frm43_Editor
             txLatPim(3).DataBindings.Add(New Binding("Text", bsLatPim, "e", True))
             txLatPim(4).DataBindings.Add(New Binding("Text", bsLatPim, "f", True))
             txLatPim(5).DataBindings.Add(New Binding("Text", bsLatPim, "g", True))
-            dtLatPim0.DataBindings.Add(New Binding("Text", bsLatPim, "h", True))
-            dtLatPim1.DataBindings.Add(New Binding("Text", bsLatPim, "i", True))
-            dtLatPim2.DataBindings.Add(New Binding("Text", bsLatPim, "j", True))
+            dtLatPim0.DataBindings.Add(New Binding("Value", bsLatPim, "h", True, DataSourceUpdateMode.OnValidation, Today))
+            dtLatPim1.DataBindings.Add(New Binding("Value", bsLatPim, "i", True, DataSourceUpdateMode.OnValidation, Today))
+            dtLatPim2.DataBindings.Add(New Binding("Value", bsLatPim, "j", True, DataSourceUpdateMode.OnValidation, Today))
         End If
     End Sub
 

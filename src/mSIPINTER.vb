@@ -88,9 +88,24 @@ Partial Public Module mSIPINTER
         End Try
     End Sub
 
-    ''' <summary>As SetTabelPG; the label only names the kind of result.</summary>
+    ''' <summary>
+    ''' As SetTabelPG, with the columns named by label: a number word ("dua", "lima", "sebelas")
+    ''' gives that many columns a, b, c ..., a number n the columns 00 to n; missing columns are
+    ''' added empty. Any other label keeps the query's names.
+    ''' </summary>
     Public Sub SetTabel(ByRef table As DataTable, ByVal sql As String, ByVal label As String)
         SetTabelPG(table, sql)
+        Dim kata() As String = {"satu", "dua", "tiga", "empat", "lima", "enam", "tujuh", "delapan", "sembilan", "sepuluh", "sebelas", "duabelas", "tigabelas", "empatbelas", "limabelas"}
+        Dim jumlah As Integer = Array.IndexOf(kata, LCase(label & "")) + 1
+        If jumlah = 0 And IsNumeric(label) Then jumlah = CInt(label) + 1
+        If jumlah = 0 Then Exit Sub
+        For i As Integer = 0 To table.Columns.Count - 1
+            table.Columns(i).ColumnName = "_" & i
+        Next
+        For i As Integer = 0 To Math.Max(jumlah, table.Columns.Count) - 1
+            Dim nama As String = If(IsNumeric(label), Format(i, "00"), If(i < 26, ChrW(97 + i).ToString, "_" & i))
+            If i < table.Columns.Count Then table.Columns(i).ColumnName = nama Else table.Columns.Add(nama)
+        Next
     End Sub
 
     ''' <summary>

@@ -1,0 +1,260 @@
+''' <summary>frm43_Editor, the full employee editor, and the frmBantu lookups it opens.</summary>
+Public Class EditorTests
+
+    Private Const Nip As String = "198203032008031003"
+
+    ''' <summary>An employee to edit, with the references that the editor's query joins.</summary>
+    Private Shared Sub BuatPegawai()
+        For Each t In {"rwpendik WHERE dik_pnsnip", "rwjabatan WHERE jab_pnsnip", "rwgolru WHERE gol_pnsnip", "rwdiklattek WHERE lat_nip",
+                       "rwdiklat WHERE lat_pnsnip", "rwberkala WHERE nip", "rwtgstam WHERE tgs_pnsnip", "rwkerja WHERE krj_nip",
+                       "ortu WHERE par_pnsnip", "istri WHERE si_pnsnip", "anak WHERE ank_pnsnip", "dbpns WHERE pns_pnsnip"}
+            Baca("DELETE FROM " & t & " = @p0", Nip)
+        Next
+        Baca("INSERT INTO dbpns (pns_pnsnip, pns_pnsnam, pns_pnssex, pns_temlhr, pns_tgllhrdt, pns_pnsagm, pns_statpn, pns_kedhuk, pns_golru, pns_tmtgol, " &
+             "pns_unitor, pns_jnsjab, pns_namjab, pns_tmtcpn, pns_tktdik, pns_penddk, pns_golawl, pns_skcpns, pns_mkthcpns, pns_mkblcpns, pns_thnker, pns_blnker, pns_telp) " &
+             "VALUES (@p0, 'Pegawai Sunting', '1', '0001', '1982-03-03', '1', '2', '01', '32', '2016-04-01', '50401', '3', 'Analis', '2008-03-01', '40', '4000', '31', 'SK-1', '0', '0', 4, 2, '0800')", Nip)
+    End Sub
+
+    ''' <summary>Logs in with the rights, opens the editor from the menu and the employee in it.</summary>
+    Private Shared Function Buka(ByVal id As String, ByVal nipUser As String, ByVal ParamArray kode() As String) As frm43_Editor
+        BuatPegawai()
+        MasukSebagai(id, nipUser, "50401", {"1003"}.Concat(kode).ToArray)
+        Dim m = SIPINTER.My.MyProject.Forms.frm0_menu
+        m.Show()
+        Klik(m.lbl43)
+        Dim f = SIPINTER.My.MyProject.Forms.frm43_Editor
+        f.tKey.Text = ""
+        f.tKey.Text = Nip
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Tutup()
+        SIPINTER.My.MyProject.Forms.frm43_Editor.Close()
+        Application.DoEvents()
+    End Sub
+
+    <Fact> Public Sub OpensEmployeeWithHisData()
+        Using j As New Jawab
+            Dim f = Buka("g3_buka", "198101012006041001")
+            Assert.Equal("Pegawai Sunting", f.tx04.Text)
+            Assert.Equal(Nip, f.tx00.Text)
+            Assert.Equal("III/b", f.cb3.Text)
+            Assert.Equal(New Date(1982, 3, 3), f.dt00.Value.Date)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub LeadershipTrainingAddedAndDeleted()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g3_pim", "198101012006041002", "010901", "010902")
+            Klik(f.PicL1)
+            Klik(f.btLatPim0)
+            f.tLatPim1.Text = "Lanrivik" : f.tLatPim2.Text = "BKPSDM" : f.tLatPim3.Text = "IV" : f.tLatPim4.Text = "STTPL-9" : f.tLatPim5.Text = "120"
+            f.dtLatPim0.Value = New Date(2019, 5, 6)
+            Klik(f.btLatPim2)
+            Dim r = Baca("SELECT lat_id, lat_sttpp, lat_tmtlat FROM rwdiklat WHERE lat_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal(New Date(2019, 5, 6), CDate(r.Rows(0)!lat_tmtlat))
+            Assert.Equal(r.Rows(0)!lat_id.ToString, f.tLatPim0.Text)
+            Klik(f.btLatPim4)
+            Assert.Equal(0, Baca("SELECT 1 FROM rwdiklat WHERE lat_pnsnip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub KgbSalaryComesFromSalaryTable()
+        For Each mk In {6, 8}
+            Baca("INSERT INTO tabelgaji (gol, mk, pns, cpns, tahun) SELECT '32', @p0, 2900000 + @p0 * 25000, 2300000, @p1 WHERE NOT EXISTS (SELECT 1 FROM tabelgaji WHERE gol = '32' AND mk = @p0 AND tahun = @p1)", mk, CStr(Year(Now)))
+        Next
+        Dim gaji = Function(mk As Integer) Baca("SELECT pns FROM tabelgaji WHERE gol = '32' AND mk = @p0 AND tahun = @p1", mk, CStr(Year(Now))).Rows(0)(0).ToString
+        Using j As New Jawab
+            Dim f = Buka("g3_kgb", "198101012006041003", "010601")
+            Klik(f.PicL1)
+            Klik(f.btKGB0)
+            f.tKGB1.Text = "32"
+            f.tKGB3.Text = "KGB-7"
+            f.tKGB4.Text = "8"
+            f.tKGB5.Text = "0"
+            Assert.Equal(gaji(8), f.tKGB6.Text)
+            f.tKGB4.Text = "6"
+            Assert.Equal(gaji(6), f.tKGB6.Text)
+            Assert.NotEqual(gaji(8), gaji(6))
+            f.dtKGB0.Value = New Date(2022, 4, 1) : f.dtKGB1.Value = New Date(2022, 3, 1)
+            Klik(f.btKGB2)
+            Dim r = Baca("SELECT gol, pokokbrkl, mkth FROM rwberkala WHERE nip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal(CDec(gaji(6)), CDec(r.Rows(0)!pokokbrkl))
+            Assert.Equal("6", Baca("SELECT pns_thnker FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)(0).ToString)
+            Tutup()
+        End Using
+    End Sub
+
+    ''' <summary>Picks the row whose column holds the value in the open frmBantu, as a double click does.</summary>
+    Private Shared Sub Pilih(ByVal kolom As String, ByVal nilai As String)
+        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
+        Application.DoEvents()
+        Dim g = b.DGV
+        Dim r = g.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) x.Cells(kolom).Value.ToString = nilai)
+        If r Is Nothing Then Throw New Exception(Cari & "/" & Jendela & ": " & g.Rows.Count & " rows, " & String.Join(",", g.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(0).Value & ""))))
+        g.CurrentCell = r.Cells(kolom)
+        g.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(r.Cells(kolom).ColumnIndex, r.Index)})
+        Application.DoEvents()
+    End Sub
+
+    <Fact> Public Sub SearchByNipListsTheEmployee()
+        Using j As New Jawab
+            Dim f = Buka("g3_cari", "198101012006041004")
+            f.tKey.Text = ""
+            f.tC0.Text = Nip
+            Application.DoEvents()
+            Assert.Equal(1, f.DGV0.Rows.Count)
+            Assert.Equal(Nip, f.tKey.Text)
+            Assert.Equal("Pegawai Sunting", f.tx04.Text)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub PersonalDataEditedAndSaved()
+        Using j As New Jawab
+            Dim f = Buka("g3_per", "198101012006041005", "010302")
+            Klik(f.btPer1)
+            f.tx33.Text = "0811223344"
+            f.tx04.Text = "Pegawai Disunting"
+            Klik(f.btPer2)
+            Dim r = Baca("SELECT pns_telp, pns_pnsnam, pns_tgllhrdt, pns_updtby FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+            Assert.Equal("0811223344", r!pns_telp)
+            Assert.Equal("Pegawai Disunting", r!pns_pnsnam)
+            Assert.Equal(New Date(1982, 3, 3), CDate(r!pns_tgllhrdt))
+            Assert.Equal("g3_per", r!pns_updtby)
+            Assert.Contains(j.Pesan, Function(p) p.Contains("Berhasil"))
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub TabsRefuseUserWithoutTheirCodes()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g3_tolak", "198101012006041006")
+            Baca("INSERT INTO rwjabatan (jab_pnsnip, jab_nmjab, jab_tmtjab, jab_tgskep) VALUES (@p0, 'Analis', '2016-01-01', '2016-01-01')", Nip)
+            Baca("INSERT INTO rwberkala (nip, gol, skbrkl, tmtbrkl, tglbrkl, mkth, mkbl, pokokbrkl) VALUES (@p0, '32', 'KGB-1', '2018-04-01', '2018-03-01', 4, 0, 2900000)", Nip)
+            Klik(f.PicL1)
+            For Each b In {f.btPer0, f.btPer1, f.btDik0, f.btDik1, f.btJab0, f.btJab1, f.btGol0, f.btLatTek0, f.btLatPim0, f.btKGB0, f.btKGB1, f.btTgsTam0, f.btRwKerja0}
+                Dim n = j.Pesan.Count
+                Klik(b)
+                Assert.True(j.Pesan.Count > n, b.Name)
+                Assert.Contains("kewenangan", j.Pesan.Last)
+                Assert.True(b.Enabled, b.Name)
+            Next
+            Dim sisa = j.Pesan.Count
+            Klik(f.btJab4)
+            Klik(f.btKGB4)
+            Assert.All(j.Pesan.Skip(sisa), Sub(p) Assert.Contains("kewenangan", p))
+            Assert.Equal(1, Baca("SELECT 1 FROM rwjabatan WHERE jab_pnsnip = @p0", Nip).Rows.Count)
+            Assert.Equal(1, Baca("SELECT 1 FROM rwberkala WHERE nip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub SpouseAddedFromFamilyTab()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g3_istri", "198101012006041007")
+            Klik(f.PicL2)
+            Klik(f.bI0)
+            f.tIs2.Text = "Istri Pegawai"
+            f.cbI1.Text = "Suami/Istri"
+            f.tIs5.Text = "1"
+            f.dtI0.Value = New Date(1985, 7, 8)
+            Klik(f.bI2)
+            Dim r = Baca("SELECT si_namasi, si_tgllhr FROM istri WHERE si_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("Istri Pegawai", r.Rows(0)!si_namasi)
+            Assert.Equal(New Date(1985, 7, 8), CDate(r.Rows(0)!si_tgllhr))
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub LookupsFillTheEditorsFields()
+        Baca("DELETE FROM lokasi WHERE lok_nokel = '9901001'")
+        Baca("INSERT INTO lokasi (lok_nokel, lok_nmkel, lok_nmkec, lok_nmkab, lok_noprop) VALUES ('9901001', 'Kelurahan Uji', 'Kecamatan Uji', 'LANRIVIK', '33')")
+        Using j As New Jawab
+            Dim f = Buka("g3_bantu", "198101012006041008", "010302", "010101")
+            Klik(f.btPer1)
+            Klik(f.btnSpeg2)
+            Pilih("a", "401")
+            Assert.Equal("401", f.tx19.Text)
+            Assert.Equal("Dinas Pendidikan", f.tx20.Text)
+            Assert.True(f.Visible)
+            Klik(f.btnSpeg0)
+            Pilih("a", "0001")
+            Assert.Equal("0001", f.tx06.Text)
+            Assert.Equal("LANRIVIK", f.tx07.Text)
+            Klik(f.btnSpeg1)
+            Pilih("a", "4500")
+            Assert.Equal("4500", f.tx16.Text)
+            Klik(f.btnSpeg5)
+            Pilih("a", "9901001")
+            Assert.Equal("Kelurahan Uji", f.tx37.Text)
+            Klik(f.btPer3)
+            Klik(f.btnC0)
+            Pilih("a", "504")
+            Assert.Equal("504", f.tC1.Text)
+            Assert.True(f.DGV0.Rows.Count > 0)
+            Klik(f.btnC1)
+            Pilih("pns_pnsnip", Nip)
+            Assert.Equal(Nip, f.tC0.Text)
+            Assert.Equal("Pegawai Sunting", f.tx04.Text)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub DrhPrintShowsTheEmployee()
+        Using j As New Jawab
+            Dim f = Buka("g3_drh", "198101012006041009")
+            Klik(f.lblCetakDRH)
+            Dim r = SIPINTER.My.MyProject.Forms.frmRptDRH
+            Dim grids = r.ReportViewer1.Controls.OfType(Of DataGridView).ToList
+            Assert.Contains(grids, Function(g) g.Rows.Cast(Of DataGridViewRow).Any(Function(x) x.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value & "").Contains("Pegawai Sunting"))))
+            r.Close()
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub NoPenaltyStatementPrinted()
+        Baca("DELETE FROM rwdisiplin WHERE hd_pnsnip = @p0", Nip)
+        Baca("INSERT INTO kepala_pd_plt (a, b, c, d, nminsduk) SELECT 'Kepala', '198101012006041010', 'Kepala Badan Uji', 'Plt', 'Badan Kepegawaian Daerah' WHERE NOT EXISTS (SELECT 1 FROM kepala_pd_plt WHERE nminsduk = 'Badan Kepegawaian Daerah')")
+        Using j As New Jawab
+            Dim f = Buka("g3_hd", "198101012006041010")
+            Klik(f.lblCetakHD)
+            Dim r = SIPINTER.My.MyProject.Forms.fRptSuperHukdis
+            Assert.True(r.Visible, String.Join("|", j.Pesan))
+            Dim grids = r.ReportViewer1.Controls.OfType(Of DataGridView).ToList
+            Assert.Contains(grids, Function(g) g.Rows.Cast(Of DataGridViewRow).Any(Function(x) x.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value & "").Contains("Pegawai Sunting"))))
+            r.Close()
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub PositionAddedWithUnitLookup()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g3_jab", "198101012006041011", "010501")
+            Klik(f.PicL1)
+            Klik(f.btJab0)
+            Klik(f.btnSJab0)
+            Pilih("a", "50401")
+            Assert.Equal("50401", f.tJab1.Text)
+            f.cbJab0.Text = "Jabatan Fungsional Umum"
+            f.tJnsJab.Text = "3"
+            f.tJab3.Text = "JFU01" : f.tJab4.Text = "Pengadministrasi Umum" : f.tJab8.Text = "SK-JAB-5"
+            f.dtJab0.Value = New Date(2020, 2, 1)
+            Klik(f.btJab2)
+            Dim r = Baca("SELECT jab_kdunor, jab_nmjab, jab_noskep, jab_jabfum, jab_tmtjab FROM rwjabatan WHERE jab_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("50401", r.Rows(0)!jab_kdunor)
+            Assert.Equal("Pengadministrasi Umum", r.Rows(0)!jab_nmjab)
+            Assert.Equal("JFU01", r.Rows(0)!jab_jabfum)
+            Assert.Equal(New Date(2020, 2, 1), CDate(r.Rows(0)!jab_tmtjab))
+            Tutup()
+        End Using
+    End Sub
+
+End Class
