@@ -1085,7 +1085,7 @@ INSERT INTO jhukum VALUES ('1','Teguran Lisan','Ringan'),('2','Teguran Tertulis'
  ('4','Pemotongan Tunjangan Kinerja 25% selama 6 Bulan','Sedang'),('5','Pemotongan Tunjangan Kinerja 25% selama 9 Bulan','Sedang'),
  ('6','Pemotongan Tunjangan Kinerja 25% selama 12 Bulan','Sedang'),('7','Penurunan Jabatan Setingkat Lebih Rendah selama 12 Bulan','Berat'),
  ('8','Pembebasan dari Jabatan menjadi Jabatan Pelaksana selama 12 Bulan','Berat'),('9','Pemberhentian dengan Hormat Tidak atas Permintaan Sendiri','Berat');
-INSERT INTO phargaan VALUES ('21','Satyalancana Karya Satya X Tahun'),('22','Satyalancana Karya Satya XX Tahun'),('23','Satyalancana Karya Satya XXX Tahun');
+INSERT INTO phargaan VALUES ('201','Satyalancana Karya Satya X Tahun'),('202','Satyalancana Karya Satya XX Tahun'),('203','Satyalancana Karya Satya XXX Tahun');
 -- basic salary by grade and years of service, every year from 2019 to 2040 (frm25_KP opens only with this year's rows)
 INSERT INTO tabelgaji (gol, mk, pns, cpns, tahun)
   SELECT g.kd_gol, m, p, round(p * 0.8), y::text

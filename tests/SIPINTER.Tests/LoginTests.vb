@@ -6,7 +6,8 @@ Public Class LoginTests
         Assert.True(Masuk("uji_login", "rahasia"))
         Assert.Equal("198001012005011001", Pengguna(0))
         Assert.Equal("uji_login", Pengguna(1))
-        Dim m = SIPINTER.My.MyProject.Forms.frm0_menu
+        ' A fresh main window, as the start runs it after the login (closing it would end the program).
+        Dim m As New frm0_menu
         m.Show()
         Application.DoEvents()
         Assert.Contains("Penguji uji_login", m.Text)
