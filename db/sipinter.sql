@@ -738,7 +738,7 @@ CREATE TABLE izinbelajar (
   izin_no text,
   izin_noauto integer,
   izin_tgl date,
-  izin_stat text,
+  izin_stat integer,
   izin_lulus text,
   izin_ket text,
   izin_jnsbea text,
@@ -1071,11 +1071,16 @@ INSERT INTO kedhuk VALUES ('01','Aktif'),('02','CLTN'),('03','Tugas Belajar'),('
  ('06','Wajib Militer'),('07','Pejabat Negara'),('08','Kepala Desa'),('09','Proses Banding'),('10','Masa Persiapan Pensiun'),
  ('11','Pensiun'),('12','Meninggal Dunia'),('13','Pindah ke Instansi Lain'),('14','Diberhentikan'),('15','Mengundurkan Diri');
 INSERT INTO agama VALUES ('1','Islam'),('2','Kristen'),('3','Katolik'),('4','Hindu'),('5','Buddha'),('6','Konghucu');
+INSERT INTO tingkatdik VALUES ('06','D-III'),('07','D-IV'),('08','S.1'),('09','S.2');
 INSERT INTO tingkatdik VALUES ('05','SD'),('10','SLTP'),('12','SLTP Kejuruan'),('15','SLTA'),('17','SLTA Kejuruan'),('18','SLTA Keguruan'),
  ('20','Diploma I'),('25','Diploma II'),('30','Diploma III'),('35','Diploma IV'),('40','S-1'),('45','S-2'),('50','S-3');
 INSERT INTO penddk (kd_penddk, nm_penddk, kd_tktdik) VALUES ('0500','SD','05'),('1000','SLTP','10'),('1500','SLTA','15'),('2000','D-I','20'),('2500','D-II','25'),
  ('3000','D-III','30'),('3500','D-IV','35'),('4000','S-1','40'),('4500','S-2','45'),('5000','S-3','50');
 INSERT INTO kablahir VALUES ('0001','LANRIVIK');
+INSERT INTO pnddk_rumpun VALUES ('01','Pendidikan'),('02','Kesehatan'),('03','Teknik'),('04','Ekonomi'),('05','Hukum'),('06','Sosial dan Politik'),
+ ('07','Pertanian'),('08','MIPA'),('09','Bahasa dan Sastra'),('10','Agama'),('11','Umum');
+INSERT INTO univ_kel VALUES ('1','Sekolah'),('2','Perguruan Tinggi');
+INSERT INTO refdiklatstr VALUES ('1','Diklat Pim Tk. I'),('2','Diklat Pim Tk. II'),('3','Diklat Pim Tk. III'),('4','Diklat Pim Tk. IV');
 INSERT INTO refunkerdetil (kdunker, nmunker, nm2, nm3, kdinsduk, nminsduk) VALUES
  ('504','Badan Kepegawaian Daerah','','','504','Badan Kepegawaian Daerah'),
  ('50401','Sekretariat','Badan Kepegawaian Daerah','','504','Badan Kepegawaian Daerah'),

@@ -174,7 +174,7 @@ Public Class frm22_Pensiun
         txt0.DataBindings.Add(New Binding("Text", sUsul, "a", True))
         txt1.DataBindings.Add(New Binding("Text", sUsul, "b", True))
         statU.DataBindings.Add(New Binding("Text", sUsul, "i", True))
-        dt0.DataBindings.Add(New Binding("Text", sUsul, "c", True))
+        dt0.DataBindings.Add(New Binding("Value", sUsul, "c", True))
         cb0.DataBindings.Add(New Binding("Text", sUsul, "d", True))
 
         MyHeader(grdUsul, "Usul")
@@ -225,7 +225,7 @@ Public Class frm22_Pensiun
             SimpanUsul(x)
             x = False
             LoadUsul()
-            sUsul.Filter = "h = '" & cb0.Text & "'"
+            sUsul.Filter = "h = '" & cbTh.Text & "'"
         End If
 
     End Sub
@@ -235,7 +235,7 @@ Public Class frm22_Pensiun
         LockUsul(True)
         x = False
         LoadUsul()
-        sUsul.Filter = "h = '" & cb0.Text & "'"
+        sUsul.Filter = "h = '" & cbTh.Text & "'"
     End Sub
 
     Private Sub BtnH_Click(sender As Object, e As EventArgs) Handles BtnH.Click
@@ -243,7 +243,7 @@ Public Class frm22_Pensiun
         If statU.Text = "1" Then
             If MsgBox("Konvirmasi data : " & txt1.Text & " akan dihapus ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "KONVIRMASI PENGHAPUSAN") = vbYes Then
                 Eksekusi("DELETE FROM mts_usul WHERE usul_id = " & txt0.Text)
-                sUsul.Filter = "h = '" & cb0.Text & "'"
+                sUsul.Filter = "h = '" & cbTh.Text & "'"
             End If
         ElseIf statU.Text = "" Then
             MsgBox("Data tidak ada")
@@ -475,9 +475,9 @@ Public Class frm22_Pensiun
             txtU19.DataBindings.Add(New Binding("Text", sDetil, "19", True))
             txtU20.DataBindings.Add(New Binding("Text", sDetil, "20", True))
             txtU24.DataBindings.Add(New Binding("Text", sDetil, "23", True))
-            dtU0.DataBindings.Add(New Binding("Text", sDetil, "22", True))
-            dtU1.DataBindings.Add(New Binding("Text", sDetil, "25", True))
-            dtU2.DataBindings.Add(New Binding("Text", sDetil, "24", True))
+            dtU0.DataBindings.Add(New Binding("Value", sDetil, "22", True))
+            dtU1.DataBindings.Add(New Binding("Value", sDetil, "25", True))
+            dtU2.DataBindings.Add(New Binding("Value", sDetil, "24", True))
             MyHeader(grdDetil, "Detil")
         End If
     End Sub
@@ -632,10 +632,10 @@ Public Class frm22_Pensiun
     Private Sub btnUc_Click(sender As Object, e As EventArgs) Handles btnUc.Click
         Dim foto As String = App_Path & "\asset\foto"
         If IO.Directory.Exists(foto) Then
-            pic.Image.Save(App_Path & "\asset\foto\" & txtU1.Text & ".JPG")
+            pic.Image.Save(IO.Path.Combine(App_Path, "asset", "foto", txtU1.Text & ".JPG"))
         Else
             IO.Directory.CreateDirectory(foto)
-            pic.Image.Save(App_Path & "\asset\foto\" & txtU1.Text & ".JPG")
+            pic.Image.Save(IO.Path.Combine(App_Path, "asset", "foto", txtU1.Text & ".JPG"))
         End If
         NipFotoCetak = txtU1.Text
         SetFormPensiun()

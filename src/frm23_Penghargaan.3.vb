@@ -24,7 +24,7 @@ Partial Public Class frm23_Penghargaan
             "AND a.usul_idunitor LIKE '" & unit & "%' order by usul_stat, usul_tglsk DESC"
         End If
         tUsul = New DataTable
-        SetTabelPG(tUsul, c)
+        SetTabel(tUsul, c, "sebelas")
         If tUsul.Rows.Count <> 0 Then
             sUsul = New BindingSource
             setBinding(True)
@@ -170,7 +170,7 @@ Partial Public Class frm23_Penghargaan
         txt1.DataBindings.Add(New Binding("Text", sUsul, "b", True))
         txt2.DataBindings.Add(New Binding("Text", sUsul, "g", True))
         statU.DataBindings.Add(New Binding("Text", sUsul, "i", True))
-        dt0.DataBindings.Add(New Binding("Text", sUsul, "c", True))
+        dt0.DataBindings.Add(New Binding("Value", sUsul, "c", True))
         MyHeader(grdUsul, "Usul")
     End Sub
 
@@ -417,7 +417,7 @@ Partial Public Class frm23_Penghargaan
             sa7.DataBindings.Add(New Binding("Text", sDetil, "q", True))
             If AllData = True Then
                 txNo.DataBindings.Add(New Binding("Text", sDetil, "t", True))
-                dtNo.DataBindings.Add(New Binding("Text", sDetil, "u", True))
+                dtNo.DataBindings.Add(New Binding("Value", sDetil, "u", True, DataSourceUpdateMode.OnValidation, Now))
             End If
             MyHeader(grdDetil, "Detil")
         End If

@@ -271,7 +271,7 @@ Public Class frm24_Fasilitasi
             txt1.DataBindings.Add(New Binding("Text", sUsul, "b", True))
             txt2.DataBindings.Add(New Binding("Text", sUsul, "g", True))
             statU.DataBindings.Add(New Binding("Text", sUsul, "i", True))
-            dt0.DataBindings.Add(New Binding("Text", sUsul, "c", True))
+            dt0.DataBindings.Add(New Binding("Value", sUsul, "c", True))
             cb1.DataBindings.Add(New Binding("Text", sUsul, "d", True))
             MyHeader(grdUsul, "Usul")
         End If
@@ -365,7 +365,7 @@ Public Class frm24_Fasilitasi
         If statU.Text = "1" Then
             If MsgBox("Konvirmasi data : " & txt1.Text & " akan dihapus ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "KONVIRMASI PENGHAPUSAN") = vbYes Then
                 Eksekusi("DELETE FROM mts_usul WHERE usul_id = " & txt0.Text)
-                Eksekusi("DELETE FROM mts_cuti WHERE mcuti_sulct_id = " & txt0.Text)
+                Eksekusi("DELETE FROM mts_kartu WHERE kar_id_mts = " & txt0.Text)
             End If
         ElseIf statU.Text = "" Then
             MsgBox("Data tidak ada")

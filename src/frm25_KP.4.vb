@@ -370,7 +370,7 @@ Partial Public Class frm25_KP
             txt2.DataBindings.Add(New Binding("Text", sUsul, "g", True))
             statU.DataBindings.Add(New Binding("Text", sUsul, "i", True))
             txPeriod.DataBindings.Add(New Binding("Text", sUsul, "f", True))
-            dt0.DataBindings.Add(New Binding("Text", sUsul, "c", True))
+            dt0.DataBindings.Add(New Binding("Value", sUsul, "c", True))
             MyHeader(grdUsul, "Usul")
         End If
     End Sub

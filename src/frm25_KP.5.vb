@@ -214,7 +214,7 @@ Partial Public Class frm25_KP
             sa7.DataBindings.Add(New Binding("Text", sDetil, "q", True))
             If AllData = True Then
                 txtU8.DataBindings.Add(New Binding("Text", sDetil, "t", True))
-                dtU0.DataBindings.Add(New Binding("Text", sDetil, "u", True))
+                dtU0.DataBindings.Add(New Binding("Value", sDetil, "u", True, DataSourceUpdateMode.OnValidation, Now))
             End If
             MyHeader(grdDetil, "Detil")
         End If

@@ -375,12 +375,12 @@ Public Class frm51_IzinBelajar
             If statPBB = 1 Then
                 EksekusiParam("INSERT INTO izinbelajar (izin_nip,izin_nam,izin_surat,izin_tglsurat,izin_pnddk_id,izin_univ_id,izin_no,izin_tgl,izin_craeby,izin_creadt,izin_stat,izin_lulus,izin_pngusul,izin_hal,izin_noauto,izin_jns) " & _
                               "VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,'2','0',@p10,@p11,@p12,'1')", _
-                              txt1.Text, txt2.Text, txt7.Text, dt0.Value.Date, txt12.Text, txt13.Text, txt8.Text, Dt1.Value.Date, _
+                              txt1.Text, txt2.Text, txt7.Text, dt0.Value.Date, txt12.Text, CInt(Val(txt13.Text)), txt8.Text, Dt1.Value.Date, _
                               Pengguna(1), Now.Date, txt14.Text, txt15.Text, CInt(Val(txt17.Text)))
             Else
                 EksekusiParam("UPDATE izinbelajar SET izin_nip = @p0, izin_nam = @p1, izin_surat = @p2, izin_tglsurat = @p3, izin_pnddk_id = @p4, izin_univ_id = @p5, " & _
                               "izin_pngusul = @p6, izin_hal = @p7, izin_no = @p8, izin_tgl = @p9, izin_updtby = @p10, izin_updtdt = @p11 WHERE izin_id = @p12", _
-                              txt1.Text, txt2.Text, txt7.Text, dt0.Value.Date, txt12.Text, txt13.Text, txt14.Text, txt15.Text, txt8.Text, Dt1.Value.Date, _
+                              txt1.Text, txt2.Text, txt7.Text, dt0.Value.Date, txt12.Text, CInt(Val(txt13.Text)), txt14.Text, txt15.Text, txt8.Text, Dt1.Value.Date, _
                               Pengguna(1), Now.Date, CInt(txt0.Text))
             End If
             MsgBox("Entry data berhasil", MsgBoxStyle.Information)

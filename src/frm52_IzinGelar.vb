@@ -211,7 +211,7 @@ Public Class frm52_IzinGelar
             tIzin(5).DataBindings.Add(New Binding("Text", bsU, "f", True))
             tIzin(6).DataBindings.Add(New Binding("Text", bsU, "g", True))
             tIzin(7).DataBindings.Add(New Binding("Text", bsU, "m", True))
-            dt0.DataBindings.Add(New Binding("Text", bsU, "n", True))
+            dt0.DataBindings.Add(New Binding("Value", bsU, "n", True))
             tIzin(8).DataBindings.Add(New Binding("Text", bsU, "h", True))
             tIzin(9).DataBindings.Add(New Binding("Text", bsU, "i", True))
             tIzin(10).DataBindings.Add(New Binding("Text", bsU, "j", True))
@@ -220,9 +220,9 @@ Public Class frm52_IzinGelar
             ' grid column of its own.
             tIzin(12).DataBindings.Add(New Binding("Text", bsU, "o", True))
             tIzin(13).DataBindings.Add(New Binding("Text", bsU, "p", True))
-            Dt1.DataBindings.Add(New Binding("Text", bsU, "q", True))
+            Dt1.DataBindings.Add(New Binding("Value", bsU, "q", True, DataSourceUpdateMode.OnValidation, Now))
             tIzin(14).DataBindings.Add(New Binding("Text", bsU, "r", True))
-            Dt2.DataBindings.Add(New Binding("Text", bsU, "s", True))
+            Dt2.DataBindings.Add(New Binding("Value", bsU, "s", True, DataSourceUpdateMode.OnValidation, Now))
             tIzin(15).DataBindings.Add(New Binding("Text", bsU, "t", True))
             tIzin(16).DataBindings.Add(New Binding("Text", bsU, "u", True))
             tIzin(17).DataBindings.Add(New Binding("Text", bsU, "v", True))
@@ -482,10 +482,10 @@ Public Class frm52_IzinGelar
                         End If
                     End If
                     If .Rows(i)(1).ToString <> "" Then
-                        ' Column 2 is dik_dikkod; a row coded 07 or 08 replaces the back titles
+                        ' Column 4 is dik_tktdik; a row at level 07 or 08 replaces the back titles
                         ' gathered so far instead of adding to them. Rows are ordered by level,
                         ' then year, so a later 07/08 row resets the list.
-                        If .Rows(i)(2).ToString = "07" Or .Rows(i)(2).ToString = "08" Then
+                        If .Rows(i)(4).ToString = "07" Or .Rows(i)(4).ToString = "08" Then
                             DikHir(1) = .Rows(i)(1).ToString
                         ElseIf DikHir(1) = "" Then
                             DikHir(1) = .Rows(i)(1).ToString

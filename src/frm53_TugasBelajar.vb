@@ -138,10 +138,10 @@ Public Class frm53_TugasBelajar
             tIzin(19).DataBindings.Add(New Binding("Text", bsU, "x", True))
             tIzin(20).DataBindings.Add(New Binding("Text", bsU, "z", True))
             cmb2.DataBindings.Add(New Binding("Text", bsU, "w", True))
-            dt0.DataBindings.Add(New Binding("Text", bsU, "q", True))
-            Dt1.DataBindings.Add(New Binding("Text", bsU, "r", True))
-            dt2.DataBindings.Add(New Binding("Text", bsU, "u", True))
-            dt3.DataBindings.Add(New Binding("Text", bsU, "v", True))
+            dt0.DataBindings.Add(New Binding("Value", bsU, "q", True))
+            Dt1.DataBindings.Add(New Binding("Value", bsU, "r", True))
+            dt2.DataBindings.Add(New Binding("Value", bsU, "u", True))
+            dt3.DataBindings.Add(New Binding("Value", bsU, "v", True))
             SetHeader()
         End If
     End Sub

@@ -215,8 +215,7 @@ Public Class frm55_AnDik
             .Columns(13).Visible = False
             .Columns(14).Width = 30 : .Columns(15).Width = 30 : .Columns(16).Visible = False : .Columns(17).Visible = False
             .Columns(18).Width = 30 : .Columns(19).Width = 70 : .Columns(20).Width = 30 : .Columns(21).Width = 200
-            .Columns(22).Width = 40 : .Columns(23).Visible = False : .Columns(24).Visible = False : .Columns(25).Visible = False
-            .Columns(26).Visible = False
+            .Columns(22).Width = 40 : .Columns(23).Visible = False : .Columns(24).Visible = False
             .Columns(0).HeaderText = "NIP" : .Columns(1).HeaderText = "Glr Dp" : .Columns(2).HeaderText = "NAMA" : .Columns(3).HeaderText = "Glr Bk"
             .Columns(4).HeaderText = "Tmp Lahir" : .Columns(5).HeaderText = "Tgl Lahir" : .Columns(6).HeaderText = "Gol" : .Columns(7).HeaderText = "Tmt Gol"
             .Columns(9).HeaderText = "Unit Kerja" : .Columns(10).HeaderText = "Jabatan" : .Columns(11).HeaderText = "Tmt str" : .Columns(12).HeaderText = "Tmt Fun"

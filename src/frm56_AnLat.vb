@@ -318,8 +318,8 @@ Public Class frm56_AnLat
     End Sub
 
     Private Sub btn0_Click(sender As Object, e As EventArgs) Handles btn0.Click
-        ' This form stays disabled after the call. Cari and Jendela are set before Show so they
-        ' already hold these values when frmBantu opens.
+        ' Cari and Jendela are set before Show so they already hold these values when frmBantu
+        ' opens.
         Me.Enabled = False
         Cari = "02"
         Jendela = "DIKLAT"

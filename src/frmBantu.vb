@@ -403,6 +403,20 @@ Public Class frmBantu
                         frm55_AnDik.txtF1.Text = .Item("b", Rw).Value
                         frm55_AnDik.btn1.Focus()
                     End With
+                Case "DIKLAT"
+                    With DGV
+                        frm56_AnLat.Enabled = True
+                        frm56_AnLat.txtF0.Text = .Item("a", Rw).Value
+                        frm56_AnLat.txtF1.Text = .Item("b", Rw).Value
+                        frm56_AnLat.btn1.Focus()
+                    End With
+                Case "LATSTR"
+                    With DGV
+                        frm57_AnLatStr.Enabled = True
+                        frm57_AnLatStr.txtF0.Text = .Item("a", Rw).Value
+                        frm57_AnLatStr.txtF1.Text = .Item("b", Rw).Value
+                        frm57_AnLatStr.btn1.Focus()
+                    End With
                 ' Within this branch the Cari value decides which group of editor fields is
                 ' filled. A Cari value with no matching ElseIf copies nothing.
                 Case "rwdik", "rwjab", "editor", "rwkerja"
@@ -1009,6 +1023,12 @@ Public Class frmBantu
             Case "AnDik"
                 frm55_AnDik.Enabled = True
                 frm55_AnDik.Focus()
+            Case "DIKLAT"
+                frm56_AnLat.Enabled = True
+                frm56_AnLat.Focus()
+            Case "LATSTR"
+                frm57_AnLatStr.Enabled = True
+                frm57_AnLatStr.Focus()
             Case "rwdik", "rwjab", "editor", "rwkerja"
                 frm43_Editor.Enabled = True
                 frm43_Editor.Focus()

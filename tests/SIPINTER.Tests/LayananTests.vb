@@ -1,0 +1,449 @@
+''' <summary>
+''' LAYANAN KEPEGAWAIAN, part 2: pension (frm22), long-service award (frm23), facilitation (frm24)
+''' and promotion (frm25) proposals, each opened from its menu entry. Every test works in its own
+''' unit 59901 (parent 599), so the batch lists hold only this class's rows.
+''' </summary>
+Public Class LayananTests
+
+    Private Const Unit As String = "59901"
+    Private ReadOnly m As SIPINTER.frm0_menu
+
+    Public Sub New()
+        Siapkan()
+        Baca("INSERT INTO refunkerdetil (kdunker, nmunker, nm2, nm3, kdinsduk, nminsduk, nip, jab) VALUES " &
+             "('599', 'Dinas Uji', '', '', '599', 'Dinas Uji', '', ''), ('59901', 'Subbagian Uji', 'Dinas Uji', '', '599', 'Dinas Uji', '', '') ON CONFLICT DO NOTHING")
+        Baca("INSERT INTO lokasi (lok_nokel, lok_nmkel, lok_nmkec, lok_nmkab, lok_noprop, lok_nmprop) VALUES ('G5KEL', 'Kelurahan Uji', 'Kecamatan Uji', 'Lanrivik', '99', 'Provinsi Uji') ON CONFLICT DO NOTHING")
+        Baca("DELETE FROM mts_pensiun WHERE pen_id_mts IN (SELECT usul_id FROM mts_usul WHERE usul_idunitor LIKE '599%')")
+        Baca("DELETE FROM mts_kartu WHERE kar_id_mts IN (SELECT usul_id FROM mts_usul WHERE usul_idunitor LIKE '599%')")
+        Baca("DELETE FROM mts_usul WHERE usul_idunitor LIKE '599%'")
+        m = SIPINTER.My.MyProject.Forms.frm0_menu
+    End Sub
+
+    ''' <summary>Logs in with the rights and shows the menu.</summary>
+    Private Sub Masuk(ByVal id As String, ByVal nip As String, ByVal ParamArray hak() As String)
+        MasukSebagai(id, nip, Unit, hak)
+        m.Show()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' An active employee of the test unit, born on the date in his NIP, with rank III/c, 20 years
+    ''' of service, an S-1 and an address: what the lookups of the screens join.
+    ''' </summary>
+    Private Sub Pegawai(ByVal nip As String, ByVal nama As String, Optional ByVal jnsjab As String = "3", Optional ByVal kodesl As String = "99", Optional ByVal jabfun As String = "")
+        Baca("DELETE FROM rwpendik WHERE dik_pnsnip = @p0", nip)
+        Baca("DELETE FROM istri WHERE si_pnsnip = @p0", nip)
+        Baca("DELETE FROM anak WHERE ank_pnsnip = @p0", nip)
+        Baca("DELETE FROM rwdisiplin WHERE hd_pnsnip = @p0", nip)
+        Baca("DELETE FROM rwharga WHERE har_pnsnip = @p0", nip)
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", nip)
+        Baca("INSERT INTO dbpns (pns_pnsnip, pns_pnsnam, pns_pnssex, pns_temlhr, pns_tgllhrdt, pns_kedhuk, pns_statpn, pns_golru, pns_tmtgol, pns_unitor, pns_jnsjab, pns_namjab, pns_kodesl, pns_jabfun, " &
+             "pns_tmtcpn, pns_tktdik, pns_penddk, pns_thnker, pns_blnker, pns_alamat, pns_kodalm) VALUES " &
+             "(@p0, @p1, '1', '0001', @p2, '01', '2', '33', '2015-04-01', @p3, @p4, 'Penata Uji', @p5, @p6, '1995-03-01', '40', '4000', 20, 3, 'Jalan Uji 1', 'G5KEL')",
+             nip, nama, New Date(CInt(Mid(nip, 1, 4)), CInt(Mid(nip, 5, 2)), CInt(Mid(nip, 7, 2))), Unit, jnsjab, kodesl, jabfun)
+        Baca("INSERT INTO rwpendik (dik_pnsnip, dik_tktdik, dik_dikkod, dik_thnlls) VALUES (@p0, '40', '4000', '1993')", nip)
+    End Sub
+
+#Region "frm22_Pensiun"
+    Private Function BukaPensiun() As SIPINTER.frm22_Pensiun
+        Klik(m.lbl22)
+        Return SIPINTER.My.MyProject.Forms.frm22_Pensiun
+    End Function
+
+    ''' <summary>A new pension batch with one retiree, as the user makes it.</summary>
+    Private Function UsulPensiun(ByVal f As SIPINTER.frm22_Pensiun, ByVal nosk As String, ByVal nip As String) As Integer
+        Klik(f.BtnT)
+        f.txt1.Text = nosk
+        f.cb0.SelectedValue = "0901"
+        Klik(f.BtnS)
+        Klik(f.btnUt)
+        f.txtU1.Text = nip
+        Klik(f.btnUr)
+        Klik(f.btnUs)
+        Return CInt(Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = @p0", nosk).Rows(0)(0))
+    End Function
+
+    <Fact> Public Sub PensiunBatchIsAddedEditedAndDeleted()
+        Masuk("g5_pen1", "198101012006041501", "0208")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Assert.True(f.Visible)
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/PEN/1"
+            f.cb0.SelectedValue = "0903"
+            Klik(f.BtnS)
+            Dim t = Baca("SELECT usul_id, usul_idjenis, usul_stat, usul_idunitor, creaby FROM mts_usul WHERE usul_nosk = 'G5/PEN/1'")
+            Assert.Equal(1, t.Rows.Count)
+            Assert.Equal("0903", t.Rows(0)("usul_idjenis"))
+            Assert.Equal(1, t.Rows(0)("usul_stat"))
+            Assert.Equal(Unit, t.Rows(0)("usul_idunitor"))
+            Assert.Equal("G5/PEN/1", f.txt1.Text)
+
+            Klik(f.BtnU)
+            f.txt1.Text = "G5/PEN/1a"
+            Klik(f.BtnS)
+            Assert.Equal(1, Baca("SELECT 1 FROM mts_usul WHERE usul_id = @p0 AND usul_nosk = 'G5/PEN/1a'", t.Rows(0)("usul_id")).Rows.Count)
+
+            Klik(f.BtnH)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_usul WHERE usul_id = @p0", t.Rows(0)("usul_id")).Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    <Fact> Public Sub PensiunRetireeIsLookedUpAndSaved()
+        Masuk("g5_pen2", "198101012006041502", "0208")
+        Pegawai("196602022000031511", "Pensiunan Satu")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Dim id = UsulPensiun(f, "G5/PEN/2", "196602022000031511")
+            Dim t = Baca("SELECT pen_nama, pen_gol, pen_gapok, pen_bup, pen_tmtpen, pen_stat, pen_unitor FROM mts_pensiun WHERE pen_id_mts = @p0", id)
+            Assert.Equal(1, t.Rows.Count)
+            Assert.Equal("Pensiunan Satu", t.Rows(0)("pen_nama"))
+            Assert.Equal("Penata (III/c)", t.Rows(0)("pen_gol"))
+            Assert.Equal("58", t.Rows(0)("pen_bup"))
+            Assert.Equal(New Date(2024, 3, 1), t.Rows(0)("pen_tmtpen"))
+            Assert.Equal(1, t.Rows(0)("pen_stat"))
+            Assert.Equal(1, f.grdDetil.RowCount)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    <Fact> Public Sub PensiunBatchIsSentAndPrinted()
+        Masuk("g5_pen3", "198101012006041503", "0208")
+        Pegawai("196603032000031512", "Pensiunan Dua")
+        Baca("INSERT INTO kepala_pd_plt (a, b, c, d, nminsduk) VALUES ('599', '197001012000031999', 'Kepala Uji', 'Kepala Dinas Uji', 'Dinas Uji') ON CONFLICT DO NOTHING")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Dim id = UsulPensiun(f, "G5/PEN/3", "196603032000031512")
+            Klik(f.BtnK)
+            Assert.Equal(2, Baca("SELECT usul_stat FROM mts_usul WHERE usul_id = @p0", id).Rows(0)(0))
+            Assert.Equal(2, Baca("SELECT pen_stat FROM mts_pensiun WHERE pen_id_mts = @p0", id).Rows(0)(0))
+            Klik(f.BtnC)
+            Dim p = SIPINTER.My.MyProject.Forms.frmProofUsul
+            Assert.True(p.Visible)
+            Assert.Equal("G5/PEN/3", p.txtU3.Text)
+            Assert.Contains("Pensiunan Dua", p.txtU5.Text)
+            Klik(p.PicX)
+            Assert.True(f.Visible)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>The rows of one data source that a report form shows.</summary>
+    Private Function Laporan(ByVal viewer As Control, ByVal sumber As String) As DataGridView
+        Return CType(viewer.Controls.Find(sumber, True)(0), DataGridView)
+    End Function
+
+    <Fact> Public Sub PensiunFormIsPrintedWithFamilyAndPhoto()
+        Masuk("g5_pen4", "198101012006041504", "0208")
+        Pegawai("196604042000031513", "Pensiunan Tiga")
+        Baca("INSERT INTO istri (si_pnsnip, si_namasi, si_posisi, si_tgllhr, si_tglnik, si_pen) VALUES (@p0, 'Istri Uji', 1, '1968-05-05', '1990-06-06', '1')", "196604042000031513")
+        Baca("INSERT INTO anak (ank_pnsnip, ank_istri, ank_anknam, ank_tgllhr, ank_status, ank_pen) VALUES (@p0, 1, 'Anak Uji', '2005-07-07', '1', '1')", "196604042000031513")
+        Dim foto = IO.Path.Combine(App_Path, "image", "foto")
+        IO.Directory.CreateDirectory(foto)
+        Using b As New Drawing.Bitmap(30, 40)
+            b.Save(IO.Path.Combine(foto, "196604042000031513.JPG"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            UsulPensiun(f, "G5/PEN/4", "196604042000031513")
+            Assert.NotNull(f.pic.Image)
+            Assert.Equal(1, f.grdIstri.RowCount)
+            Assert.Equal(1, f.grdAnak.RowCount)
+            Klik(f.btnUc)
+            Assert.True(IO.File.Exists(IO.Path.Combine(App_Path, "asset", "foto", "196604042000031513.JPG")))
+            Dim r = SIPINTER.My.MyProject.Forms.fRptUsulPensiun
+            Assert.True(r.Visible)
+            Dim utama = Laporan(r.ReportViewer1, "DataSet1")
+            Assert.Equal("Pensiunan Tiga", utama.Rows(0).Cells("c").Value)
+            Assert.Equal("58", utama.Rows(0).Cells("b").Value)
+            Assert.Equal("Istri Uji", Laporan(r.ReportViewer1, "DataSet2").Rows(0).Cells("b").Value)
+            Assert.Equal("Anak Uji", Laporan(r.ReportViewer1, "DataSet3").Rows(0).Cells("b").Value)
+            r.Close()
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    <Fact> Public Sub PensiunOpensTheRetireesFamily()
+        Masuk("g5_pen5", "198101012006041505", "0208")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Klik(f.btnKeluarga)
+            Dim k = SIPINTER.My.MyProject.Forms.frm12_Keluarga
+            Assert.True(k.Visible)
+            Assert.False(f.Visible)
+            Assert.Equal("USULPEN", Jendela)
+            k.Close()
+            f.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The retirement age (BUP) as the screen works it out from the position: 60 for echelon II,
+    ''' the JFT's own age from jabfun, 58 otherwise; retirement starts the month after the birthday.
+    ''' </summary>
+    <Fact> Public Sub PensiunAgeFollowsThePosition()
+        Masuk("g5_pen6", "198101012006041506", "0208")
+        Baca("INSERT INTO jabfun (jbf_kodjab, jbf_namjab, jbf_usipen) VALUES ('G5JF1', 'Guru Uji', 60), ('G5JF2', 'Analis Uji', NULL) ON CONFLICT DO NOTHING")
+        Pegawai("196505152000031521", "Eselon Dua", "1", "21")
+        Pegawai("196505152000031522", "Eselon Tiga", "1", "31")
+        Pegawai("196505152000031523", "Guru Fungsional", "2", "99", "G5JF1")
+        Pegawai("196505152000031524", "Analis Fungsional", "2", "99", "G5JF2")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/PEN/6"
+            f.cb0.SelectedValue = "0901"
+            Klik(f.BtnS)
+            For Each c In {New With {.nip = "196505152000031521", .bup = "60", .tmt = "01-06-2025"},
+                           New With {.nip = "196505152000031522", .bup = "58", .tmt = "01-06-2023"},
+                           New With {.nip = "196505152000031523", .bup = "60", .tmt = "01-06-2025"},
+                           New With {.nip = "196505152000031524", .bup = "58", .tmt = "01-06-2023"}}
+                Klik(f.btnUt)
+                f.txtU1.Text = c.nip
+                Klik(f.btnUr)
+                Assert.Equal(c.bup, f.txtU24.Text)
+                Assert.Equal(c.tmt, Format(f.dtU1.Value, "dd-MM-yyyy"))
+                Klik(f.btnUb)
+            Next
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+#End Region
+
+#Region "frm23_Penghargaan"
+    Private Function BukaHarga() As SIPINTER.frm23_Penghargaan
+        Klik(m.lbl23)
+        Return SIPINTER.My.MyProject.Forms.frm23_Penghargaan
+    End Function
+
+    ''' <summary>Looks the nominee up, picks the award, ticks the documents and saves.</summary>
+    Private Sub Calon(ByVal f As SIPINTER.frm23_Penghargaan, ByVal nip As String, ByVal jenis As String)
+        Klik(f.btnUt)
+        f.txtU1.Text = nip
+        Klik(f.btnUr)
+        f.cbH.SelectedValue = jenis
+        For Each c In {f.Chk0, f.Chk1, f.Chk2, f.Chk3, f.Chk4, f.Chk5, f.Chk6}
+            c.Checked = True
+        Next
+        Klik(f.btnUs)
+    End Sub
+
+    <Fact> Public Sub HargaBatchWithNomineeIsPrintedAndSent()
+        Masuk("g5_har1", "198101012006041511", "0209")
+        Pegawai("197001012000031531", "Calon Satya")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/HAR/1"
+            Klik(f.BtnS)
+            Dim id = Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = 'G5/HAR/1' AND usul_idjenis = '076' AND usul_stat = 1").Rows(0)(0)
+            Calon(f, "197001012000031531", "202")
+            Dim t = Baca("SELECT kar_nama, kar_jns, kar_tipe, kar_gol, kar_sa1, kar_stat FROM mts_kartu WHERE kar_id_mts = @p0", id)
+            Assert.Equal(1, t.Rows.Count)
+            Assert.Equal("Calon Satya", t.Rows(0)("kar_nama"))
+            Assert.Equal("076", t.Rows(0)("kar_jns"))
+            Assert.Equal("202", t.Rows(0)("kar_tipe"))
+            Assert.Equal("Penata (III/c)", t.Rows(0)("kar_gol"))
+            Assert.Equal("1", t.Rows(0)("kar_sa1"))
+
+            Klik(f.BtnC)
+            Dim p = SIPINTER.My.MyProject.Forms.frmProofUsul
+            Assert.True(p.Visible)
+            Assert.Equal("G5/HAR/1", p.txtU3.Text)
+            Dim lampiran As New DataTable
+            BukaTabel(lampiran, "SELECT b, f FROM temp2")
+            Assert.Equal(1, lampiran.Rows.Count)
+            Assert.Equal("Nomor G5/HAR/1", lampiran.Rows(0)("b"))
+            Assert.Contains("Calon Satya", lampiran.Rows(0)("f").ToString)
+            Klik(p.PicX)
+
+            Klik(f.BtnK)
+            Assert.Equal(2, Baca("SELECT usul_stat FROM mts_usul WHERE usul_id = @p0", id).Rows(0)(0))
+            Assert.Equal(2, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows(0)(0))
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A nominee needs the years of service of the award (from the CPNS month in his NIP), no
+    ''' penalty above level 3, and no earlier award of the same kind.
+    ''' </summary>
+    <Fact> Public Sub HargaNomineeMustBeEligible()
+        Masuk("g5_har2", "198101012006041512", "0209")
+        Pegawai("197001012000031532", "Calon Muda")
+        Pegawai("197001012000031533", "Calon Hukuman")
+        Pegawai("197001012000031534", "Calon Berulang")
+        Baca("INSERT INTO rwdisiplin (hd_pnsnip, hd_jnshuk, hd_tmthuk) VALUES ('197001012000031533', '5', '2020-01-01')")
+        Baca("INSERT INTO rwharga (har_pnsnip, har_jnshar, har_tahun, har_nosk, har_tglsk) VALUES ('197001012000031534', '201', '2012', 'KEP/1', '2012-08-17')")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/HAR/2"
+            Klik(f.BtnS)
+            Dim id = Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = 'G5/HAR/2'").Rows(0)(0)
+            Calon(f, "197001012000031532", "203")
+            Assert.Contains(j.Pesan, Function(s) s.Contains("masa kerja tidak memenuhi syarat"))
+            Klik(f.btnUb)
+            Calon(f, "197001012000031533", "201")
+            Assert.Contains(j.Pesan, Function(s) s.Contains("hukuman disiplin"))
+            Klik(f.btnUb)
+            Calon(f, "197001012000031534", "201")
+            Assert.Contains(j.Pesan, Function(s) s.Contains("KEP/1"))
+            Klik(f.btnUb)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Calon(f, "197001012000031534", "202")
+            Assert.Equal(1, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>A sent nominee as the BKD sees it: rejected with a reason, finished with the certificate, collected into rwharga.</summary>
+    <Fact> Public Sub HargaBkdRejectsFinishesAndCollects()
+        Pegawai("197001012000031535", "Calon Tolak")
+        Pegawai("197001012000031536", "Calon Selesai")
+        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('G5/HAR/3', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
+        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat) VALUES (@p0, '197001012000031535', 'Calon Tolak', '076', '201', 2), (@p0, '197001012000031536', 'Calon Selesai', '076', '202', 2)", id)
+        Masuk("g5_har3", "198101012006041513", "0209", "020901")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.btnTampil)
+            Assert.Equal(2, f.grdDetil.RowCount)
+            Dim baris = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Tolak")
+            f.grdDetil.CurrentCell = baris.Cells(2)
+            Assert.Equal("Calon Tolak", f.txtU2.Text)
+            f.sa7.Text = "Berkas tidak lengkap"
+            Klik(f.btnTolak)
+            Assert.Equal("Berkas tidak lengkap", Baca("SELECT kar_ket FROM mts_kartu WHERE kar_nip = '197001012000031535' AND kar_stat = 4").Rows(0)(0))
+
+            baris = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Selesai")
+            f.grdDetil.CurrentCell = baris.Cells(2)
+            f.txNo.Text = "SLKS/202/1"
+            f.dtNo.Value = New Date(2024, 8, 17)
+            Klik(f.btnSelesai)
+            Dim t = Baca("SELECT kar_stat, kar_nokar, kar_tgl FROM mts_kartu WHERE kar_nip = '197001012000031536'")
+            Assert.Equal(5, t.Rows(0)("kar_stat"))
+            Assert.Equal("SLKS/202/1", t.Rows(0)("kar_nokar"))
+
+            Klik(f.btnTampil) : Klik(f.btnTampil)
+            baris = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Selesai")
+            f.grdDetil.CurrentCell = baris.Cells(2)
+            Klik(f.btnSimpeg)
+            Assert.Equal(6, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_nip = '197001012000031536'").Rows(0)(0))
+            Dim h = Baca("SELECT har_jnshar, har_tahun, har_nosk, har_tglsk FROM rwharga WHERE har_pnsnip = '197001012000031536'")
+            Assert.Equal(1, h.Rows.Count)
+            Assert.Equal("202", h.Rows(0)("har_jnshar"))
+            Assert.Equal("2024", h.Rows(0)("har_tahun"))
+            Assert.Equal("SLKS/202/1", h.Rows(0)("har_nosk"))
+            Klik(f.PicX)
+        End Using
+    End Sub
+#End Region
+
+#Region "frm24_Fasilitasi"
+    Private Function BukaFasilitasi() As SIPINTER.frm24_Fasilitasi
+        Klik(m.lbl24)
+        Return SIPINTER.My.MyProject.Forms.frm24_Fasilitasi
+    End Function
+
+    Private Function UsulKartu(ByVal f As SIPINTER.frm24_Fasilitasi, ByVal nosk As String, ByVal jenis As String, ByVal nip As String) As Integer
+        Klik(f.BtnT)
+        f.txt1.Text = nosk
+        f.cb1.SelectedValue = jenis
+        Klik(f.BtnS)
+        Dim id = CInt(Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = @p0", nosk).Rows(0)(0))
+        Klik(f.btnUt)
+        f.txtU1.Text = nip
+        Klik(f.btnUr)
+        Klik(f.btnUs)
+        Return id
+    End Function
+
+    <Fact> Public Sub FasilitasiKarpegBatchIsSavedSentAndPrinted()
+        Masuk("g5_fas1", "198101012006041521", "0210")
+        Pegawai("198505052010011541", "Calon Karpeg")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            Dim id = UsulKartu(f, "G5/FAS/1", "074", "198505052010011541")
+            Assert.Equal("074", Baca("SELECT usul_idjenis FROM mts_usul WHERE usul_id = @p0", id).Rows(0)(0))
+            Dim t = Baca("SELECT kar_nama, kar_jns, kar_gol, kar_stat FROM mts_kartu WHERE kar_id_mts = @p0", id)
+            Assert.Equal(1, t.Rows.Count)
+            Assert.Equal("074", t.Rows(0)("kar_jns"))
+            Assert.Equal("Penata (III/c)", t.Rows(0)("kar_gol"))
+            Klik(f.BtnK)
+            Assert.Equal(2, Baca("SELECT usul_stat FROM mts_usul WHERE usul_id = @p0", id).Rows(0)(0))
+            Assert.Equal(2, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows(0)(0))
+            Klik(f.BtnC)
+            Dim p = SIPINTER.My.MyProject.Forms.frmProofUsul
+            Assert.True(p.Visible)
+            Assert.Contains("Calon Karpeg", p.txtU5.Text)
+            Klik(p.PicX)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    <Fact> Public Sub FasilitasiBatchDeleteRemovesItsRows()
+        Masuk("g5_fas2", "198101012006041522", "0210")
+        Pegawai("198505052010011542", "Calon Taspen")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            Dim id = UsulKartu(f, "G5/FAS/2", "075", "198505052010011542")
+            Assert.Equal(1, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Klik(f.BtnH)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_usul WHERE usul_id = @p0", id).Rows.Count)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>A card is proposed only once: Karpeg or Taspen not when the number exists, Karis not for a woman's NIP.</summary>
+    <Fact> Public Sub FasilitasiRefusesWhatTheEmployeeHas()
+        Masuk("g5_fas3", "198101012006041523", "0210")
+        Pegawai("198505052010011543", "Punya Karpeg")
+        Baca("UPDATE dbpns SET pns_karpeg = 'K-123' WHERE pns_pnsnip = '198505052010011543'")
+        Pegawai("198505052010012544", "Pegawai Wanita")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            Dim id = UsulKartu(f, "G5/FAS/3", "074", "198505052010011543")
+            Assert.Contains(j.Pesan, Function(s) s.Contains("K-123"))
+            Klik(f.btnUb)
+            Klik(f.BtnU)
+            f.cb1.SelectedValue = "072"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = "198505052010012544"
+            Klik(f.btnUr)
+            Klik(f.btnUs)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Karsu"))
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+#End Region
+
+#Region "frm25_KP"
+    <Fact> Public Sub KpBatchIsAddedForThePeriodAndDeleted()
+        Masuk("g5_kp1", "198101012006041531", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Klik(m.lbl25)
+            Dim f = SIPINTER.My.MyProject.Forms.frm25_KP
+            Assert.True(f.Visible)
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/KP/1"
+            f.cb1.SelectedValue = "0811"
+            Klik(f.BtnS)
+            Dim t = Baca("SELECT usul_id, usul_idjenis, usul_stat, usul_periode FROM mts_usul WHERE usul_nosk = 'G5/KP/1'")
+            Assert.Equal(1, t.Rows.Count)
+            Assert.Equal("0811", t.Rows(0)("usul_idjenis"))
+            Assert.Equal(1, t.Rows(0)("usul_stat"))
+            Assert.Equal(f.cb0.Text, t.Rows(0)("usul_periode"))
+            Assert.Equal("G5/KP/1", f.txt1.Text)
+            Klik(f.BtnH)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_usul WHERE usul_id = @p0", t.Rows(0)("usul_id")).Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+#End Region
+
+End Class
