@@ -1042,7 +1042,7 @@ CREATE VIEW mts_pen AS SELECT *, pen_nip AS kar_nip FROM mts_pensiun;
 CREATE VIEW formasi_rekap AS
   SELECT f.id, f.kdjab, f.jnsjab, f.unitor, f.nmjab, f.formasi, f.class, u.nminsduk,
          (SELECT count(*) FROM dbpns WHERE pns_unitor = f.unitor AND pns_kedhuk = '01'
-            AND CASE f.jnsjab WHEN '1' THEN pns_jabstr WHEN '2' THEN pns_jabfun ELSE pns_jabfum END = f.kdjab)::integer AS bez
+            AND CASE f.jnsjab WHEN '1' THEN pns_jabstr WHEN '2' THEN pns_jabfun WHEN '4' THEN pns_tgstam WHEN '5' THEN pns_tgsgrds ELSE pns_jabfum END = f.kdjab)::integer AS bez
   FROM refformasi f LEFT JOIN refunkerdetil u ON u.kdunker = f.unitor;
 CREATE VIEW rekap_jab_opd AS SELECT DISTINCT kdinsduk AS unor, nminsduk AS nmunker FROM refunkerdetil;
 CREATE VIEW rekap_gol_opd AS
@@ -1064,9 +1064,9 @@ INSERT INTO golru VALUES ('11','I/a','Juru Muda'),('12','I/b','Juru Muda Tingkat
  ('21','II/a','Pengatur Muda'),('22','II/b','Pengatur Muda Tingkat I'),('23','II/c','Pengatur'),('24','II/d','Pengatur Tingkat I'),
  ('31','III/a','Penata Muda'),('32','III/b','Penata Muda Tingkat I'),('33','III/c','Penata'),('34','III/d','Penata Tingkat I'),
  ('41','IV/a','Pembina'),('42','IV/b','Pembina Tingkat I'),('43','IV/c','Pembina Utama Muda'),('44','IV/d','Pembina Utama Madya'),('45','IV/e','Pembina Utama');
-INSERT INTO eselon (ech_echcod, ech_echnam, ech_jab) VALUES ('11','I.a','Jabatan Pimpinan Tinggi Madya'),('12','I.b','Jabatan Pimpinan Tinggi Madya'),
- ('21','II.a','Jabatan Pimpinan Tinggi Pratama'),('22','II.b','Jabatan Pimpinan Tinggi Pratama'),('31','III.a','Jabatan Administrator'),('32','III.b','Jabatan Administrator'),
- ('41','IV.a','Jabatan Pengawas'),('42','IV.b','Jabatan Pengawas'),('51','V.a','Jabatan Pengawas'),('88','JFT','Jabatan Fungsional'),('99','JFU','Jabatan Pelaksana');
+INSERT INTO eselon (ech_echcod, ech_echnam, ech_jab, ech_tunjab) VALUES ('11','I.a','Jabatan Pimpinan Tinggi Madya',5500000),('12','I.b','Jabatan Pimpinan Tinggi Madya',4375000),
+ ('21','II.a','Jabatan Pimpinan Tinggi Pratama',3250000),('22','II.b','Jabatan Pimpinan Tinggi Pratama',2025000),('31','III.a','Jabatan Administrator',1260000),('32','III.b','Jabatan Administrator',980000),
+ ('41','IV.a','Jabatan Pengawas',540000),('42','IV.b','Jabatan Pengawas',490000),('51','V.a','Jabatan Pengawas',360000),('88','JFT','Jabatan Fungsional',NULL),('99','JFU','Jabatan Pelaksana',NULL);
 INSERT INTO kedhuk VALUES ('01','Aktif'),('02','CLTN'),('03','Tugas Belajar'),('04','Pemberhentian Sementara'),('05','Penerima Uang Tunggu'),
  ('06','Wajib Militer'),('07','Pejabat Negara'),('08','Kepala Desa'),('09','Proses Banding'),('10','Masa Persiapan Pensiun'),
  ('11','Pensiun'),('12','Meninggal Dunia'),('13','Pindah ke Instansi Lain'),('14','Diberhentikan'),('15','Mengundurkan Diri');
@@ -1099,7 +1099,7 @@ INSERT INTO tabelgaji (gol, mk, pns, cpns, tahun)
                              * (1 + 0.04 * (substring(g.kd_gol FROM 2 FOR 1)::integer - 1)) * (1 + 0.015 * m), -2) AS p) b;
 INSERT INTO anak_stat VALUES ('1','Anak Kandung'),('2','Anak Tiri'),('3','Anak Angkat');
 INSERT INTO tgsguru (guru_idtgs, guru_nmtgs) VALUES ('21','Guru Kelas'),('22','Guru Pendidikan Agama'),('23','Guru PJOK'),('31','Guru Mata Pelajaran'),('32','Guru BP/BK');
-INSERT INTO mts_stat VALUES (1,'Usul'),(2,'Diterima BKD'),(3,'Proses'),(4,'TMS'),(5,'Selesai'),(6,'Diambil');
+INSERT INTO mts_stat VALUES (1,'Usul'),(2,'Terkirim BKD'),(3,'Proses'),(4,'TMS'),(5,'Selesai'),(6,'Diambil');
 INSERT INTO mts_refcuti (cuti_id, cuti_jenis) VALUES ('1','Cuti Tahunan'),('2','Cuti Besar'),('3','Cuti Sakit'),('4','Cuti Melahirkan'),
  ('5','Cuti Karena Alasan Penting'),('6','Cuti di Luar Tanggungan Negara');
 INSERT INTO mts_refusul VALUES ('071','Usul Cuti','2','2000-01-01','2099-12-31'),('072','Usul Karis','3','2000-01-01','2099-12-31'),

@@ -267,7 +267,7 @@ Partial Public Class frm0_menu
         ' date formatting in the modules opened from here follows en-US whatever the Windows
         ' regional setting is. The ":" in the "HH:mm:ss" pattern used when sending chat is the
         ' culture's time separator, so it comes out as a colon under this culture.
-        Application.CurrentCulture = New CultureInfo("EN-US")
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("EN-US")
 
         ' Any exception stops the remaining steps and only shows a message. If it happens before
         ' SetMenuSamping runs, every side-menu label stays visible.

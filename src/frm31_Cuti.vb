@@ -506,7 +506,7 @@ Public Class frm31_Cuti
                                 If Not .Item(1, i).Value = "" Then
                                     xC.cells(iRow, 3) = .Item(1, i).Value
                                 End If
-                                If Not .Item(11, i).Value = "" Then
+                                If Not .Item(11, i).Value.ToString = "" Then
                                     xC.cells(iRow, 4) = .Item(11, i).Value
                                 End If
                                 If Not .Item(3, i).Value = "" Then

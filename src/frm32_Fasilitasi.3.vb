@@ -168,13 +168,13 @@ Partial Public Class frm32_Fasilitasi
                     If cBu.Text = "Semua" Then
                         Bsf.Filter = ""
                     Else
-                        Bsf.Filter = "stat_nam = '" & cBu.Text & "'"
+                        Bsf.Filter = "h = '" & cBu.Text & "'"
                     End If
                 Else
                     If cBu.Text = "Semua" Then
-                        Bsf.Filter = "refusul_name = '" & cB0.Text & "'"
+                        Bsf.Filter = "f = '" & cB0.Text & "'"
                     Else
-                        Bsf.Filter = "refusul_name = '" & cB0.Text & "' AND stat_nam = '" & cBu.Text & "'"
+                        Bsf.Filter = "f = '" & cB0.Text & "' AND h = '" & cBu.Text & "'"
                     End If
                 End If
                 myGrd.DataSource = Bsf
@@ -244,13 +244,13 @@ Partial Public Class frm32_Fasilitasi
             If cBu.Text = "Semua" Then
                 Bsf.Filter = ""
             Else
-                Bsf.Filter = "stat_nam = '" & cBu.Text & "'"
+                Bsf.Filter = "h = '" & cBu.Text & "'"
             End If
         Else
             If cBu.Text = "Semua" Then
-                Bsf.Filter = "refusul_name = '" & cB0.Text & "'"
+                Bsf.Filter = "f = '" & cB0.Text & "'"
             Else
-                Bsf.Filter = "refusul_name = '" & cB0.Text & "' AND stat_nam = '" & cBu.Text & "'"
+                Bsf.Filter = "f = '" & cB0.Text & "' AND h = '" & cBu.Text & "'"
             End If
         End If
     End Sub

@@ -130,22 +130,22 @@ Partial Public Class frm32_Fasilitasi
 
         LoadData(cbTH.Text)
 
-        ' "Semua" drops the refusul_name condition and an empty cBu drops the stat_nam condition,
+        ' "Semua" drops the type condition (f) and an empty cBu drops the status condition (h),
         ' so the filter shown before reloading is applied again.
         If cB0.Text = "Semua" Then
             '1. INI JIKA KEDUA-DUANYA SEMUA
             If cBu.Text = "" Then
                 Bsf.Filter = ""
             Else
-                Bsf.Filter = "stat_nam = '" & cBu.Text & "'"
+                Bsf.Filter = "h = '" & cBu.Text & "'"
             End If
 
         Else
             If cBu.Text = "" Then
-                Bsf.Filter = "refusul_name = '" & cB0.Text & "'"
+                Bsf.Filter = "f = '" & cB0.Text & "'"
 
             Else
-                Bsf.Filter = "refusul_name = '" & cB0.Text & "' AND stat_nam = '" & cBu.Text & "'"
+                Bsf.Filter = "f = '" & cB0.Text & "' AND h = '" & cBu.Text & "'"
             End If
 
         End If

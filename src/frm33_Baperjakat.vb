@@ -280,7 +280,7 @@ Public Class frm33_Baperjakat
     End Sub
 
 
-    Private Sub grdJab_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub grdJab_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdDetail.CellContentClick
         br = grdDetail.CurrentRow.Index
         If btn0.Enabled Then
             With grdDetail

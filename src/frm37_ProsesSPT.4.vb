@@ -283,7 +283,7 @@ Partial Public Class frm37_ProsesSPT
 
         If tG4.Text = "Proses Usul" Then
             MsgBox("Data belum dikirim oleh satker !", MsgBoxStyle.Critical)
-        ElseIf tJFU.Rows.Count = 0 Then
+        ElseIf tJFT.Rows.Count = 0 Then
             MsgBox("Data tidak ada !", MsgBoxStyle.Information, "DATA TIDAK ADA")
         Else
             If tG10.Text = "" Then tG10.Text = "820/     /" & Date.Now.Year

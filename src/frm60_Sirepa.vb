@@ -102,7 +102,7 @@ Public Class frm60_Sirepa
             aSQL = "SELECT id,kdjab,jnsjab,unitor,nmjab,formasi,bez,(formasi-bez) as keb,nminsduk,class " _
                    + "FROM formasi_rekap WHERE unitor LIKE '" + MySqlHelper.EscapeString(txtUnor.Text) + "%'" + yKdJab + " order by unitor, class DESC, kdjab"
             tFormasi = New DataTable
-            Call SetTabelPG(tFormasi, aSQL)
+            Call SetTabel(tFormasi, aSQL, "sepuluh")
 
             ' With no rows, the grid, the bindings and the detail keep the previous result. Errors
             ' are swallowed and leave the screen unchanged as well.
@@ -163,7 +163,7 @@ Public Class frm60_Sirepa
             ' NIP, name, position, golongan, education and unit name, bound as c to h to tD0 to
             ' tD5.
             tDetil = New DataTable
-            SetTabelPG(tDetil, aSQL)
+            SetTabel(tDetil, aSQL, "delapan")
 
             If tDetil.Rows.Count <> 0 Then
                 sDetil = New BindingSource

@@ -95,9 +95,9 @@ Public Class frm64_TgsGuru
     Private Sub SetHeader()
         With DGV
             ' Column 4 holds the task id, which is shown only in txt4. The name column takes
-            ' whatever width is left, e.g. 1266 - 1000 = 266.
+            ' whatever width is left, e.g. 1266 - 1000 = 266, and at least 200 on a narrower grid.
             .Columns(4).Visible = False
-            .Columns(0).Width = 120 : .Columns(2).Width = 200 : .Columns(3).Width = 300 : .Columns(5).Width = 160 : .Columns(6).Width = 150 : .Columns(1).Width = .Width - 1000
+            .Columns(0).Width = 120 : .Columns(2).Width = 200 : .Columns(3).Width = 300 : .Columns(5).Width = 160 : .Columns(6).Width = 150 : .Columns(1).Width = Math.Max(200, .Width - 1000)
             .Columns(0).HeaderText = "NIP" : .Columns(1).HeaderText = "NAMA" : .Columns(2).HeaderText = "JABATAN" : .Columns(3).HeaderText = "PENDIDIKAN" : .Columns(5).HeaderText = "TUGAS GURU" : .Columns(6).HeaderText = "TUGAS TAMBAHAN"
             GridColor(DGV, Color.DarkSlateGray, Color.FromArgb(236, 255, 255), Color.DarkSlateGray)
         End With

@@ -629,8 +629,8 @@ Public Class frm65_FormasiGuru
 
                 ' Sis(1) and Sis(2) collect the rombel and pupil totals that end up in the 'Z' row
                 ' under c and d.
-                Sis(1) += CDbl(.Rows(0)("c").ToString)
-                Sis(2) += CDbl(.Rows(0)("d").ToString)
+                Sis(1) += CDbl(.Rows(i)("c").ToString)
+                Sis(2) += CDbl(.Rows(i)("d").ToString)
                 Sis(3) += BebGru
 
                 Sis(4) += Rbl(0)

@@ -93,7 +93,7 @@ Partial Public Module mSIPINTER
         FixFoto = False
         pic.Image = Nothing
         Try
-            Dim berkas As String = App_Path & "\image\foto\" & Trim(nip) & ".JPG"
+            Dim berkas As String = Jalur(App_Path & "\image\foto\" & Trim(nip) & ".JPG")
             If Trim(nip) <> "" AndAlso System.IO.File.Exists(berkas) Then
                 pic.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(berkas)))
                 FixFoto = True

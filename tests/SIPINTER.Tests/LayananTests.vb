@@ -141,12 +141,15 @@ Public Class LayananTests
         Baca("INSERT INTO anak (ank_pnsnip, ank_istri, ank_anknam, ank_tgllhr, ank_status, ank_pen) VALUES (@p0, 1, 'Anak Uji', '2005-07-07', '1', '1')", "196604042000031513")
         Dim foto = IO.Path.Combine(App_Path, "image", "foto")
         IO.Directory.CreateDirectory(foto)
+        IO.Directory.CreateDirectory(IO.Path.Combine(App_Path, "asset", "foto"))
         Using b As New Drawing.Bitmap(30, 40)
             b.Save(IO.Path.Combine(foto, "196604042000031513.JPG"), Drawing.Imaging.ImageFormat.Jpeg)
         End Using
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaPensiun()
             UsulPensiun(f, "G5/PEN/4", "196604042000031513")
+            ' The user picks the saved retiree in the detail grid, which shows his photo and family.
+            f.grdDetil.GetType.GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grdDetil, {New DataGridViewCellEventArgs(0, 0)})
             Assert.NotNull(f.pic.Image)
             Assert.Equal(1, f.grdIstri.RowCount)
             Assert.Equal(1, f.grdAnak.RowCount)
@@ -173,8 +176,9 @@ Public Class LayananTests
             Assert.True(k.Visible)
             Assert.False(f.Visible)
             Assert.Equal("USULPEN", Jendela)
-            k.Close()
-            f.Close()
+            Klik(k.PicX)
+            Assert.True(f.Visible)
+            Klik(f.PicX)
         End Using
     End Sub
 

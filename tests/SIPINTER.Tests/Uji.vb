@@ -58,6 +58,11 @@ Public Module Uji
     ''' <summary>Logs in through frmLogin as the program's start does; True when the dialog ends with OK.</summary>
     Public Function Masuk(ByVal id As String, ByVal pwd As String) As Boolean
         Siapkan()
+        ' A new session: the screens an earlier test left open are closed (the main window, whose
+        ' closing ends the program, is only hidden).
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If TypeOf f Is frm0_menu Then f.Hide() Else f.Dispose()
+        Next
         Using f As New frmLogin
             f.Show()
             f.txtUser.Text = id
