@@ -435,7 +435,7 @@ Public Class SidakTests
             Dim f = Tubel()
             Try
                 Pilih(f.grd, "a", a)
-                Assert.Equal("Diterima BKD", f.grd.CurrentRow.Cells("s").Value)
+                Assert.Equal("Terkirim BKD", f.grd.CurrentRow.Cells("s").Value)
                 Klik(f.BtPBB6)
                 Pilih(f.grd, "a", a)
                 Assert.Equal("Proses", f.grd.CurrentRow.Cells("s").Value)
