@@ -200,6 +200,8 @@ Public Class EditorTests
             Assert.Equal("504", f.tC1.Text)
             Assert.True(f.DGV0.Rows.Count > 0)
             Klik(f.btnC1)
+            SIPINTER.My.MyProject.Forms.frmBantu.txt1.Text = "Pegawai Sunting"
+            Klik(SIPINTER.My.MyProject.Forms.frmBantu.btnC)
             Pilih("pns_pnsnip", Nip)
             Assert.Equal(Nip, f.tC0.Text)
             Assert.Equal("Pegawai Sunting", f.tx04.Text)

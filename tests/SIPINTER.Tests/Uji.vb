@@ -58,11 +58,6 @@ Public Module Uji
     ''' <summary>Logs in through frmLogin as the program's start does; True when the dialog ends with OK.</summary>
     Public Function Masuk(ByVal id As String, ByVal pwd As String) As Boolean
         Siapkan()
-        ' A new session: the screens an earlier test left open are closed (the main window, whose
-        ' closing ends the program, is only hidden).
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If TypeOf f Is frm0_menu Then f.Hide() Else f.Dispose()
-        Next
         Using f As New frmLogin
             f.Show()
             f.txtUser.Text = id
@@ -74,6 +69,11 @@ Public Module Uji
 
     ''' <summary>A user with the given rights, logged in.</summary>
     Public Sub MasukSebagai(ByVal id As String, ByVal nip As String, ByVal unor As String, ByVal ParamArray kode() As String)
+        ' A new session: the screens an earlier test left open are closed (the main window, whose
+        ' closing ends the program, is only hidden).
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If TypeOf f Is frm0_menu Then f.Hide() Else f.Dispose()
+        Next
         BuatPengguna(id, "rahasia", nip, unor, kode)
         If Not Masuk(id, "rahasia") Then Throw New Exception("login failed for " & id)
     End Sub
