@@ -411,7 +411,7 @@ CREATE TABLE rwdisiplin (
   hd_pnsnip text,
   hd_jnshuk text,
   hd_noskep text,
-  hd_tgskep text,
+  hd_tgskep date,
   hd_tmthuk date,
   hd_pp text,
   hd_ket text,
@@ -1069,7 +1069,7 @@ INSERT INTO eselon (ech_echcod, ech_echnam, ech_jab, ech_tunjab) VALUES ('11','I
  ('41','IV.a','Jabatan Pengawas',540000),('42','IV.b','Jabatan Pengawas',490000),('51','V.a','Jabatan Pengawas',360000),('88','JFT','Jabatan Fungsional',NULL),('99','JFU','Jabatan Pelaksana',NULL);
 INSERT INTO kedhuk VALUES ('01','Aktif'),('02','CLTN'),('03','Tugas Belajar'),('04','Pemberhentian Sementara'),('05','Penerima Uang Tunggu'),
  ('06','Wajib Militer'),('07','Pejabat Negara'),('08','Kepala Desa'),('09','Proses Banding'),('10','Masa Persiapan Pensiun'),
- ('11','Pensiun'),('12','Meninggal Dunia'),('13','Pindah ke Instansi Lain'),('14','Diberhentikan'),('15','Mengundurkan Diri');
+ ('11','Pensiun'),('12','Meninggal Dunia'),('13','Pindah Instansi'),('14','Diberhentikan'),('15','Mengundurkan Diri');
 INSERT INTO agama VALUES ('1','Islam'),('2','Kristen'),('3','Katolik'),('4','Hindu'),('5','Buddha'),('6','Konghucu');
 INSERT INTO tingkatdik VALUES ('06','D-III'),('07','D-IV'),('08','S.1'),('09','S.2');
 INSERT INTO tingkatdik VALUES ('05','SD'),('10','SLTP'),('12','SLTP Kejuruan'),('15','SLTA'),('17','SLTA Kejuruan'),('18','SLTA Keguruan'),

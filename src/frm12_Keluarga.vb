@@ -657,7 +657,7 @@ Public Class frm12_Keluarga
             tAnak0.DataBindings.Add(New Binding("Text", sAnak, "c", True))
             tAnak1.DataBindings.Add(New Binding("Text", sAnak, "d", True))
             tAnak2.DataBindings.Add(New Binding("Text", sAnak, "e", True))
-            dAnak.DataBindings.Add(New Binding("Text", sAnak, "f", True))
+            dAnak.DataBindings.Add(New Binding("Value", sAnak, "f", True))
             cAnak1.DataBindings.Add(New Binding("Text", sAnak, "g", True))
             cAnak2.DataBindings.Add(New Binding("Text", sAnak, "h", True))
             cAnak3.DataBindings.Add(New Binding("Text", sAnak, "k", True))

@@ -342,7 +342,7 @@ Public Class frm15_Pensiun
 
     Private Sub t1_KeyDown(sender As Object, e As KeyEventArgs) Handles t1.KeyDown
         If e.KeyCode = Keys.F1 Then
-            Jendela = "Pensiun"
+            Jendela = "RekPensiun"
             Cari = "02"
             Me.Enabled = False
             frmBantu.Show()

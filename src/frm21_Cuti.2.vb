@@ -269,7 +269,7 @@ Partial Public Class frm21_Cuti
             statU.DataBindings.Add(New Binding("Text", sUsul, "i", True))
             ' These bindings make txt0 follow the current row, which in turn drives
             ' txt0_TextChanged.
-            dt0.DataBindings.Add(New Binding("Text", sUsul, "c", True))
+            dt0.DataBindings.Add(New Binding("Value", sUsul, "c", True, DataSourceUpdateMode.OnValidation, Now))
 
             MyHeader(grdUsul, "Usul")
         End If

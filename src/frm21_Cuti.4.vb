@@ -103,4 +103,99 @@ Partial Public Class frm21_Cuti
         End If
         grdDetil.Refresh()
     End Sub
+    Private Sub frm21_Cuti_Load(sender As Object, e As EventArgs) Handles Me.Load
+        MYt = {txtU0, txtU1, txtU2, txtU3, txtU4, txtU5, txtU6, txtU7}
+        sa = {sa0, sa1, sa2, sa3, sa4, sa5, sa6, sa7}
+        LoadStat()
+        cb0.Text = ThC.ToString
+        LoadUsul()
+        SetBtnUsul(True)
+        SetBtnDetil(True)
+        LockUsul(True)
+        LockDetil(True)
+        Jendela = "Cuti"
+    End Sub
+
+    Private Sub cb0_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cb0.SelectedIndexChanged
+        ' LoadUsul selects the batches of the year in cb0.
+        LoadUsul()
+    End Sub
+
+    Private Sub btnUs_Click(sender As Object, e As EventArgs) Handles btnUs.Click
+        If txtU2.Text = "" Then
+            MsgBox("Klik cari untuk menambahkan pegawai !", MsgBoxStyle.Information, "DATA KOSONG!")
+            btnUr.Focus()
+            Exit Sub
+        End If
+        SetBtnDetil(True)
+        LockDetil(True)
+        SimpanDetil(y)
+        y = False
+        LoadDetil(CInt(Desimal(txt0.Text)))
+    End Sub
+
+    Private Sub btnUb_Click(sender As Object, e As EventArgs) Handles btnUb.Click
+        SetBtnDetil(True)
+        LockDetil(True)
+        y = False
+        LoadDetil(CInt(Desimal(txt0.Text)))
+    End Sub
+
+    Private Sub btnUh_Click(sender As Object, e As EventArgs) Handles btnUh.Click
+        If statU.Text = "1" Then
+            If MsgBox("Usulan atas nama : " & txtU2.Text & " akan dihapus ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "KONVIRMASI PENGHAPUSAN") = vbYes Then
+                Eksekusi("DELETE FROM mts_cuti WHERE mcuti_id = @p0", CInt(Desimal(txtU0.Text)))
+            End If
+        Else
+            MsgBox("Maaf data sudah terkirim", MsgBoxStyle.Information)
+        End If
+        LoadDetil(CInt(Desimal(txt0.Text)))
+    End Sub
+
+    ''' <summary>
+    ''' Prints the leave form of the row shown: SetFormCuti stages it, frmPreprint takes the
+    ''' signatories and opens frmRptCuti.
+    ''' </summary>
+    Private Sub btnUc_Click(sender As Object, e As EventArgs) Handles btnUc.Click
+        If grdDetil.RowCount <> 0 Then
+            SetFormCuti()
+            Jendela = "CutiDetil"
+            Hide()
+            frmPreprint.Show()
+        Else
+            MsgBox("Silahkan masukkan PNS yg akan cuti !", MsgBoxStyle.OkOnly)
+        End If
+    End Sub
+
+    ''' <summary>The day count runs from the first to the last day of leave, both included.</summary>
+    Private Sub dtC0_ValueChanged(sender As Object, e As EventArgs) Handles dtC0.ValueChanged, dtC1.ValueChanged
+        txtC0.Text = (DateDiff(DateInterval.Day, dtC0.Value.Date, dtC1.Value.Date) + 1).ToString
+    End Sub
+
+    ''' <summary>An emptied day count is worked out again from the two dates.</summary>
+    Private Sub txtC0_TextChanged(sender As Object, e As EventArgs) Handles txtC0.TextChanged
+        If txtC0.Text = "" Then dtC0_ValueChanged(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The employee shown: the leave days he took in the year of the leave, by type 1 to 5
+    ''' (tN for type 1, t2 to t5), and his annual leave in the years before (tN1, tN2).
+    ''' </summary>
+    Private Sub txtU2_TextChanged(sender As Object, e As EventArgs) Handles txtU2.TextChanged
+        Dim tb() As TextBox = {t1, t2, t3, t4, t5}
+        Dim th As Integer = Year(dtC0.Value)
+        Dim tJml As New DataTable
+        SetTabelPG(tJml, "SELECT mcuti_jenis AS a, mcuti_thn AS b, SUM(mcuti_jml) AS c FROM mts_cuti WHERE mcuti_nip = @p0 GROUP BY mcuti_jenis, mcuti_thn", txtU1.Text)
+        For i As Integer = 1 To 4
+            tb(i).Text = Desimal(tJml.Compute("SUM(c)", "a = '" & (i + 1) & "' AND b = '" & th & "'")).ToString
+        Next
+        tN.Text = Desimal(tJml.Compute("SUM(c)", "a = '1' AND b = '" & th & "'")).ToString
+        tN1.Text = Desimal(tJml.Compute("SUM(c)", "a = '1' AND b = '" & (th - 1) & "'")).ToString
+        tN2.Text = Desimal(tJml.Compute("SUM(c)", "a = '1' AND b = '" & (th - 2) & "'")).ToString
+    End Sub
+
+    ''' <summary>The year N's annual leave is the one shown as Cuti Tahunan.</summary>
+    Private Sub tN_TextChanged(sender As Object, e As EventArgs) Handles tN.TextChanged
+        t1.Text = tN.Text
+    End Sub
 End Class

@@ -213,8 +213,8 @@ Public Class frm46_HukDis
             txHD(9).DataBindings.Add(New Binding("Text", bsHukDis, "k", True))
             txHD(10).DataBindings.Add(New Binding("Text", bsHukDis, "j", True))
             cbHukDis.DataBindings.Add(New Binding("Text", bsHukDis, "l", True))
-            dtHukDis0.DataBindings.Add(New Binding("Text", bsHukDis, "m", True))
-            dtHukDis1.DataBindings.Add(New Binding("Text", bsHukDis, "n", True))
+            dtHukDis0.DataBindings.Add(New Binding("Value", bsHukDis, "m", True, DataSourceUpdateMode.OnValidation, Now))
+            dtHukDis1.DataBindings.Add(New Binding("Value", bsHukDis, "n", True, DataSourceUpdateMode.OnValidation, Now))
         End If
     End Sub
     Private Sub btnT_Click(sender As Object, e As EventArgs) Handles BtnT.Click

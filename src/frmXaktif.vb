@@ -42,6 +42,7 @@ Public Class frmXaktif
         Me.PicX.Image = DirectCast(RM.GetObject("LeftArrowWhite"), Image)
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
+        Jendela = xJendela
         ' The caller is restored according to Jendela. If it matches neither value, only this form
         ' closes.
         If Jendela = "Personal" Then
@@ -59,6 +60,7 @@ Public Class frmXaktif
     Private m_MousePressed As Boolean
     Private m_OldX, m_OldY As Integer
     Dim xNip As String
+    Dim xJendela As String
     Private Sub LoadPen(ByVal xNip As String)
         Dim tnpg As New DataTable
         ' All three tables are joined, so no row comes back if the employee's status or agency
@@ -100,6 +102,7 @@ Public Class frmXaktif
         End If
         tnpg = Nothing
 
+        xJendela = Jendela
         If Jendela = "Pensiun" Then
             lblNam.Text = "Data ASN a.n. " & frm15_Pensiun.txNam.Text & " / NIP. " & frm15_Pensiun.txNip.Text
             ' This is only a preset for the pension screen. LoadPen overwrites it when the
@@ -139,6 +142,7 @@ Public Class frmXaktif
     End Sub
 
     Private Sub btBatal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btBatal.Click
+        Jendela = xJendela
         If Jendela = "Personal" Then
             frm43_Editor.Enabled = True
             frm43_Editor.Visible = True
@@ -166,6 +170,7 @@ Public Class frmXaktif
     End Sub
 
     Private Sub btSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSimpan.Click
+        Jendela = xJendela
         ExecutePen()
         If Jendela = "Personal" Then
             frm43_Editor.Enabled = True
@@ -181,8 +186,8 @@ Public Class frmXaktif
 
     Private Sub txt0_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt0.KeyDown
         If e.KeyCode = Keys.F1 Then
-            ' Jendela is overwritten here. The close handlers read it again to decide which caller
-            ' to re-enable.
+            ' Jendela is overwritten here (and frmBantu leaves "Personal" in it). The close handlers
+            ' put back the caller's value kept at Load before they read it.
             Jendela = "Aktifasi"
             Cari = "11"
             ' This form stays disabled until frmBantu re-enables it.
