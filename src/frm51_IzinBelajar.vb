@@ -52,46 +52,6 @@ Public Class frm51_IzinBelajar
         frm0_menu.Focus()
     End Sub
 
-    ''' <summary>
-    ''' Runs one statement on PostgreSQL with its values as parameters @p0, @p1, ... in order.
-    ''' Errors are thrown to the caller.
-    ''' </summary>
-    Private Sub EksekusiParam(ByVal sql As String, ByVal ParamArray nilai() As Object)
-        Using cn As New NpgsqlConnection(My.Settings.PgConnection)
-            cn.Open()
-            Using cmd As New NpgsqlCommand(sql, cn)
-                For i As Integer = 0 To nilai.Length - 1
-                    cmd.Parameters.AddWithValue("p" & i, If(nilai(i), DBNull.Value))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' The local report store: App_Path combined with My.Settings.ReportStore unless that is rooted.
-    ''' </summary>
-    Private Function BerkasLokal() As String
-        Dim f As String = Replace(My.Settings.ReportStore, "\", CStr(System.IO.Path.DirectorySeparatorChar))
-        If System.IO.Path.IsPathRooted(f) Then Return f
-        Return System.IO.Path.Combine(App_Path, f)
-    End Function
-
-    ''' <summary>
-    ''' Runs one statement on the local report store with its values as parameters @p0, @p1, ...
-    ''' </summary>
-    Private Sub EntryLokal(ByVal sql As String, ByVal ParamArray nilai() As Object)
-        Using cn As New SqliteConnection("Data Source=" & BerkasLokal())
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn)
-                For i As Integer = 0 To nilai.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(nilai(i), DBNull.Value))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Sub SetBtnPBB(ByVal Aktive As Boolean)
         BtPBB1.Enabled = Aktive
         BtPBB2.Enabled = Aktive
@@ -273,7 +233,7 @@ Public Class frm51_IzinBelajar
         If txt0.Text = "" Then Exit Sub
         If MsgBox("Yakin anda akan menghapus data ini ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
-                EksekusiParam("DELETE FROM izinbelajar WHERE izin_id = @p0", CInt(txt0.Text))
+                Eksekusi("DELETE FROM izinbelajar WHERE izin_id = @p0", CInt(txt0.Text))
             Catch ex As Exception
                 MsgBox("Data tidak dapat dihapus !", MsgBoxStyle.Critical)
             End Try
@@ -355,7 +315,7 @@ Public Class frm51_IzinBelajar
         If txt0.Text = "" Then Exit Sub
         If MsgBox("Apakah izin belajar sudah selesai?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "SELESAI?") = MsgBoxResult.Yes Then
             Try
-                EksekusiParam("UPDATE izinbelajar SET izin_stat = 5, izin_no = @p0, izin_tgl = @p1, izin_updtby = @p2, izin_updtdt = @p3 WHERE izin_id = @p4", _
+                Eksekusi("UPDATE izinbelajar SET izin_stat = 5, izin_no = @p0, izin_tgl = @p1, izin_updtby = @p2, izin_updtdt = @p3 WHERE izin_id = @p4", _
                               txt8.Text, Dt1.Value.Date, Pengguna(1), Now.Date, CInt(txt0.Text))
             Catch ex As Exception
                 MsgBox("Kesalahan entry data tidak dapat disimpan", MsgBoxStyle.Critical)
@@ -373,12 +333,12 @@ Public Class frm51_IzinBelajar
     Private Function SimpanPBB() As Boolean
         Try
             If statPBB = 1 Then
-                EksekusiParam("INSERT INTO izinbelajar (izin_nip,izin_nam,izin_surat,izin_tglsurat,izin_pnddk_id,izin_univ_id,izin_no,izin_tgl,izin_craeby,izin_creadt,izin_stat,izin_lulus,izin_pngusul,izin_hal,izin_noauto,izin_jns) " & _
+                Eksekusi("INSERT INTO izinbelajar (izin_nip,izin_nam,izin_surat,izin_tglsurat,izin_pnddk_id,izin_univ_id,izin_no,izin_tgl,izin_craeby,izin_creadt,izin_stat,izin_lulus,izin_pngusul,izin_hal,izin_noauto,izin_jns) " & _
                               "VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,'2','0',@p10,@p11,@p12,'1')", _
                               txt1.Text, txt2.Text, txt7.Text, dt0.Value.Date, txt12.Text, CInt(Val(txt13.Text)), txt8.Text, Dt1.Value.Date, _
                               Pengguna(1), Now.Date, txt14.Text, txt15.Text, CInt(Val(txt17.Text)))
             Else
-                EksekusiParam("UPDATE izinbelajar SET izin_nip = @p0, izin_nam = @p1, izin_surat = @p2, izin_tglsurat = @p3, izin_pnddk_id = @p4, izin_univ_id = @p5, " & _
+                Eksekusi("UPDATE izinbelajar SET izin_nip = @p0, izin_nam = @p1, izin_surat = @p2, izin_tglsurat = @p3, izin_pnddk_id = @p4, izin_univ_id = @p5, " & _
                               "izin_pngusul = @p6, izin_hal = @p7, izin_no = @p8, izin_tgl = @p9, izin_updtby = @p10, izin_updtdt = @p11 WHERE izin_id = @p12", _
                               txt1.Text, txt2.Text, txt7.Text, dt0.Value.Date, txt12.Text, CInt(Val(txt13.Text)), txt14.Text, txt15.Text, txt8.Text, Dt1.Value.Date, _
                               Pengguna(1), Now.Date, CInt(txt0.Text))
@@ -415,7 +375,7 @@ Public Class frm51_IzinBelajar
         EntryData("DELETE FROM izin_bljr")
         With grd
             br = .CurrentRow.Index
-            EntryLokal("INSERT INTO izin_bljr(izin_pengusul,izin_nousul,izin_tglusul,izin_nip,izin_nam,izin_gol,izin_jab,izin_unor,izin_nosurat,izin_tglsurat,izin_pnddk,izin_univ,izin_jenjang,izin_hal) " & _
+            EntryData("INSERT INTO izin_bljr(izin_pengusul,izin_nousul,izin_tglusul,izin_nip,izin_nam,izin_gol,izin_jab,izin_unor,izin_nosurat,izin_tglsurat,izin_pnddk,izin_univ,izin_jenjang,izin_hal) " & _
                        "VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)", _
                        txt14.Text, .Item("h", br).Value.ToString, SebutTanggal(dt0.Value), PisahNIP(.Item("b", br).Value), _
                        .Item("c", br).Value.ToString, Replace(.Item("d", br).Value.ToString, "Tingkat", "Tk.") & " (" & .Item("e", br).Value.ToString & ")", _
@@ -437,7 +397,7 @@ Public Class frm51_IzinBelajar
         Dim oApp As Microsoft.Office.Interop.Word.Application
         Dim docname As String = ""
         oApp = CreateObject("Word.Application")
-        EksekusiParam("UPDATE izinbelajar SET izin_stat = 3, izin_no = @p0, izin_tgl = @p1, izin_updtby = @p2, izin_updtdt = @p3 WHERE izin_id = @p4", _
+        Eksekusi("UPDATE izinbelajar SET izin_stat = 3, izin_no = @p0, izin_tgl = @p1, izin_updtby = @p2, izin_updtdt = @p3 WHERE izin_id = @p4", _
                       txt8.Text, Dt1.Value.Date, Pengguna(1), Now.Date, CInt(txt0.Text))
         SetPBB()
         Saring()
@@ -454,7 +414,7 @@ Public Class frm51_IzinBelajar
         With oApp.Documents.Open(docname)
             With .MailMerge
                 .MainDocumentType = Microsoft.Office.Interop.Word.WdMailMergeMainDocType.wdFormLetters
-                .OpenDataSource(BerkasLokal(), SQLStatement:="SELECT * FROM `izin_bljr`")
+                .OpenDataSource(App_Path & "\asset\report.mdb", SQLStatement:="SELECT * FROM `izin_bljr`")
                 .Destination = Microsoft.Office.Interop.Word.WdMailMergeDestination.wdSendToNewDocument
                 .Execute()
             End With
