@@ -150,7 +150,9 @@ CREATE TABLE refjabstr (
   unitor text,
   lv1 text,
   lv2 text,
-  tunjangan numeric
+  tunjangan numeric,
+  par text,
+  pj text
 );
 CREATE TABLE refjabfum (
   kdjabfum text PRIMARY KEY,
@@ -1085,6 +1087,8 @@ INSERT INTO refunkerdetil (kdunker, nmunker, nm2, nm3, kdinsduk, nminsduk) VALUE
  ('504','Badan Kepegawaian Daerah','','','504','Badan Kepegawaian Daerah'),
  ('50401','Sekretariat','Badan Kepegawaian Daerah','','504','Badan Kepegawaian Daerah'),
  ('401','Dinas Pendidikan','','','401','Dinas Pendidikan');
+-- the structural-position map (frm45_Petajab) opens only with one position at least
+INSERT INTO refjabstr (kdjabstr, nmjab, kdesl, unitor) VALUES ('50400','Kepala Badan Kepegawaian Daerah','22','504');
 INSERT INTO refjnskp VALUES ('01','Pengangkatan CPNS'),('02','Reguler'),('03','Pilihan (Jabatan Struktural)'),('04','Pilihan (Jabatan Fungsional)'),('05','Penyesuaian Ijazah');
 INSERT INTO jhukum VALUES ('1','Teguran Lisan','Ringan'),('2','Teguran Tertulis','Ringan'),('3','Pernyataan Tidak Puas Secara Tertulis','Ringan'),
  ('4','Pemotongan Tunjangan Kinerja 25% selama 6 Bulan','Sedang'),('5','Pemotongan Tunjangan Kinerja 25% selama 9 Bulan','Sedang'),

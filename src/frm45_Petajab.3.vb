@@ -36,13 +36,13 @@ Partial Public Class frm45_Petajab
         Dim maksLevel As Integer = CInt(tPetaJab.Compute("MAX(LEVEL)", ""))
         Dim ImgEs As New ImageList
         ImgEs.ImageSize = New Size(20, 20)
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es2a.png"))
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es2b.png"))
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es3a.png"))
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es3b.png"))
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es4a.png"))
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es4b.png"))
-        ImgEs.Images.Add(Image.FromFile(App_Path & "\asset\es5.png"))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es2a.png")))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es2b.png")))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es3a.png")))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es3b.png")))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es4a.png")))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es4b.png")))
+        ImgEs.Images.Add(Image.FromFile(IO.Path.Combine(App_Path, "asset", "es5.png")))
         TreeView1.ImageList = ImgEs
 
 

@@ -3,8 +3,9 @@ Partial Public Module mSIPINTER
 #Region "Pegawai"
     ''' <summary>
     ''' Fills ArrPNS for one employee: (0) full name, (1) education, (2) position, (3) echelon,
-    ''' (4) golongan, (5) pangkat, (6) TMT of the position, (7) Diklat Pim level, (8) NIP. An
-    ''' unknown NIP leaves every slot empty.
+    ''' (4) golongan, (5) pangkat, (6) TMT of the position, (7) Diklat Pim level, (8) NIP. The key
+    ''' is a NIP, or a structural position code (frm45_Petajab's tree), which finds the active
+    ''' employee holding it. An unknown key leaves every slot empty.
     ''' </summary>
     Public Sub CariPNS(ByVal nip As Object)
         For i As Integer = 0 To 8
@@ -13,7 +14,7 @@ Partial Public Module mSIPINTER
         Dim t As DataTable = TabelRef("SELECT a.pns_glrdpn,a.pns_pnsnam,a.pns_glrblk,f.nm_penddk,a.pns_namjab,e.ech_echnam,b.nm_gol,b.nm_pkt," &
             "CASE a.pns_jnsjab WHEN '1' THEN a.pns_tmtstr WHEN '2' THEN a.pns_tmtfun END AS tmtjab,a.pns_latstr,a.pns_pnsnip " &
             "FROM dbpns a LEFT JOIN golru b ON a.pns_golru = b.kd_gol LEFT JOIN penddk f ON a.pns_penddk = f.kd_penddk " &
-            "LEFT JOIN eselon e ON a.pns_kodesl = e.ech_echcod WHERE a.pns_pnsnip = @p0", nip & "")
+            "LEFT JOIN eselon e ON a.pns_kodesl = e.ech_echcod WHERE a.pns_pnsnip = @p0 OR (a.pns_jabstr = @p0 AND substring(a.pns_kedhuk FROM 1 FOR 1) = '0')", nip & "")
         If t.Rows.Count = 0 Then Exit Sub
         With t.Rows(0)
             ArrPNS(0) = FullName(.Item(0), .Item(1), .Item(2))
