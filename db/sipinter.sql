@@ -931,8 +931,9 @@ CREATE TABLE skp_kondetil (
   det_tglok date,
   det_updtdt date
 );
+CREATE SEQUENCE skp_tugas_kd;
 CREATE TABLE skp_tugas (
-  tgs_kdtgs text PRIMARY KEY,
+  tgs_kdtgs text PRIMARY KEY DEFAULT nextval('skp_tugas_kd')::text,
   tgs_nmtugas text,
   tgs_detil text
 );
@@ -956,7 +957,7 @@ CREATE TABLE skp_tgstam (
   tgstam_jenis text,
   tgstam_nam text,
   tgstam_tgl date,
-  tgstam_ver text,
+  tgstam_ver integer,
   tgstam_tglver date
 );
 CREATE TABLE skp_refkrit (

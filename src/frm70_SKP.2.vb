@@ -33,4 +33,10 @@ Partial Public Class frm70_SKP
         End Try
     End Sub
 
+    ' Mono validates every bound box on closing and cannot parse an empty score back into its
+    ' number column, which would cancel the close; .NET closes.
+    Private Sub frm70_SKP_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
+
 End Class

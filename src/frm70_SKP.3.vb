@@ -452,8 +452,8 @@ Partial Public Class frm70_SKP
             txtSKPdet(11).DataBindings.Add(New Binding("Text", bsSKPdet, "l", True))
             txtSKPdet(12).DataBindings.Add(New Binding("Text", bsSKPdet, "m", True))
             txtSKPdet(13).DataBindings.Add(New Binding("Text", bsSKPdet, "n", True))
-            dt1.DataBindings.Add(New Binding("Text", bsSKPdet, "o", True))
-            dt2.DataBindings.Add(New Binding("Text", bsSKPdet, "p", True))
+            dt1.DataBindings.Add(New Binding("Value", bsSKPdet, "o", True))
+            dt2.DataBindings.Add(New Binding("Value", bsSKPdet, "p", True))
 
             grdSkpDet.DataSource = bsSKPdet
             SetTabelSkpDetil()

@@ -256,7 +256,7 @@ Partial Public Class frm70_SKP
     ''' rating, including an empty value, gives white.
     ''' </summary>
     Private Sub GridKet(grd As DataGridView)
-        grd.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        If Not grd.Font.Equals(New System.Drawing.Font("Segoe UI", 9.0!)) Then grd.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         For baris As Integer = 0 To grd.RowCount - 1
             ' Cell 22 is alias w (kon_capaian). The achievement value is rated through Kriteria,
             ' and the rating picks the row colour.

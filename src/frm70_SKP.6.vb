@@ -271,8 +271,8 @@ Partial Public Class frm70_SKP
         txtprog(7).DataBindings.Add(New Binding("Text", bsProg, "h", True))
         txtprog(8).DataBindings.Add(New Binding("Text", bsProg, "i", True))
         txtprog(9).DataBindings.Add(New Binding("Text", bsProg, "j", True))
-        dtKeg0.DataBindings.Add(New Binding("Text", bsProg, "k", True))
-        dtKeg1.DataBindings.Add(New Binding("Text", bsProg, "l", True))
+        dtKeg0.DataBindings.Add(New Binding("Value", bsProg, "k", True))
+        dtKeg1.DataBindings.Add(New Binding("Value", bsProg, "l", True, DataSourceUpdateMode.OnValidation, Now))
 
         ' The grid and the text boxes share bsProg, so selecting a grid row moves the bound text
         ' boxes to that row.

@@ -248,7 +248,7 @@ Partial Public Class frm70_SKP
         Next
         SPButir = "SELECT tgstam_id as a,tgstam_tab_id as b,tgstam_jenis as c,tgstam_nam as d,tgstam_tgl as e,tgstam_ver as f,tgstam_tglver as g" _
                                     & " FROM skp_tgstam" _
-                                    & " where tgstam_tab_id = " & Int(txtT1.Text) _
+                                    & " where tgstam_tab_id = " & Int(tSKP0.Text) _
                                     & " and tgstam_ver = 1" _
                                     & " order by tgstam_tgl"
         tpbb = New DataTable

@@ -90,7 +90,7 @@ Partial Public Class frm70_SKP
         txtTgsTam0.DataBindings.Add(New Binding("Text", bsTgsTam, "a", True))
         txtTgsTam1.DataBindings.Add(New Binding("Text", bsTgsTam, "d", True))
         txtTgsTam2.DataBindings.Add(New Binding("Text", bsTgsTam, "f", True))
-        dtKeg.DataBindings.Add(New Binding("Text", bsTgsTam, "e", True))
+        dtKeg.DataBindings.Add(New Binding("Value", bsTgsTam, "e", True))
 
         grdTgsTam.DataSource = bsTgsTam
         SetGrdTgsTam()
@@ -341,7 +341,7 @@ Partial Public Class frm70_SKP
 
     Private Sub BtPBB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtPBB5.Click
         If JendelaUser = "PNS" Then
-            If txt0.Text = "" Then
+            If txtTgsTam0.Text = "" Then
                 MsgBox("Tidak ada Tugas terpilih !")
                 Exit Sub
             End If

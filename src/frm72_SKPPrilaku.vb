@@ -58,7 +58,7 @@ Public Class frm72_SKPPrilaku
     Private Sub LoadData()
         Dim qUser As String = "SELECT pri_id as a,pri_tab_id as b,pri_krit_id as c,pri_krit_aspek as d,pri_krit_urai as e,pri_krit_angka as f,pri_krit_sebutan as g " & _
         "FROM skp_prilaku " & _
-        "WHERE pri_tab_id = " & Pegawai(1) & "ORDER BY pri_krit_id"
+        "WHERE pri_tab_id = " & Pegawai(1) & " ORDER BY pri_krit_id"
         grdUser.DataSource = Nothing : grdUser.Refresh()
         tKriteria = New DataTable
         SetTabelPG(tKriteria, qUser)
@@ -105,7 +105,7 @@ Public Class frm72_SKPPrilaku
         Dim myTot As Double = 0
         Dim qUser As String = "SELECT pri_id as a,pri_tab_id as b,pri_krit_id as c,pri_krit_aspek as d,pri_krit_urai as e,pri_krit_angka as f,pri_krit_sebutan as g " & _
         "FROM skp_prilaku " & _
-        "WHERE pri_tab_id = " & Pegawai(1) & "ORDER BY pri_krit_id"
+        "WHERE pri_tab_id = " & Pegawai(1) & " ORDER BY pri_krit_id"
         Dim idx, ind, iok, ikom, idis, ikjs, j As Double
         Try
             If Pegawai(2) = "Struktural" Then : x = 6 : Else : x = 5 : End If

@@ -3,6 +3,7 @@
 ''' inactive status and fingerprint status synced to it. Group g10's own unit 583 (OPD 8301).
 ''' </summary>
 Public Class PresensiTests
+    Implements IDisposable
     Const Nip As String = "198310102008011001"
     Const NipPindah As String = "198310112008011002"
     Const NipLama As String = "198310122008011003"
@@ -31,6 +32,17 @@ Public Class PresensiTests
         End Using
         Return t
     End Function
+
+    ''' <summary>The attendance server is shared: each test's rows there go when it ends.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each n In {Nip, NipPindah, NipLama, NipPensiun, NipCltn}
+            Absen("DELETE FROM com_master_pegawai WHERE nip = @p0", n)
+            Absen("DELETE FROM com_shift_kerja WHERE nip = @p0", n)
+            Absen("DELETE FROM temp WHERE nip = @p0", n)
+        Next
+        Absen("DELETE FROM com_master_departemen WHERE kode = '8301'")
+        Absen("DELETE FROM com_master_departemen_unit WHERE KOLOK IN ('8301000', '8301001')")
+    End Sub
 
     ''' <summary>An employee of unit 58301 (OPD 583), last changed on the given day.</summary>
     Private Sub Pegawai(ByVal nip As String, ByVal nama As String, ByVal kedhuk As String, ByVal diubah As Date)
@@ -235,7 +247,6 @@ Public Class PresensiTests
         Klik(f.Button3)
         Dim r = f.grdHasil.Rows(Kolom(f.grdHasil, 0).IndexOf(Nip))
         Assert.Equal("2", r.Cells(2).Value)
-        Absen("DELETE FROM temp WHERE nip = @p0", Nip)
     End Sub
 
     <Fact> Public Sub ClosingDropsTheConnectionAndReturnsToTheMenu()
@@ -295,9 +306,15 @@ End Class
 ''' attendance from the attendance server (PetaJabHost/PetaJabPort, database kabupaten_absensi).
 ''' </summary>
 Public Class PetajabTests
+    Implements IDisposable
     Const Nip As String = "198310202008011010"
     Const Pejabat As String = "198310212008011011"
     Const Mantan As String = "195310222008011012"
+
+    ''' <summary>The holder's attendance row on the shared server goes when a test ends.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PresensiTests.AbsenDi("kabupaten_absensi", "DELETE FROM com_shift_kerja WHERE nip = @p0", Pejabat)
+    End Sub
 
     ''' <summary>Positions G10A &gt; G10B &gt; G10C; G10X is marked pj, G10Y names a parent that is not there.</summary>
     Private Sub Jabatan()
