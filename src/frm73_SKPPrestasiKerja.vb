@@ -54,44 +54,6 @@ Public Class frm73_SKPPrestasiKerja
         frm70_SKP.Focus()
     End Sub
 
-    ''' <summary>
-    ''' Fills t from PostgreSQL with the query's values as parameters @p0, @p1, ... in order.
-    ''' </summary>
-    Private Sub BacaPG(ByVal t As DataTable, ByVal sql As String, ByVal ParamArray nilai() As Object)
-        Using cn As New NpgsqlConnection(My.Settings.PgConnection)
-            Using da As New NpgsqlDataAdapter(sql, cn)
-                For i As Integer = 0 To nilai.Length - 1
-                    da.SelectCommand.Parameters.AddWithValue("p" & i, If(nilai(i), DBNull.Value))
-                Next
-                da.Fill(t)
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' The local report store: App_Path combined with My.Settings.ReportStore unless that is rooted.
-    ''' </summary>
-    Private Function BerkasLokal() As String
-        Dim f As String = Replace(My.Settings.ReportStore, "\", CStr(System.IO.Path.DirectorySeparatorChar))
-        If System.IO.Path.IsPathRooted(f) Then Return f
-        Return System.IO.Path.Combine(App_Path, f)
-    End Function
-
-    ''' <summary>
-    ''' Runs one statement on the local report store with its values as parameters @p0, @p1, ...
-    ''' </summary>
-    Private Sub EntryLokal(ByVal sql As String, ByVal ParamArray nilai() As Object)
-        Using cn As New SqliteConnection("Data Source=" & BerkasLokal())
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn)
-                For i As Integer = 0 To nilai.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(nilai(i), DBNull.Value))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Sub btnCari_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCari.Click
         Jendela = "PK"
         Cari = "01"
@@ -113,7 +75,7 @@ Public Class frm73_SKPPrestasiKerja
         tSkp = New DataTable
         If txtA1.Text = "" Then Exit Sub
         Try
-            BacaPG(tSkp, "SELECT tab_id as a,tab_periodth::TEXT as b,tab_period1 as c,tab_period2 as d," & _
+            SetTabelPG(tSkp, "SELECT tab_id as a,tab_periodth::TEXT as b,tab_period1 as c,tab_period2 as d," & _
                    "(SELECT avg(kon_tab_nilskp::NUMERIC) FROM skp_tabdetil WHERE kon_tab_id = tab_id) as e," & _
                    "tab_op as f,tab_int as g,tab_kom as h,tam_dis as i,tab_kjs as j,tab_kep as k,tab_pennam as l,tab_pennip as m " & _
                    "FROM skp_tabskp WHERE tab_nip = @p0 ORDER BY tab_periodth DESC,tab_id DESC", txtA1.Text)
@@ -210,7 +172,7 @@ Public Class frm73_SKPPrestasiKerja
             If nipPenilai <> "" Then nipPenilai = "NIP. " & PisahNIP(nipPenilai)
             EntryData("DELETE FROM temp")
             For Each b As DataRow In tNilai.Rows
-                EntryLokal("INSERT INTO temp (a,b,c,d,e,f,g,h,i,j,t,u,v,w) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)", _
+                EntryData("INSERT INTO temp (a,b,c,d,e,f,g,h,i,j,t,u,v,w) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)", _
                            txtA0.Text, PisahNIP(txtA1.Text), txtA2.Text & ", " & txtA3.Text, txtA4.Text, txtA5.Text, periode, _
                            b("g"), b("h"), b("i"), b("j"), b("t"), "Lanrivik, " & SebutTanggal(Now), r("l").ToString, nipPenilai)
             Next
