@@ -106,37 +106,6 @@ Public Class SidakTests
         Return p
     End Function
 
-    ''' <summary>Answers the next save dialog with the given file, as the user types it and clicks Save.</summary>
-    Private Class SimpanSebagai
-        Implements IDisposable
-        Private ReadOnly tm As New Timer With {.Interval = 100}
-        Private ReadOnly berkas As String
-
-        Public Sub New(ByVal namaBerkas As String)
-            berkas = namaBerkas
-            AddHandler tm.Tick, AddressOf Isi
-            tm.Start()
-        End Sub
-
-        Private Sub Isi(sender As Object, e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                If f.GetType.Name = "DialogForm" Then
-                    Dim d = TryCast(f.GetType.GetField("owner", Fl).GetValue(f), FileDialog)
-                    If d IsNot Nothing Then
-                        tm.Stop()
-                        CType(GetType(FileDialog).GetField("fileNameComboBox", Fl).GetValue(d), ComboBox).Text = berkas
-                        GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Fl).Invoke(d, {Nothing, EventArgs.Empty})
-                    End If
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tm.Stop()
-            tm.Dispose()
-        End Sub
-    End Class
-
     Private Shared Sub Tutup(ByVal f As Form, ByVal x As Control)
         If f.Visible Then Klik(x)
         If Not f.IsDisposed Then f.Close()
@@ -409,7 +378,7 @@ Public Class SidakTests
         Pegawai("197702022006041208", "Pegawai Tubel Rekap", "97701", "4000")
         Usul("197702022006041208", "Pegawai Tubel Rekap", "2", 2, "G7S1")
         Dim b = Berkas("tubel")
-        Using j As New Jawab(DialogResult.OK), s As New SimpanSebagai(b)
+        Using j As New Jawab(DialogResult.OK), s As New Simpan(b)
             BukaTubel("g7_tb7", "197701012005011207")
             Dim f = Tubel()
             Try
@@ -684,7 +653,7 @@ Public Class SidakTests
         Dim a = Usul("197702022006041227", "Pegawai Gelar Ekspor", "1", 5, "G7S1", "3")
         Baca("UPDATE izinbelajar SET izin_glr_no = '862/27/BKD', izin_glr_bk = 'S.Kom' WHERE izin_id = @p0", a)
         Dim bk = Berkas("gelar")
-        Using j As New Jawab(DialogResult.OK), s As New SimpanSebagai(bk)
+        Using j As New Jawab(DialogResult.OK), s As New Simpan(bk)
             BukaGelar("g7_gl7", "197701012005011227")
             Dim f = Gelar()
             Try

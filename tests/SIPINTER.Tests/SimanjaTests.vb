@@ -376,43 +376,6 @@ Public Class SimanjaTests
         Return p
     End Function
 
-    ''' <summary>Answers the next save dialog with the given file.</summary>
-    Private Class SimpanSebagai
-        Implements IDisposable
-        Private ReadOnly tm As New Timer With {.Interval = 100}
-        Private ReadOnly berkas As String
-        Public Sub New(ByVal nama As String)
-            berkas = nama
-            AddHandler tm.Tick, AddressOf Isi
-            tm.Start()
-        End Sub
-        Private Sub Isi(sender As Object, e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                If f.GetType.Name = "DialogForm" AndAlso f.Visible Then
-                    Dim st As New Stack(Of Control)({f})
-                    Dim kotak As ComboBox = Nothing, tombol As Button = Nothing
-                    While st.Count > 0
-                        Dim c = st.Pop()
-                        If TypeOf c Is ComboBox AndAlso kotak Is Nothing AndAlso c.Parent Is f AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then kotak = CType(c, ComboBox)
-                        If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = "Save" Then tombol = CType(c, Button)
-                        For Each k As Control In c.Controls
-                            st.Push(k)
-                        Next
-                    End While
-                    If kotak IsNot Nothing AndAlso tombol IsNot Nothing Then
-                        tm.Stop()
-                        kotak.Text = berkas
-                        tombol.PerformClick()
-                    End If
-                End If
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tm.Stop()
-            tm.Dispose()
-        End Sub
-    End Class
-
     <Fact> Public Sub SkpScoreIsFortyPercentBehaviourAndSixtyPercentTargets()
         Dim f = BukaSkp("g8_nilai", "198501012010011816")
         Dim tab = CInt(f.tSKP0.Text)
@@ -576,7 +539,7 @@ Public Class SimanjaTests
         Dim p = BukaPenilaian("g8_eks", "198501012010011827")
         Dim berkas = IO.Path.Combine(IO.Path.GetTempPath, "g8_rekapSKP.xls")
         IO.File.Delete(berkas)
-        Using j As New Jawab, s As New SimpanSebagai(berkas)
+        Using j As New Jawab, s As New Simpan(berkas)
             Klik(p.btnExp)
             Assert.Empty(j.Pesan)
         End Using
