@@ -69,11 +69,13 @@ Public Module Uji
 
     ''' <summary>A user with the given rights, logged in.</summary>
     Public Sub MasukSebagai(ByVal id As String, ByVal nip As String, ByVal unor As String, ByVal ParamArray kode() As String)
-        ' A new session: the screens an earlier test left open are closed (the main window, whose
-        ' closing ends the program, is only hidden).
+        ' A new session, as a new start of the program: the screens an earlier test left open are
+        ' closed (the main window, whose closing ends the program, is only hidden) and the routing
+        ' values are empty.
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If TypeOf f Is frm0_menu Then f.Hide() Else f.Dispose()
         Next
+        Jendela = "" : JendelaUser = "" : Cari = ""
         BuatPengguna(id, "rahasia", nip, unor, kode)
         If Not Masuk(id, "rahasia") Then Throw New Exception("login failed for " & id)
     End Sub
