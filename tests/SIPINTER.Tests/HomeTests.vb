@@ -27,8 +27,13 @@ Public MustInherit Class UjiHome
 
     ''' <summary>Opens a screen from the menu: the menu is shown, its entry clicked.</summary>
     Protected Shared Sub Buka(ByVal entri As Control)
+        ' Any main window is only hidden: disposing one ends the program (Matiin).
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If f IsNot Menu Then f.Dispose()
+            If TypeOf f Is frm0_menu Then
+                If f IsNot Menu Then f.Hide()
+            Else
+                f.Dispose()
+            End If
         Next
         Menu.Show()
         Application.DoEvents()
