@@ -226,7 +226,7 @@ Partial Class frm42_Presensi
         Me.txtServer.Name = "txtServer"
         Me.txtServer.Size = New System.Drawing.Size(146, 26)
         Me.txtServer.TabIndex = 308
-        Me.txtServer.Text = "10.100.2.39"
+        Me.txtServer.Text = My.Settings.PresensiServer
         '
         'txtPwd
         '

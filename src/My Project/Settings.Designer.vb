@@ -136,6 +136,18 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("10.100.2.39")>  _
+        Public Property PresensiServer() As String
+            Get
+                Return CType(Me("PresensiServer"),String)
+            End Get
+            Set
+                Me("PresensiServer") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("asset\report.db")>  _
         Public Property ReportStore() As String
             Get

@@ -16,6 +16,7 @@ Public Module Uji
             .PresensiHost = "127.0.0.1" : .PresensiPort = "3306"
             .PresensiAdminHost = "127.0.0.1" : .PresensiAdminPort = "3306"
             .PetaJabHost = "127.0.0.1" : .PetaJabPort = "3306"
+            .PresensiServer = "127.0.0.1"
         End With
     End Sub
 
