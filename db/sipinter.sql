@@ -354,12 +354,13 @@ CREATE TABLE rwjabatan (
   jab_updtnip text,
   jab_updtdt date
 );
+CREATE SEQUENCE rwpendik_dikid_seq;
 CREATE TABLE rwpendik (
   dik_id serial PRIMARY KEY,
   dik_pnsnip text,
   dik_tktdik text,
   dik_dikkod text,
-  dik_dikid text,
+  dik_dikid text DEFAULT nextval('rwpendik_dikid_seq')::text,
   dik_thnlls text,
   dik_nosttb text,
   dik_tglsttb date,

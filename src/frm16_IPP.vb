@@ -222,6 +222,15 @@ Public Class frm16_IPP
                 ' of the full name.
                 sIPP.Filter = "b LIKE '%" & TC3.Text.Replace("'", "''") & "%'"
             End If
+            ' The filter rebuilds the rows, which empties the unbound skor and kat columns.
+            For i As Integer = 0 To DGV0.RowCount - 1
+                Dim Score As Decimal = 0
+                For kolom As Integer = 5 To 11
+                    Score += DGV0.Item(kolom, i).Value
+                Next
+                DGV0.Item(12, i).Value = Score
+                DGV0.Item(13, i).Value = KategoriIPP(Score)
+            Next
         End If
 
 

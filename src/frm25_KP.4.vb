@@ -461,12 +461,12 @@ Partial Public Class frm25_KP
 
     Private Sub BtnK_Click(sender As Object, e As EventArgs) Handles BtnK.Click
         ' Only an unsent proposal (status 1) with at least one detail row can be sent. Sending
-        ' sets status 2 on the proposal and on its detail rows in mts_golreg, after which LoadUsul
+        ' sets status 2 on the proposal and on its detail rows in mts_kartu, after which LoadUsul
         ' no longer lists it.
         If statU.Text = "1" And tDetil.Rows.Count <> 0 Then
             If MsgBox("Konvirmasi usulan no : " & txt1.Text & " akan dikirim, pastikan sudah cetak usulan!!!", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Konfirmasi Pengiriman") = MsgBoxResult.Yes Then
                 Eksekusi("UPDATE mts_usul SET usul_stat = 2 WHERE usul_id = " & CLng(txt0.Text))
-                Eksekusi("UPDATE mts_golreg SET gol_stat = 2 WHERE gol_usul_id = " & CLng(txt0.Text))
+                Eksekusi("UPDATE mts_kartu SET kar_stat = 2 WHERE kar_id_mts = " & CLng(txt0.Text))
             End If
         Else
             MsgBox("Maaf data sudah terkirim/silahkan isi detail usulan")
@@ -490,7 +490,7 @@ Partial Public Class frm25_KP
     End Sub
 
     Private Sub txt0_TextChanged(sender As Object, e As EventArgs) Handles txt0.TextChanged
-
+        LoadDetil()
     End Sub
 
     Private Sub ListPrint()

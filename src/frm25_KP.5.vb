@@ -130,7 +130,7 @@ Partial Public Class frm25_KP
            & "a.kar_sa2 as j,a.kar_sa3 as k,a.kar_sa4 as l,a.kar_sa5 as m,a.kar_sa6 as n,a.kar_sa7 as o,b.stat_nam as p,a.kar_ket as q," _
            & "x.usul_nosk as r, x.usul_tglsk as s, a.kar_nokar as t, a.kar_tgl as u " _
            & "FROM mts_kartu a , mts_stat b,mts_usul x WHERE a.kar_stat = b.stat_id And a.kar_id_mts = x.usul_id And kar_jns = '076' " _
-           & "AND date_part('year', x.usul_tglsk) = '" & Kutip(cb0.Text) _
+           & "AND date_part('year', x.usul_tglsk) = '" & Kutip(Mid(cb0.Text, 1, 4)) _
            & "' AND a.kar_stat > 1 ORDER BY a.kar_stat,x.usul_tglsk,x.usul_idunitor"
         Else
 
@@ -139,7 +139,7 @@ Partial Public Class frm25_KP
            & "a.kar_sa2 as j,a.kar_sa3 as k,a.kar_sa4 as l,a.kar_sa5 as m,a.kar_sa6 as n,a.kar_sa7 as o,b.stat_nam as p,a.kar_ket as q," _
            & "x.usul_nosk as r, x.usul_tglsk as s, a.kar_nokar as t, a.kar_tgl as u " _
            & "FROM mts_kartu a , mts_stat b,mts_usul x WHERE a.kar_stat = b.stat_id And a.kar_id_mts = x.usul_id And kar_jns = '076' " _
-           & "AND date_part('year', x.usul_tglsk) = '" & Kutip(cb0.Text) & "' AND a.kar_stat > 1 AND x.usul_idunitor LIKE '" & unit & "%' " _
+           & "AND date_part('year', x.usul_tglsk) = '" & Kutip(Mid(cb0.Text, 1, 4)) & "' AND a.kar_stat > 1 AND x.usul_idunitor LIKE '" & unit & "%' " _
            & "ORDER BY a.kar_stat,x.usul_tglsk,x.usul_idunitor"
         End If
         SetTabelPG(tDetil, sSQL)

@@ -412,6 +412,7 @@ Public Class frm55_AnDik
                     If Not IsDBNull(grd.Item("nminsduk", i).Value) Then .Cells(x, 7) = grd.Item("nminsduk", i).Value
                     '------------------------------------------------------------------------------
                     rh = New DataTable
+                    SetTabelPG(rh, "SELECT lat_namlat, lat_tglsttp FROM rwdiklattek WHERE lat_nip = @p0 ORDER BY lat_tglsttp", grd.Item("pns_pnsnip", i).Value)
                     If rh.Rows.Count = 0 Then GoTo 50
                     For z = 0 To rh.Rows.Count - 1
                         .Cells(x + z, 8) = z + 1
@@ -420,6 +421,7 @@ Public Class frm55_AnDik
                     Next
 
 50:                 tk = New DataTable
+                    SetTabelPG(tk, "SELECT nm_penddk, dik_thnlls FROM rwpendik, penddk WHERE dik_dikkod = kd_penddk AND dik_pnsnip = @p0 ORDER BY dik_thnlls", grd.Item("pns_pnsnip", i).Value)
                     If tk.Rows.Count = 0 Then GoTo 100
                     For n = 0 To tk.Rows.Count - 1
                         .Cells(x + n, 11) = n + 1
