@@ -1104,7 +1104,7 @@ INSERT INTO tabelgaji (gol, mk, pns, cpns, tahun)
        LATERAL (SELECT round((CASE substring(g.kd_gol FROM 1 FOR 1) WHEN '1' THEN 1560800 WHEN '2' THEN 2022200 WHEN '3' THEN 2579400 ELSE 3044300 END)
                              * (1 + 0.04 * (substring(g.kd_gol FROM 2 FOR 1)::integer - 1)) * (1 + 0.015 * m), -2) AS p) b;
 INSERT INTO anak_stat VALUES ('1','Anak Kandung'),('2','Anak Tiri'),('3','Anak Angkat');
-INSERT INTO tgsguru (guru_idtgs, guru_nmtgs) VALUES ('21','Guru Kelas'),('22','Guru Pendidikan Agama'),('23','Guru PJOK'),('31','Guru Mata Pelajaran'),('32','Guru BP/BK');
+INSERT INTO tgsguru (guru_idtgs, guru_nmtgs, guru_flag) VALUES ('201','Guru Kelas','1'),('203','Guru Pendidikan Agama','1'),('204','Guru PJOK','1'),('313','Guru BP/BK','1');
 INSERT INTO mts_stat VALUES (1,'Usul'),(2,'Terkirim BKD'),(3,'Proses'),(4,'TMS'),(5,'Selesai'),(6,'Diambil');
 INSERT INTO mts_refcuti (cuti_id, cuti_jenis) VALUES ('1','Cuti Tahunan'),('2','Cuti Besar'),('3','Cuti Sakit'),('4','Cuti Melahirkan'),
  ('5','Cuti Karena Alasan Penting'),('6','Cuti di Luar Tanggungan Negara');

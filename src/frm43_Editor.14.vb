@@ -177,7 +177,7 @@ Partial Public Class frm43_Editor
             tAnak1.DataBindings.Add(New Binding("Text", sAnak, "d", True))
             tAnak2.DataBindings.Add(New Binding("Text", sAnak, "e", True))
 
-            dAnak.DataBindings.Add(New Binding("Text", sAnak, "f", True))
+            dAnak.DataBindings.Add(New Binding("Value", sAnak, "f", True))
             cAnak1.DataBindings.Add(New Binding("Text", sAnak, "g", True))
             cAnak2.DataBindings.Add(New Binding("Text", sAnak, "h", True))
             cAnak3.DataBindings.Add(New Binding("Text", sAnak, "k", True))
@@ -217,7 +217,7 @@ Partial Public Class frm43_Editor
             ins = "UPDATE anak SET ank_istri = " & (cAnak0.SelectedIndex + 1) & ", " & _
                       "ank_posisi = '" & tAnk(4).Text & "', " & _
                       "ank_anknam = '" & tAnk(0).Text & "', " & _
-                      "ank_temlhr = " & tAnk(1).Text & ", " & _
+                      "ank_temlhr = '" & tAnk(1).Text & "', " & _
                       "ank_tgllhr = '" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "', " & _
                       "ank_status = '" & (cAnak2.SelectedIndex + 1) & "', " & _
                        "ank_anksex = '" & Mid(cAnak1.Text, 1, 1) & "', " & _

@@ -437,7 +437,7 @@ Partial Public Class frm43_Editor
 
     Private Sub KosongLatTek()
         For a = 0 To 4
-            txLatPim(a).Text = ""
+            txLatTek(a).Text = ""
         Next
     End Sub
     ''' <summary>

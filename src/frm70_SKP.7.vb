@@ -107,7 +107,7 @@ Partial Public Class frm70_SKP
         Dim lola As Double = 0
         Dim SPButir As String
         Dim ProgPBB As Double = 0
-        If tUrtug.Rows.Count = 0 Then
+        If tUrtug Is Nothing OrElse tUrtug.Rows.Count = 0 Then
             MsgBox("Anda belum melakukan kontrak !", MsgBoxStyle.Critical)
             Exit Sub
         End If

@@ -1,0 +1,334 @@
+''' <summary>frm43_Editor's education, rank, technical-training, extra-duty, work-unit, parents and children tabs.</summary>
+Public Class EditorMoreTests
+
+    Private Const Nip As String = "198404042009041016"
+
+    ''' <summary>An employee to edit (rank III/b, 4 years 2 months of service), with no histories.</summary>
+    Private Shared Sub BuatPegawai()
+        For Each t In {"rwpendik WHERE dik_pnsnip", "rwjabatan WHERE jab_pnsnip", "rwgolru WHERE gol_pnsnip", "rwdiklattek WHERE lat_nip",
+                       "rwdiklat WHERE lat_pnsnip", "rwberkala WHERE nip", "rwtgstam WHERE tgs_pnsnip", "rwkerja WHERE krj_nip",
+                       "ortu WHERE par_pnsnip", "istri WHERE si_pnsnip", "anak WHERE ank_pnsnip", "dbpns WHERE pns_pnsnip"}
+            Baca("DELETE FROM " & t & " = @p0", Nip)
+        Next
+        Baca("INSERT INTO dbpns (pns_pnsnip, pns_pnsnam, pns_pnssex, pns_temlhr, pns_tgllhrdt, pns_pnsagm, pns_statpn, pns_kedhuk, pns_golru, pns_tmtgol, " &
+             "pns_unitor, pns_jnsjab, pns_namjab, pns_tmtcpn, pns_tktdik, pns_penddk, pns_golawl, pns_skcpns, pns_mkthcpns, pns_mkblcpns, pns_thnker, pns_blnker, pns_telp) " &
+             "VALUES (@p0, 'Pegawai Riwayat', '1', '0001', '1984-04-04', '1', '2', '01', '32', '2016-04-01', '50401', '3', 'Analis', '2009-04-01', '15', '1500', '31', 'SK-1', '0', '0', 4, 2, '0800')", Nip)
+    End Sub
+
+    ''' <summary>Logs in with the rights, opens the editor from the menu and the employee in it.</summary>
+    Private Shared Function Buka(ByVal id As String, ByVal nipUser As String, ByVal ParamArray kode() As String) As frm43_Editor
+        BuatPegawai()
+        MasukSebagai(id, nipUser, "50401", {"1003"}.Concat(kode).ToArray)
+        Dim m = SIPINTER.My.MyProject.Forms.frm0_menu
+        m.Show()
+        Klik(m.lbl43)
+        Dim f = SIPINTER.My.MyProject.Forms.frm43_Editor
+        f.tKey.Text = ""
+        f.tKey.Text = Nip
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Tutup()
+        SIPINTER.My.MyProject.Forms.frm43_Editor.Close()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Picks the row whose column holds the value in the open frmBantu, as a double click does.</summary>
+    Private Shared Sub Pilih(ByVal kolom As String, ByVal nilai As String)
+        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
+        Application.DoEvents()
+        Dim g = b.DGV
+        Dim r = g.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) x.Cells(kolom).Value.ToString = nilai)
+        If r Is Nothing Then Throw New Exception(Cari & "/" & Jendela & ": " & g.Rows.Count & " rows")
+        g.CurrentCell = r.Cells(kolom)
+        g.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(r.Cells(kolom).ColumnIndex, r.Index)})
+        Application.DoEvents()
+    End Sub
+
+    <Fact> Public Sub EducationAddedEditedCancelledAndDeleted()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g16_dik", "198601012010041601", "011001", "011002", "011003")
+            Klik(f.PicL1)
+            Klik(f.btDik0)
+            f.tDik1.Text = "08"
+            Assert.Equal("S.1", f.lblDik0.Text)
+            f.tDik2.Text = "4000" : f.tDik3.Text = "S-1" : f.tDik4.Text = "12"
+            f.tDik5.Text = "Universitas Uji" : f.tDik6.Text = "Lanrivik" : f.tDik8.Text = "S.Kom" : f.tDik10.Text = "IJZ-77"
+            f.dtDik0.Value = New Date(2006, 8, 1)
+            Klik(f.btDik2)
+            Dim r = Baca("SELECT dik_dikid, dik_tktdik, dik_dikkod, dik_nmsek, dik_glrblk, dik_univ_id, dik_tglsttb, dik_thnlls FROM rwpendik WHERE dik_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("Universitas Uji", r.Rows(0)!dik_nmsek)
+            Assert.Equal("S.Kom.", r.Rows(0)!dik_glrblk)
+            Assert.Equal(12, CInt(r.Rows(0)!dik_univ_id))
+            Assert.Equal(New Date(2006, 8, 1), CDate(r.Rows(0)!dik_tglsttb))
+            Dim p = Baca("SELECT pns_penddk, pns_tkdikhir, pns_thnlls, pns_glrblk FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+            Assert.Equal("4000", p!pns_penddk)
+            Assert.Equal("08", p!pns_tkdikhir)
+            Assert.Equal("2006", p!pns_thnlls)
+            Assert.Equal("S.Kom.", p!pns_glrblk)
+            Assert.Equal(r.Rows(0)!dik_dikid.ToString, f.tDik0.Text)
+            Assert.Equal("Universitas Uji", f.tDik5.Text)
+
+            Klik(f.btDik1)
+            f.tDik5.Text = "Universitas Lanrivik"
+            Klik(f.btDik2)
+            Assert.Equal("Universitas Lanrivik", Baca("SELECT dik_nmsek FROM rwpendik WHERE dik_pnsnip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btDik1)
+            f.tDik5.Text = "Batal"
+            Klik(f.btDik3)
+            Assert.Equal("Universitas Lanrivik", f.tDik5.Text)
+            Assert.Equal("Universitas Lanrivik", Baca("SELECT dik_nmsek FROM rwpendik WHERE dik_pnsnip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btDik4)
+            Assert.Equal(0, Baca("SELECT 1 FROM rwpendik WHERE dik_pnsnip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub RankAddedEditedCancelledAndDeleted()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g16_gol", "198601012010041602", "010401", "010402", "010403")
+            Klik(f.PicL1)
+            Klik(f.btGol0)
+            f.cbGol0.SelectedValue = "33"
+            Assert.Equal("33", f.tGol1.Text)
+            Assert.Equal("Penata", f.tGol2.Text)
+            f.cbGol1.SelectedValue = "02"
+            f.tGol3.Text = "SK-KP-33" : f.tGol4.Text = "10" : f.tGol5.Text = "2" : f.tGol6.Text = "0"
+            f.tGol7.Text = "BKN-33" : f.tGol8.Text = "3500000" : f.cbGol2.Text = "BUPATI"
+            f.dtGol0.Value = New Date(2020, 4, 1) : f.dtGol1.Value = New Date(2020, 3, 2) : f.dtGol2.Value = New Date(2020, 3, 1)
+            Klik(f.btGol2)
+            Dim r = Baca("SELECT gol_idgol, gol_kodgol, gol_noskep, gol_tmtgol, gol_jeniskp, gol_pokok FROM rwgolru WHERE gol_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("33", r.Rows(0)!gol_kodgol)
+            Assert.Equal("02", r.Rows(0)!gol_jeniskp)
+            Assert.Equal(New Date(2020, 4, 1), CDate(r.Rows(0)!gol_tmtgol))
+            Assert.Equal(3500000D, CDec(r.Rows(0)!gol_pokok))
+            Dim p = Baca("SELECT pns_golru, pns_tmtgol, pns_thnker, pns_blnker FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+            Assert.Equal("33", p!pns_golru)
+            Assert.Equal(New Date(2020, 4, 1), CDate(p!pns_tmtgol))
+            Assert.Equal("10", p!pns_thnker.ToString)
+            Assert.Equal(r.Rows(0)!gol_idgol.ToString, f.tGol0.Text)
+
+            Klik(f.btGol1)
+            f.tGol3.Text = "SK-KP-33A"
+            Klik(f.btGol2)
+            Assert.Equal("SK-KP-33A", Baca("SELECT gol_noskep FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btGol1)
+            f.tGol3.Text = "Batal"
+            Klik(f.btGol3)
+            Assert.Equal("SK-KP-33A", f.tGol3.Text)
+            Assert.Equal("SK-KP-33A", Baca("SELECT gol_noskep FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btGol4)
+            Assert.Equal(0, Baca("SELECT 1 FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub TechnicalTrainingAddedEditedCancelledAndDeleted()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g16_tek", "198601012010041603", "010901", "010902")
+            Klik(f.PicL1)
+            Klik(f.btLatTek0)
+            f.cbLatTek.Text = "Teknis"
+            f.tLatTek1.Text = "Diklat Arsip" : f.tLatTek2.Text = "Lanrivik" : f.tLatTek3.Text = "BKPSDM" : f.tLatTek4.Text = "STTPL-3" : f.tLatTek5.Text = "40"
+            f.dtLatTek0.Value = New Date(2018, 6, 30)
+            f.dtLatTek1.Value = New Date(2018, 6, 25)
+            Klik(f.btLatTek2)
+            Dim r = Baca("SELECT lat_id, lat_jns, lat_namlat, lat_jam, lat_tglsttp, lat_mulai, lat_selesai FROM rwdiklattek WHERE lat_nip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("Teknis", r.Rows(0)!lat_jns)
+            Assert.Equal(40D, CDec(r.Rows(0)!lat_jam))
+            Assert.Equal(New Date(2018, 6, 30), CDate(r.Rows(0)!lat_tglsttp))
+            Assert.Equal(New Date(2018, 6, 25), CDate(r.Rows(0)!lat_mulai))
+            Assert.Equal(New Date(2018, 6, 30), CDate(r.Rows(0)!lat_selesai))
+            Assert.Equal(r.Rows(0)!lat_id.ToString, f.tLatTek0.Text)
+
+            Klik(f.btLatTek1)
+            f.tLatTek1.Text = "Diklat Kearsipan"
+            Klik(f.btLatTek2)
+            Assert.Equal("Diklat Kearsipan", Baca("SELECT lat_namlat FROM rwdiklattek WHERE lat_nip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btLatTek1)
+            f.tLatTek1.Text = "Batal"
+            Klik(f.btLatTek3)
+            Assert.Equal("Diklat Kearsipan", f.tLatTek1.Text)
+
+            Klik(f.btLatTek4)
+            Assert.Equal(0, Baca("SELECT 1 FROM rwdiklattek WHERE lat_nip = @p0", Nip).Rows.Count)
+            Assert.Equal("", f.tLatTek1.Text)
+            Tutup()
+        End Using
+    End Sub
+
+    ''' <summary>The duty kinds the tab offers: a head-of-school parent and one post under it, in a unit.</summary>
+    Private Shared Sub BuatTugas()
+        Baca("INSERT INTO tgstam (tam_kdtam, tam_namtam, tam_kdlok, tam_par) VALUES ('02', 'Kepala Sekolah', '', NULL) ON CONFLICT (tam_kdtam) DO NOTHING")
+        Baca("DELETE FROM tgstam WHERE tam_kdtam = '02916'")
+        Baca("INSERT INTO tgstam (tam_kdtam, tam_namtam, tam_kdlok, tam_par) VALUES ('02916', 'Kepala Sekolah Uji', '50401', '02')")
+    End Sub
+
+    <Fact> Public Sub ExtraDutyAddedWithNextIdEditedCancelledAndDeleted()
+        BuatTugas()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g16_tgs", "198601012010041604", "010701", "010702", "010703")
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts) SELECT COALESCE(MAX(tgs_id), 0) + 5, '198601012010041699', 'Lain' FROM rwtgstam")
+            Dim akhir = CInt(Baca("SELECT MAX(tgs_id) FROM rwtgstam").Rows(0)(0))
+            Klik(f.PicL1)
+            Klik(f.btTgsTam0)
+            f.cbTgsTam0.Text = "Pengangkatan Pertama"
+            f.cbTgsTam1.SelectedIndex = -1
+            f.cbTgsTam1.SelectedValue = "02"
+            f.cbTgsTam2.SelectedValue = "02916"
+            Assert.Equal("50401", f.tTgsTam1.Text)
+            f.cbTgsTam3.Text = "LAINNYA"
+            f.tTgsTam3.Text = "SK-TGS-1" : f.tTgsTam4.Text = "SPMT-1" : f.tTgsTam5.Text = "SPP-1"
+            f.dtTgsTam0.Value = New Date(2021, 1, 4)
+            f.dtTgsTam5.Value = New Date(2025, 1, 4)
+            Klik(f.btTgsTam2)
+            Dim r = Baca("SELECT tgs_id, tgs_kdtgs, tgs_nmtgs, tgs_nosk, tgs_tmttgs, tgs_tglspp FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal(akhir + 1, CInt(r.Rows(0)!tgs_id))
+            Assert.Equal("02916", r.Rows(0)!tgs_kdtgs)
+            Assert.Equal("Kepala Sekolah Uji", r.Rows(0)!tgs_nmtgs)
+            Assert.Equal(New Date(2021, 1, 4), CDate(r.Rows(0)!tgs_tmttgs))
+            Assert.Equal(New Date(2021, 1, 4), CDate(r.Rows(0)!tgs_tglspp))
+            Dim p = Baca("SELECT pns_tgstam, pns_tmttgstam, pns_unitor FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+            Assert.Equal("02916", p!pns_tgstam)
+            Assert.Equal(New Date(2021, 1, 4), CDate(p!pns_tmttgstam))
+            Assert.Equal("50401", p!pns_unitor)
+
+            Klik(f.btTgsTam1)
+            f.tTgsTam3.Text = "SK-TGS-2"
+            Klik(f.btTgsTam2)
+            Assert.Equal("SK-TGS-2", Baca("SELECT tgs_nosk FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btTgsTam1)
+            f.tTgsTam3.Text = "Batal"
+            Klik(f.btTgsTam3)
+            Assert.Equal("SK-TGS-2", f.tTgsTam3.Text)
+
+            Klik(f.btTgsTam4)
+            Assert.Equal(0, Baca("SELECT 1 FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+        Baca("DELETE FROM rwtgstam WHERE tgs_pnsnip = '198601012010041699'")
+    End Sub
+
+    <Fact> Public Sub WorkUnitAddedFromLookupEditedCancelledAndDeleted()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g16_krj", "198601012010041605", "010801", "010802", "010803")
+            Baca("UPDATE dbpns SET pns_unitor = '401' WHERE pns_pnsnip = @p0", Nip)
+            Klik(f.PicL1)
+            Klik(f.btRwKerja0)
+            Klik(f.btSRwKerja)
+            Pilih("a", "50401")
+            Assert.Equal("50401", f.tRwKerja1.Text)
+            Assert.NotEqual("", f.tRwKerja2.Text)
+            f.cbKerja0.SelectedIndex = 2
+            Assert.Equal("3", f.tRWkerja6.Text)
+            f.tRwKerja4.Text = "Analis Data" : f.tRwKerja5.Text = "ST-01"
+            f.dtRwKerja0.Value = New Date(2019, 7, 1)
+            Klik(f.btRwKerja2)
+            Dim r = Baca("SELECT krj_id, krj_kdunker, krj_jnsjab, krj_namjab, krj_sktugas, krj_tmt, krj_tglsk FROM rwkerja WHERE krj_nip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("50401", r.Rows(0)!krj_kdunker)
+            Assert.Equal("3", r.Rows(0)!krj_jnsjab)
+            Assert.Equal("ST-01", r.Rows(0)!krj_sktugas)
+            Assert.Equal(New Date(2019, 7, 1), CDate(r.Rows(0)!krj_tmt))
+            Assert.Equal(New Date(2019, 7, 1), CDate(r.Rows(0)!krj_tglsk))
+            Assert.Equal("50401", Baca("SELECT pns_unitor FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)(0))
+            Assert.Equal(r.Rows(0)!krj_id.ToString, f.tRwKerja0.Text)
+
+            Klik(f.btRwKerja1)
+            f.tRwKerja5.Text = "ST-02"
+            Klik(f.btRwKerja2)
+            Assert.Equal("ST-02", Baca("SELECT krj_sktugas FROM rwkerja WHERE krj_nip = @p0", Nip).Rows(0)(0))
+
+            Klik(f.btRwKerja1)
+            f.tRwKerja5.Text = "Batal"
+            Klik(f.btRwKerja3)
+            Assert.Equal("ST-02", f.tRwKerja5.Text)
+
+            Klik(f.btRwKerja4)
+            Assert.Equal(0, Baca("SELECT 1 FROM rwkerja WHERE krj_nip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub ParentEditedWithBirthplaceLookupAndCancelled()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("g16_ortu", "198601012010041606")
+            Klik(f.PicL2)
+            Dim r = Baca("SELECT par_id, par_sex FROM ortu WHERE par_pnsnip = @p0 ORDER BY par_id", Nip)
+            Assert.Equal(2, r.Rows.Count)
+            Assert.Equal(r.Rows(1)!par_id.ToString, f.tPar0.Text)
+            Klik(f.btnPar0)
+            f.tPar2.Text = "Ibu Pegawai" : f.tPar4.Text = "SLTA" : f.cbPar0.Text = "PETANI" : f.cbPar2.Text = "HIDUP"
+            Klik(f.btnPar3)
+            Pilih("a", "0001")
+            Assert.Equal("0001", f.tPar9.Text)
+            Assert.Equal("LANRIVIK", f.tPar3.Text)
+            f.dtPar.Value = New Date(1960, 2, 3)
+            Klik(f.btnPar1)
+            Dim p = Baca("SELECT par_nam, par_sex, par_tmplhr, par_tgllhr, par_pekerjaan, par_stat FROM ortu WHERE par_id = @p0", CInt(r.Rows(1)!par_id)).Rows(0)
+            Assert.Equal("Ibu Pegawai", p!par_nam)
+            Assert.Equal("IBU", p!par_sex)
+            Assert.Equal("0001", p!par_tmplhr)
+            Assert.Equal(New Date(1960, 2, 3), CDate(p!par_tgllhr))
+            Assert.Equal("PETANI", p!par_pekerjaan)
+
+            Klik(f.btnPar0)
+            f.tPar2.Text = "Batal"
+            Klik(f.btnPar2)
+            Assert.Equal("Ibu Pegawai", f.tPar2.Text)
+            Assert.Equal("Ibu Pegawai", Baca("SELECT par_nam FROM ortu WHERE par_id = @p0", CInt(r.Rows(1)!par_id)).Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub ChildAddedEditedCancelledAndDeleted()
+        Using j As New Jawab(DialogResult.OK)
+            Dim f = Buka("g16_anak", "198601012010041607")
+            Klik(f.PicL2)
+            Klik(f.bA0)
+            f.tAnak0.Text = "Anak Pegawai"
+            Klik(f.bA5)
+            Pilih("a", "0001")
+            Assert.Equal("0001", f.tAnak1.Text)
+            f.dAnak.Value = New Date(2012, 9, 10)
+            f.cAnak1.Text = "Perempuan" : f.cAnak2.SelectedIndex = 0 : f.cAnak3.Text = "SD" : f.cAnak4.Text = "PELAJAR" : f.tAnak4.Text = "1"
+            Klik(f.bA2)
+            Dim r = Baca("SELECT ank_id, ank_anknam, ank_temlhr, ank_tgllhr, ank_anksex, ank_status FROM anak WHERE ank_pnsnip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("P", r.Rows(0)!ank_anksex)
+            Assert.Equal("1", r.Rows(0)!ank_status)
+            Assert.Equal(New Date(2012, 9, 10), CDate(r.Rows(0)!ank_tgllhr))
+            Assert.Equal(r.Rows(0)!ank_id.ToString, f.tAnak5.Text)
+            Assert.Equal(New Date(2012, 9, 10), f.dAnak.Value.Date)
+
+            Klik(f.bA1)
+            f.tAnak0.Text = "Anak Disunting"
+            Klik(f.bA2)
+            r = Baca("SELECT ank_anknam, ank_temlhr FROM anak WHERE ank_pnsnip = @p0", Nip)
+            Assert.Equal("Anak Disunting", r.Rows(0)!ank_anknam)
+            Assert.Equal("0001", r.Rows(0)!ank_temlhr)
+            Assert.Equal("Anak Disunting", f.tAnak0.Text)
+
+            Klik(f.bA1)
+            f.tAnak0.Text = "Batal"
+            Klik(f.bA3)
+            Assert.Equal("Anak Disunting", f.tAnak0.Text)
+
+            Klik(f.bA4)
+            Assert.Equal(0, Baca("SELECT 1 FROM anak WHERE ank_pnsnip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+End Class
