@@ -698,7 +698,7 @@ Public Class frm12_Keluarga
             Eks = "UPDATE anak SET ank_istri = " & cAnak0.SelectedIndex + 1 & ", " &
                   "ank_posisi = '" & tAnk(4).Text & "', " &
                   "ank_anknam = '" & tAnk(0).Text & "', " &
-                  "ank_temlhr = " & tAnk(1).Text & ", " &
+                  "ank_temlhr = '" & tAnk(1).Text & "', " &
                   "ank_tgllhr = '" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "', " &
                   "ank_status = '" & cAnak2.SelectedIndex + 1 & "', " &
                   "ank_anksex = '" & Mid(cAnak1.Text, 1, 1) & "', " &
