@@ -1075,10 +1075,10 @@ INSERT INTO kedhuk VALUES ('01','Aktif'),('02','CLTN'),('03','Tugas Belajar'),('
  ('06','Wajib Militer'),('07','Pejabat Negara'),('08','Kepala Desa'),('09','Proses Banding'),('10','Masa Persiapan Pensiun'),
  ('11','Pensiun'),('12','Meninggal Dunia'),('13','Pindah Instansi'),('14','Diberhentikan'),('15','Mengundurkan Diri');
 INSERT INTO agama VALUES ('1','Islam'),('2','Kristen'),('3','Katolik'),('4','Hindu'),('5','Buddha'),('6','Konghucu');
-INSERT INTO tingkatdik VALUES ('06','D-III'),('07','D-IV'),('08','S.1'),('09','S.2');
-INSERT INTO tingkatdik VALUES ('05','SD'),('10','SLTP'),('12','SLTP Kejuruan'),('15','SLTA'),('17','SLTA Kejuruan'),('18','SLTA Keguruan'),
+INSERT INTO tingkatdik VALUES ('01','SD'),('02','SMP'),('03','SMA'),('04','D-I'),('05','D-II'),('06','D-III'),('07','D-IV'),('08','S.1'),('09','S.2'),('10','S.3');
+INSERT INTO tingkatdik VALUES ('12','SLTP Kejuruan'),('15','SLTA'),('17','SLTA Kejuruan'),('18','SLTA Keguruan'),
  ('20','Diploma I'),('25','Diploma II'),('30','Diploma III'),('35','Diploma IV'),('40','S-1'),('45','S-2'),('50','S-3');
-INSERT INTO penddk (kd_penddk, nm_penddk, kd_tktdik) VALUES ('0500','SD','05'),('1000','SLTP','10'),('1500','SLTA','15'),('2000','D-I','20'),('2500','D-II','25'),
+INSERT INTO penddk (kd_penddk, nm_penddk, kd_tktdik) VALUES ('0500','SD','01'),('1000','SLTP','02'),('1500','SLTA','15'),('2000','D-I','20'),('2500','D-II','25'),
  ('3000','D-III','30'),('3500','D-IV','35'),('4000','S-1','40'),('4500','S-2','45'),('5000','S-3','50');
 INSERT INTO kablahir VALUES ('0001','LANRIVIK');
 INSERT INTO pnddk_rumpun VALUES ('01','Pendidikan'),('02','Kesehatan'),('03','Teknik'),('04','Ekonomi'),('05','Hukum'),('06','Sosial dan Politik'),

@@ -77,6 +77,10 @@ Public Module Uji
             If TypeOf f Is frm0_menu Then f.Hide() Else f.Dispose()
         Next
         Jendela = "" : JendelaUser = "" : Cari = ""
+        ' The drawing objects of the closed screens are finalized now, while nothing draws:
+        ' libgdiplus is not safe against a finalizer freeing them in the middle of a paint.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         BuatPengguna(id, "rahasia", nip, unor, kode)
         If Not Masuk(id, "rahasia") Then Throw New Exception("login failed for " & id)
     End Sub
