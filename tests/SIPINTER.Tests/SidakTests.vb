@@ -281,6 +281,8 @@ Public Class SidakTests
             BukaTubel("g7_tb2", "197701012005011202")
             Dim f = Tubel()
             Try
+                f.Cmb0.SelectedValue = "08"
+                Application.DoEvents()
                 Assert.True(Ada(f.grd, "a", a))
                 Assert.False(Ada(f.grd, "a", b))
                 Assert.False(Ada(f.grd, "a", c))
