@@ -79,16 +79,10 @@ Partial Public Module mSIPINTER
     ' The position of the head in kepala_unor: of the unit's Perangkat Daerah, or else of the
     ' closest unit on the unit's code (the code itself or its prefix of 1, 3, 5, 7, 8 or 11).
     Private Function KepalaCetak(ByVal unit As String, ByVal pd As Boolean) As String
-        Dim t As DataTable
-        If pd Then
-            t = TabelRef("SELECT jabatan FROM kepala_unor WHERE kode = @p0", KunciPD(unit))
-        Else
-            t = TabelRef("SELECT jabatan FROM kepala_unor WHERE kode IN (@p0, substring(@p0 from 1 for 1), " &
-                            "substring(@p0 from 1 for 3), substring(@p0 from 1 for 5), substring(@p0 from 1 for 7), " &
-                            "substring(@p0 from 1 for 8), substring(@p0 from 1 for 11)) ORDER BY kode DESC LIMIT 1", If(unit, ""))
-        End If
-        If t.Rows.Count = 0 Then Return ""
-        Return t.Rows(0)(0).ToString
+        If pd Then Return NilaiRef("SELECT jabatan FROM kepala_unor WHERE kode = @p0", KunciPD(unit))
+        Return NilaiRef("SELECT jabatan FROM kepala_unor WHERE kode IN (@p0, substring(@p0 from 1 for 1), " &
+                        "substring(@p0 from 1 for 3), substring(@p0 from 1 for 5), substring(@p0 from 1 for 7), " &
+                        "substring(@p0 from 1 for 8), substring(@p0 from 1 for 11)) ORDER BY kode DESC LIMIT 1", If(unit, ""))
     End Function
 
 End Module

@@ -266,15 +266,7 @@ Partial Public Module mSIPINTER
 #Region "Rights and password"
     ''' <summary>True when otoritas holds exactly this operator and code; False on any failure.</summary>
     Public Function CekOtoritas(ByVal operatorName As String, ByVal kode As String) As Boolean
-        Try
-            Using cmd As New NpgsqlCommand("SELECT COUNT(*) FROM otoritas WHERE operator = @op AND kdotoritas = @kd", KoneksiPG)
-                cmd.Parameters.AddWithValue("op", operatorName & "")
-                cmd.Parameters.AddWithValue("kd", kode & "")
-                Return CLng(cmd.ExecuteScalar) > 0
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
+        Return NilaiRef("SELECT 1 FROM otoritas WHERE operator = @p0 AND kdotoritas = @p1 LIMIT 1", operatorName & "", kode & "") <> ""
     End Function
 
     Private ReadOnly kunciPwd() As Byte = System.Text.Encoding.ASCII.GetBytes("SIPINTER")
