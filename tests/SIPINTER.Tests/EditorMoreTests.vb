@@ -34,18 +34,6 @@ Public Class EditorMoreTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Picks the row whose column holds the value in the open frmBantu, as a double click does.</summary>
-    Private Shared Sub Pilih(ByVal kolom As String, ByVal nilai As String)
-        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
-        Application.DoEvents()
-        Dim g = b.DGV
-        Dim r = g.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) x.Cells(kolom).Value.ToString = nilai)
-        If r Is Nothing Then Throw New Exception(Cari & "/" & Jendela & ": " & g.Rows.Count & " rows")
-        g.CurrentCell = r.Cells(kolom)
-        g.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(r.Cells(kolom).ColumnIndex, r.Index)})
-        Application.DoEvents()
-    End Sub
-
     <Fact> Public Sub EducationAddedEditedCancelledAndDeleted()
         Using j As New Jawab(DialogResult.Yes)
             Dim f = Buka("g16_dik", "198601012010041601", "011001", "011002", "011003")
@@ -227,7 +215,7 @@ Public Class EditorMoreTests
             Klik(f.PicL1)
             Klik(f.btRwKerja0)
             Klik(f.btSRwKerja)
-            Pilih("a", "50401")
+            PilihBantu("50401")
             Assert.Equal("50401", f.tRwKerja1.Text)
             Assert.NotEqual("", f.tRwKerja2.Text)
             f.cbKerja0.SelectedIndex = 2
@@ -271,7 +259,7 @@ Public Class EditorMoreTests
             Klik(f.btnPar0)
             f.tPar2.Text = "Ibu Pegawai" : f.tPar4.Text = "SLTA" : f.cbPar0.Text = "PETANI" : f.cbPar2.Text = "HIDUP"
             Klik(f.btnPar3)
-            Pilih("a", "0001")
+            PilihBantu("0001")
             Assert.Equal("0001", f.tPar9.Text)
             Assert.Equal("LANRIVIK", f.tPar3.Text)
             f.dtPar.Value = New Date(1960, 2, 3)
@@ -299,7 +287,7 @@ Public Class EditorMoreTests
             Klik(f.bA0)
             f.tAnak0.Text = "Anak Pegawai"
             Klik(f.bA5)
-            Pilih("a", "0001")
+            PilihBantu("0001")
             Assert.Equal("0001", f.tAnak1.Text)
             f.dAnak.Value = New Date(2012, 9, 10)
             f.cAnak1.Text = "Perempuan" : f.cAnak2.SelectedIndex = 0 : f.cAnak3.Text = "SD" : f.cAnak4.Text = "PELAJAR" : f.tAnak4.Text = "1"

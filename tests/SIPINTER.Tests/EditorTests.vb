@@ -90,18 +90,6 @@ Public Class EditorTests
         End Using
     End Sub
 
-    ''' <summary>Picks the row whose column holds the value in the open frmBantu, as a double click does.</summary>
-    Private Shared Sub Pilih(ByVal kolom As String, ByVal nilai As String)
-        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
-        Application.DoEvents()
-        Dim g = b.DGV
-        Dim r = g.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) x.Cells(kolom).Value.ToString = nilai)
-        If r Is Nothing Then Throw New Exception(Cari & "/" & Jendela & ": " & g.Rows.Count & " rows, " & String.Join(",", g.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(0).Value & ""))))
-        g.CurrentCell = r.Cells(kolom)
-        g.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(r.Cells(kolom).ColumnIndex, r.Index)})
-        Application.DoEvents()
-    End Sub
-
     <Fact> Public Sub SearchByNipListsTheEmployee()
         Using j As New Jawab
             Dim f = Buka("g3_cari", "198101012006041004")
@@ -180,29 +168,29 @@ Public Class EditorTests
             Dim f = Buka("g3_bantu", "198101012006041008", "010302", "010101")
             Klik(f.btPer1)
             Klik(f.btnSpeg2)
-            Pilih("a", "401")
+            PilihBantu("401")
             Assert.Equal("401", f.tx19.Text)
             Assert.Equal("Dinas Pendidikan", f.tx20.Text)
             Assert.True(f.Visible)
             Klik(f.btnSpeg0)
-            Pilih("a", "0001")
+            PilihBantu("0001")
             Assert.Equal("0001", f.tx06.Text)
             Assert.Equal("LANRIVIK", f.tx07.Text)
             Klik(f.btnSpeg1)
-            Pilih("a", "4500")
+            PilihBantu("4500")
             Assert.Equal("4500", f.tx16.Text)
             Klik(f.btnSpeg5)
-            Pilih("a", "9901001")
+            PilihBantu("9901001")
             Assert.Equal("Kelurahan Uji", f.tx37.Text)
             Klik(f.btPer3)
             Klik(f.btnC0)
-            Pilih("a", "504")
+            PilihBantu("504")
             Assert.Equal("504", f.tC1.Text)
             Assert.True(f.DGV0.Rows.Count > 0)
             Klik(f.btnC1)
             SIPINTER.My.MyProject.Forms.frmBantu.txt1.Text = "Pegawai Sunting"
             Klik(SIPINTER.My.MyProject.Forms.frmBantu.btnC)
-            Pilih("pns_pnsnip", Nip)
+            PilihBantu(Nip, "pns_pnsnip")
             Assert.Equal(Nip, f.tC0.Text)
             Assert.Equal("Pegawai Sunting", f.tx04.Text)
             Tutup()
@@ -242,7 +230,7 @@ Public Class EditorTests
             Klik(f.PicL1)
             Klik(f.btJab0)
             Klik(f.btnSJab0)
-            Pilih("a", "50401")
+            PilihBantu("50401")
             Assert.Equal("50401", f.tJab1.Text)
             f.cbJab0.Text = "Jabatan Fungsional Umum"
             f.tJnsJab.Text = "3"

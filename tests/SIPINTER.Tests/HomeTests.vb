@@ -40,34 +40,9 @@ Public MustInherit Class UjiHome
         Klik(entri)
     End Sub
 
-    ''' <summary>Picks the row whose column a (or the named column) holds nilai in the open frmBantu, by a double click.</summary>
-    Protected Shared Sub Pilih(ByVal nilai As String, Optional ByVal kolom As String = "a")
-        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
-        Application.DoEvents()
-        For i As Integer = 0 To b.DGV.RowCount - 1
-            If CStr(b.DGV.Item(kolom, i).Value) = nilai Then
-                Dim c = b.DGV.Columns(kolom).Index
-                If Not b.DGV.Columns(kolom).Visible Then c = b.DGV.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.Visible).Index
-                b.DGV.CurrentCell = b.DGV.Item(c, i)
-                b.DGV.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b.DGV, {New DataGridViewCellEventArgs(c, i)})
-                Application.DoEvents()
-                Return
-            End If
-        Next
-        Throw New Exception("frmBantu holds no row " & nilai)
-    End Sub
-
     ''' <summary>The rows a report form's viewer shows for the data source named ds.</summary>
     Protected Shared Function Laporan(ByVal f As Form, ByVal ds As String) As DataTable
-        Application.DoEvents()
-        For Each c As Control In f.Controls.Cast(Of Control).SelectMany(Function(x) Semua(x))
-            If TypeOf c Is DataGridView AndAlso c.Name = ds Then Return CType(CType(c, DataGridView).DataSource, DataTable)
-        Next
-        Throw New Exception("no grid " & ds)
-    End Function
-
-    Private Shared Function Semua(ByVal c As Control) As IEnumerable(Of Control)
-        Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Semua(x)))
+        Return CType(GridLaporan(f, ds).DataSource, DataTable)
     End Function
 
     ''' <summary>The cells of a grid's column, top to bottom.</summary>
@@ -106,7 +81,7 @@ Public Class DukTests
         Buka(Menu.lbl14)
         Dim f = SIPINTER.My.MyProject.Forms.frm14_Duk
         Klik(f.btnCari)
-        Pilih("G2D")
+        PilihBantu("G2D")
         Assert.True(f.Enabled)
         Assert.Equal("Dinas Uji DUK", f.tSD1.Text)
         Using j As New Jawab
@@ -128,7 +103,7 @@ Public Class DukTests
         Buka(Menu.lbl14)
         Dim f = SIPINTER.My.MyProject.Forms.frm14_Duk
         Klik(f.btnCari)
-        Pilih("G2D")
+        PilihBantu("G2D")
         f.chk.Checked = True
         f.cb0.SelectedIndex = 2
         Using j As New Jawab
@@ -154,7 +129,7 @@ Public Class DukTests
         Buka(Menu.lbl14)
         Dim f = SIPINTER.My.MyProject.Forms.frm14_Duk
         Klik(f.btnCari)
-        Pilih("G2D")
+        PilihBantu("G2D")
         f.chk.Checked = True
         Using j As New Jawab
             Klik(f.btnPar0)
@@ -196,7 +171,7 @@ Public Class PensiunTests
         Buka(Menu.lbl15)
         Dim f = SIPINTER.My.MyProject.Forms.frm15_Pensiun
         Klik(f.btnCari)
-        Pilih("G2P")
+        PilihBantu("G2P")
         f.dt0.Value = New Date(2026, 6, 17)
         Using j As New Jawab
             Klik(f.btnTampil)
@@ -232,7 +207,7 @@ Public Class PensiunTests
         Buka(Menu.lbl15)
         Dim f = SIPINTER.My.MyProject.Forms.frm15_Pensiun
         f.t1.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.t1, {New KeyEventArgs(Keys.F1)})
-        Pilih("G2P")
+        PilihBantu("G2P")
         Assert.True(f.Enabled)
         Assert.Equal("G2P", f.t0.Text)
         Tutup(f)
@@ -253,7 +228,7 @@ Public Class PensiunTests
             x.cmb.Text = "Pindah Instansi"
             Assert.True(x.txt0.Visible)
             x.txt0.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x.txt0, {New KeyEventArgs(Keys.F1)})
-            Pilih("G2I")
+            PilihBantu("G2I")
             Assert.Equal("Instansi Uji", x.txt1.Text)
             x.txt2.Text = "800/G2/2026"
             x.dt0.Value = New Date(2026, 6, 1)
@@ -336,7 +311,7 @@ Public Class IppTests
         Dim f = Tampil()
         Assert.Equal({"198001012005011001"}, Kolom(f.DGV0, 0))
         Klik(f.btnC0)
-        Pilih("G2Q")
+        PilihBantu("G2Q")
         f.chkUPT.Checked = True
         Klik(f.btnTampil0)
         Assert.Equal({"198001012005011001", "198002022005011002"}, Kolom(f.DGV0, 0))
@@ -396,9 +371,9 @@ Public Class KeluargaTests
         f.cbPar2.Text = "HIDUP"
         f.dtPar.Value = New Date(1950, 7, 8)
         Klik(f.btnPar4)
-        Pilih("G2L1")
+        PilihBantu("G2L1")
         Klik(f.btnPar3)
-        Pilih("3399")
+        PilihBantu("3399")
         Assert.Equal("Kecamatan Uji", f.tPar7.Text)
         Klik(f.btnPar1)
         Dim r = Baca("SELECT par_nam, par_sex, par_pekerjaan, par_lok, par_tmplhr, par_tgllhr, par_stat FROM ortu WHERE par_pnsnip = @p0 AND par_sex = 'IBU'", Nip).Rows(0)
@@ -423,7 +398,7 @@ Public Class KeluargaTests
         f.dtI1.Value = New Date(2000, 4, 5)
         f.chkIstri.Checked = True
         Klik(f.Bi5)
-        Pilih("3399")
+        PilihBantu("3399")
         Using j As New Jawab
             Klik(f.bI2)
             Assert.Empty(j.Pesan)
@@ -471,7 +446,7 @@ Public Class KeluargaTests
         f.dAnak.Value = New Date(2010, 9, 10)
         f.chkAnak.Checked = True
         Klik(f.bA5)
-        Pilih("3399")
+        PilihBantu("3399")
         Klik(f.bA2)
         Dim r = Baca("SELECT ank_anknam, ank_istri, ank_temlhr, ank_tgllhr, ank_anksex, ank_status, ank_pnddk, ank_job, ank_pen FROM anak WHERE ank_pnsnip = @p0", Nip)
         Assert.Equal(1, r.Rows.Count)
@@ -536,7 +511,7 @@ Public Class PersonalTests
         f.txt13.Text = "O"
         f.txt14.Text = "Jl. Uji 1"
         Klik(f.btnCariDs)
-        Pilih("G2L2")
+        PilihBantu("G2L2")
         Assert.Equal("Kecamatan Personal", f.txt16.Text)
         Using j As New Jawab
             Klik(f.BtnSimpan)

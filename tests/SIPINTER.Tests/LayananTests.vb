@@ -129,11 +129,6 @@ Public Class LayananTests
         End Using
     End Sub
 
-    ''' <summary>The rows of one data source that a report form shows.</summary>
-    Private Function Laporan(ByVal viewer As Control, ByVal sumber As String) As DataGridView
-        Return CType(viewer.Controls.Find(sumber, True)(0), DataGridView)
-    End Function
-
     <Fact> Public Sub PensiunFormIsPrintedWithFamilyAndPhoto()
         Masuk("g5_pen4", "198101012006041504", "0208")
         Pegawai("196604042000031513", "Pensiunan Tiga")
@@ -157,11 +152,11 @@ Public Class LayananTests
             Assert.True(IO.File.Exists(IO.Path.Combine(App_Path, "asset", "foto", "196604042000031513.JPG")))
             Dim r = SIPINTER.My.MyProject.Forms.fRptUsulPensiun
             Assert.True(r.Visible)
-            Dim utama = Laporan(r.ReportViewer1, "DataSet1")
+            Dim utama = GridLaporan(r.ReportViewer1, "DataSet1")
             Assert.Equal("Pensiunan Tiga", utama.Rows(0).Cells("c").Value)
             Assert.Equal("58", utama.Rows(0).Cells("b").Value)
-            Assert.Equal("Istri Uji", Laporan(r.ReportViewer1, "DataSet2").Rows(0).Cells("b").Value)
-            Assert.Equal("Anak Uji", Laporan(r.ReportViewer1, "DataSet3").Rows(0).Cells("b").Value)
+            Assert.Equal("Istri Uji", GridLaporan(r.ReportViewer1, "DataSet2").Rows(0).Cells("b").Value)
+            Assert.Equal("Anak Uji", GridLaporan(r.ReportViewer1, "DataSet3").Rows(0).Cells("b").Value)
             r.Close()
             Klik(f.PicX)
         End Using

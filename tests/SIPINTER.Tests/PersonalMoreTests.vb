@@ -130,7 +130,7 @@ Public Class PersonalMoreTests
         Klik(f.btnCariGr)
         Dim b = SIPINTER.My.MyProject.Forms.frmBantu
         Assert.DoesNotContain("3G14", Kolom(b.DGV, "a"))
-        Pilih("2G14")
+        PilihBantu("2G14")
         Assert.True(f.Enabled)
         Assert.Equal({"2G14", "Guru Kelas Uji"}, {f.txtIdGuru.Text, f.txt26.Text})
         Using j As New Jawab

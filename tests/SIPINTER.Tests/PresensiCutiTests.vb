@@ -35,19 +35,6 @@ Public Module G4
         Application.DoEvents()
     End Sub
 
-    ''' <summary>The rows of the report viewer's first data grid.</summary>
-    Public Function GridLaporan(ByVal f As Form) As DataGridView
-        Dim semua As New List(Of DataGridView)
-        Dim cari As Action(Of Control) = Sub(c)
-                                             For Each k As Control In c.Controls
-                                                 If TypeOf k Is DataGridView Then semua.Add(k)
-                                                 cari(k)
-                                             Next
-                                         End Sub
-        cari(f)
-        Return semua.First
-    End Function
-
     Public Function Nilai(ByVal g As DataGridView, ByVal baris As Integer, ByVal kolom As String) As String
         Return Convert.ToString(g.Rows(baris).Cells(kolom).Value)
     End Function
@@ -164,7 +151,7 @@ Public Class CutiTests
         Klik(p.BtnC)
         Dim r = Terbuka(Of fRptUsul)()
         Assert.NotNull(r)
-        Assert.Equal("800/G4/04-A", Nilai(GridLaporan(r), 0, "c"))
+        Assert.Equal("800/G4/04-A", Nilai(GridLaporan(r, "DataSet1"), 0, "c"))
         Klik(p.Button1)
         Assert.NotNull(Terbuka(Of fRptListUsul)())
         Klik(p.PicX)
@@ -181,7 +168,7 @@ Public Class CutiTests
         Assert.NotNull(p)
         Assert.Equal("Kepala Dinas", p.cb0.Text)
         Klik(p.btnCetak)
-        Dim g = GridLaporan(Terbuka(Of frmRptCuti)())
+        Dim g = GridLaporan(Terbuka(Of frmRptCuti)(), "DataSet1")
         Assert.Equal("PEGAWAI CUTI G4", Nilai(g, 0, "a"))
         Assert.Equal("4 hari", Nilai(g, 0, "l"))
         Assert.Equal("Kepala Dinas", Nilai(g, 0, "w"))

@@ -92,12 +92,6 @@ Public Class SimanjaTests
         End Using
     End Sub
 
-    ''' <summary>The grid in which the ReportViewer stand-in of a report form shows its data set.</summary>
-    Private Function GridLaporan(ByVal r As Form) As DataGridView
-        Application.DoEvents()
-        Return CType(r.Controls.Find("DataSet1", True)(0), DataGridView)
-    End Function
-
     <Fact> Public Sub ContractEditIsSavedAndCancelGoesBack()
         BuatPenilai("197001011995031803", "Atasan Dua")
         Dim f = BukaSkp("g8_ubah", "198501012010011803")
@@ -217,7 +211,7 @@ Public Class SimanjaTests
         Using j As New Jawab
             Klik(f.BtUrt6)
         End Using
-        Dim g = GridLaporan(Layar.fRptSKP1)
+        Dim g = GridLaporan(Layar.fRptSKP1, "DataSet1")
         Assert.Equal(1, g.RowCount)
         Assert.Equal("Atasan Tujuh", g("a", 0).Value)
         Assert.Equal("Tugas Cetak G8", g("l", 0).Value)
@@ -234,7 +228,7 @@ Public Class SimanjaTests
         Using j As New Jawab
             Klik(f.BtUrt7)
         End Using
-        Dim g = GridLaporan(Layar.fRptSKP2)
+        Dim g = GridLaporan(Layar.fRptSKP2, "DataSet1")
         Assert.Equal("Tugas Capaian G8", g("h", 0).Value)
         Assert.Equal("Nilai Capaian SKP :", g("h", g.RowCount - 2).Value)
         Assert.Equal("Atasan Delapan", g("v", 0).Value)
@@ -639,7 +633,7 @@ Public Class SimanjaTests
             Assert.Equal("Baik", k.txtKrit.Text)
             Klik(k.btnCetak)
         End Using
-        Dim g = GridLaporan(Layar.fRptSKP2)
+        Dim g = GridLaporan(Layar.fRptSKP2, "DataSet1")
         Assert.Equal("Staf Prestasi", g("a", 0).Value)
         Assert.Equal("Nilai Prestasi Kerja", g("h", g.RowCount - 1).Value)
         Assert.Equal("86.00", g("j", g.RowCount - 1).Value)

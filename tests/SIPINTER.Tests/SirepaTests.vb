@@ -79,22 +79,8 @@ Public Class SirepaTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Double-clicks the row of the lookup whose column a holds the value, as the user picks it.</summary>
-    Private Shared Sub Pilih(ByVal nilai As String)
-        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
-        Application.DoEvents()
-        Dim r = b.DGV.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("a").Value.ToString = nilai)
-        b.DGV.CurrentCell = r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        b.DGV.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b.DGV, {New DataGridViewCellEventArgs(0, r.Index)})
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function Isi(ByVal g As DataGridView, ByVal kolom As String) As List(Of String)
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(kolom).Value.ToString).ToList
-    End Function
-
-    Private Shared Function Laporan(ByVal viewer As Control, ByVal nama As String) As DataGridView
-        Return CType(viewer.Controls.Find(nama, True).First, DataGridView)
     End Function
 
 #Region "frm60_Sirepa"
@@ -167,7 +153,7 @@ Public Class SirepaTests
                 Dim f = Sirepa("g9_unit", "197903032007031004", "504", "0401", "010101")
                 Assert.Equal("504", f.txtUnor.Text)
                 Klik(f.btnS)
-                Pilih(Kantor)
+                PilihBantu(Kantor)
                 Assert.Equal(Kantor, f.txtUnor.Text)
                 Assert.True(f.Visible)
                 Klik(f.btn0)
@@ -185,7 +171,7 @@ Public Class SirepaTests
                 Dim f = Sirepa("g9_cetak", "197903032007031005", Kantor)
                 Klik(f.btn0)
                 Klik(f.btn1)
-                Dim g = Laporan(SIPINTER.My.MyProject.Forms.frmRptFormasi.ReportViewer1, "DataSet1")
+                Dim g = GridLaporan(SIPINTER.My.MyProject.Forms.frmRptFormasi.ReportViewer1, "DataSet1")
                 Assert.Equal({"Analis Sirepauji", "Pranata Sirepauji"}, Isi(g, "b"))
                 Assert.Equal({"9", "3", "1", "2"}, {"c", "d", "e", "f"}.Select(Function(c) g.Rows(0).Cells(c).Value.ToString))
             Finally
@@ -276,7 +262,7 @@ Public Class SirepaTests
                 Klik(s.lblm1)
                 Dim f = SIPINTER.My.MyProject.Forms.frm61_Formasi
                 Klik(f.btnS)
-                Pilih(Kantor)
+                PilihBantu(Kantor)
                 Assert.Equal(Kantor, f.txtUnor.Text)
                 Klik(f.btnTampilkan)
                 Assert.Equal(2, f.DGV.Rows.Count)
@@ -439,7 +425,7 @@ Public Class SirepaTests
                 f.DGV.CurrentCell = f.DGV.Rows(Isi(f.DGV, "a").IndexOf(guru)).Cells(0)
                 Klik(f.btnEdit)
                 Klik(f.btnS1)
-                Pilih("209")
+                PilihBantu("209")
                 Assert.Equal({"209", "Guru Mulok Uji"}, {f.txt4.Text, f.txt5.Text})
                 Klik(f.btnSimpan)
                 Assert.Equal("209", Baca("SELECT pns_tgsgrds FROM dbpns WHERE pns_pnsnip = @p0", guru).Rows(0)(0).ToString)
@@ -480,7 +466,7 @@ Public Class SirepaTests
             Try
                 Dim f = TugasGuru("g9_tgu", "197907072011071004", "0401", "010101")
                 Klik(f.btnS0)
-                Pilih(Kecamatan)
+                PilihBantu(Kecamatan)
                 Assert.Equal(Kecamatan, f.txtUnor.Text)
                 Klik(f.btnTampilkan)
                 Assert.Contains("197901012005011101", Isi(f.DGV, "a"))
@@ -564,7 +550,7 @@ Public Class SirepaTests
             Try
                 Dim f = FormasiGuru("g9_fgcsd", "197908082012081004", "SD", Kecamatan)
                 Klik(f.btn1)
-                Dim g = Laporan(SIPINTER.My.MyProject.Forms.frptForGur.ReportViewer1, "DataSet1")
+                Dim g = GridLaporan(SIPINTER.My.MyProject.Forms.frptForGur.ReportViewer1, "DataSet1")
                 Assert.Equal({Sd1, Sd2, "Z"}, Isi(g, "a"))
                 Assert.Equal({"SD Negeri 1 Sirepauji", "-2", "SDN Kecamatan Sirepauji"}, {"b", "i", "m"}.Select(Function(c) g.Rows(0).Cells(c).Value.ToString))
             Finally
@@ -579,9 +565,9 @@ Public Class SirepaTests
                 Dim f = FormasiGuru("g9_fgcsmp", "197908082012081005", "SMP", Smp)
                 Klik(f.btn1)
                 Dim v = SIPINTER.My.MyProject.Forms.fRptForGurSMP.ReportViewer1
-                Dim g = Laporan(v, "dsFormasi")
+                Dim g = GridLaporan(v, "dsFormasi")
                 Assert.Equal({"4", "6", "-2", "SMPN 99 Sirepauji"}, Baris(g, "391", "c", "d", "e", "f"))
-                Dim t = Laporan(v, "dsGuru")
+                Dim t = GridLaporan(v, "dsGuru")
                 Assert.Equal(8, t.Rows.Count)
                 Assert.Contains("197901012005011208", Isi(t, "b"))
             Finally

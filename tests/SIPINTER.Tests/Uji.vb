@@ -91,6 +91,29 @@ Public Module Uji
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Picks the row of the open frmBantu whose column kolom holds nilai, as a double click on it does.</summary>
+    Public Sub PilihBantu(ByVal nilai As String, Optional ByVal kolom As String = "a")
+        Dim b = SIPINTER.My.MyProject.Forms.frmBantu
+        Application.DoEvents()
+        For i As Integer = 0 To b.DGV.RowCount - 1
+            If CStr(b.DGV.Item(kolom, i).Value) = nilai Then
+                Dim c = b.DGV.Columns(kolom).Index
+                If Not b.DGV.Columns(kolom).Visible Then c = b.DGV.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.Visible).Index
+                b.DGV.CurrentCell = b.DGV.Item(c, i)
+                b.DGV.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b.DGV, {New DataGridViewCellEventArgs(c, i)})
+                Application.DoEvents()
+                Return
+            End If
+        Next
+        Throw New Exception("frmBantu (Cari " & Cari & ", Jendela " & Jendela & ") holds no row " & nilai)
+    End Sub
+
+    ''' <summary>The grid in which the ReportViewer stand-in inside f shows the data source named sumber.</summary>
+    Public Function GridLaporan(ByVal f As Control, ByVal sumber As String) As DataGridView
+        Application.DoEvents()
+        Return CType(f.Controls.Find(sumber, True).First, DataGridView)
+    End Function
+
     ''' <summary>
     ''' Answers every message box that opens while it lives with the given button, and keeps the
     ''' texts shown. Use: Using j As New Jawab(DialogResult.Yes) ... End Using.
