@@ -338,6 +338,7 @@ Partial Public Class frm21_Cuti
         LockUsul(True)
         x = False
         LoadUsul()
+        If tUsul.Rows.Count = 0 Then Exit Sub
         sUsul.Filter = "h = '" & cb0.Text.Replace("'", "''") & "'"
     End Sub
 
@@ -359,6 +360,7 @@ Partial Public Class frm21_Cuti
 
         ' The list is reloaded in every branch, including when deletion is declined.
         LoadUsul()
+        If tUsul.Rows.Count = 0 Then Exit Sub
         sUsul.Filter = "h = '" & cb0.Text.Replace("'", "''") & "'"
     End Sub
 

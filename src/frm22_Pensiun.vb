@@ -280,6 +280,7 @@ Public Class frm22_Pensiun
             idUsul = CType(sUsul.Current, DataRowView)("k").ToString
 
             Pracetak(tDetil.Rows(0)(2).ToString, tDetil.Rows.Count, idUsul, cb0.Text, txt1.Text, dt0.Value)
+            Jendela = "Pensiun"
             Me.Hide()
             frmProofUsul.Show()
         Else

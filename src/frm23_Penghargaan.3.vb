@@ -226,8 +226,8 @@ Partial Public Class frm23_Penghargaan
             SimpanUsul(x)
             x = False
             LoadUsul()
+            sUsul.Filter = "h = '" & cb0.Text & "'"
         End If
-        sUsul.Filter = "h = '" & cb0.Text & "'"
     End Sub
 
     Private Sub BtnB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnB.Click

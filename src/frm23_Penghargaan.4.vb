@@ -89,10 +89,6 @@ Partial Public Class frm23_Penghargaan
     Private Sub btnUs_Click(sender As Object, e As EventArgs) Handles btnUs.Click
         Cursor = Cursors.WaitCursor
         Dim MauLanjut As Boolean = False
-        ' The CPNS start date comes from the NIP: characters 9–12 are the year and 13–14 the
-        ' month, with the day fixed to 01. For example, "198501012010031001" gives 2010-03-01.
-        ' This runs before the empty-name check, so txtU1 must already hold a NIP in this layout.
-        Dim tglCpns As Date = DateValue(Mid(txtU1.Text, 9, 4) & "-" & Mid(txtU1.Text, 13, 2) & "-" & "01")
         Dim MaKerCpns As Integer = 0
         If txtU2.Text = "" Then
             MsgBox("Klik cari untuk menambahkan pegawai !", MsgBoxStyle.Information, "DATA KOSONG!")
@@ -100,6 +96,9 @@ Partial Public Class frm23_Penghargaan
             Cursor = Cursors.Default
             Exit Sub
         End If
+        ' The CPNS start date comes from the NIP: characters 9–12 are the year and 13–14 the
+        ' month, with the day fixed to 01. For example, "198501012010031001" gives 2010-03-01.
+        Dim tglCpns As Date = DateValue(Mid(txtU1.Text, 9, 4) & "-" & Mid(txtU1.Text, 13, 2) & "-" & "01")
 
         If cbH.Text = "" Then
             MsgBox("Pilih jenis penghargaan!", MsgBoxStyle.Information)

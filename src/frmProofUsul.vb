@@ -70,6 +70,11 @@ Public Class frmProofUsul
                 frm24_Fasilitasi.Visible = True
                 frm24_Fasilitasi.Focus()
                 Me.Close()
+            Case "UsulKP"
+                frm25_KP.Show()
+                frm25_KP.Visible = True
+                frm25_KP.Focus()
+                Me.Close()
         End Select
     End Sub
 

@@ -445,4 +445,79 @@ Public Class LayananTests
     End Sub
 #End Region
 
+    ''' <summary>frm23: saving an empty batch number when no batch exists yet only shows the message.</summary>
+    <Fact> Public Sub HargaEmptyNumberWithoutAnyBatch()
+        Masuk("g5_har4", "198101012006041514", "0209")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            Klik(f.BtnS)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Nomor Pengantar tidak boleh kosong"))
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>frm22: after the family screen, the proof's back arrow still returns to the pension screen.</summary>
+    <Fact> Public Sub PensiunProofReturnsAfterTheFamily()
+        Masuk("g5_pen7", "198101012006041507", "0208")
+        Pegawai("196607072000031514", "Pensiunan Empat")
+        Baca("INSERT INTO kepala_pd_plt (a, b, c, d, nminsduk) VALUES ('599', '197001012000031999', 'Kepala Uji', 'Kepala Dinas Uji', 'Dinas Uji') ON CONFLICT DO NOTHING")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            UsulPensiun(f, "G5/PEN/7", "196607072000031514")
+            Klik(f.BtnK)
+            Klik(f.btnKeluarga)
+            Klik(SIPINTER.My.MyProject.Forms.frm12_Keluarga.PicX)
+            Klik(f.BtnC)
+            Dim p = SIPINTER.My.MyProject.Forms.frmProofUsul
+            Assert.True(p.Visible)
+            Klik(p.PicX)
+            Assert.True(f.Visible)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>frm25: the proof's back arrow returns to the promotion screen.</summary>
+    <Fact> Public Sub KpProofReturnsToTheScreen()
+        Masuk("g5_kp2", "198101012006041532", "0207")
+        Pegawai("197001012000031537", "Calon Pangkat Uji")
+        Using j As New Jawab(DialogResult.Yes)
+            Klik(m.lbl25)
+            Dim f = SIPINTER.My.MyProject.Forms.frm25_KP
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/KP/2"
+            f.cb1.SelectedValue = "0811"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = "197001012000031537"
+            Klik(f.btnUr)
+            For Each c In {f.Chk0, f.Chk1, f.Chk2, f.Chk3, f.Chk4, f.Chk5, f.Chk6}
+                c.Checked = True
+            Next
+            Klik(f.btnUs)
+            Klik(f.BtnC)
+            Dim p = SIPINTER.My.MyProject.Forms.frmProofUsul
+            Assert.True(p.Visible)
+            Klik(p.PicX)
+            Assert.True(f.Visible)
+            Assert.False(p.Visible)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>frm23: saving a nominee before one is looked up asks for the lookup.</summary>
+    <Fact> Public Sub HargaNomineeWithoutEmployeeAsksForLookup()
+        Masuk("g5_har5", "198101012006041515", "0209")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/HAR/5"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            Klik(f.btnUs)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Klik cari"))
+            Klik(f.PicX)
+        End Using
+    End Sub
+
 End Class

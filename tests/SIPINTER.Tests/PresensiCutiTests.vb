@@ -221,6 +221,20 @@ Public Class CutiTests
         Tutup(f)
     End Sub
 
+    ''' <summary>A year without a batch yet: Tambah then Batal, and Hapus, show the empty list.</summary>
+    <Fact> Public Sub BatalAndHapusWithoutAnyBatch()
+        Bersihkan()
+        Dim f = Buka("g4_cuti8", "0203")
+        Using j As New Jawab(DialogResult.Yes)
+            Klik(f.BtnT)
+            Klik(f.BtnB)
+            Klik(f.BtnH)
+            Assert.Contains(j.Pesan, Function(p) p.Contains("Data tidak ada"))
+        End Using
+        Assert.Equal(0, f.grdUsul.RowCount)
+        Tutup(f)
+    End Sub
+
 End Class
 
 ''' <summary>frm46_HukDis: the penalties list, its filters, picking, adding, editing and deleting.</summary>
