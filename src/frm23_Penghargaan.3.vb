@@ -235,6 +235,7 @@ Partial Public Class frm23_Penghargaan
         LockUsul(True)
         x = False
         LoadUsul()
+        If tUsul.Rows.Count = 0 Then Exit Sub
         sUsul.Filter = "h = '" & cb0.Text & "'"
     End Sub
 
@@ -249,6 +250,7 @@ Partial Public Class frm23_Penghargaan
             MsgBox("Maaf data yang sudah terkirim tidak dapat dihapus")
         End If
         LoadUsul()
+        If tUsul.Rows.Count = 0 Then Exit Sub
         sUsul.Filter = "h = '" & cb0.Text & "'"
     End Sub
 

@@ -445,14 +445,17 @@ Public Class LayananTests
     End Sub
 #End Region
 
-    ''' <summary>frm23: saving an empty batch number when no batch exists yet only shows the message.</summary>
-    <Fact> Public Sub HargaEmptyNumberWithoutAnyBatch()
+    ''' <summary>frm23: Simpan with an empty number, Batal and Hapus when no batch exists yet only show their messages.</summary>
+    <Fact> Public Sub HargaWithoutAnyBatch()
         Masuk("g5_har4", "198101012006041514", "0209")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaHarga()
             Klik(f.BtnT)
             Klik(f.BtnS)
             Assert.Contains(j.Pesan, Function(s) s.Contains("Nomor Pengantar tidak boleh kosong"))
+            Klik(f.BtnB)
+            Klik(f.BtnH)
+            Assert.Contains(j.Pesan, Function(s) s = "Data tidak ada")
             Klik(f.PicX)
         End Using
     End Sub
