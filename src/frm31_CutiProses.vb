@@ -441,7 +441,67 @@ Public Class frm31_CutiProses
     End Sub
 
     Private Sub bTnAmbil1_Click(sender As System.Object, e As System.EventArgs) Handles bTnAmbil1.Click
-
+        ' As in frm31_Cuti: when the current row is finished (5), each ticked row gets the pick-up
+        ' number and date, the taker (the requester when no NIP is typed) and status 6, and with
+        ' chkCetak the receipt lists them from row 10 of the TandaTerima template.
+        If TxStat.Text <> "5" Then
+            MsgBox("Maaf data belum selesai / sudah diambil", MsgBoxStyle.Critical, "OPERASI GAGAL")
+            Exit Sub
+        End If
+        If tU6.Text = "" Then
+            MsgBox("Nomor pengambilan tidak boleh kosong !", MsgBoxStyle.Information, "NOMOR AMBIL?")
+            tU6.Focus()
+            Exit Sub
+        End If
+        Dim xNipA As String = If(txtNipAmbil.Text <> "", txtNipAmbil.Text, t3.Text)
+        Dim cnt As Integer = 0
+        For i As Integer = 0 To myGrd.RowCount - 1
+            If myGrd.Item("chk", i).Value = True Then cnt += 1
+        Next
+        If cnt = 0 Then
+            MsgBox("Silahkan pilih ceklis yang akan diambil pada kolom pilih!", MsgBoxStyle.Information, "PILIH DATA DULU")
+            Exit Sub
+        End If
+        If MsgBox("Sejumlah " & cnt & " berkas akan diambil ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "PROSES AMBIL BERKAS") <> MsgBoxResult.Yes Then Exit Sub
+        Dim iRow As Integer = 10
+        Dim xA, xB, xC As System.Object
+        If chkCetak.Checked Then
+            xA = CreateObject("Excel.Application")
+            xB = xA.Workbooks.Open(App_Path & "\asset\TandaTerima.xls")
+            xC = xB.Worksheets("BKD")
+            xC.Cells(1, 2) = cB0.Text.ToUpper
+            xC.Cells(5, 4) = "Nomor: " & tU2.Text
+            xC.Cells(5, 5) = "Tanggal: " & SebutTanggal(dtU3.Value)
+        End If
+        For i As Integer = 0 To myGrd.RowCount - 1
+            If myGrd.Item("chk", i).Value = True Then
+                Eksekusi("UPDATE mts_cuti SET mcuti_noambil = @p0, mcuti_tglambil = @p1, mcuti_stat = 6, mcuti_nipambil = @p2, mcuti_updtby = @p3, mcuti_updtdt = @p4 WHERE mcuti_id = @p5",
+                         tU6.Text, Format(dtU3.Value, "yyyy-MM-dd"), xNipA, Pengguna(1), Format(Now, "yyyy-MM-dd"), myGrd.Item(0, i).Value)
+                If chkCetak.Checked Then
+                    ' Receipt columns A to E: running number, name, NIP, day count and unit.
+                    xC.Cells(iRow, 1) = iRow - 9
+                    xC.Cells(iRow, 2) = myGrd.Item(2, i).Value & ""
+                    xC.Cells(iRow, 3) = myGrd.Item(1, i).Value & ""
+                    xC.Cells(iRow, 4) = myGrd.Item(11, i).Value & ""
+                    xC.Cells(iRow, 5) = myGrd.Item(3, i).Value & ""
+                    iRow += 1
+                End If
+            End If
+        Next
+        If chkCetak.Checked Then
+            For Each garis In {Excel.XlBordersIndex.xlEdgeTop, Excel.XlBordersIndex.xlEdgeBottom, Excel.XlBordersIndex.xlInsideHorizontal, Excel.XlBordersIndex.xlInsideVertical, Excel.XlBordersIndex.xlEdgeLeft, Excel.XlBordersIndex.xlEdgeRight}
+                xC.Range("A10:E" & (iRow - 1)).Borders(garis).LineStyle = Excel.XlLineStyle.xlContinuous
+            Next
+            xC.Cells(iRow + 2, 5) = "Sukamaju, " & SebutTanggal(Now)
+            xC.Cells(iRow + 3, 5) = "yang mengambil,"
+            Using dlg As New SaveFileDialog With {.InitialDirectory = "C:\", .Title = "Save As", .OverwritePrompt = True, .FileName = "Book1", .DefaultExt = ".xls", .Filter = "Excel Workbook(*.xls)|", .AddExtension = True}
+                If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then xB.SaveAs(dlg.FileName)
+            End Using
+            xA.Visible = True
+        End If
+        LoadData(cmbTh.Text)
+        txtNama.Text = ""
+        GridColor(myGrd, Color.FromArgb(56, 68, 79), Color.FromArgb(241, 242, 247), Color.FromArgb(56, 68, 79))
     End Sub
 
     Private Sub ExpExcl()

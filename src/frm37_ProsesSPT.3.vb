@@ -268,11 +268,6 @@ Partial Public Class frm37_ProsesSPT
                         MYt(4).Text = .Rows(0)("pns_unitor")
                         ' Example: rank "Penata" and grade "III/c" give "Penata (III/c)".
                         MYt(6).Text = .Rows(0)("nm_pkt") & " (" & .Rows(0)("nm_gol") & ")"
-                        If Not IsDBNull(.Rows(0)("pns_tmtgol"))
-                            MYt(7).Text = .Rows(0)("pns_tmtgol")
-                        Else
-                            MYt(7).Text = ""
-                        End If
                         MYt(8).Text = .Rows(0)("nm_penddk")
                         If Not IsDBNull(.Rows(0)("pns_glrdpn"))
                             dNmDep = .Rows(0)("pns_glrdpn")

@@ -54,6 +54,7 @@ Public Class frm71_SKPPenilaian
     End Sub
     Private Sub PicX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.Click
         ' The parent screen is restored before this one closes.
+        JendelaUser = "PNS"
         frm70_SKP.Visible = True
         frm70_SKP.Enabled = True
         Me.Close()

@@ -255,4 +255,21 @@ Public Class SimanjaMoreTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub EmployeeAddsExtraTaskAfterTheAppraisalScreen()
+        Dim f = BukaSkp("h7_tam", "198501012010017701", "50401", "")
+        Dim tab = CInt(f.tSKP0.Text)
+        Klik(f.lblPkp)
+        Klik(Layar.frm71_SKPPenilaian.PicX)
+        Using j As New Jawab
+            Klik(f.lbltgsTam)
+            Klik(f.BtPBB1)
+            Assert.Empty(j.Pesan)
+            f.cmbTgs.Text = "SURAT TUGAS"
+            f.txtTgsTam1.Text = "Panitia H7"
+            Klik(f.BtPBB3)
+        End Using
+        Assert.Equal("Panitia H7", Baca("SELECT tgstam_nam FROM skp_tgstam WHERE tgstam_tab_id = @p0", tab).Rows(0)(0))
+        f.Close()
+    End Sub
+
 End Class
