@@ -201,7 +201,7 @@ Partial Public Class frm11_Personal
         txtSex.Text = cb02.Text
         txtStatPeg.Text = cb00.Text
         txtKedHuk.Text = cb01.Text
-        If DateValue(DtPik1.Value) <> DateValue(Now) Then
+        If DateValue(DtPik3.Value) <> DateValue(Now) Then
             txtPNS.Text = Format(DtPik3.Value, "yyyy-MM-dd")
         Else
             txtPNS.Text = ""

@@ -285,12 +285,12 @@ Partial Public Class frm11_Personal
             ' Simpan Foto Pada Path Image\Foto 
             '-----------------------------------------------------
 
-            Dim tPath As String = App_Path & "\image\foto"
+            Dim tPath As String = IO.Path.Combine(App_Path, "image", "foto")
             If Directory.Exists(tPath) Then
-                pic.Image.Save(App_Path & "\image\foto\" & txt0.Text & ".JPG")
+                pic.Image.Save(IO.Path.Combine(tPath, txt0.Text & ".JPG"))
             Else
                 Directory.CreateDirectory(tPath)
-                pic.Image.Save(App_Path & "\image\foto\" & txt0.Text & ".JPG")
+                pic.Image.Save(IO.Path.Combine(tPath, txt0.Text & ".JPG"))
             End If
         End If
 

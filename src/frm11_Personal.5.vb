@@ -68,7 +68,7 @@ Partial Public Class frm11_Personal
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
-        Else
+        End If
 
             ' A new table, so the columns of the disciplinary query are not carried into the
             ' agency lookup.
@@ -95,7 +95,6 @@ Partial Public Class frm11_Personal
                 Me.Cursor = Cursors.Default
                 MsgBox("Gagal mengambil data BKD", MsgBoxStyle.Critical, "GAGAL")
             End If
-        End If
         Me.Cursor = Cursors.Default
 
     End Sub

@@ -291,10 +291,10 @@ Public Class frm41_Otoritas
         Else
             xLvl = 0
         End If
-        If txt6.Text = "" Then
+        If txt5.Text = "" Then
             xBid = ""
         Else
-            xBid = AmanSQL(txt6.Text)
+            xBid = AmanSQL(txt5.Text)
         End If
 
         If txt4.Text = "" Then

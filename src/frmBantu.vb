@@ -359,8 +359,15 @@ Public Class frmBantu
                         End If
 
                     End With
-                ' Copies nothing, so choosing a row only reaches Close().
                 Case "Pengguna"
+                    With DGV
+                        frm41_Otoritas.Enabled = True
+                        frm41_Otoritas.txt0.Text = .Item("pns_pnsnip", Rw).Value
+                        frm41_Otoritas.txt1.Text = mSIPINTER.FullName(.Item("pns_glrdpn", Rw).Value, .Item("pns_pnsnam", Rw).Value, .Item("pns_glrblk", Rw).Value)
+                        frm41_Otoritas.txt5.Text = .Item("pns_unitor", Rw).Value
+                        frm41_Otoritas.txt6.Text = .Item("nminsduk", Rw).Value
+                        frm41_Otoritas.txt2.Focus()
+                    End With
                 ' This branch fills frm11_Personal. The lowercase "personal" Case further down
                 ' fills frm43_Editor.
                 Case "Personal"

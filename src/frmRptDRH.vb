@@ -19,7 +19,7 @@ Public Class frmRptDRH
             .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet3", dt3))
             .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet4", dt4))
             .EnableExternalImages = True
-            .SetParameters(New Microsoft.Reporting.WinForms.ReportParameter("Xfoto", "file:\\\" + App_Path + "\image\foto\" + NipFotoCetak + ".JPG"))
+            .SetParameters(New Microsoft.Reporting.WinForms.ReportParameter("Xfoto", New Uri(IO.Path.Combine(App_Path, "image", "foto", NipFotoCetak + ".JPG")).AbsoluteUri))
         End With
 
         ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)

@@ -488,7 +488,7 @@ Public Class OtoritasTests
             f.txt2.Text = "g1_lama"
             f.txtPwd.Text = "kunci satu"
             f.txt4.Text = "baru@lanrivik.test"
-            f.txt6.Text = "50401"
+            f.txt5.Text = "50401"
             f.cmbLvl.Text = "Admin"
             Using j As New Jawab
                 Klik(f.BtnSimpan)
@@ -607,6 +607,33 @@ Public Class OtoritasTests
             End Using
             Assert.Equal({"0905"}, Hak("g1_cabut"))
             Assert.DoesNotContain(f.grdUser.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(2).Value & "") = "g1_cabut")
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>F1 on a new account's NIP picks the employee in frmBantu; the account is saved with his unit code and can log in.</summary>
+    <Fact> Public Sub NewUserPickedWithF1SavedWithUnitCode()
+        MasukSebagai("h6_admin", "197001012000016601", "50401", "1001")
+        BuatPengguna("h6_baru", "rahasia", "197001012000016602", "50401")
+        Baca("DELETE FROM web_user WHERE user_id = 'h6_baru'")
+        Baca("UPDATE dbpns SET pns_temlhr = '0001', pns_penddk = '4000' WHERE pns_pnsnip = '197001012000016602'")
+        Dim f = Buka()
+        Try
+            Klik(f.btnTambah)
+            f.txt0.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txt0, {New KeyEventArgs(Keys.F1)})
+            PilihBantu("197001012000016602", "pns_pnsnip")
+            Assert.True(f.Enabled)
+            Assert.Equal({"197001012000016602", "Penguji h6_baru, S.Kom"}, {f.txt0.Text, f.txt1.Text})
+            f.txt2.Text = "h6_baru"
+            f.txtPwd.Text = "kunci baru"
+            Using j As New Jawab
+                Klik(f.BtnSimpan)
+            End Using
+            Assert.Equal("50401", Baca("SELECT user_unor FROM web_user WHERE user_id = 'h6_baru'").Rows(0)(0))
+            Using j As New Jawab
+                Assert.True(Masuk("h6_baru", "kunci baru"))
+            End Using
         Finally
             f.Close()
         End Try
