@@ -251,18 +251,18 @@ Public Class frm14_Duk
             ' The TMT shown is the structural one for type 1 and the functional one for type 2.
             ' Other types get an empty string.
             If grdDuk("pns_jnsjab", x).Value = "1" Then
-                sTMT = grdDuk("pns_tmtstr", x).Value
+                sTMT = grdDuk("pns_tmtstr", x).Value & ""
             ElseIf grdDuk("pns_jnsjab", x).Value = "2" Then
-                sTMT = grdDuk("pns_tmtfun", x).Value
+                sTMT = grdDuk("pns_tmtfun", x).Value & ""
             Else
                 sTMT = ""
             End If
-            ' Every cell read into a String here must be non-null. A DBNull value cannot convert
-            ' and ends the loop with temp only partly filled.
+            ' Apart from the TMT and leadership training cells, which take & "" so that a DBNull
+            ' value reads as "", every cell read into a String here must be non-null.
             InsDUK = grdDuk("nminsduk", x).Value
             thnker = grdDuk("pns_thnker", x).Value
             blnker = grdDuk("pns_blnker", x).Value
-            Select Case grdDuk("pns_latstr", x).Value
+            Select Case grdDuk("pns_latstr", x).Value & ""
                 Case "1"
                     rPengsiapan = "Pim I"
                 Case "2"
@@ -274,8 +274,8 @@ Public Class frm14_Duk
                 Case Else
                     rPengsiapan = ""
             End Select
-            sTglLat = grdDuk("pns_tgllatstr", x).Value
-            sJam = grdDuk("pns_jamlatstr", x).Value
+            sTglLat = grdDuk("pns_tgllatstr", x).Value & ""
+            sJam = grdDuk("pns_jamlatstr", x).Value & ""
             sPeg = grdDuk("nm_penddk", x).Value
             lama = grdDuk("pns_thnlls", x).Value
             EntryData("INSERT INTO temp(a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q) VALUES('" & no & "','" & SqlText(NIP) & "','" & SqlText(tLahir) & "','" & SqlText(Golru) & "','" & SqlText(rTMT) & "','" & SqlText(sNama) & "','" & SqlText(sTgl) & "','" & SqlText(Jabatan) & "','" & SqlText(sTMT) & "','" & SqlText(InsDUK) & "','" & SqlText(thnker) & "','" & SqlText(blnker) & "','" & SqlText(rPengsiapan) & "','" & SqlText(sTglLat) & "','" & SqlText(sJam) & "','" & SqlText(sPeg) & "','" & SqlText(lama) & "')")

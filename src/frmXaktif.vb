@@ -74,7 +74,7 @@ Public Class frmXaktif
             cmb.Text = tnpg.Rows(0)("b")
             txt0.Text = tnpg.Rows(0)("c")
             txt1.Text = tnpg.Rows(0)("d")
-            txt2.Text = tnpg.Rows(0)("e")
+            txt2.Text = tnpg.Rows(0)("e") & ""
             ' An empty or invalid stored date falls back to today, and saving then writes that
             ' date.
             If IsDate(tnpg.Rows(0)("f")) Then

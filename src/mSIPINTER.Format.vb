@@ -86,12 +86,12 @@ Partial Public Module mSIPINTER
 
     ''' <summary>
     ''' Shows App_Path\image\foto\[nip].JPG, the file the DRH print saves, in pic. The file is read
-    ''' into memory so that it stays free for that save. With no such file, pic is cleared.
-    ''' FixFoto tells whether pic now holds a photo.
+    ''' into memory so that it stays free for that save. With no such file, pic shows the blank
+    ''' head. FixFoto tells whether pic now holds a photo.
     ''' </summary>
     Public Sub SetFoto(ByVal nip As String, ByVal pic As PictureBox)
         FixFoto = False
-        pic.Image = Nothing
+        pic.Image = My.Resources.BlankHead
         Try
             Dim berkas As String = Jalur(App_Path & "\image\foto\" & Trim(nip) & ".JPG")
             If Trim(nip) <> "" AndAlso System.IO.File.Exists(berkas) Then

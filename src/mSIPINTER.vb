@@ -187,13 +187,21 @@ Partial Public Module mSIPINTER
     End Function
 
     ''' <summary>
+    ''' The statement as SQLite reads it: inside its '...' literals the MySQL-style escapes that the
+    ''' callers write, \' and \\, become '' and \.
+    ''' </summary>
+    Private Function SqlLokal(ByVal sql As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(sql, "'(?:''|\\[\s\S]|[^'\\])*'", Function(m) System.Text.RegularExpressions.Regex.Replace(m.Value, "\\([\\'])", Function(x) If(x.Groups(1).Value = "'", "''", "\")))
+    End Function
+
+    ''' <summary>
     ''' Runs a statement on the local report store; Access' "DELETE * FROM" is taken as
     ''' "DELETE FROM". values, when given, are the statement's parameters @p0, @p1 ... A failure
     ''' is thrown to the caller.
     ''' </summary>
     Public Sub EntryData(ByVal sql As String, ByVal ParamArray nilai() As Object)
         sql = System.Text.RegularExpressions.Regex.Replace(sql, "^\s*DELETE\s+\*\s+FROM\s", "DELETE FROM ", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-        Using cn As SqliteConnection = KoneksiLokal(), cmd As New SqliteCommand(sql, cn)
+        Using cn As SqliteConnection = KoneksiLokal(), cmd As New SqliteCommand(SqlLokal(sql), cn)
             For i As Integer = 0 To nilai.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, If(nilai(i), DBNull.Value))
             Next
@@ -208,7 +216,7 @@ Partial Public Module mSIPINTER
     Public Sub BukaTabel(ByRef table As DataTable, ByVal sql As String)
         table.Clear()
         Try
-            Using cn As SqliteConnection = KoneksiLokal(), da As New SqliteDataAdapter(sql, cn)
+            Using cn As SqliteConnection = KoneksiLokal(), da As New SqliteDataAdapter(SqlLokal(sql), cn)
                 da.Fill(table)
             End Using
         Catch ex As Exception

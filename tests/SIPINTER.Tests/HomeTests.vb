@@ -146,6 +146,24 @@ Public Class DukTests
         End Using
         Assert.False(SIPINTER.My.MyProject.Forms.frm14_Duk.Visible)
     End Sub
+
+    <Fact> Public Sub UnitPrintedWithoutLeadershipTraining()
+        Siapkan3()
+        Baca("UPDATE dbpns SET pns_latstr = NULL, pns_tgllatstr = NULL, pns_jamlatstr = NULL, pns_tmtstr = NULL WHERE pns_unitor = 'G2D' AND pns_pnsnip LIKE '19751%'")
+        Buka(Menu.lbl14)
+        Dim f = SIPINTER.My.MyProject.Forms.frm14_Duk
+        Klik(f.btnCari)
+        PilihBantu("G2D")
+        Using j As New Jawab
+            Klik(f.btnPar0)
+        End Using
+        Klik(f.btnCetak)
+        Dim r = Laporan(SIPINTER.My.MyProject.Forms.frmRptDUK, "DataSet1")
+        Assert.Equal(2, r.Rows.Count)
+        Assert.Equal({"", "", "", ""}, {r.Rows(0)("i"), r.Rows(0)("m"), r.Rows(0)("n"), r.Rows(1)("o")})
+        SIPINTER.My.MyProject.Forms.frmRptDUK.Close()
+        Tutup(f)
+    End Sub
 End Class
 
 ''' <summary>frm15_Pensiun: who reaches retirement age by the chosen month, its print, and deactivation through frmXaktif.</summary>
@@ -246,6 +264,52 @@ Public Class PensiunTests
         Assert.Equal("g2_pen", r("pns_updtby"))
         Tutup(f)
     End Sub
+
+    <Fact> Public Sub XaktifOpensWithoutPensionDecree()
+        Siapkan4()
+        Baca("DELETE FROM instansi WHERE ins_inskod = 'G2I'")
+        Baca("INSERT INTO instansi VALUES ('G2I', 'Instansi Uji')")
+        Baca("UPDATE dbpns SET pns_insduk = 'G2I' WHERE pns_pnsnip = '196805312000011001'")
+        Dim f = Tampil()
+        f.grdPensiun.CurrentCell = f.grdPensiun.Item(0, 1)
+        f.grdPensiun.GetType.GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grdPensiun, {EventArgs.Empty})
+        Application.DoEvents()
+        Dim x = SIPINTER.My.MyProject.Forms.frmXaktif
+        Assert.Equal({"G2I", "Instansi Uji", ""}, {x.txt0.Text, x.txt1.Text, x.txt2.Text})
+        x.Close()
+        Tutup(f)
+    End Sub
+
+    ''' <summary>frm22_Pensiun's pension form for a retiree without a photo file: the blank picture is saved, the form opens.</summary>
+    <Fact> Public Sub PensionFormPrintedWithoutPhoto()
+        Const Nip As String = "196607072000011901"
+        MasukSebagai("h1_pen", "198301012006041901", "G2R", "0208")
+        BuatUnit("G2R", "Dinas Uji Foto")
+        BuatPegawai(Nip, "Tanpa Foto", "G2R", New Date(1966, 7, 7), "33", "3")
+        Baca("DELETE FROM lokasi WHERE lok_nokel = 'G2L3'")
+        Baca("INSERT INTO lokasi (lok_nokel, lok_nmkel, lok_nmkec, lok_nmkab, lok_noprop) VALUES ('G2L3', 'Desa Foto', 'Kecamatan Foto', 'Kabupaten Foto', '33')")
+        Baca("UPDATE dbpns SET pns_kodalm = 'G2L3' WHERE pns_pnsnip = @p0", Nip)
+        Baca("DELETE FROM rwpendik WHERE dik_pnsnip = @p0", Nip)
+        Baca("INSERT INTO rwpendik (dik_pnsnip, dik_tktdik, dik_dikkod, dik_thnlls) VALUES (@p0, '40', '4000', '1993')", Nip)
+        Baca("DELETE FROM mts_usul WHERE usul_idunitor = 'G2R'")
+        Using j As New Jawab(DialogResult.Yes)
+            Buka(Menu.lbl22)
+            Dim f = SIPINTER.My.MyProject.Forms.frm22_Pensiun
+            Klik(f.BtnT)
+            f.txt1.Text = "H1/PEN/1"
+            f.cb0.SelectedValue = "0901"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = Nip
+            Klik(f.btnUr)
+            Klik(f.btnUc)
+            Assert.False(FixFoto)
+            Dim r = SIPINTER.My.MyProject.Forms.fRptUsulPensiun
+            Assert.Equal("Tanpa Foto, S.E.", GridLaporan(r.ReportViewer1, "DataSet1").Rows(0).Cells("c").Value)
+            r.Close()
+            Tutup(f)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>frm16_IPP with frptIPPrekap: the IPP recap by NIP, unit and position type, the name filter and the print.</summary>
@@ -337,6 +401,18 @@ Public Class IppTests
         SIPINTER.My.MyProject.Forms.frptIPPrekap.Close()
         f.TC3.Text = "Pelak"
         Assert.Equal({"198002022005011002"}, Kolom(f.DGV0, 0))
+        Tutup(f)
+    End Sub
+
+    <Fact> Public Sub RecapPrintedWithApostropheInName()
+        Siapkan5()
+        Baca("UPDATE dbpns SET pns_pnsnam = 'MUHAMMAD MA''RUF' WHERE pns_pnsnip = '198001012005011001'")
+        Dim f = Tampil()
+        Klik(f.btnCetak)
+        Dim r = Laporan(SIPINTER.My.MyProject.Forms.frptIPPrekap, "DataSet1")
+        Assert.Equal({"198001012005011001", "198002022005011002"}, r.Rows.Cast(Of DataRow).Select(Function(x) CStr(x("b"))).ToArray)
+        Assert.Contains("MUHAMMAD MA'RUF", CStr(r.Rows(0)("c")))
+        SIPINTER.My.MyProject.Forms.frptIPPrekap.Close()
         Tutup(f)
     End Sub
 End Class
