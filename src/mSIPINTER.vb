@@ -188,10 +188,10 @@ Partial Public Module mSIPINTER
 
     ''' <summary>
     ''' The statement as SQLite reads it: inside its '...' literals the MySQL-style escapes that the
-    ''' callers write, \' and \\, become '' and \.
+    ''' callers write (MySqlHelper.EscapeString, AmanSQL) are read: \' becomes '', and \x the character x.
     ''' </summary>
     Private Function SqlLokal(ByVal sql As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(sql, "'(?:''|\\[\s\S]|[^'\\])*'", Function(m) System.Text.RegularExpressions.Regex.Replace(m.Value, "\\([\\'])", Function(x) If(x.Groups(1).Value = "'", "''", "\")))
+        Return System.Text.RegularExpressions.Regex.Replace(sql, "'(?:''|\\[\s\S]|[^'\\])*'", Function(m) System.Text.RegularExpressions.Regex.Replace(m.Value, "\\([\s\S])", Function(x) If(x.Groups(1).Value = "'", "''", x.Groups(1).Value)))
     End Function
 
     ''' <summary>
