@@ -449,6 +449,7 @@ Partial Public Class frm25_KP
         If MsgBox("Konvirmasi data : " & txt1.Text & " akan dihapus ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "KONVIRMASI PENGHAPUSAN") = MsgBoxResult.Yes Then
 
             If EksekusiPG("DELETE FROM mts_usul WHERE usul_id = " & CLng(txt0.Text), "Menghapus usulan KP id " & txt0.Text) Then
+                Eksekusi("DELETE FROM mts_kartu WHERE kar_id_mts = @p0", CLng(txt0.Text))
                 ' 0 & 64 concatenates to "064", which converts to style 64 (Information); 0 & 16
                 ' likewise gives 16 (Critical).
                 MsgBox("Usulan KP berhasil dihapus", (0 & 64), "BERHASIL")

@@ -86,7 +86,7 @@ Partial Public Class frm25_KP
         End If
         txtU14.Text = txtU31.Text
         txtU15.Text = txtU32.Text
-        txtU16.Text = FindValue(tGaji, "a = '" & kdGol & "' AND b = '" & Th & "'", 2)
+        txtU16.Text = FindValue(tGaji, "a = '" & kdGol & "' AND b = '" & txtU14.Text & "'", 2)
     End Sub
 
     Private Sub cbGol_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbGol.SelectedIndexChanged
@@ -130,8 +130,8 @@ Partial Public Class frm25_KP
            & "a.kar_sa2 as j,a.kar_sa3 as k,a.kar_sa4 as l,a.kar_sa5 as m,a.kar_sa6 as n,a.kar_sa7 as o,b.stat_nam as p,a.kar_ket as q," _
            & "x.usul_nosk as r, x.usul_tglsk as s, a.kar_nokar as t, a.kar_tgl as u " _
            & "FROM mts_kartu a , mts_stat b,mts_usul x WHERE a.kar_stat = b.stat_id And a.kar_id_mts = x.usul_id And kar_jns = '076' " _
-           & "AND date_part('year', x.usul_tglsk) = '" & Kutip(Mid(cb0.Text, 1, 4)) _
-           & "' AND a.kar_stat > 1 ORDER BY a.kar_stat,x.usul_tglsk,x.usul_idunitor"
+           & "AND x.usul_periode = @p0" _
+           & " AND a.kar_stat > 1 ORDER BY a.kar_stat,x.usul_tglsk,x.usul_idunitor"
         Else
 
             sSQL = "SELECT a.kar_id as a,a.kar_id_mts as b,a.kar_nip as c,a.kar_nama as d,a.kar_jab as e," _
@@ -139,10 +139,10 @@ Partial Public Class frm25_KP
            & "a.kar_sa2 as j,a.kar_sa3 as k,a.kar_sa4 as l,a.kar_sa5 as m,a.kar_sa6 as n,a.kar_sa7 as o,b.stat_nam as p,a.kar_ket as q," _
            & "x.usul_nosk as r, x.usul_tglsk as s, a.kar_nokar as t, a.kar_tgl as u " _
            & "FROM mts_kartu a , mts_stat b,mts_usul x WHERE a.kar_stat = b.stat_id And a.kar_id_mts = x.usul_id And kar_jns = '076' " _
-           & "AND date_part('year', x.usul_tglsk) = '" & Kutip(Mid(cb0.Text, 1, 4)) & "' AND a.kar_stat > 1 AND x.usul_idunitor LIKE '" & unit & "%' " _
+           & "AND x.usul_periode = @p0 AND a.kar_stat > 1 AND x.usul_idunitor LIKE '" & unit & "%' " _
            & "ORDER BY a.kar_stat,x.usul_tglsk,x.usul_idunitor"
         End If
-        SetTabelPG(tDetil, sSQL)
+        SetTabelPG(tDetil, sSQL, cb0.Text)
         AllData = True
         If tDetil.Rows.Count <> 0 Then
             sDetil = New BindingSource
@@ -227,15 +227,15 @@ Partial Public Class frm25_KP
                                        & "kar_sa3,kar_sa4,kar_sa5,kar_sa6,kar_sa7,kar_tipe,kar_jab,kar_unor,kar_gol,kar_creaby,kar_creadt,kar_stat) " _
                    & "VALUES ('" & Kutip(txt0.Text) & "','" & Kutip(MYt(1).Text) & "','" & Kutip(MYt(2).Text) & "','076','" _
                    & Kutip(sa(0).Text) & "','" & Kutip(sa(1).Text) & "','" & Kutip(sa(2).Text) & "','" & Kutip(sa(3).Text) & "','" _
-                   & Kutip(sa(4).Text) & "','" & Kutip(sa(5).Text) & "','" & Kutip(sa(6).Text) & "','" & Kutip(cbGol.SelectedValue) & "','" & Kutip(MYt(3).Text) & "','" _
-                   & Kutip(MYt(5).Text) & "','" & Kutip(MYt(6).Text) & "','" & Pengguna(1) & "','" _
+                   & Kutip(sa(4).Text) & "','" & Kutip(sa(5).Text) & "','" & Kutip(sa(6).Text) & "','" & Kutip(cbGol.SelectedValue) & "','" & Kutip(MYt(17).Text) & "','" _
+                   & Kutip(MYt(7).Text) & "','" & Kutip(MYt(8).Text) & "','" & Pengguna(1) & "','" _
                    & Format(Now(), "yyyy-MM-dd") & "',1)"
         Else
             sSQL = "UPDATE mts_kartu SET kar_id_mts = '" & Kutip(txt0.Text) & "', kar_nip = '" & Kutip(MYt(1).Text) & "', kar_nama = '" & Kutip(MYt(2).Text) _
                  & "', kar_jns = '076', kar_sa1 = '" & Kutip(sa(0).Text) & "', kar_sa2 = '" & Kutip(sa(1).Text) & "', kar_sa3 = '" _
                  & Kutip(sa(2).Text) & "', kar_sa4 = '" & Kutip(sa(3).Text) & "', kar_sa5 = '" & Kutip(sa(4).Text) & "', kar_sa6 = '" _
                  & Kutip(sa(5).Text) & "', kar_sa7 = '" & Kutip(sa(6).Text) & "', kar_jab = '" & Kutip(MYt(3).Text) & "', kar_unor = '" _
-                 & Kutip(MYt(5).Text) & "', kar_gol = '" & Kutip(MYt(6).Text) & "', kar_updtby = '" & Pengguna(1) & "', kar_updtdt = '" _
+                 & Kutip(MYt(7).Text) & "', kar_gol = '" & Kutip(MYt(6).Text) & "', kar_updtby = '" & Pengguna(1) & "', kar_updtdt = '" _
                  & Format(Now(), "yyyy-MM-dd") & "' WHERE kar_id = '" & Kutip(MYt(0).Text) & "'"
         End If
         Eksekusi(sSQL)
@@ -256,8 +256,8 @@ Partial Public Class frm25_KP
             End If
         Else
             btnTampil.Text = "Tampilkan Semua"
-            pUsulTop.Enabled = False
-            grdUsul.Enabled = False
+            pUsulTop.Enabled = True
+            grdUsul.Enabled = True
             pCtrl.Enabled = True
             tDetil = Nothing
             setBindingDet(False)
@@ -293,7 +293,7 @@ Partial Public Class frm25_KP
                             txtKdUnor.Text = .Rows(0).Item("d")
                             MYt(7).Text = .Rows(0).Item("e")
                             MYt(8).Text = .Rows(0).Item("f") & " / " & .Rows(0).Item("g")
-                            dt0.Value = Str2date(.Rows(0).Item("h"))
+                            dtU0.Value = Str2date(.Rows(0).Item("h"))
                         End With
                     End If
                     LoadNew(MYt(1).Text)

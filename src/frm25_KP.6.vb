@@ -7,7 +7,6 @@ Partial Public Class frm25_KP
         Dim xN As Boolean = False
         Dim nDate As Date
         Dim MK As Integer = 0
-        nDate = DateValue(Mid(txtU1.Text, 9, 4) & "-" & Mid(txtU1.Text, 13, 2) & "-01")
         Dim jns As Object
 
         If txtU2.Text = "" Then
@@ -15,6 +14,7 @@ Partial Public Class frm25_KP
             btnUr.Focus()
             GoTo SELESAI
         End If
+        nDate = DateValue(Mid(txtU1.Text, 9, 4) & "-" & Mid(txtU1.Text, 13, 2) & "-01")
         If cb1.Text = "" Then
             MsgBox("Pilih jenis penghargaan!", MsgBoxStyle.Information)
             cb1.Focus()

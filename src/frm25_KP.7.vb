@@ -220,12 +220,16 @@ Partial Public Class frm25_KP
                 Exit Sub
             End If
 
-            ' har_tahun is the year of the certificate date in dtU0, not the current year.
-            ' har_creadt is today's date.
-            If EksekusiPG("INSERT INTO rwharga (har_pnsnip,har_jnshar,har_tahun,har_nosk,har_tglsk,har_creaby,har_creadt) VALUES ('" & Replace(txtU1.Text, "'", "''") & "','" & cb1.SelectedValue & "','" & Year(dtU0.Value) & "','" & Replace(txtU8.Text, "'", "''") & "','" & Format(dtU0.Value, "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')", "Insert rwharga a.n. " & txtU2.Text) = False Then
+            ' The new rank (kar_tipe) goes into the rank history with the decree number and date
+            ' in txtU8 and dtU0; its TMT is the first day of the batch's period, as LoadUsul reads it.
+            Try
+                Eksekusi("INSERT INTO rwgolru (gol_pnsnip,gol_kodgol,gol_noskep,gol_tmtgol,gol_tgskep,gol_creaby,gol_creadt) SELECT kar_nip,kar_tipe,@p1," &
+                         "(substring(usul_periode,1,4) || CASE WHEN usul_periode LIKE '%April' THEN '-04-01' ELSE '-10-01' END)::date,@p2,@p3,@p4 " &
+                         "FROM mts_kartu, mts_usul WHERE kar_id_mts = usul_id AND kar_id = @p0", CInt(MYt(0).Text), txtU8.Text, Format(dtU0.Value, "yyyy-MM-dd"), Pengguna(1), Format(Now, "yyyy-MM-dd"))
+            Catch ex As Exception
                 MsgBox("Gagal menyimpan ke simpeg", vbCritical, "GAGAL")
                 Exit Sub
-            End If
+            End Try
 
             LoadSemua()
 
@@ -251,7 +255,7 @@ Partial Public Class frm25_KP
             Exit Sub
         End If
 
-        CariEfile(txtU1.Text, txtU6.Text)
+        CariEfile(txtU1.Text, Golru(txtOldGol.Text))
 
         Dim TrackingStr As String = App_Path & "\Berkas\" & txtU1.Text
 

@@ -197,10 +197,6 @@ Public Class KpTests
             PilihCalon(f, "Calon Selesai KP")
             Klik(f.btnSimpeg)
             Assert.Equal(6, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows(0)(0))
-            Dim h = Baca("SELECT har_tahun, har_nosk FROM rwharga WHERE har_pnsnip = '197001012000031304'")
-            Assert.Equal(1, h.Rows.Count)
-            Assert.Equal("2026", h.Rows(0)("har_tahun"))
-            Assert.Equal("KP/823/9", h.Rows(0)("har_nosk"))
             f.Close()
         End Using
     End Sub
@@ -265,6 +261,104 @@ Public Class KpTests
             Assert.Equal(0, f.grdDetil.RowCount)
             Assert.Equal(1, Baca("SELECT 1 FROM mts_usul WHERE usul_id = @p0", id).Rows.Count)
             Klik(f.PicX)
+        End Using
+    End Sub
+
+    <Fact> Public Sub KpNomineeSavedWithoutLookupAsksForIt()
+        BatchLama("G13/KP/6", "197001012000031306", "Calon Ada KP", 1)
+        Masuk("g13_kp5", "198201012006041305", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            PilihUsul(f, "G13/KP/6")
+            Klik(f.btnUt)
+            Klik(f.btnUs)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Klik cari untuk menambahkan pegawai"))
+            f.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A looked-up nominee: the batch keeps its date, the new rank's salary is that of the service
+    ''' years just computed, his last-rank e-file is found, and he is saved with his position, unit and grade.
+    ''' </summary>
+    <Fact> Public Sub KpLookedUpNomineeKeepsBatchDateSalaryAndRank()
+        Pegawai("197001012000031307", "Calon Cari KP")
+        Baca("DELETE FROM efiling WHERE pns_pnsnip = '197001012000031307'")
+        Baca("INSERT INTO efiling (pns_pnsnip, idjendok, nmfile) VALUES ('197001012000031307', '14_33', '197001012000031307_14_33.pdf')")
+        BatchLama("G13/KP/7", "197001012000031308", "Calon Lain KP", 1)
+        Masuk("g13_kp6", "198201012006041306", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            PilihUsul(f, "G13/KP/7")
+            Klik(f.btnUt)
+            f.txtU1.Text = "197001012000031307"
+            Klik(f.btnUr)
+            Assert.Equal(New Date(CInt(Mid(Periode(), 1, 4)), 1, 15), f.dt0.Value.Date)
+            Assert.NotEqual(0, CInt(f.txtU14.Text))
+            Assert.Equal(Baca("SELECT pns FROM tabelgaji WHERE gol = '34' AND mk = @p0 AND tahun = @p1", CInt(f.txtU14.Text), CStr(Year(Now))).Rows(0)(0).ToString, f.txtU16.Text)
+
+            Dim pilihSemua = {f.Chk0, f.Chk1, f.Chk2, f.Chk3, f.Chk4, f.Chk5, f.Chk6}
+            For Each c In pilihSemua : c.Checked = True : Next
+            Try
+                Klik(f.btnDownload)
+            Catch ex As Exception
+                ' The e-file server is not here: the check marks the files found before the download.
+            End Try
+            Assert.True(f.Chk1.Checked)
+            Assert.False(f.Chk0.Checked)
+
+            For Each c In pilihSemua : c.Checked = True : Next
+            Klik(f.btnUs)
+            Dim t = Baca("SELECT kar_jab, kar_unor, kar_gol FROM mts_kartu WHERE kar_nip = '197001012000031307'")
+            Assert.Equal("Penata Uji", t.Rows(0)("kar_jab"))
+            Assert.Equal("Dinas Uji KP", t.Rows(0)("kar_unor"))
+            Assert.Equal("III/c / Penata", t.Rows(0)("kar_gol"))
+            f.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Deleting a batch removes its nominees; "Tampilkan Semua" lists the period's nominees of a
+    ''' batch written the year before, and the way back leaves the batch list usable.
+    ''' </summary>
+    <Fact> Public Sub KpBatchDeletedAndAllNomineesOfThePeriod()
+        Dim hapus = BatchLama("G13/KP/9", "197001012000031309", "Calon Hapus KP", 1)
+        Dim lalu = BatchLama("G13/KP/10", "197001012000031310", "Calon Lalu KP", 2)
+        Baca("UPDATE mts_usul SET usul_tglsk = @p0 WHERE usul_id = @p1", New Date(CInt(Mid(Periode(), 1, 4)) - 1, 12, 1), lalu)
+        Masuk("g13_kp7", "198201012006041307", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            PilihUsul(f, "G13/KP/9")
+            Klik(f.BtnH)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", hapus).Rows.Count)
+
+            Klik(f.btnTampil)
+            Assert.Contains(f.grdDetil.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells(3).Value.ToString = "Calon Lalu KP")
+            Klik(f.btnTampil)
+            Assert.True(f.pUsulTop.Enabled)
+            Assert.True(f.grdUsul.Enabled)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact> Public Sub KpFinishedPromotionGoesIntoTheRankHistory()
+        Pegawai("197001012000031312", "Calon Simpeg KP")
+        Baca("DELETE FROM rwgolru WHERE gol_pnsnip = '197001012000031312'")
+        Dim id = BatchLama("G13/KP/12", "197001012000031312", "Calon Simpeg KP", 5)
+        Baca("UPDATE mts_kartu SET kar_nokar = 'KP/823/12', kar_tgl = '2026-10-01' WHERE kar_id_mts = @p0", id)
+        Masuk("g13_kp8", "198201012006041308", "0207", "020901")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            Klik(f.btnTampil)
+            PilihCalon(f, "Calon Simpeg KP")
+            Klik(f.btnSimpeg)
+            Dim g = Baca("SELECT gol_kodgol, gol_noskep, gol_tgskep FROM rwgolru WHERE gol_pnsnip = '197001012000031312'")
+            Assert.Equal(1, g.Rows.Count)
+            Assert.Equal("34", g.Rows(0)("gol_kodgol"))
+            Assert.Equal("KP/823/12", g.Rows(0)("gol_noskep"))
+            Assert.Equal("2026-10-01", g.Rows(0)("gol_tgskep"))
+            Assert.Equal(0, Baca("SELECT 1 FROM rwharga WHERE har_pnsnip = '197001012000031312'").Rows.Count)
+            f.Close()
         End Using
     End Sub
 
