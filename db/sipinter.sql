@@ -254,7 +254,7 @@ CREATE TABLE dbpns (
   pns_tmtgol date,
   pns_thnker integer,
   pns_blnker integer,
-  pns_kredit numeric,
+  pns_kredit text,
   pns_unitor text,
   pns_namunor text,
   pns_insduk text,
@@ -309,7 +309,7 @@ CREATE TABLE rwgolru (
   gol_jeniskp text,
   gol_mkth integer,
   gol_mkbl integer,
-  gol_kredit numeric,
+  gol_kredit text,
   gol_pejabat text,
   gol_nombkn text,
   gol_tglbkn date,
@@ -424,7 +424,7 @@ CREATE TABLE rwdisiplin (
   hd_updtdt date
 );
 CREATE TABLE rwharga (
-  har_id serial PRIMARY KEY,
+  har_id integer PRIMARY KEY,
   har_pnsnip text,
   har_jnshar text,
   har_tahun text,
@@ -681,7 +681,7 @@ CREATE TABLE mts_kartu (
   kar_nokar text,
   kar_tgl date,
   kar_nopros text,
-  kar_tglpros date,
+  kar_tglpros date DEFAULT CURRENT_DATE,
   kar_noambil text,
   kar_tglambil date,
   kar_nipambil text,
@@ -903,10 +903,10 @@ CREATE TABLE skp_kontrak (
   kon_satwaktu text,
   kon_bea numeric,
   kon_kegbln integer,
-  kon_kuanout_ubah numeric,
-  kon_waktu_ubah numeric,
-  kon_bea_ubah numeric,
-  kon_ubah text,
+  kon_kuanout_ubah numeric DEFAULT 0,
+  kon_waktu_ubah numeric DEFAULT 0,
+  kon_bea_ubah numeric DEFAULT 0,
+  kon_ubah text DEFAULT '0',
   kon_rkredit numeric DEFAULT 0,
   kon_rkuan numeric DEFAULT 0,
   kon_rkual numeric DEFAULT 0,
@@ -1010,6 +1010,9 @@ CREATE FUNCTION jabatan(text, text, text, text) RETURNS text LANGUAGE sql STABLE
 $$;
 CREATE FUNCTION latpim_jns(text) RETURNS text LANGUAGE sql STABLE AS $$ SELECT lat_nm FROM refdiklatstr WHERE lat_id = $1 $$;
 CREATE FUNCTION tugas_tam(text) RETURNS text LANGUAGE sql STABLE AS $$ SELECT tam_namtam FROM tgstam WHERE tam_kdtam = $1 $$;
+-- frm32_Fasilitasi writes the next rwharga id itself (the largest + 1); the other inserts take the same from the default
+CREATE FUNCTION rwharga_id_berikut() RETURNS integer LANGUAGE sql VOLATILE AS $$ SELECT coalesce(max(har_id), 0) + 1 FROM rwharga $$;
+ALTER TABLE rwharga ALTER COLUMN har_id SET DEFAULT rwharga_id_berikut();
 CREATE FUNCTION bobot_dik(text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
   SELECT CASE WHEN $1 = '50' THEN 25 WHEN $1 = '45' THEN 20 WHEN $1 IN ('40', '35') THEN 15 WHEN $1 = '30' THEN 10
               WHEN $1 IN ('25', '20') THEN 5 ELSE 1 END::numeric
@@ -1105,12 +1108,14 @@ INSERT INTO tabelgaji (gol, mk, pns, cpns, tahun)
                              * (1 + 0.04 * (substring(g.kd_gol FROM 2 FOR 1)::integer - 1)) * (1 + 0.015 * m), -2) AS p) b;
 INSERT INTO anak_stat VALUES ('1','Anak Kandung'),('2','Anak Tiri'),('3','Anak Angkat');
 INSERT INTO tgsguru (guru_idtgs, guru_nmtgs, guru_flag) VALUES ('201','Guru Kelas','1'),('203','Guru Pendidikan Agama','1'),('204','Guru PJOK','1'),('313','Guru BP/BK','1');
-INSERT INTO mts_stat VALUES (1,'Usul'),(2,'Terkirim BKD'),(3,'Proses'),(4,'TMS'),(5,'Selesai'),(6,'Diambil');
+INSERT INTO tgstam (tam_kdtam, tam_namtam) VALUES ('0101','Koordinator Wilayah'),('0102','Kepala SD Kecamatan'),('0103','Kepala SMP'),('010601','Kepala TK'),
+ ('02','Kepala Sanggar Kegiatan Belajar'),('03','Kepala Puskesmas');
+INSERT INTO mts_stat VALUES (1,'Proses Usul'),(2,'Terkirim BKD'),(3,'Proses BKN/Kemendagri/Asmanan'),(4,'Tidak Memenuhi Syarat'),(5,'Selesai'),(6,'Sudah diambil');
 INSERT INTO mts_refcuti (cuti_id, cuti_jenis) VALUES ('1','Cuti Tahunan'),('2','Cuti Besar'),('3','Cuti Sakit'),('4','Cuti Melahirkan'),
  ('5','Cuti Karena Alasan Penting'),('6','Cuti di Luar Tanggungan Negara');
 INSERT INTO mts_refusul VALUES ('071','Usul Cuti','2','2000-01-01','2099-12-31'),('072','Usul Karis','3','2000-01-01','2099-12-31'),
  ('073','Usul Karsu','3','2000-01-01','2099-12-31'),('074','Usul Karpeg','3','2000-01-01','2099-12-31'),('075','Usul Taspen','3','2000-01-01','2099-12-31'),
- ('076','Usul Satyalancana','6','2000-01-01','2099-12-31'),('08','Usul Kenaikan Pangkat','0','2000-01-01','2099-12-31'),
+ ('076','Usul Satyalancana','3','2000-01-01','2099-12-31'),('08','Usul Kenaikan Pangkat','0','2000-01-01','2099-12-31'),
  ('0811','KP Reguler','4','2000-01-01','2099-12-31'),('0812','KP Pilihan (Jabatan Struktural)','4','2000-01-01','2099-12-31'),
  ('0813','KP Pilihan (Penyesuaian Ijazah)','4','2000-01-01','2099-12-31'),('0821','KP Pilihan (Jabatan Fungsional)','4','2000-01-01','2099-12-31'),
  ('0901','Pensiun Batas Usia','5','2000-01-01','2099-12-31'),('0902','Pensiun Janda/Duda','5','2000-01-01','2099-12-31'),

@@ -319,4 +319,31 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub RankWithEmptyCreditIsSaved()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h2_gol", "198602022010041621", "010401")
+            Klik(f.PicL1)
+            Klik(f.btGol0)
+            f.cbGol0.SelectedValue = "33"
+            f.cbGol1.SelectedValue = "02"
+            f.tGol3.Text = "SK-KP-H2" : f.tGol4.Text = "10" : f.tGol5.Text = "2" : f.tGol6.Text = ""
+            f.dtGol0.Value = New Date(2020, 4, 1)
+            Klik(f.btGol2)
+            Assert.Equal("SK-KP-H2", Baca("SELECT gol_noskep FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows(0)(0))
+            Assert.Equal("33", Baca("SELECT pns_golru FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub OpensWithTheExtraDutyKinds()
+        Using j As New Jawab(DialogResult.OK)
+            Dim f = Buka("h2_tgs", "198602022010041622")
+            Assert.DoesNotContain(j.Pesan, Function(p) p.Contains("Tugas Tambahan"))
+            Dim kode = f.cbTgsTam1.Items.Cast(Of DataRowView).Select(Function(r) r("a").ToString)
+            Assert.Contains("0101", kode)
+            Assert.Contains("03", kode)
+            Tutup()
+        End Using
+    End Sub
+
 End Class

@@ -445,4 +445,24 @@ Public Class LayananTests
     End Sub
 #End Region
 
+    ''' <summary>A collected award is refused a second time, so it keeps one history row.</summary>
+    <Fact> Public Sub HargaCollectedTwiceKeepsOneHistoryRow()
+        Pegawai("197001012000031591", "Calon Dua Kali")
+        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H2/HAR/1', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
+        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat, kar_nokar, kar_tgl) VALUES (@p0, '197001012000031591', 'Calon Dua Kali', '076', '202', 5, 'SLKS/H2/1', '2024-08-17')", id)
+        Masuk("h2_har", "198101012006041591", "0209", "020901")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.btnTampil)
+            For Each kali In {1, 2}
+                f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Dua Kali").Cells(2)
+                Klik(f.btnSimpeg)
+                Klik(f.btnTampil) : Klik(f.btnTampil)
+            Next
+            Assert.Contains("Data telah diproses!!", j.Pesan)
+            Assert.Equal(1, Baca("SELECT 1 FROM rwharga WHERE har_pnsnip = '197001012000031591'").Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
 End Class

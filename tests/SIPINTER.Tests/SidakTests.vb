@@ -409,7 +409,7 @@ Public Class SidakTests
                 Assert.Equal("Terkirim BKD", f.grd.CurrentRow.Cells("s").Value)
                 Klik(f.BtPBB6)
                 Pilih(f.grd, "a", a)
-                Assert.Equal("Proses", f.grd.CurrentRow.Cells("s").Value)
+                Assert.Equal("Proses BKN/Kemendagri/Asmanan", f.grd.CurrentRow.Cells("s").Value)
                 Klik(f.btnSelesai)
                 Assert.False(Ada(f.grd, "a", a))
             Finally

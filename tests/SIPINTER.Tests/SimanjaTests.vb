@@ -643,4 +643,38 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    ''' <summary>A teacher's tasks put in by the teacher button print in the achievement report.</summary>
+    <Fact> Public Sub TeacherButtonTasksPrintTheAchievement()
+        Const Guru As String = "198502022010011831"
+        BuatPenilai("197002021995031831", "Atasan Guru")
+        Baca("DELETE FROM pak_guru WHERE pak_golru = 'III/C'")
+        Baca("INSERT INTO pak_guru VALUES ('III/C', '0', '0.5', '0.75')")
+        Baca("DELETE FROM skp_reltgs WHERE rel_jab = 'H2G'")
+        Baca("DELETE FROM skp_tugas WHERE tgs_kdtgs = 'H2T1'")
+        Baca("INSERT INTO skp_tugas VALUES ('H2T1', 'Mengajar H2', '0')")
+        Baca("INSERT INTO skp_reltgs VALUES ('H2T1', 'H2G', '3')")
+        TutupSisa()
+        Baca("DELETE FROM skp_tabskp WHERE tab_nip = @p0", Guru)
+        MasukSebagai("h2_guru", Guru, "50401")
+        Baca("UPDATE dbpns SET pns_namjab = 'Guru Kelas', pns_jabfum = 'H2G' WHERE pns_pnsnip = @p0", Guru)
+        Assert.True(Masuk("h2_guru", "rahasia"))
+        Dim m = Layar.frm0_menu
+        m.Show()
+        JendelaUser = "PNS"
+        Using j As New Jawab
+            Klik(m.picSimanja)
+        End Using
+        Dim f = Layar.frm70_SKP
+        BuatKontrak(f, "197002021995031831")
+        Klik(f.lblUrtug)
+        Using j As New Jawab
+            Klik(f.btnGuru)
+            Klik(f.BtUrt7)
+            Assert.Empty(j.Pesan)
+        End Using
+        Assert.Equal("Mengajar H2 (0.5)", GridLaporan(Layar.fRptSKP2, "DataSet1")("h", 0).Value)
+        Layar.fRptSKP2.Close()
+        f.Close()
+    End Sub
+
 End Class
