@@ -519,6 +519,10 @@ Public Class LayananTests
             Klik(f.btnUt)
             Klik(f.btnUs)
             Assert.Contains(j.Pesan, Function(s) s.Contains("Klik cari"))
+            Klik(f.PicX)
+        End Using
+    End Sub
+
     ''' <summary>A collected award is refused a second time, so it keeps one history row.</summary>
     <Fact> Public Sub HargaCollectedTwiceKeepsOneHistoryRow()
         Pegawai("197001012000031591", "Calon Dua Kali")

@@ -413,6 +413,9 @@ Public Class OtoritasTests
 
     ''' <summary>Puts the users grid on the row of this user id, as a click on the row does.</summary>
     Private Shared Sub PilihUser(ByVal f As frm41_Otoritas, ByVal id As String)
+        ' the first page holds 100 users only: a search for the test's users (Penguji g1_...) first
+        f.txtCari.Text = "Penguji " & Split(id, "_")(0) & "_"
+        Klik(f.btnS)
         ' another row first, so that the user id changes and the user's rights are read
         f.DGuser.CurrentCell = f.DGuser.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(2).Value & "") <> id).Cells(0)
         Application.DoEvents()
