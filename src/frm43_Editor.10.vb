@@ -38,14 +38,16 @@ Partial Public Class frm43_Editor
                 PosLatpIM = 0
             End If
 
+            ' cbLatPim lists refdiklatstr's names in code order, so the chosen item's position
+            ' plus one is its lat_kodlat code.
             bpes = "INSERT INTO rwdiklat (lat_pnsnip,lat_kodlat,lat_lokasi,lat_instansi,lat_angkat,lat_sttpp,lat_jmljam,lat_tmtlat,lat_mulai,lat_selesai,lat_creaby,lat_creadt) " & _
-                              "VALUES('" & SaveSQL(tKey.Text) & "','" & SaveSQL(CStr(cbLatPim.SelectedValue)) & "','" & SaveSQL(txLatPim(1).Text) & "','" & SaveSQL(txLatPim(2).Text) & "','" & SaveSQL(txLatPim(3).Text) & "','" & SaveSQL(txLatPim(4).Text) & "'," & Desimal(txLatPim(5).Text) & "," & _
+                              "VALUES('" & SaveSQL(tKey.Text) & "','" & SaveSQL(CStr(cbLatPim.Items.IndexOf(cbLatPim.Text) + 1)) & "','" & SaveSQL(txLatPim(1).Text) & "','" & SaveSQL(txLatPim(2).Text) & "','" & SaveSQL(txLatPim(3).Text) & "','" & SaveSQL(txLatPim(4).Text) & "'," & Desimal(txLatPim(5).Text) & "," & _
                               "'" & Format(dtLatPim0.Value, "yyyy-MM-dd") & "','" & Format(dtLatPim1.Value, "yyyy-MM-dd") & "','" & Format(dtLatPim2.Value, "yyyy-MM-dd") & "','" & SaveSQL(Pengguna(1)) & "','" & Format(Now, "yyyy-MM-dd") & "')"
         Else
             ' On edit, the current position is kept so the same row is reselected after the
             ' reload.
             PosLatpIM = bsLatPim.Position
-            bpes = "UPDATE rwdiklat SET lat_kodlat = '" & SaveSQL(CStr(cbLatPim.SelectedValue)) & "', " & _
+            bpes = "UPDATE rwdiklat SET lat_kodlat = '" & SaveSQL(CStr(cbLatPim.Items.IndexOf(cbLatPim.Text) + 1)) & "', " & _
                    "lat_lokasi = '" & SaveSQL(txLatPim(1).Text) & "', " & _
                    "lat_instansi = '" & SaveSQL(txLatPim(2).Text) & "', " & _
                    "lat_angkat = '" & SaveSQL(txLatPim(3).Text) & "', " & _

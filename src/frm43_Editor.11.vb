@@ -32,7 +32,7 @@ Partial Public Class frm43_Editor
 
     Private Sub cbTgsTam1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbTgsTam1.SelectedIndexChanged
         ' This runs only while btTgsTam0 is disabled and a duty is chosen. Other selection
-        ' changes, including those during data binding, leave the dependent list untouched.
+        ' changes, such as those of a load outside an edit, leave the dependent list untouched.
         If btTgsTam0.Enabled = False And cbTgsTam1.Text <> "" Then
             tbRefTgs = New DataTable
             ' This is a prefix match on the chosen code, so a parent code also pulls every child
@@ -128,10 +128,6 @@ Partial Public Class frm43_Editor
             DGVTgsTam.DataSource = bsTGSTAM
             SetDGVTGSTAM()
 
-            ' These two boxes may still hold bindings to bsRefTgs from the duty pick list.
-            tTgsTam1.DataBindings.Clear()
-            tTgsTam2.DataBindings.Clear()
-
 
             txTGSTAM(0).DataBindings.Add(New Binding("Text", bsTGSTAM, "a", True))
             cbTGSTAM(0).DataBindings.Add(New Binding("Text", bsTGSTAM, "b", True))
@@ -139,6 +135,10 @@ Partial Public Class frm43_Editor
             cbTGSTAM(2).DataBindings.Add(New Binding("Text", bsTGSTAM, "e", True))
             cbTGSTAM(3).DataBindings.Add(New Binding("Text", bsTGSTAM, "f", True))
 
+            ' Binding cbTGSTAM(1) above may have bound these two boxes to bsRefTgs from the duty
+            ' pick list.
+            tTgsTam1.DataBindings.Clear()
+            tTgsTam2.DataBindings.Clear()
             txTGSTAM(2).DataBindings.Add(New Binding("Text", bsTGSTAM, "g", True))
             txTGSTAM(3).DataBindings.Add(New Binding("Text", bsTGSTAM, "h", True))
             txTGSTAM(4).DataBindings.Add(New Binding("Text", bsTGSTAM, "i", True))

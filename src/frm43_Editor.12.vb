@@ -40,24 +40,26 @@ Partial Public Class frm43_Editor
             DGVTgsTam.Enabled = True
             PlusTGSTAM = False
             MsgBox("Data berhasil tersimpan!", MsgBoxStyle.Information, "SUKSES!!!")
-            LoadTGSTAM(tKey.Text)
+            LoadPer(tKey.Text)
             ' With no date in bf the main record's additional-duty fields are always cleared.
-            ' Otherwise they are cleared only when more days have passed since the entered TMT
-            ' than since bf: a TMT 10 days ago against a bf 5 days ago gives 10 > 5 and clears
-            ' them. tPeg must hold at least one row.
+            ' Otherwise they are cleared when the entered TMT is on or after bf, the TMT of the
+            ' duty the main record holds now (tPeg was just reloaded). The history is reloaded
+            ' after this, as the reload moves the picker to the newest row. tPeg must hold at
+            ' least one row.
             If Not IsDate(tPeg.Rows(0)("bf")) Then
                 'Jika data pns kosong ditik mutasi masih dimungkinkan data utama kosong
                 qy = "UPDATE dbpns Set pns_tgstam = '',pns_tmttgstam = null," & _
                 "pns_updtby='" & mSIPINTER.Pengguna(1) & "',pns_updtdt='" & Format(Now, "yyyy-MM-dd") & "'" & _
                 " Where pns_pnsnip= '" & MySqlHelper.EscapeString(tKey.Text) & "'"
                 mSIPINTER.Eksekusi(qy)
-            ElseIf DateDiff("d", DateValue(dtTGSTAM(0).Value), DateValue(Now)) > DateDiff("d", DateValue(tPeg.Rows(0)("bf").ToString), DateValue(Now)) Then
+            ElseIf DateValue(dtTGSTAM(0).Value) >= DateValue(tPeg.Rows(0)("bf").ToString) Then
                 'Jika bukan update data utama kosong
                 qy = "UPDATE dbpns Set pns_tgstam = '',pns_tmttgstam = null," & _
                 "pns_updtby='" & mSIPINTER.Pengguna(1) & "',pns_updtdt='" & Format(Now, "yyyy-MM-dd") & "'" & _
                 " Where pns_pnsnip= '" & MySqlHelper.EscapeString(tKey.Text) & "'"
                 mSIPINTER.Eksekusi(qy)
             End If
+            LoadTGSTAM(tKey.Text)
         Else
             If PlusTGSTAM Then 'Tambah data
                 If DGVTgsTam.RowCount <> 0 Then

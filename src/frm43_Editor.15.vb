@@ -91,15 +91,15 @@ Partial Public Class frm43_Editor
 
                 For iRow = 0 To .Rows.Count - 1
 
-                    ' A blank cell gives a blank date. Otherwise DateValue parses the cell with
-                    ' the current culture and it is rewritten as dd-MM-yyyy.
-                    If .Item(6, iRow).Value = "" Then
+                    ' A cell without a date gives a blank date. Otherwise the cell's date is
+                    ' rewritten as dd-MM-yyyy.
+                    If .Item(6, iRow).Value & "" = "" Then
                         tNg(0) = ""
                     Else
                         tNg(0) = Format(DateValue(.Item(6, iRow).Value), "dd-MM-yyyy")
                     End If
 
-                    If .Item(7, iRow).Value = "" Then
+                    If .Item(7, iRow).Value & "" = "" Then
                         tNg(1) = ""
                     Else
                         tNg(1) = Format(DateValue(.Item(7, iRow).Value), "dd-MM-yyyy")
@@ -130,13 +130,13 @@ Partial Public Class frm43_Editor
 
                 For iRow = 0 To .Rows.Count - 1
 
-                    If .Item(14, iRow).Value = "" Then
+                    If .Item(14, iRow).Value & "" = "" Then
                         tNg(0) = ""
                     Else
                         tNg(0) = Format(DateValue(.Item(14, iRow).Value), "dd-MM-yyyy")
                     End If
 
-                    If .Item(15, iRow).Value = "" Then
+                    If .Item(15, iRow).Value & "" = "" Then
                         tNg(1) = ""
                     Else
                         tNg(1) = Format(DateValue(.Item(15, iRow).Value), "dd-MM-yyyy")
@@ -265,12 +265,12 @@ Partial Public Class frm43_Editor
         ' when missing. Image.Save with a path alone keeps the image's own encoding, so the
         ' extension does not convert it.
         If FixFoto = True Then
-            Dim PathDir As String = App_Path & "\image\foto" 'Determine the directory path.
+            Dim PathDir As String = IO.Path.Combine(App_Path, "image", "foto") 'Determine the directory path.
             If Directory.Exists(PathDir) Then 'Check if directory is there.
-                pic.Image.Save(App_Path & "\image\foto\" & tx00.Text & ".JPG")
+                pic.Image.Save(IO.Path.Combine(PathDir, tx00.Text & ".JPG"))
             Else
                 System.IO.Directory.CreateDirectory(PathDir)
-                pic.Image.Save(App_Path & "\image\foto\" & tx00.Text & ".JPG")
+                pic.Image.Save(IO.Path.Combine(PathDir, tx00.Text & ".JPG"))
             End If
 
         End If
@@ -320,8 +320,9 @@ Partial Public Class frm43_Editor
                 Exit Sub
             End If
 
-        Else
-            ' Reached only when the employee has no disciplinary rows at all.
+        End If
+            ' Reached when the employee has no disciplinary rows or only light ones (type up
+            ' to 3).
             TblTemp = New DataTable
             ' The signatory row is the one whose nminsduk is 'Badan Kepegawaian Daerah'. The
             ' subquery builds rank and grade text for the NIP stored in its column b.
@@ -375,7 +376,6 @@ Partial Public Class frm43_Editor
                 MsgBox("Gagal mengambil data BKD", MsgBoxStyle.Critical, "GAGAL")
             End If
 
-        End If
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -303,6 +303,8 @@ Partial Public Class frm43_Editor
             End If
             If i < 10 Then
                 Cb(i).DataBindings.Clear()
+                ' The old selection goes too, or picking the item it held would not show.
+                Cb(i).SelectedIndex = -1
                 Cb(i).Text = ""
             End If
         Next

@@ -324,8 +324,8 @@ Partial Public Class frm43_Editor
 
 
             ' dbpns is changed only when this row's grade code is numerically above the current
-            ' grade in tx24, so older or equal rows leave the main record alone.
-            If Desimal(tx24.Text) < Desimal(txGol(1).Text) Then
+            ' grade in MGol, so older or equal rows leave the main record alone.
+            If MGol < Desimal(txGol(1).Text) Then
                 ' Years and months of service are copied only when this row's total is longer;
                 ' otherwise only the grade, TMT and credit change.
                 If mkdata > mkedit Then

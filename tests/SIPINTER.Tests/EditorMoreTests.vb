@@ -319,4 +319,55 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub ExtraDutyEditCancelledAfterAnotherParentIsPicked()
+        BuatTugas()
+        Baca("INSERT INTO tgstam (tam_kdtam, tam_namtam, tam_kdlok, tam_par) VALUES ('03', 'Kepala UPT', '', NULL) ON CONFLICT (tam_kdtam) DO NOTHING")
+        Baca("DELETE FROM tgstam WHERE tam_kdtam = '03916'")
+        Baca("INSERT INTO tgstam (tam_kdtam, tam_namtam, tam_kdlok, tam_par) VALUES ('03916', 'Kepala UPT Uji', '401', '03')")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h5_tgsbtl", "198701012011041506", "010702")
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_kdtgs, tgs_nmtgs, tgs_lok, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Pengangkatan Pertama', '02916', 'Kepala Sekolah Uji', 'Dinas Uji', 'SK-TGS-7', '2021-01-04' FROM rwtgstam", Nip)
+            Klik(f.PicL1)
+            Assert.Equal("02", f.cbTgsTam1.SelectedValue)
+            Klik(f.btTgsTam1)
+            f.cbTgsTam1.SelectedValue = "03"
+            f.tTgsTam3.Text = "SK-KETIK"
+            Klik(f.btTgsTam3)
+            Assert.Equal("SK-TGS-7", f.tTgsTam3.Text)
+            Assert.Equal("02", f.cbTgsTam1.SelectedValue)
+            Assert.Equal("Dinas Uji", f.tTgsTam2.Text)
+            Assert.True(f.btTgsTam1.Enabled)
+            Assert.True(f.tTgsTam3.ReadOnly)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub LaterDismissalClearsTheCurrentDuty()
+        BuatTugas()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h5_tgsbht", "198701012011041507", "010701")
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_kdtgs, tgs_nmtgs, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Pengangkatan Pertama', '02916', 'Kepala Sekolah Uji', 'SK-TGS-8', '2021-01-04' FROM rwtgstam", Nip)
+            Baca("UPDATE dbpns SET pns_tgstam = '02916', pns_tmttgstam = '2021-01-04' WHERE pns_pnsnip = @p0", Nip)
+            f.tKey.Text = ""
+            f.tKey.Text = Nip
+            Klik(f.PicL1)
+            For Each tmt In {New Date(2020, 6, 1), New Date(2023, 6, 1)}
+                Klik(f.btTgsTam0)
+                f.cbTgsTam0.Text = "Pemberhentian"
+                f.tTgsTam3.Text = "SK-BHT-" & tmt.Year
+                f.dtTgsTam0.Value = tmt
+                Klik(f.btTgsTam2)
+                Dim p = Baca("SELECT pns_tgstam, pns_tmttgstam FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+                If tmt.Year = 2020 Then
+                    Assert.Equal("02916", p!pns_tgstam)
+                Else
+                    Assert.Equal("", p!pns_tgstam)
+                    Assert.True(IsDBNull(p!pns_tmttgstam))
+                End If
+            Next
+            Assert.Equal(3, Baca("SELECT 1 FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
 End Class

@@ -247,4 +247,112 @@ Public Class EditorTests
         End Using
     End Sub
 
+    <Fact> Public Sub OlderRankLeavesTheCurrentGrade()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h5_gol", "198701012011041501", "010401")
+            Klik(f.PicL1)
+            Klik(f.btGol0)
+            f.cbGol0.SelectedValue = "31"
+            f.tGol3.Text = "SK-KP-31" : f.tGol4.Text = "2" : f.tGol5.Text = "0" : f.tGol6.Text = "0"
+            f.dtGol0.Value = New Date(2012, 4, 1)
+            Klik(f.btGol2)
+            Assert.Equal("31", Baca("SELECT gol_kodgol FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows(0)(0))
+            Dim p = Baca("SELECT pns_golru, pns_tmtgol FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+            Assert.Equal("32", p!pns_golru)
+            Assert.Equal(New Date(2016, 4, 1), CDate(p!pns_tmtgol))
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub LeadershipTrainingKeepsItsLevel()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h5_pim", "198701012011041502", "010901")
+            Klik(f.PicL1)
+            Klik(f.btLatPim0)
+            f.cbLatPim.Text = "Diklat Pim Tk. III"
+            f.tLatPim1.Text = "Lanrivik" : f.tLatPim2.Text = "BKPSDM" : f.tLatPim3.Text = "II" : f.tLatPim4.Text = "STTPL-3" : f.tLatPim5.Text = "90"
+            f.dtLatPim0.Value = New Date(2019, 5, 6)
+            Klik(f.btLatPim2)
+            Assert.Equal("3", Baca("SELECT lat_kodlat FROM rwdiklat WHERE lat_pnsnip = @p0", Nip).Rows(0)(0))
+            Assert.Equal("Diklat Pim Tk. III", f.cbLatPim.Text)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub NewEmployeeSavedFromTheScreen()
+        Const Baru As String = "199001012015031001"
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Baru)
+        Using j As New Jawab
+            Dim f = Buka("h5_baru", "198701012011041503", "010301")
+            Klik(f.btPer0)
+            f.tx00.Text = Baru
+            f.tx04.Text = "Pegawai Baru" : f.tx05.Text = "L" : f.tx10.Text = "SK-CPNS-9" : f.tx12.Text = "0" : f.tx13.Text = "0"
+            f.dt00.Value = New Date(1990, 1, 1)
+            f.dt01.Value = New Date(2015, 3, 1)
+            f.cb6.Text = "CPNS"
+            f.cb0.SelectedValue = "01"
+            f.cb8.SelectedValue = "31"
+            f.cb3.SelectedValue = "31"
+            f.cb1.SelectedValue = "40"
+            f.cb7.Text = "Fungsional Umum"
+            f.cb4.SelectedValue = "1"
+            f.cb2.SelectedValue = "99"
+            Klik(f.btnSpeg0)
+            PilihBantu("0001")
+            Klik(f.btnSpeg1)
+            PilihBantu("4500")
+            Klik(f.btnSpeg2)
+            PilihBantu("401")
+            Klik(f.btPer2)
+            Assert.Contains(j.Pesan, Function(p) p.Contains("Berhasil"))
+            Dim r = Baca("SELECT pns_pnsnam, pns_pnsagm, pns_kodesl, pns_golru, pns_unitor, pns_kedhuk, pns_golawl, pns_jnsjab FROM dbpns WHERE pns_pnsnip = @p0", Baru)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal({"Pegawai Baru", "1", "99", "31", "401", "01", "31", "3"}, r.Rows(0).ItemArray.Select(Function(x) x.ToString))
+            Tutup()
+        End Using
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Baru)
+    End Sub
+
+    <Fact> Public Sub DrhPrintWithRankAndPositionHistory()
+        Dim foto = IO.Path.Combine(App_Path, "image", "foto", Nip & ".JPG")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(foto))
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(foto, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Using j As New Jawab
+            Dim f = Buka("h5_drh", "198701012011041504")
+            Baca("INSERT INTO rwgolru (gol_pnsnip, gol_kodgol, gol_noskep, gol_tmtgol, gol_mkth, gol_mkbl) VALUES (@p0, '32', 'SK-KP-32', '2016-04-01', 4, 0)", Nip)
+            Baca("INSERT INTO rwjabatan (jab_pnsnip, jab_nmjab, jab_tmtjab, jab_tgskep) VALUES (@p0, 'Analis', '2016-01-02', '2016-01-01')", Nip)
+            Klik(f.PicL1)
+            IO.File.Delete(foto)
+            Klik(f.lblCetakDRH)
+            Dim r = SIPINTER.My.MyProject.Forms.frmRptDRH
+            Assert.True(r.Visible, String.Join("|", j.Pesan))
+            Dim gol = CType(GridLaporan(r, "DataSet2").DataSource, DataTable).Rows(0)
+            Assert.Equal({"01-04-2016", ""}, {gol!d.ToString, gol!e.ToString})
+            Dim jab = CType(GridLaporan(r, "DataSet3").DataSource, DataTable).Rows(0)
+            Assert.Equal({"01-01-2016", "02-01-2016"}, {jab!f.ToString, jab!g.ToString})
+            Assert.True(IO.File.Exists(foto))
+            r.Close()
+            Tutup()
+        End Using
+        IO.File.Delete(foto)
+    End Sub
+
+    <Fact> Public Sub NoPenaltyStatementPrintedWithOnlyALightPenalty()
+        Baca("DELETE FROM rwdisiplin WHERE hd_pnsnip = @p0", Nip)
+        Baca("INSERT INTO rwdisiplin (hd_pnsnip, hd_jnshuk, hd_tmthuk) VALUES (@p0, '2', '2019-02-01')", Nip)
+        Baca("INSERT INTO kepala_pd_plt (a, b, c, d, nminsduk) SELECT 'Kepala', '198701012011041505', 'Kepala Badan Uji', 'Plt', 'Badan Kepegawaian Daerah' WHERE NOT EXISTS (SELECT 1 FROM kepala_pd_plt WHERE nminsduk = 'Badan Kepegawaian Daerah')")
+        Using j As New Jawab
+            Dim f = Buka("h5_hd", "198701012011041505")
+            Klik(f.lblCetakHD)
+            Dim r = SIPINTER.My.MyProject.Forms.fRptSuperHukdis
+            Assert.True(r.Visible, String.Join("|", j.Pesan))
+            Assert.Contains("Pegawai Sunting", String.Join("|", CType(GridLaporan(r, "DataSet1").DataSource, DataTable).Rows(0).ItemArray))
+            r.Close()
+            Tutup()
+        End Using
+        Baca("DELETE FROM rwdisiplin WHERE hd_pnsnip = @p0", Nip)
+    End Sub
+
 End Class
