@@ -350,8 +350,12 @@ Public Class KpTests
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaKp()
             Klik(f.btnTampil)
-            PilihCalon(f, "Calon Simpeg KP")
-            Klik(f.btnSimpeg)
+            For Each kali In {1, 2}
+                PilihCalon(f, "Calon Simpeg KP")
+                Klik(f.btnSimpeg)
+                Klik(f.btnTampil) : Klik(f.btnTampil)
+            Next
+            Assert.Contains("Data telah diproses!!", j.Pesan)
             Dim g = Baca("SELECT gol_kodgol, gol_noskep, gol_tgskep FROM rwgolru WHERE gol_pnsnip = '197001012000031312'")
             Assert.Equal(1, g.Rows.Count)
             Assert.Equal("34", g.Rows(0)("gol_kodgol"))
