@@ -8,7 +8,7 @@ Public Class PersonalMoreTests
     Private Shared Sub Siapkan11(ByVal unor As String)
         MasukSebagai("g14_per", Nip, unor)
         Baca("UPDATE dbpns SET pns_temlhr = '0001', pns_pnsagm = '1', pns_penddk = '4000', pns_tktdik = '40', pns_pnssex = 'L', pns_stswin = '0', pns_tgsgrds = '' WHERE pns_pnsnip = @p0", Nip)
-        For Each t In {"rwjabatan WHERE jab_pnsnip", "rwgolru WHERE gol_pnsnip", "rwpendik WHERE dik_pnsnip", "rwdiklattek WHERE lat_nip", "mts_cuti WHERE mcuti_nip", "skp_tabdetil WHERE kon_tab_nip", "skp_tabskp WHERE tab_nip"}
+        For Each t In {"rwjabatan WHERE jab_pnsnip", "rwgolru WHERE gol_pnsnip", "rwpendik WHERE dik_pnsnip", "rwdiklattek WHERE lat_nip", "mts_cuti WHERE mcuti_nip", "skp_tabdetil WHERE kon_tab_nip", "skp_tabskp WHERE tab_nip", "rwdisiplin WHERE hd_pnsnip"}
             Baca("DELETE FROM " & t & " = @p0", Nip)
         Next
     End Sub
@@ -154,31 +154,23 @@ Public Class PersonalMoreTests
         Tutup(f)
     End Sub
 
-    Private Const NipH6 As String = "197404052000031661"
-
-    ''' <summary>A user of his own, without TMT PNS or penalties, with frm11 opened from the menu.</summary>
-    Private Shared Function Buka11H6() As frm11_Personal
-        MasukSebagai("h6_per", NipH6, "50401")
-        Baca("UPDATE dbpns SET pns_temlhr = '0001', pns_pnsagm = '1', pns_penddk = '4000', pns_tktdik = '40', pns_pnssex = 'L', pns_stswin = '0' WHERE pns_pnsnip = @p0", NipH6)
-        Baca("DELETE FROM rwdisiplin WHERE hd_pnsnip = @p0", NipH6)
-        Return Buka11()
-    End Function
-
     ''' <summary>Without a TMT PNS its box stays empty instead of showing today.</summary>
     <Fact> Public Sub NoTmtPnsLeavesBoxEmpty()
-        Dim f = Buka11H6()
+        Siapkan11("50401")
+        Dim f = Buka11()
         Assert.Equal("", f.txtPNS.Text)
         Tutup(f)
     End Sub
 
     ''' <summary>The DRH print saves the shown photo, and its Xfoto parameter is a file URI naming that file.</summary>
     <Fact> Public Sub DrhPhotoParameterNamesSavedPhoto()
-        Dim berkas = IO.Path.Combine(App_Path, "image", "foto", NipH6 & ".JPG")
+        Dim berkas = IO.Path.Combine(App_Path, "image", "foto", Nip & ".JPG")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(berkas))
         Using b As New Drawing.Bitmap(4, 4)
             b.Save(berkas, Drawing.Imaging.ImageFormat.Jpeg)
         End Using
-        Dim f = Buka11H6()
+        Siapkan11("50401")
+        Dim f = Buka11()
         Assert.NotNull(f.pic.Image)
         IO.File.Delete(berkas)
         Klik(f.lblCetakDRH)
@@ -187,19 +179,21 @@ Public Class PersonalMoreTests
         Assert.Equal(berkas, New Uri(xfoto).LocalPath)
         Assert.True(IO.File.Exists(New Uri(xfoto).LocalPath))
         r.Close()
+        IO.File.Delete(berkas)
         Tutup(f)
     End Sub
 
     ''' <summary>A light penalty (code up to 3) does not stop the no-penalty statement.</summary>
     <Fact> Public Sub LightPenaltyStillGetsStatement()
-        Baca("INSERT INTO kepala_pd_plt (a, b, c, d, nminsduk) SELECT '504', @p0, 'Kepala Uji', 'Kepala Badan', 'Badan Kepegawaian Daerah' WHERE NOT EXISTS (SELECT 1 FROM kepala_pd_plt WHERE nminsduk = 'Badan Kepegawaian Daerah')", NipH6)
-        Dim f = Buka11H6()
-        Baca("INSERT INTO rwdisiplin (hd_pnsnip, hd_jnshuk, hd_tmthuk) VALUES (@p0, '3', '2020-01-02')", NipH6)
+        Baca("INSERT INTO kepala_pd_plt (a, b, c, d, nminsduk) SELECT '504', @p0, 'Kepala Uji', 'Kepala Badan', 'Badan Kepegawaian Daerah' WHERE NOT EXISTS (SELECT 1 FROM kepala_pd_plt WHERE nminsduk = 'Badan Kepegawaian Daerah')", Nip)
+        Siapkan11("50401")
+        Dim f = Buka11()
+        Baca("INSERT INTO rwdisiplin (hd_pnsnip, hd_jnshuk, hd_tmthuk) VALUES (@p0, '3', '2020-01-02')", Nip)
         Using j As New Jawab
             Klik(f.Button1)
             Assert.Empty(j.Pesan)
         End Using
-        Assert.Equal(NipH6, Laporan(SIPINTER.My.MyProject.Forms.fRptSuperHukdis, "DataSet1").Rows(0)("h"))
+        Assert.Equal(Nip, Laporan(SIPINTER.My.MyProject.Forms.fRptSuperHukdis, "DataSet1").Rows(0)("h"))
         SIPINTER.My.MyProject.Forms.fRptSuperHukdis.Close()
         Tutup(f)
     End Sub
