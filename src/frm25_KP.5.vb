@@ -56,7 +56,7 @@ Partial Public Class frm25_KP
 
     End Sub
 
-    Private Sub CariGolBaru(ByVal kdGol As String, ByVal Th As String)
+    Private Sub CariGolBaru(ByVal kdGol As String)
 
         txtPkt.Text = FindValue(tGol, "a = '" & kdGol & "'", 2)
         txtU26.Text = txtPkt.Text & " / " & cbGol.Text
@@ -91,7 +91,7 @@ Partial Public Class frm25_KP
 
     Private Sub cbGol_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbGol.SelectedIndexChanged
         Try
-            CariGolBaru(cbGol.SelectedValue, Desimal(txtU14.Text))
+            CariGolBaru(cbGol.SelectedValue)
         Catch ex As Exception
 
         End Try
