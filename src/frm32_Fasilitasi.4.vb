@@ -300,54 +300,55 @@ Partial Public Class frm32_Fasilitasi
                     End If
                     .Cells(5, 11) = SebutTanggal(dtU1.Value)
                     If tLayanan.Rows.Count <> 0 Then
-                        ' Every row of tLayanan is exported. There is no checkbox filter here.
-                        For i As Integer = 0 To tLayanan.Rows.Count - 1
-                            ' rc rises once per row here, so i + 1 equals rc - 9.
-                            .Cells(rc, 1) = i + 1
-                            dt = New System.Data.DataTable
-                            ' The NIP comes from tLayanan column 2. The query must return a row,
-                            ' since dt(0) is read below.
-                            SetTabel(dt, sp & MySqlHelper.EscapeString(tLayanan(i).Item(2).ToString) & "'", "lima")
-                            If Not IsDBNull(tLayanan(i).Item(3)) Then
-                                .Cells(rc, 2) = tLayanan(i).Item(3).ToString
+                        ' Only rows ticked in the "chk" column are exported, as for Karpeg.
+                        For i As Integer = 0 To myGrd.Rows.Count - 1
+                            If myGrd("chk", i).Value = True Then
+                                .Cells(rc, 1) = rc - 9
+                                dt = New System.Data.DataTable
+                                ' The NIP comes from grid column 1. The query must return a row,
+                                ' since dt(0) is read below.
+                                SetTabel(dt, sp & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "'", "lima")
+                                If Not IsDBNull(myGrd.Item(2, i).Value) Then
+                                    .Cells(rc, 2) = myGrd.Item(2, i).Value.ToString
+                                End If
+                                If Not IsDBNull(myGrd.Item(1, i).Value) Then
+                                    .Cells(rc, 3) = PisahNIP(myGrd.Item(1, i).Value.ToString)
+                                End If
+                                If Not IsDBNull(dt(0)(1)) Then
+                                    .Cells(rc, 4) = dt(0)(1).ToString
+                                End If
+                                If Not IsDBNull(dt(0)(2)) Then
+                                    .Cells(rc, 5) = dt(0)(2).ToString
+                                End If
+                                If Not IsDBNull(dt(0)(3)) Then
+                                    .Cells(rc, 6) = dt(0)(3).ToString
+                                End If
+                                ' Grid flag columns 17 to 20 map to sheet columns G to J.
+                                If myGrd.Item(17, i).Value.ToString = "1" Then
+                                    .Cells(rc, 7) = s
+                                Else
+                                    .Cells(rc, 7) = "-"
+                                End If
+                                If myGrd.Item(18, i).Value.ToString = "1" Then
+                                    .Cells(rc, 8) = s
+                                Else
+                                    .Cells(rc, 8) = "-"
+                                End If
+                                If myGrd.Item(19, i).Value.ToString = "1" Then
+                                    .Cells(rc, 9) = s
+                                Else
+                                    .Cells(rc, 9) = "-"
+                                End If
+                                If myGrd.Item(20, i).Value.ToString = "1" Then
+                                    .Cells(rc, 10) = s
+                                Else
+                                    .Cells(rc, 10) = "-"
+                                End If
+                                If Not IsDBNull(dt(0)(4)) Then
+                                    .Cells(rc, 11) = dt(0)(4).ToString
+                                End If
+                                rc = rc + 1
                             End If
-                            If Not IsDBNull(tLayanan(i).Item(2)) Then
-                                .Cells(rc, 3) = PisahNIP(tLayanan(i).Item(2).ToString)
-                            End If
-                            If Not IsDBNull(dt(0)(1)) Then
-                                .Cells(rc, 4) = dt(0)(1).ToString
-                            End If
-                            If Not IsDBNull(dt(0)(2)) Then
-                                .Cells(rc, 5) = dt(0)(2).ToString
-                            End If
-                            If Not IsDBNull(dt(0)(3)) Then
-                                .Cells(rc, 6) = dt(0)(3).ToString
-                            End If
-                            ' tLayanan flag columns 8 to 11 map to sheet columns G to J.
-                            If tLayanan(i).Item(8).ToString = "1" Then
-                                .Cells(rc, 7) = s
-                            Else
-                                .Cells(rc, 7) = "-"
-                            End If
-                            If tLayanan(i).Item(9).ToString = "1" Then
-                                .Cells(rc, 8) = s
-                            Else
-                                .Cells(rc, 8) = "-"
-                            End If
-                            If tLayanan(i).Item(10).ToString = "1" Then
-                                .Cells(rc, 9) = s
-                            Else
-                                .Cells(rc, 9) = "-"
-                            End If
-                            If tLayanan(i).Item(11).ToString = "1" Then
-                                .Cells(rc, 10) = s
-                            Else
-                                .Cells(rc, 10) = "-"
-                            End If
-                            If Not IsDBNull(dt(0)(4)) Then
-                                .Cells(rc, 11) = dt(0)(4).ToString
-                            End If
-                            rc = rc + 1
                         Next
                         sf = "A9:K" & rc - 1
                         osheet.Range(sf).Borders(XlBordersIndex.xlEdgeTop).LineStyle = XlLineStyle.xlContinuous
@@ -367,60 +368,62 @@ Partial Public Class frm32_Fasilitasi
                     End If
                     .Cells(5, 12) = SebutTanggal(dtU1.Value)
                     If tLayanan.Rows.Count <> 0 Then
-                        ' Name, NIP and the other details come straight from tLayanan columns 2 to
-                        ' 6. dt is filled but never read in this case.
-                        For i As Integer = 0 To tLayanan.Rows.Count - 1
-                            .Cells(rc, 1) = i + 1
-                            dt = New System.Data.DataTable
-                            SetTabel(dt, sp & MySqlHelper.EscapeString(tLayanan(i).Item(2).ToString) & "'", "lima")
-                            If Not IsDBNull(tLayanan(i).Item(3)) Then
-                                .Cells(rc, 2) = tLayanan(i).Item(3).ToString
+                        ' Only ticked rows are exported. Position and grade come from the proposal
+                        ' row in mts_kartu.
+                        For i As Integer = 0 To myGrd.Rows.Count - 1
+                            If myGrd("chk", i).Value = True Then
+                                .Cells(rc, 1) = rc - 9
+                                dt = New System.Data.DataTable
+                                SetTabelPG(dt, "SELECT kar_jab, kar_gol FROM mts_kartu WHERE kar_id = @p0", myGrd.Item(0, i).Value)
+                                If Not IsDBNull(myGrd.Item(2, i).Value) Then
+                                    .Cells(rc, 2) = myGrd.Item(2, i).Value.ToString
+                                End If
+                                If Not IsDBNull(myGrd.Item(1, i).Value) Then
+                                    .Cells(rc, 3) = PisahNIP(myGrd.Item(1, i).Value.ToString)
+                                End If
+                                If Not IsDBNull(dt(0)(0)) Then
+                                    .Cells(rc, 4) = dt(0)(0).ToString
+                                End If
+                                If Not IsDBNull(dt(0)(1)) Then
+                                    .Cells(rc, 5) = dt(0)(1).ToString
+                                End If
+                                ' Grid flag columns 17 to 22 map to sheet columns F to K. The unit
+                                ' goes to L after the flags.
+                                If myGrd.Item(17, i).Value.ToString = "1" Then
+                                    .Cells(rc, 6) = s
+                                Else
+                                    .Cells(rc, 6) = "-"
+                                End If
+                                If myGrd.Item(18, i).Value.ToString = "1" Then
+                                    .Cells(rc, 7) = s
+                                Else
+                                    .Cells(rc, 7) = "-"
+                                End If
+                                If myGrd.Item(19, i).Value.ToString = "1" Then
+                                    .Cells(rc, 8) = s
+                                Else
+                                    .Cells(rc, 8) = "-"
+                                End If
+                                If myGrd.Item(20, i).Value.ToString = "1" Then
+                                    .Cells(rc, 9) = s
+                                Else
+                                    .Cells(rc, 9) = "-"
+                                End If
+                                If myGrd.Item(21, i).Value.ToString = "1" Then
+                                    .Cells(rc, 10) = s
+                                Else
+                                    .Cells(rc, 10) = "-"
+                                End If
+                                If myGrd.Item(22, i).Value.ToString = "1" Then
+                                    .Cells(rc, 11) = s
+                                Else
+                                    .Cells(rc, 11) = "-"
+                                End If
+                                If Not IsDBNull(myGrd.Item(3, i).Value) Then
+                                    .Cells(rc, 12) = myGrd.Item(3, i).Value.ToString
+                                End If
+                                rc = rc + 1
                             End If
-                            If Not IsDBNull(tLayanan(i).Item(2)) Then
-                                .Cells(rc, 3) = PisahNIP(tLayanan(i).Item(2).ToString)
-                            End If
-                            If Not IsDBNull(tLayanan(i).Item(4)) Then
-                                .Cells(rc, 4) = tLayanan(i).Item(4).ToString
-                            End If
-                            If Not IsDBNull(tLayanan(i).Item(6)) Then
-                                .Cells(rc, 5) = tLayanan(i).Item(6).ToString
-                            End If
-                            ' tLayanan flag columns 8 to 13 map to sheet columns F to K. Column 5
-                            ' goes to L after the flags.
-                            If tLayanan(i).Item(8).ToString = "1" Then
-                                .Cells(rc, 6) = s
-                            Else
-                                .Cells(rc, 6) = "-"
-                            End If
-                            If tLayanan(i).Item(9).ToString = "1" Then
-                                .Cells(rc, 7) = s
-                            Else
-                                .Cells(rc, 7) = "-"
-                            End If
-                            If tLayanan(i).Item(10).ToString = "1" Then
-                                .Cells(rc, 8) = s
-                            Else
-                                .Cells(rc, 8) = "-"
-                            End If
-                            If tLayanan(i).Item(11).ToString = "1" Then
-                                .Cells(rc, 9) = s
-                            Else
-                                .Cells(rc, 9) = "-"
-                            End If
-                            If tLayanan(i).Item(12).ToString = "1" Then
-                                .Cells(rc, 10) = s
-                            Else
-                                .Cells(rc, 10) = "-"
-                            End If
-                            If tLayanan(i).Item(13).ToString = "1" Then
-                                .Cells(rc, 11) = s
-                            Else
-                                .Cells(rc, 11) = "-"
-                            End If
-                            If Not IsDBNull(tLayanan(i).Item(5)) Then
-                                .Cells(rc, 12) = tLayanan(i).Item(5).ToString
-                            End If
-                            rc = rc + 1
                         Next
                         ' The Satyalancana table runs to column L.
                         sf = "A9:L" & rc - 1
