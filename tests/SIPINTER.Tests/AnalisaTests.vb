@@ -109,11 +109,6 @@ Public Class AnalisaTests
             b.Save(IO.Path.Combine(folder, nip & ".JPG"), Drawing.Imaging.ImageFormat.Jpeg)
         End Using
     End Sub
-
-    Private Shared Sub Tutup(ByVal f As Form, ByVal x As Control)
-        If f.Visible Then Klik(x)
-        If Not f.IsDisposed Then f.Close()
-    End Sub
 #End Region
 
 #Region "frm55_AnDik"

@@ -1,38 +1,13 @@
 ''' <summary>frm43_Editor's education, rank, technical-training, extra-duty, work-unit, parents and children tabs.</summary>
 Public Class EditorMoreTests
+    Inherits EditorUji
 
     Private Const Nip As String = "198404042009041016"
 
-    ''' <summary>An employee to edit (rank III/b, 4 years 2 months of service), with no histories.</summary>
-    Private Shared Sub BuatPegawai()
-        For Each t In {"rwpendik WHERE dik_pnsnip", "rwjabatan WHERE jab_pnsnip", "rwgolru WHERE gol_pnsnip", "rwdiklattek WHERE lat_nip",
-                       "rwdiklat WHERE lat_pnsnip", "rwberkala WHERE nip", "rwtgstam WHERE tgs_pnsnip", "rwkerja WHERE krj_nip",
-                       "ortu WHERE par_pnsnip", "istri WHERE si_pnsnip", "anak WHERE ank_pnsnip", "dbpns WHERE pns_pnsnip"}
-            Baca("DELETE FROM " & t & " = @p0", Nip)
-        Next
-        Baca("INSERT INTO dbpns (pns_pnsnip, pns_pnsnam, pns_pnssex, pns_temlhr, pns_tgllhrdt, pns_pnsagm, pns_statpn, pns_kedhuk, pns_golru, pns_tmtgol, " &
-             "pns_unitor, pns_jnsjab, pns_namjab, pns_tmtcpn, pns_tktdik, pns_penddk, pns_golawl, pns_skcpns, pns_mkthcpns, pns_mkblcpns, pns_thnker, pns_blnker, pns_telp) " &
-             "VALUES (@p0, 'Pegawai Riwayat', '1', '0001', '1984-04-04', '1', '2', '01', '32', '2016-04-01', '50401', '3', 'Analis', '2009-04-01', '15', '1500', '31', 'SK-1', '0', '0', 4, 2, '0800')", Nip)
-    End Sub
-
-    ''' <summary>Logs in with the rights, opens the editor from the menu and the employee in it.</summary>
     Private Shared Function Buka(ByVal id As String, ByVal nipUser As String, ByVal ParamArray kode() As String) As frm43_Editor
-        BuatPegawai()
-        MasukSebagai(id, nipUser, "50401", {"1003"}.Concat(kode).ToArray)
-        Dim m = SIPINTER.My.MyProject.Forms.frm0_menu
-        m.Show()
-        Klik(m.lbl43)
-        Dim f = SIPINTER.My.MyProject.Forms.frm43_Editor
-        f.tKey.Text = ""
-        f.tKey.Text = Nip
-        Application.DoEvents()
-        Return f
+        BuatPegawai(Nip, "Pegawai Riwayat", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        Return BukaEditor(Nip, id, nipUser, kode)
     End Function
-
-    Private Shared Sub Tutup()
-        SIPINTER.My.MyProject.Forms.frm43_Editor.Close()
-        Application.DoEvents()
-    End Sub
 
     <Fact> Public Sub EducationAddedEditedCancelledAndDeleted()
         Using j As New Jawab(DialogResult.Yes)

@@ -1,38 +1,47 @@
-''' <summary>frm43_Editor, the full employee editor, and the frmBantu lookups it opens.</summary>
-Public Class EditorTests
+''' <summary>What the frm43_Editor tests share: an employee to edit, the editor opened on him, and its close.</summary>
+Public MustInherit Class EditorUji
 
-    Private Const Nip As String = "198203032008031003"
-
-    ''' <summary>An employee to edit, with the references that the editor's query joins.</summary>
-    Private Shared Sub BuatPegawai()
+    ''' <summary>An employee to edit with no histories, with the references that the editor's query joins: rank III/b, 4 years 2 months of service.</summary>
+    Protected Shared Sub BuatPegawai(ByVal pns As String, ByVal nama As String, ByVal lahir As Date, ByVal cpns As Date, ByVal tktdik As String, ByVal penddk As String)
         For Each t In {"rwpendik WHERE dik_pnsnip", "rwjabatan WHERE jab_pnsnip", "rwgolru WHERE gol_pnsnip", "rwdiklattek WHERE lat_nip",
                        "rwdiklat WHERE lat_pnsnip", "rwberkala WHERE nip", "rwtgstam WHERE tgs_pnsnip", "rwkerja WHERE krj_nip",
                        "ortu WHERE par_pnsnip", "istri WHERE si_pnsnip", "anak WHERE ank_pnsnip", "dbpns WHERE pns_pnsnip"}
-            Baca("DELETE FROM " & t & " = @p0", Nip)
+            Baca("DELETE FROM " & t & " = @p0", pns)
         Next
         Baca("INSERT INTO dbpns (pns_pnsnip, pns_pnsnam, pns_pnssex, pns_temlhr, pns_tgllhrdt, pns_pnsagm, pns_statpn, pns_kedhuk, pns_golru, pns_tmtgol, " &
              "pns_unitor, pns_jnsjab, pns_namjab, pns_tmtcpn, pns_tktdik, pns_penddk, pns_golawl, pns_skcpns, pns_mkthcpns, pns_mkblcpns, pns_thnker, pns_blnker, pns_telp) " &
-             "VALUES (@p0, 'Pegawai Sunting', '1', '0001', '1982-03-03', '1', '2', '01', '32', '2016-04-01', '50401', '3', 'Analis', '2008-03-01', '40', '4000', '31', 'SK-1', '0', '0', 4, 2, '0800')", Nip)
+             "VALUES (@p0, @p1, '1', '0001', @p2, '1', '2', '01', '32', '2016-04-01', '50401', '3', 'Analis', @p3, @p4, @p5, '31', 'SK-1', '0', '0', 4, 2, '0800')", pns, nama, lahir, cpns, tktdik, penddk)
     End Sub
 
-    ''' <summary>Logs in with the rights, opens the editor from the menu and the employee in it.</summary>
-    Private Shared Function Buka(ByVal id As String, ByVal nipUser As String, ByVal ParamArray kode() As String) As frm43_Editor
-        BuatPegawai()
+    ''' <summary>Logs in with the rights, opens the editor from the menu and the employee pns in it.</summary>
+    Protected Shared Function BukaEditor(ByVal pns As String, ByVal id As String, ByVal nipUser As String, ByVal ParamArray kode() As String) As frm43_Editor
         MasukSebagai(id, nipUser, "50401", {"1003"}.Concat(kode).ToArray)
         Dim m = SIPINTER.My.MyProject.Forms.frm0_menu
         m.Show()
         Klik(m.lbl43)
         Dim f = SIPINTER.My.MyProject.Forms.frm43_Editor
         f.tKey.Text = ""
-        f.tKey.Text = Nip
+        f.tKey.Text = pns
         Application.DoEvents()
         Return f
     End Function
 
-    Private Shared Sub Tutup()
+    Protected Shared Sub Tutup()
         SIPINTER.My.MyProject.Forms.frm43_Editor.Close()
         Application.DoEvents()
     End Sub
+End Class
+
+''' <summary>frm43_Editor, the full employee editor, and the frmBantu lookups it opens.</summary>
+Public Class EditorTests
+    Inherits EditorUji
+
+    Private Const Nip As String = "198203032008031003"
+
+    Private Shared Function Buka(ByVal id As String, ByVal nipUser As String, ByVal ParamArray kode() As String) As frm43_Editor
+        BuatPegawai(Nip, "Pegawai Sunting", New Date(1982, 3, 3), New Date(2008, 3, 1), "40", "4000")
+        Return BukaEditor(Nip, id, nipUser, kode)
+    End Function
 
     <Fact> Public Sub OpensEmployeeWithHisData()
         Using j As New Jawab

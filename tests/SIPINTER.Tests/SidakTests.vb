@@ -105,11 +105,6 @@ Public Class SidakTests
         If IO.File.Exists(p) Then IO.File.Delete(p)
         Return p
     End Function
-
-    Private Shared Sub Tutup(ByVal f As Form, ByVal x As Control)
-        If f.Visible Then Klik(x)
-        If Not f.IsDisposed Then f.Close()
-    End Sub
 #End Region
 
 #Region "frm58_univ"

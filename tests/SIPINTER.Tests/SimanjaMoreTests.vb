@@ -41,23 +41,6 @@ Public Class SimanjaMoreTests
         Return id
     End Function
 
-    ''' <summary>A new contract with the appraiser looked up by NIP, saved.</summary>
-    Private Sub BuatKontrak(ByVal f As frm70_SKP, ByVal nipPenilai As String)
-        Using j As New Jawab
-            Klik(f.btnKon1)
-            f.txtP2.Text = nipPenilai
-            Klik(f.btnCari)
-            Klik(f.btnKon3)
-        End Using
-    End Sub
-
-    ''' <summary>Raises a grid's cell event as a click of the user on that cell would.</summary>
-    Private Sub SelKlik(ByVal g As DataGridView, ByVal kolom As Integer, ByVal baris As Integer, ByVal peristiwa As String)
-        g.CurrentCell = g(kolom, baris)
-        g.GetType.GetMethod(peristiwa, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(kolom, baris)})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>In the open frmBantu: types the name, searches (mode 01) when asked, double-clicks the first row.</summary>
     Private Sub Pilih(ByVal nama As String, ByVal kolom As String, ByVal cari As Boolean)
         Dim b = Layar.frmBantu

@@ -49,16 +49,6 @@ Public Class SimanjaTests
              nip, nama, "G8" & Right(nip, 4))
     End Sub
 
-    ''' <summary>A new contract with the appraiser looked up by NIP, saved; the form stays open.</summary>
-    Private Sub BuatKontrak(ByVal f As frm70_SKP, ByVal nipPenilai As String)
-        Using j As New Jawab
-            Klik(f.btnKon1)
-            f.txtP2.Text = nipPenilai
-            Klik(f.btnCari)
-            Klik(f.btnKon3)
-        End Using
-    End Sub
-
     <Fact> Public Sub ContractIsMadeWithTheAppraiserLookedUp()
         BuatPenilai("197001011995031802", "Atasan Satu")
         Dim f = BukaSkp("g8_kon", "198501012010011802")
@@ -335,13 +325,6 @@ Public Class SimanjaTests
             Assert.Contains("On progres", j.Pesan)
         End Using
         f.Close()
-    End Sub
-
-    ''' <summary>Raises a grid's cell event as a click of the user on that cell would.</summary>
-    Private Sub SelKlik(ByVal g As DataGridView, ByVal kolom As Integer, ByVal baris As Integer, ByVal peristiwa As String)
-        g.CurrentCell = g(kolom, baris)
-        g.GetType.GetMethod(peristiwa, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(kolom, baris)})
-        Application.DoEvents()
     End Sub
 
     ''' <summary>

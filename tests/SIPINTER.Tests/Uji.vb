@@ -91,6 +91,29 @@ Public Module Uji
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Raises a grid's cell event as a click of the user on that cell would.</summary>
+    Public Sub SelKlik(ByVal g As DataGridView, ByVal kolom As Integer, ByVal baris As Integer, ByVal peristiwa As String)
+        g.CurrentCell = g(kolom, baris)
+        g.GetType.GetMethod(peristiwa, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(kolom, baris)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Closes a screen with its close control x while it is shown, and in any case.</summary>
+    Public Sub Tutup(ByVal f As Form, ByVal x As Control)
+        If f.Visible Then Klik(x)
+        If Not f.IsDisposed Then f.Close()
+    End Sub
+
+    ''' <summary>In frm70_SKP: a new contract with the appraiser looked up by NIP, saved; the form stays open.</summary>
+    Public Sub BuatKontrak(ByVal f As frm70_SKP, ByVal nipPenilai As String)
+        Using j As New Jawab
+            Klik(f.btnKon1)
+            f.txtP2.Text = nipPenilai
+            Klik(f.btnCari)
+            Klik(f.btnKon3)
+        End Using
+    End Sub
+
     ''' <summary>Picks the row of the open frmBantu whose column kolom holds nilai, as a double click on it does.</summary>
     Public Sub PilihBantu(ByVal nilai As String, Optional ByVal kolom As String = "a")
         Dim b = SIPINTER.My.MyProject.Forms.frmBantu
