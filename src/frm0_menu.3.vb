@@ -146,7 +146,7 @@ Partial Public Class frm0_menu
             ' example, 3 permission rows give indexes 0 to 3, with index 3 unset.
             ReDim ArrMenu(tbLoadMenu.Rows.Count)
             For i = 0 To tbLoadMenu.Rows.Count - 1
-                ArrMenu(i) = tbLoadMenu(i)(1).ToString
+                ArrMenu(i) = tbLoadMenu.Rows(i)(1).ToString
             Next
         Else
             ' With no permission rows the array holds two Nothing entries, so CekMenu returns
