@@ -48,11 +48,15 @@ Partial Public Class frm11_Personal
     ''' </summary>
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicP1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicP1.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
@@ -324,7 +328,8 @@ Partial Public Class frm11_Personal
                 dtx = Nothing
             End If
         Catch exc As Exception
-            ' Any failure is swallowed, so the chart may be left partly configured.
+            ' Any failure is reported, though the chart may be left partly configured.
+            MsgBox(exc.Message, MsgBoxStyle.Critical)
             dt = Nothing
         End Try
         dt = Nothing
@@ -353,7 +358,8 @@ Partial Public Class frm11_Personal
                 Chart3.DataBind()
             End If
         Catch exc As Exception
-            ' Errors are swallowed here as well, so nothing is reported to the user.
+            ' Errors are reported to the user here as well.
+            MsgBox(exc.Message, MsgBoxStyle.Critical)
             dt = Nothing
         End Try
         dt = Nothing
