@@ -24,7 +24,7 @@ Partial Public Class frm11_Personal
         ' Hapus Dulu Isi File Temp Crystal Report
         '-----------------------------------------
 
-        SetTabelPG(dtab, "SELECT pns_thnker as a, pns_blnker as b FROM dbpns WHERE pns_pnsnip = '" & txt0.Text & "'")
+        SetTabelPG(dtab, "SELECT pns_thnker as a, pns_blnker as b FROM dbpns WHERE pns_pnsnip = '" & Replace(txt0.Text, "'", "''") & "'")
 
         EntryData("DELETE FROM temp")
         EntryData("DELETE FROM temp2")
@@ -96,19 +96,19 @@ Partial Public Class frm11_Personal
 
 
         Dim Qtemp As String = "INSERT INTO temp(a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q) VALUES(" & _
-                              "'" & txt3.Text & "'," & _
-                              "'" & txt0.Text & "'," & _
-                              "'" & Mid(txt5.Text, 1, txt5.Text.IndexOf(",")) & ", " & SebutTanggal(DtPik1.Value) & "'," & _
-                              "'" & cb02.Text & "'," & _
-                              "'" & cb10.Text & "'," & _
-                              "'" & txt10.Text & " (" & cb08.Text & ")'," & _
-                              "'" & cb09.Text & "'," & _
+                              "'" & Replace(txt3.Text, "'", "''") & "'," & _
+                              "'" & Replace(txt0.Text, "'", "''") & "'," & _
+                              "'" & Replace(Mid(txt5.Text, 1, txt5.Text.IndexOf(",")) & ", " & SebutTanggal(DtPik1.Value), "'", "''") & "'," & _
+                              "'" & Replace(cb02.Text, "'", "''") & "'," & _
+                              "'" & Replace(cb10.Text, "'", "''") & "'," & _
+                              "'" & Replace(txt10.Text & " (" & cb08.Text & ")", "'", "''") & "'," & _
+                              "'" & Replace(cb09.Text, "'", "''") & "'," & _
                               "'" & tMK & "'," & _
                               "'" & tPensiun & "'," & _
-                              "'" & unitkerja & "'," & _
-                              "'" & txt9.Text & "'," & _
-                              "'" & cb04.Text & "'," & _
-                              "'" & Trim(txt14.Text) & Chr(13) & Chr(10) & ToProperCase(txt15.Text) & " - " & ToProperCase(txt16.Text) & " - " & ToProperCase(txt17.Text) & "'," & _
+                              "'" & Replace(unitkerja, "'", "''") & "'," & _
+                              "'" & Replace(txt9.Text, "'", "''") & "'," & _
+                              "'" & Replace(cb04.Text, "'", "''") & "'," & _
+                              "'" & Replace(Trim(txt14.Text) & Chr(13) & Chr(10) & ToProperCase(txt15.Text) & " - " & ToProperCase(txt16.Text) & " - " & ToProperCase(txt17.Text), "'", "''") & "'," & _
                               "'Lanrivik, " & SebutTanggal(DateValue(Now)) & "'," & _
                               "'" & ArrPLT(0) & "'," & _
                               "'" & ArrPLT(1) & "'," & _
@@ -144,8 +144,8 @@ Partial Public Class frm11_Personal
 
                     Qtemp = "INSERT INTO temp2(a,b,c,d,e,f,g) VALUES(" & _
                                           "'" & i + 1 & "'," & _
-                                          "'" & .Rows(i).Item(0).ToString & " (" & .Rows(i).Item(1).ToString & ")'," & _
-                                          "'" & .Rows(i).Item(2).ToString & "'," & _
+                                          "'" & SqlTeks(.Rows(i).Item(0).ToString & " (" & .Rows(i).Item(1).ToString & ")") & "'," & _
+                                          "'" & SqlTeks(.Rows(i).Item(2).ToString) & "'," & _
                                           "'" & Diklat(0) & "'," & _
                                           "'" & Diklat(1) & "'," & _
                                           "'" & .Rows(i).Item(6).ToString & " th.'," & _
@@ -169,6 +169,7 @@ Partial Public Class frm11_Personal
             If .Rows.Count <> 0 Then
                 jenis = ""
                 For i As Integer = 0 To .Rows.Count - 1
+                    jenis = ""
                     If .Rows(i).Item(0).ToString() <> "" Then
 
                         Select Case .Rows(i).Item(0).ToString()
@@ -193,10 +194,10 @@ Partial Public Class frm11_Personal
 
                     Qtemp = "INSERT INTO temp3(a,b,c,d,e,f,g) VALUES(" & _
                             "'" & i + 1 & "'," & _
-                            "'" & .Rows(i).Item(2).ToString & "'," & _
+                            "'" & SqlTeks(.Rows(i).Item(2).ToString) & "'," & _
                             "'" & jenis & "'," & _
-                            "'" & .Rows(i).Item(1).ToString & "'," & _
-                            "'" & .Rows(i).Item(3).ToString & "'," & _
+                            "'" & SqlTeks(.Rows(i).Item(1).ToString) & "'," & _
+                            "'" & SqlTeks(.Rows(i).Item(3).ToString) & "'," & _
                             "'" & Diklat(0) & "'," & _
                             "'" & Diklat(1) & "')"
                     EntryData(Qtemp)
@@ -233,9 +234,9 @@ Partial Public Class frm11_Personal
 
             Qtemp = "INSERT INTO temp4(a,b,c,d,e) VALUES(" & _
                      "'" & urut & "'," & _
-                     "'" & tTempPswn.Rows(0).Item(0).ToString & "'," & _
+                     "'" & SqlTeks(tTempPswn.Rows(0).Item(0).ToString) & "'," & _
                      "'" & JenisKel(0) & "'," & _
-                     "'" & ToProperCase(tTempPswn.Rows(0).Item(1).ToString) & ", " & Diklat(0) & "'," & _
+                     "'" & SqlTeks(ToProperCase(tTempPswn.Rows(0).Item(1).ToString)) & ", " & Diklat(0) & "'," & _
                      "'" & JenisKel(1) & "')"
             EntryData(Qtemp)
             urut += 1
@@ -268,9 +269,9 @@ Partial Public Class frm11_Personal
 
                     Qtemp = "INSERT INTO temp4(a,b,c,d,e) VALUES(" & _
                             "'" & urut & "'," & _
-                            "'" & .Rows(i).Item(0).ToString & "'," & _
+                            "'" & SqlTeks(.Rows(i).Item(0).ToString) & "'," & _
                             "'Anak'," & _
-                            "'" & ToProperCase(.Rows(i).Item(1).ToString) & ", " & Diklat(0) & "'," & _
+                            "'" & SqlTeks(ToProperCase(.Rows(i).Item(1).ToString)) & ", " & Diklat(0) & "'," & _
                             "'" & JenisKel(1) & "')"
                     EntryData(Qtemp)
 
@@ -319,10 +320,15 @@ Partial Public Class frm11_Personal
         Else
             grdJab.DataSource = tJabatan
             For i As Integer = 0 To 5
-                If Not IsDBNull(grdJab(i, tJabatan.Rows.Count - 1).Value) Then
-                    tJab(i).Text = CStr(grdJab(i, tJabatan.Rows.Count - 1).Value)
+                If Not IsDBNull(grdJab(i, 0).Value) Then
+                    tJab(i).Text = CStr(grdJab(i, 0).Value)
                 End If
             Next
+            Select Case tJab(0).Text
+                Case "1" : tJab(0).Text = "Struktural"
+                Case "2" : tJab(0).Text = "Jabatan Fungsional Tertentu"
+                Case "3" : tJab(0).Text = "Jabatan Fungsional Umum"
+            End Select
 
             lblJabatan.Text = "Jumlah Riwayat Jabatan : " & tJabatan.Rows.Count
 
