@@ -52,13 +52,17 @@ Public Class frm15_Pensiun
 
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
 
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
 
@@ -166,10 +170,10 @@ Public Class frm15_Pensiun
             Progres.Minimum = 0
             Progres.Maximum = .Rows.Count
             Progres.Value = 0
-            ' Mandatory age: type "2" takes jbf_usipen from jabfun, a kodesl starting with "2"
-            ' takes 60, and everyone else takes 58.
+            ' Mandatory age: type "2" with a jbf_usipen from jabfun takes that value, a kodesl
+            ' starting with "2" takes 60, and everyone else takes 58.
             For i As Integer = 0 To .Rows.Count - 1
-                If .Rows(i)(7).ToString = "2" Then
+                If .Rows(i)(7).ToString = "2" AndAlso Not IsDBNull(.Rows(i)(15)) Then
                     usiaWajib = Desimal(.Rows(i)(15))
                     ' VB evaluates And before Or, so this means: age equals the mandatory age with
                     ' extra months or days, or age is above it. In other words, strictly past the
