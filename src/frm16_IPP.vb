@@ -45,11 +45,15 @@ Public Class frm16_IPP
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         frm0_menu.Visible = True
@@ -123,7 +127,7 @@ Public Class frm16_IPP
 
         tIPP = New DataTable
         SetTabelPG(tIPP, Msql)
-        ' With no rows, the grid and lblSkor keep the previous result.
+        ' With no rows, the grid, lblSkor and tKey are emptied.
         If tIPP.Rows.Count <> 0 Then
             sIPP = New BindingSource
             DGV0.DataSource = Nothing
@@ -207,6 +211,13 @@ Public Class frm16_IPP
             ' tKey follows the NIP of the current row, and the double-click handler checks it.
             tKey.DataBindings.Add(New Binding("Text", sIPP, "a", True))
 
+        Else
+            sIPP = Nothing
+            DGV0.DataSource = Nothing
+            DGV0.Columns.Clear()
+            lblSkor.Text = ""
+            tKey.DataBindings.Clear()
+            tKey.Text = ""
         End If
         Me.Cursor = Cursors.Default
     End Sub
@@ -218,9 +229,9 @@ Public Class frm16_IPP
             If TC3.Text = "" Then
                 sIPP.Filter = ""
             Else
-                ' Quotes are doubled to fit the DataView filter syntax. The match is a substring
-                ' of the full name.
-                sIPP.Filter = "b LIKE '%" & TC3.Text.Replace("'", "''") & "%'"
+                ' Quotes are doubled and *, %, [ and ] are bracketed to fit the DataView filter
+                ' syntax. The match is a substring of the full name.
+                sIPP.Filter = "b LIKE '%" & System.Text.RegularExpressions.Regex.Replace(TC3.Text, "[*%\[\]]", "[$0]").Replace("'", "''") & "%'"
             End If
             ' The filter rebuilds the rows, which empties the unbound skor and kat columns.
             For i As Integer = 0 To DGV0.RowCount - 1
