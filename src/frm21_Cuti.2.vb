@@ -124,6 +124,11 @@ Partial Public Class frm21_Cuti
             LoadDetil(CInt(Desimal(txt0.Text)))
         Else
             MsgBox("Data tidak ada!!!", vbInformation + vbOKOnly, "BELUM ADA USULAN")
+            If sUsul IsNot Nothing Then setBinding(False)
+            dt0.DataBindings.Clear()
+            txt0.Text = ""
+            statU.Text = ""
+            KosongUsul()
             grdUsul.DataSource = Nothing
         End If
 
