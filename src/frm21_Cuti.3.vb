@@ -231,6 +231,10 @@ Partial Public Class frm21_Cuti
             End If
         Catch ex As Exception
             dtU = Nothing
+            For i = 2 To 7
+                MYt(i).Text = ""
+            Next
+            MsgBox("Data pegawai gagal dimuat : " & ex.Message, MsgBoxStyle.Exclamation, "Cuti")
         End Try
     End Sub
     Private Sub btnUt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUt.Click
