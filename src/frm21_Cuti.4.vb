@@ -3,9 +3,9 @@ Partial Public Class frm21_Cuti
 
     ''' <summary>
     ''' Writes the one row the printed leave form reads from the temp table, after looking up the
-    ''' employee's service record and the office head.
+    ''' employee's service record and the office head. False when he has no service record.
     ''' </summary>
-    Private Sub SetFormCuti()
+    Private Function SetFormCuti() As Boolean
         Dim d(5) As String
         Dim a(3) As String
         Dim tKepala, tPns As DataTable
@@ -14,9 +14,9 @@ Partial Public Class frm21_Cuti
         If tPns.Rows.Count <> 0 Then
             a(0) = tPns.Rows(0)(0) : a(1) = tPns.Rows(0)(1) : a(2) = tPns.Rows(0)(2) : a(3) = tPns.Rows(0)(3)
         Else
-            ' Execution goes on after the message, so the service fields in the row come out
-            ' empty.
+            ' Stops after the message, so no form is written or printed without service fields.
             MsgBox("Data tidak ada!", MsgBoxStyle.Critical) : tPns = Nothing : tKepala = Nothing
+            Exit Function
         End If
         ' The insert reads row 0 of this result, so this query must return at least one row.
         tKepala = New DataTable : SetTabelPG(tKepala, "SELECT nip as a,nama as b,jabatan as c FROM kepala_unor where kode = '504'")
@@ -37,9 +37,10 @@ Partial Public Class frm21_Cuti
         ' Values follow columns a to ae in order. For example, service 12 and 3 becomes "12th 3
         ' bl", and 5 days becomes "5 hari".
         EntryData("INSERT INTO temp(a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z,aa,ab,ac,ad,ae) " & _
-                  "VALUES('" & SqlText(txtU2.Text) & "','" & SqlText(txtU1.Text) & "','" & SqlText(txtU3.Text) & "','" & SqlText(a(0)) & "th " & SqlText(a(1)) & " bl" & "','" & SqlText(txtU5.Text) & "','" & d(0) & "','" & d(1) & "','" & d(2) & "','" & d(3) & "','" & d(4) & "','-','" & SqlText(txtC0.Text) & " hari" & "','" & SqlText(SebutTanggal(dtC0.Value)) & " s/d " & SqlText(SebutTanggal(dtC1.Value)) & "','" & SqlText(tN2.Text) & "','" & SqlText(tN1.Text) & "','" & SqlText(t1.Text) & "','" & SqlText(t2.Text) & "','" & SqlText(t3.Text) & "','" & SqlText(t4.Text) & "','" & SqlText(t5.Text) & "',' ','" & SqlText(txtU9.Text) & "','" & SqlText(txtU8.Text) & "','" & SqlText(tKepala(0)(1)) & "','" & SqlText(tKepala(0)(0)) & "','" & SqlText(txtIzin.Text) & "','" & SqlText(SebutTanggal(dtSurat.Value)) & "','" & SqlText(a(2)) & "','" & SqlText(txtC1.Text) & "','" & SqlText(txtC2.Text) & "','" & SqlText(a(3)) & "')")
+                  "VALUES('" & SqlText(txtU2.Text) & "','" & SqlText(txtU1.Text) & "','" & SqlText(txtU3.Text) & "','" & SqlText(a(0)) & "th " & SqlText(a(1)) & " bl" & "','" & SqlText(txtU5.Text) & "','" & d(0) & "','" & d(1) & "','" & d(2) & "','" & d(3) & "','" & d(4) & "','-','" & SqlText(txtC0.Text) & " hari" & "','" & SqlText(SebutTanggal(dtC0.Value)) & " s/d " & SqlText(SebutTanggal(dtC1.Value)) & "','" & SqlText(tN2.Text) & "','" & SqlText(tN1.Text) & "','" & SqlText(t1.Text) & "','" & SqlText(t2.Text) & "','" & SqlText(t3.Text) & "','" & SqlText(t4.Text) & "','" & SqlText(t5.Text) & "',' ','" & SqlText(txtU9.Text) & "','" & SqlText(txtU8.Text) & "','" & SqlText(tKepala.Rows(0)(1)) & "','" & SqlText(tKepala.Rows(0)(0)) & "','" & SqlText(txtIzin.Text) & "','" & SqlText(SebutTanggal(dtSurat.Value)) & "','" & SqlText(a(2)) & "','" & SqlText(txtC1.Text) & "','" & SqlText(txtC2.Text) & "','" & SqlText(a(3)) & "')")
         tPns = Nothing : tKepala = Nothing
-    End Sub
+        Return True
+    End Function
     ''' <summary>
     ''' Doubles single quotes for SQL literals. Nothing becomes "".
     ''' </summary>
@@ -76,7 +77,7 @@ Partial Public Class frm21_Cuti
             Me.pRightTop.Enabled = True
             Me.btnTampil.BackColor = Color.SteelBlue
             Me.pCtrl.Enabled = True
-            tDetil = Nothing
+            tDetil = New DataTable
             setBindingDet(False) : KosongDetil()
             Panel1.Enabled = False
         End If
@@ -84,7 +85,7 @@ Partial Public Class frm21_Cuti
     End Sub
 
     Private Sub cbStat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbStat.SelectedIndexChanged
-        If grdDetil.RowCount <> 0 Then
+        If grdDetil.RowCount <> 0 OrElse (sDetil IsNot Nothing AndAlso sDetil.Filter <> "") Then
             Me.Cursor = Cursors.WaitCursor
             ' "Proses Usul" shows every row. Any other status filters on column m.
             If Me.cbStat.Text = "Proses Usul" Then : Me.sDetil.Filter = ""
@@ -158,7 +159,7 @@ Partial Public Class frm21_Cuti
     ''' </summary>
     Private Sub btnUc_Click(sender As Object, e As EventArgs) Handles btnUc.Click
         If grdDetil.RowCount <> 0 Then
-            SetFormCuti()
+            If Not SetFormCuti() Then Exit Sub
             Jendela = "CutiDetil"
             Hide()
             frmPreprint.Show()
