@@ -475,7 +475,7 @@ Partial Public Class frm23_Penghargaan
             pLeft.Enabled = True
             pCtrl.Enabled = True
 
-            tDetil = Nothing
+            tDetil = New DataTable
             setBindingDet(False)
             KosongDetil()
             Me.pAdmin.Enabled = False
