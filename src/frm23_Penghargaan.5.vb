@@ -132,10 +132,11 @@ Partial Public Class frm23_Penghargaan
         Dim i As Integer
         Dim url As String, folderX As String
         Dim RemoteFile As String, LocalFile As String
-        Dim Ok As Boolean
+        Dim Ok As Boolean, Gagal As Boolean
 
         Cursor = Cursors.WaitCursor
         Ok = False
+        Gagal = False
         ' Each employee gets a folder under Berkas named by the value passed in, and files of the
         ' same name in it are overwritten.
         folderX = App_Path & "\Berkas\" & xnip
@@ -148,22 +149,26 @@ Partial Public Class frm23_Penghargaan
                 RemoteFile = LokeFile(i)
                 LocalFile = folderX & "\" & LokeFile(i)
                 ' Removing an old copy first means a file left over from an earlier download
-                ' cannot make slot 6 look successful.
+                ' cannot be taken for a fresh one.
                 If File.Exists(LocalFile) Then
                     File.Delete(LocalFile)
                 End If
                 url = "https://" & "berkas.example/s1p1nt3r/upload/" & RemoteFile
 
-                Using WR As New System.Net.WebClient()
-                    WR.DownloadFile(url, LocalFile)
-                End Using
+                Try
+                    Using WR As New System.Net.WebClient()
+                        WR.DownloadFile(url, LocalFile)
+                    End Using
+                    Ok = True
+                Catch ex As Exception
+                    Gagal = True
+                End Try
             End If
         Next i
 
-        ' Success is judged only by slot 6 having arrived. Slots 0 to 5 are not checked, and an
-        ' empty slot 6 tests the folder path itself, which File.Exists reports as False.
-        If File.Exists(folderX & "\" & LokeFile(6)) Then
-            Ok = True
+        ' Success means at least one file arrived and no download failed.
+        If Gagal Then
+            Ok = False
         End If
 
         Cursor = Cursors.Default
@@ -172,9 +177,9 @@ Partial Public Class frm23_Penghargaan
 #End Region
 #Region "Combo"
     Private Sub cbStat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbStat.SelectedIndexChanged
-        ' The filter is applied only when the grid has rows, so an empty grid keeps whatever
-        ' filter it had.
-        If grdDetil.RowCount <> 0 Then
+        ' The filter is applied when the grid has rows or is already filtered, so a filter that
+        ' left no rows can still be replaced.
+        If grdDetil.RowCount <> 0 OrElse (sDetil IsNot Nothing AndAlso sDetil.Filter <> "") Then
             Cursor = Cursors.WaitCursor
             ' "Proses Usul" shows every row. Any other choice keeps only rows whose column p
             ' equals the combo text exactly.
