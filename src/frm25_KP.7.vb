@@ -114,9 +114,14 @@ Partial Public Class frm25_KP
                 If System.IO.File.Exists(xPath & "\" & LokeFile(i)) = True Then
                     System.IO.File.Delete(xPath & "\" & LokeFile(i))
                 End If
-                Using wClient As New System.Net.WebClient()
-                    wClient.DownloadFile("https://files.example/s1p1nt3r/upload/" & LokeFile(i), xPath & "\" & LokeFile(i))
-                End Using
+                Try
+                    Using wClient As New System.Net.WebClient()
+                        wClient.DownloadFile("https://files.example/s1p1nt3r/upload/" & LokeFile(i), xPath & "\" & LokeFile(i))
+                    End Using
+                Catch ex As Exception
+                    Cursor = Cursors.Default
+                    Exit Function
+                End Try
             End If
         Next
         ' Success is judged only by the file for LokeFile(6). If LokeFile(6) is empty, the checked
@@ -130,8 +135,8 @@ Partial Public Class frm25_KP
         If xAda Then DownloadSemua = True
     End Function
     Private Sub cbStat_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cbStat.SelectedIndexChanged
-        ' With an empty grid the filter and title are left as they are.
-        If grdDetil.RowCount = 0 Then Exit Sub
+        ' An empty grid keeps its filter and title, unless a filter emptied it.
+        If grdDetil.RowCount = 0 AndAlso (sDetil Is Nothing OrElse sDetil.Filter = "") Then Exit Sub
         Cursor = Cursors.WaitCursor
         ' "Proses Usul" shows every status. Any other choice keeps only rows whose column p equals
         ' the combo text.
@@ -179,7 +184,7 @@ Partial Public Class frm25_KP
     End Sub
     Private Sub btnSelesai_Click(sender As System.Object, e As System.EventArgs) Handles btnSelesai.Click
         Cursor = Cursors.WaitCursor
-        If txtU8.Text = "" Or dtU0.Value = Now Then
+        If txtU8.Text = "" Or dtU0.Value.Date = Today Then
             MsgBox("Nomor & Tgl Sertifikat wajib diisi", 0 + 64)
             txtU8.Focus()
         Else
@@ -217,6 +222,7 @@ Partial Public Class frm25_KP
             ' the status stays 6 and this method does not undo it.
             If EksekusiPG("UPDATE mts_kartu SET kar_stat = 6 WHERE kar_id = " & MYt(0).Text, "Proses ambil penghargaan a.n. " & txtU2.Text) = False Then
                 MsgBox("Gagal menyelesaikan proses", vbCritical, "GAGAL")
+                Cursor = Cursors.Default
                 Exit Sub
             End If
 
@@ -228,6 +234,7 @@ Partial Public Class frm25_KP
                          "FROM mts_kartu, mts_usul WHERE kar_id_mts = usul_id AND kar_id = @p0", CInt(MYt(0).Text), txtU8.Text, Format(dtU0.Value, "yyyy-MM-dd"), Pengguna(1), Format(Now, "yyyy-MM-dd"))
             Catch ex As Exception
                 MsgBox("Gagal menyimpan ke simpeg", vbCritical, "GAGAL")
+                Cursor = Cursors.Default
                 Exit Sub
             End Try
 
