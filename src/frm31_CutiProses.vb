@@ -131,7 +131,7 @@ Public Class frm31_CutiProses
             t3.DataBindings.Add(New Binding("Text", Bsf, "b", True))
             t2.DataBindings.Add(New Binding("Text", Bsf, "d", True))
             TxStat.DataBindings.Add(New Binding("Text", Bsf, "g", True))
-            txtJenis.DataBindings.Add(New Binding("Text", Bsf, "e", True))
+            txtJenis.DataBindings.Add(New Binding("Text", Bsf, "f", True))
             tU2.DataBindings.Add(New Binding("Text", Bsf, "j", True))
             dtU2.DataBindings.Add(New Binding("Text", Bsf, "k", True))
             tU4.DataBindings.Add(New Binding("Text", Bsf, "l", True))
@@ -304,7 +304,7 @@ Public Class frm31_CutiProses
         If cari <> "" Then
             ' Quotes are doubled for the DataView filter syntax. The filter applies to the name
             ' column c and changes what ExpExcl exports.
-            Bsf.Filter = "c LIKE '%" & Replace(cari, "'", "''") & "%'"
+            Bsf.Filter = "c LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(cari, "'", "''"), "[*%\[\]]", "[$0]") & "%'"
         Else
             Bsf.Filter = ""
         End If
@@ -389,6 +389,10 @@ Public Class frm31_CutiProses
         End If
 
         SetTabelPG(iNip, Str)
+        If iNip.Rows.Count = 0 Then
+            MsgBox("Template surat untuk unit kerja ini tidak ditemukan !", MsgBoxStyle.Information, "DATA?")
+            Exit Sub
+        End If
         With myGrd
             ' The letter is built from the current grid row, not from rows ticked in the "chk"
             ' column.
@@ -564,6 +568,8 @@ Public Class frm31_CutiProses
             appXL.Visible = True
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            wbXl.Close(False)
+            appXL.Quit()
             appXL = Nothing
             wbXl = Nothing
             Me.Cursor = Cursors.Default

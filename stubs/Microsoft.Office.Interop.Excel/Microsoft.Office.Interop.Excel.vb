@@ -19,12 +19,16 @@ Namespace Microsoft.Office.Interop.Excel
         Private ReadOnly buku As New Workbooks
 
         Public Property Visible As Boolean
+        Public Property DisplayAlerts As Boolean
 
         Public ReadOnly Property Workbooks As Workbooks
             Get
                 Return buku
             End Get
         End Property
+
+        Public Sub Quit()
+        End Sub
     End Class
 
     Public Class Workbooks
@@ -70,6 +74,9 @@ Namespace Microsoft.Office.Interop.Excel
                 ws.Tulis(sb)
             Next
             File.WriteAllText(Berkas.Jalur(CStr(Filename)), sb.ToString())
+        End Sub
+
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
         End Sub
     End Class
 
