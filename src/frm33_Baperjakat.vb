@@ -177,12 +177,14 @@ Public Class frm33_Baperjakat
             SetTabel(tBaperjakat, Qstr, "sebelas")
             If tBaperjakat.Rows.Count = 0 Then
                 MsgBox("Data masih kosong !", vbInformation)
+                grdDetail.DataSource = tBaperjakat
             Else
                 grdDetail.DataSource = tBaperjakat
                 SetGrd("detail", grdDetail)
             End If
         Catch ex As Exception
-            grdDetail = Nothing
+            MsgBox(ex.Message, vbCritical)
+            grdDetail.DataSource = Nothing
             tBaperjakat = Nothing
         End Try
     End Sub
@@ -212,6 +214,7 @@ Public Class frm33_Baperjakat
                 prog.Maximum = .Rows.Count
                 prog.Minimum = 0
                 prog.Value = 0
+                prog.Visible = True
                 For i = 0 To .Rows.Count - 1
                     tampung = .Rows(i).Item(1).ToString
                     If Not IsDBNull(.Rows(i).Item(2)) Then
@@ -223,15 +226,15 @@ Public Class frm33_Baperjakat
                     Else
                         lokasi = ""
                     End If
-                    pin = FullName(.Rows(i).Item(6).ToString, SaveSQL(.Rows(i).Item(5).ToString), .Rows(i).Item(7).ToString)
+                    pin = FullName(SaveSQL(.Rows(i).Item(6).ToString), SaveSQL(.Rows(i).Item(5).ToString), SaveSQL(.Rows(i).Item(7).ToString))
                     If pin <> "" Then
                         If Not IsDBNull(.Rows(i).Item(8)) Then
-                            pin &= ", " & .Rows(i).Item(8).ToString & " TMT " & Format(CDate(.Rows(i).Item(9).ToString), "dd-MM-yyyy")
+                            pin &= ", " & SaveSQL(.Rows(i).Item(8).ToString) & " TMT " & Format(CDate(.Rows(i).Item(9).ToString), "dd-MM-yyyy")
                         End If
                     End If
                     Eksekusi("INSERT INTO bap_detil(jab_bap_id,jab_kdjab,jab_nmjab,jab_nipjabold,jab_no," & _
                              "jab_jenis,jab_pert,jab_ket) VALUES(" & txtIdUsul.Text & ",'" & _
-                             .Rows(i).Item(0).ToString & "','" & tampung & "','" & .Rows(i).Item(4).ToString & "','" & _
+                             .Rows(i).Item(0).ToString & "','" & SaveSQL(tampung) & "','" & .Rows(i).Item(4).ToString & "','" & _
                              i + 1 & "','Horizontal','Proses','" & pin & "')")
                     prog.Value = prog.Value + 1
                 Next
@@ -260,14 +263,15 @@ Public Class frm33_Baperjakat
             End If
             tUsul = Nothing
         Catch ex As Exception
-            grdDetail = Nothing
+            grdDetail.DataSource = Nothing
             tUsul = Nothing
         End Try
     End Sub
 
     Private Sub btnTampilkan_Click(sender As Object, e As System.EventArgs) Handles btnTampilkan.Click
+        If txtIdUsul.Text = "" Then Exit Sub
         SetBap(Int(txtIdUsul.Text))
-        If tBaperjakat.Rows.Count = 0 Then
+        If tBaperjakat IsNot Nothing AndAlso tBaperjakat.Rows.Count = 0 Then
             If MsgBox("Data Masih Kosong, apakah anda akan memasukan jabatan yang kosong ?", vbQuestion + vbYesNo) = vbYes Then
                 Cursor = Cursors.WaitCursor
                 InsJabKosong(Ese)
@@ -465,7 +469,7 @@ Public Class frm33_Baperjakat
             grdUsul.DataSource = Nothing
             If tUsul.Rows.Count = 0 Then
                 MsgBox("Belum ada data terentry", vbInformation, "IZIN BELAJAR ?")
-                Kosong()
+                KosongU()
             Else
                 sUsul = New BindingSource
                 sUsul.DataSource = tUsul
@@ -486,7 +490,8 @@ Public Class frm33_Baperjakat
                 SetGrd("usul", grdUsul)
             End If
         Catch ex As Exception
-            grdUsul = Nothing
+            MsgBox(ex.Message, vbCritical)
+            grdUsul.DataSource = Nothing
         End Try
     End Sub
 
@@ -511,7 +516,7 @@ Public Class frm33_Baperjakat
                         .Columns(8).Width = 100
                         .Columns(9).Width = 100
                         .Columns(10).Width = 250
-                        .Columns(11).Visible = False
+                        If .ColumnCount > 11 Then .Columns(11).Visible = False
 
                         .Columns(4).HeaderText = "NO"
                         .Columns(5).HeaderText = "PNS YG DIPERTIMBANGKAN"
