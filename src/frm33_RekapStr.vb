@@ -99,11 +99,8 @@ Public Class frm33_RekapStr
         tRJAB = New DataTable
 
         SetTabelPG(tRJAB, SQL)
-        ' On zero rows BindData is skipped, so the grid and lblRekap keep showing the previous
-        ' result.
-        If tRJAB.Rows.Count <> 0 Then
-            BindData()
-        End If
+        ' BindData also runs on zero rows, so the grid and lblRekap show the empty result.
+        BindData()
     End Sub
     Private Sub BindData()
         sRJAB = New BindingSource
@@ -154,11 +151,11 @@ Public Class frm33_RekapStr
     End Sub
     Private Sub pDGV_Resize(sender As Object, e As System.EventArgs) Handles pDGV.Resize
         SetGridPos(pDGV, DGV)
+        pLine0.Width = DGV.Width
         Try
             ' Columns(3) exists only after the first successful load, so before that this throws
             ' and the empty Catch ignores it.
             DGV.Columns(3).Width = DGV.Width - 760
-            pLine0.Width = DGV.Width
         Catch ex As Exception
         End Try
     End Sub
@@ -176,7 +173,7 @@ Public Class frm33_RekapStr
         If TextBox1.Text = "" Then
             sRJAB.Filter = ""
         Else
-            sRJAB.Filter = "d LIKE '%" & Replace(TextBox1.Text, "'", "''") & "%'"
+            sRJAB.Filter = "d LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(TextBox1.Text, "'", "''"), "[*%\[\]]", "[$0]") & "%'"
         End If
         DGV.Refresh()
         lblRekap.Text = "Menampilkan " & DGV.RowCount & " Jabatan"
@@ -184,7 +181,7 @@ Public Class frm33_RekapStr
 
     Private Sub cb1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cb1.SelectedIndexChanged
         TextBox1.Text = ""
-        If DGV.RowCount = 0 Then Exit Sub
+        If sRJAB Is Nothing Then Exit Sub
         If cb1.Text = "" Then
             sRJAB.Filter = ""
         Else
