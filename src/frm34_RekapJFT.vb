@@ -58,7 +58,7 @@ Public Class frm34_RekapJFT
 
         SetTabelPG(tJJF, "SELECT kd as a,nam as b FROM jabfun_jenjang ORDER BY kd")
 
-        If tUN.Rows.Count <> 0 Then
+        If tJJF.Rows.Count <> 0 Then
             cb3.DataSource = tJJF
             cb3.DisplayMember = "b"
             cb3.ValueMember = "a"
@@ -114,10 +114,8 @@ Public Class frm34_RekapJFT
 
         tRJAB = New DataTable
         SetTabelPG(tRJAB, Qry)
-        ' With no rows, BindData is skipped and the grid and label keep the previous results.
-        If tRJAB.Rows.Count <> 0 Then
-            BindData()
-        End If
+        ' BindData also runs with no rows, so the grid and label show the empty result.
+        BindData()
     End Sub
     Private Sub BindData()
         Dim Lbr As Integer
@@ -237,9 +235,8 @@ Public Class frm34_RekapJFT
     End Sub
 
     Private Sub cb2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb2.SelectedIndexChanged
-        ' sRJAB exists only after a load that returned rows, so filters are applied only while the
-        ' grid has rows.
-        If DGV.RowCount <> 0 Then
+        ' sRJAB exists only after a load, so filters are applied only once data has been loaded.
+        If sRJAB IsNot Nothing Then
             ' Changing the position name resets the level selection to "Semua".
             cb3.Text = "Semua"
             If cb2.Text = "Semua" Then
@@ -255,7 +252,7 @@ Public Class frm34_RekapJFT
     End Sub
 
     Private Sub cb3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb3.SelectedIndexChanged
-        If DGV.RowCount <> 0 Then
+        If sRJAB IsNot Nothing Then
             If cb2.Text = "Semua" Then
                 If cb3.Text = "" Or cb3.Text = "Semua" Then
                     sRJAB.Filter = ""
