@@ -112,10 +112,8 @@ Public Class frm35_RekapTgsTam
                 Replace(CStr(cb0.SelectedValue), "'", "''") & "%' AND y.ese = '99' ORDER BY kode"
         End If
         tRJAB = New DataTable : SetTabelPG(tRJAB, vSQL)
-        ' If the query returns no rows, the grid and the label keep the previous result.
-        If tRJAB.Rows.Count <> 0 Then
-            BindData()
-        End If
+        ' The grid and the label are rebound even when the query returns no rows.
+        BindData()
     End Sub
     Private Sub BindData()
         sRJAB = New BindingSource
@@ -184,7 +182,7 @@ Public Class frm35_RekapTgsTam
         If TextBox1.Text = "" Then
             sRJAB.Filter = ""
         Else
-            Dim vCari As String = Replace(TextBox1.Text, "'", "''")
+            Dim vCari As String = System.Text.RegularExpressions.Regex.Replace(Replace(TextBox1.Text, "'", "''"), "[*%\[\]]", "[$0]")
             ' The text filter matches the job (d) or the name (b) anywhere in the value.
             sRJAB.Filter = "d LIKE '%" & vCari & "%' OR b LIKE '%" & vCari & "%'"
         End If
@@ -193,9 +191,9 @@ Public Class frm35_RekapTgsTam
     End Sub
     Private Sub cb1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cb1.SelectedIndexChanged
         TextBox1.Text = ""
-        ' The row-count check also covers the case where nothing has been loaded yet and sRJAB is
+        ' The check covers the case where nothing has been loaded yet and sRJAB is
         ' Nothing.
-        If DGV.RowCount <> 0 Then
+        If sRJAB IsNot Nothing Then
             If cb1.Text = "" Then
                 sRJAB.Filter = ""
             Else
