@@ -144,7 +144,7 @@ Partial Public Class frm37_ProsesSPT
     Public Sub setCmbJFU()
         Try
             Dim r As Integer = grdJFU.CurrentRow.Index
-            cbU.SelectedValue = grdJFU.Item(16, r).Value
+            cbU.SelectedValue = grdJFU.Item(9, r).Value
         Catch ex As Exception
             MsgBox("Err")
         End Try
@@ -229,6 +229,10 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub BtnFu_Click(sender As System.Object, e As System.EventArgs) Handles BtnFu.Click
+        If MYf(0).Text = "" Then
+            MsgBox("Data tidak ada !", MsgBoxStyle.Information, "DATA TIDAK ADA")
+            Exit Sub
+        End If
         SetBtnJFT(false)
         LockJFT(false)
         If tG10.Text = "" Then tG10.Text = "820/         /" & Year(DateValue(Now))
@@ -263,12 +267,12 @@ Partial Public Class frm37_ProsesSPT
                 If t.Rows.Count > 0 Then
                     With t
                         MYt(1).Text = .Rows(0)("pns_pnsnip")
-                        MYt(3).Text = .Rows(0)("pns_namjab")
+                        MYt(3).Text = .Rows(0)("pns_namjab").ToString
                         MYt(5).Text = .Rows(0)("nminsduk")
                         MYt(4).Text = .Rows(0)("pns_unitor")
                         ' Example: rank "Penata" and grade "III/c" give "Penata (III/c)".
                         MYt(6).Text = .Rows(0)("nm_pkt") & " (" & .Rows(0)("nm_gol") & ")"
-                        MYt(8).Text = .Rows(0)("nm_penddk")
+                        MYt(8).Text = .Rows(0)("nm_penddk").ToString
                         If Not IsDBNull(.Rows(0)("pns_glrdpn"))
                             dNmDep = .Rows(0)("pns_glrdpn")
                         Else
@@ -314,6 +318,10 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub btnUu_Click(sender As Object, e As EventArgs) Handles btnUu.Click
+        If MYt(0).Text = "" Then
+            MsgBox("Data tidak ada !", MsgBoxStyle.Information, "DATA TIDAK ADA")
+            Exit Sub
+        End If
         SetBtnJFU(False)
         LockJFU(False)
         If txtU7.Text = "" Then txtU7.Text = ("820/     /" & DateTime.Now.Year)
