@@ -12,9 +12,9 @@ Partial Public Class frm37_ProsesSPT
             MsgBox("Nomor SK belum diisi!", MsgBoxStyle.Critical)
             tG10.Focus()
         ElseIf MsgBox("Data akan dikirim ke simpeg ?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Ok Then
-            Eksekusi("UPDATE mts_fun SET mtsfun_stat = 6, mtsfun_unker = '" & MYf(7).Text & "', mtsfun_unitnam = '" & MYf(8).Text & "', mtsfun_skfun = '" & MYf(10).Text & "', mtsfun_tglnew = '" & Format(dtF.Value, "yyyy-MM-dd") & "', mtsfun_updtby = '" & Pengguna(1) & "', mtsfun_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE mtsfun_id = " & MYf(0).Text)
-            Eksekusi("INSERT INTO rwkerja (krj_nip,krj_kdunker,krj_nmunker,krj_tmt,krj_sktugas,krj_tglsk,krj_namjab,kjr_creaby,krj_creadt) VALUES ('" & tG1.Text & "','" & tG7.Text & "','" & tG8.Text & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & tG10.Text & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & tG3.Text & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')")
-            Eksekusi("UPDATE dbpns SET pns_unitor = '" & tG7.Text & "',pns_updtby = '" & Pengguna(1) & "',pns_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE pns_pnsnip = '" & tG1.Text & "'")
+            Eksekusi("UPDATE mts_fun SET mtsfun_stat = 6, mtsfun_unker = '" & MYf(7).Text.Replace("'", "''") & "', mtsfun_unitnam = '" & MYf(8).Text.Replace("'", "''") & "', mtsfun_skfun = '" & MYf(10).Text.Replace("'", "''") & "', mtsfun_tglnew = '" & Format(dtF.Value, "yyyy-MM-dd") & "', mtsfun_updtby = '" & Pengguna(1) & "', mtsfun_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE mtsfun_id = " & MYf(0).Text)
+            Eksekusi("INSERT INTO rwkerja (krj_nip,krj_kdunker,krj_nmunker,krj_tmt,krj_sktugas,krj_tglsk,krj_namjab,kjr_creaby,krj_creadt) VALUES ('" & tG1.Text.Replace("'", "''") & "','" & tG7.Text.Replace("'", "''") & "','" & tG8.Text.Replace("'", "''") & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & tG10.Text.Replace("'", "''") & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & tG3.Text.Replace("'", "''") & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')")
+            Eksekusi("UPDATE dbpns SET pns_unitor = '" & tG7.Text.Replace("'", "''") & "',pns_updtby = '" & Pengguna(1) & "',pns_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE pns_pnsnip = '" & tG1.Text.Replace("'", "''") & "'")
 
             MsgBox("Data telah masuk ke simpeg !", MsgBoxStyle.Information)
             LoadJFT(cbTahun.Text)
@@ -42,7 +42,7 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub txtCariNamaF_TextChanged(sender As Object, e As EventArgs) Handles txtCariNamaF.TextChanged
-        bsF.Filter = ("c LIKE '%" & txtCariNamaF.Text.Replace("'", "''") & "%'")
+        bsF.Filter = ("c LIKE '%" & System.Text.RegularExpressions.Regex.Replace(txtCariNamaF.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "%'")
 
     End Sub
 
@@ -64,7 +64,7 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub grdJFT_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles grdJFT.DataError
-        bsF.Filter = "m = '" & cmbStatF.Text & "'"
+        bsF.Filter = If(cmbStatF.Text = "", "", "m = '" & cmbStatF.Text & "'")
     End Sub
 
     Private Sub dtF_ValueChanged(sender As Object, e As EventArgs) Handles dtF.ValueChanged
@@ -72,7 +72,7 @@ Partial Public Class frm37_ProsesSPT
 
         If DateValue(dtF.Value).Day > 5 Then
             MsgBox("Maaf tanggal/TMT SPT tidak boleh lebih dari tanggal 5", 1 + 64, "TANGGAL " & DateValue(dtF.Value).Day & "TIDAK SESUAI")
-            dtF.Value = New Date(DateTime.Now.Year, DateTime.Now.Month, 1)
+            dtF.Value = New Date(dtF.Value.Year, dtF.Value.Month, 1)
         End If
     End Sub
 
@@ -166,6 +166,7 @@ Partial Public Class frm37_ProsesSPT
             oXL.Visible = True
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            oXL.Quit()
             oXL = Nothing
             Me.Cursor = Cursors.Default
         End Try
@@ -229,6 +230,10 @@ Partial Public Class frm37_ProsesSPT
             dbase(13) = Tembusan(3)
             dbase(14) = Tembusan(4)
         End If
+
+        For k As Integer = 0 To 14
+            dbase(k) = Replace(dbase(k), "'", "''")
+        Next
 
         EntryData("INSERT INTO skMts (nama,nip,golru,jabold,unorold,jabnew,unornew,pnddk,nosk,tglsk,temb5,temb6,temb7,temb8,temb9) VALUES('" & dbase(0) & "','" & dbase(1) & "','" & dbase(2) & "','" & dbase(3) & "','" & dbase(4) & "','" & dbase(5) & "','" & dbase(6) & "','" & dbase(7) & "','" & dbase(8) & "','" & dbase(9) & "','" & dbase(10) & "','" & dbase(11) & "','" & dbase(12) & "','" & dbase(13) & "','" & dbase(14) & "')")
 
