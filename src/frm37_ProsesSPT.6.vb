@@ -16,8 +16,8 @@ Partial Public Class frm37_ProsesSPT
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Converts one document to PDF. The output folder is set inside the method, so only fileName
-    ''' and sourceFolder choose the input.
+    ''' Converts one document to PDF. fileName and sourceFolder choose the input; the PDF is
+    ''' written to outputFolder.
     ''' </summary>
     Public Shared Sub Convert(ByVal fileName As String, _
                               ByVal sourceFolder As String, _
@@ -31,15 +31,14 @@ Partial Public Class frm37_ProsesSPT
             'prevents macro virus dialog box when opening .docm files
             wordApplication.WordBasic.DisableAutoMacros()
 
-            outputFolder = "C:\Users\JohnDoe\Downloads\Telegram Desktop"
             ' open the word document in background
             wordDocument = wordApplication.Documents.Open(sourceFolder + "\" + fileName, _
             ConfirmConversions:=False, ReadOnly:=False, AddToRecentFiles:=False, Revert:=False)
 
             ' saveas PDF document
             If wordDocument IsNot Nothing Then
-                ' Only a ".docx" ending is swapped, e.g. "letter.docx" becomes "letter.pdf".
-                Dim target As String = outputFolder + "\" + fileName.Replace(".docx", ".pdf")
+                ' The file extension is swapped, e.g. "letter.docx" becomes "letter.pdf".
+                Dim target As String = outputFolder + "\" + Path.ChangeExtension(fileName, ".pdf")
                 ' Removes an earlier PDF of the same name first; a missing file is not an error.
                 File.Delete(target)
                 wordDocument.SaveAs(target, Word.WdSaveFormat.wdFormatPDF, False, , True, , False, False, True, True, False, _
