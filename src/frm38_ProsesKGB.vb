@@ -101,9 +101,10 @@ Public Class frm38_ProsesKGB
             z.f,z.pns_jnsjab,z.g DESC,z.h DESC"
 
         SetTabelPG(tBerkala, strQuery)
-        ' With no rows the grid is unbound and the previous count label stays as it was.
+        ' With no rows the grid is unbound and the count label shows zero.
         If tBerkala.Rows.Count = 0 Then
             grdBerkala.DataSource = Nothing
+            lblBerkala.Text = "Jumlah : 0 baris"
             Me.Cursor = Cursors.Default
         Else
             SetBindingKGB(True)
