@@ -12,6 +12,7 @@ Public Class frm42_Presensi
     Private tbDepartUnit As DataTable
     Private sDepartUnit As BindingSource
     Private xTh, xBl As String
+    Private bInaktif As Boolean
     Protected Overrides ReadOnly Property CreateParams As CreateParams
         Get
             Dim param As CreateParams = MyBase.CreateParams
@@ -90,10 +91,12 @@ Public Class frm42_Presensi
 
             ' The result is kept in tbdbpns and bound to the grid that UpdatePeg and ActInactive
             ' read from.
+            bInaktif = False
             tbdbpns = New DataTable
             SetTabelPG(tbdbpns, Kueri)
             If tbdbpns.Rows.Count = 0 Then
                 MsgBox("Data tidak ada", MsgBoxStyle.Information)
+                DGVdbpns.DataSource = Nothing
                 Exit Sub
             End If
             DGVdbpns.DataSource = tbdbpns
@@ -103,7 +106,8 @@ Public Class frm42_Presensi
             lblRow.Text = "Jumlah perubahan data: " & tbdbpns.Rows.Count
         Catch ex As Exception
             tbdbpns = Nothing
-            DGVdbpns = Nothing
+            DGVdbpns.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LoadINAKTIVE()
@@ -117,6 +121,7 @@ Public Class frm42_Presensi
                     " WHERE a.pns_unitor = b.kdunker AND a.pns_golru = d.kd_gol AND a.pns_kodesl = e.ech_echcod AND char_length(pns_unitor) < 8 AND a.pns_kedhuk::INTEGER > 10 AND b.kdinsduk = f.kdinsduk " &
                     "ORDER BY a.pns_kedhuk DESC, a.pns_unitor"
 
+            bInaktif = False
             tbdbpns = New DataTable
             SetTabelPG(tbdbpns, Kueri)
             If tbdbpns.Rows.Count = 0 Then
@@ -124,13 +129,15 @@ Public Class frm42_Presensi
                 Exit Sub
             End If
             DGVdbpns.DataSource = tbdbpns
+            bInaktif = True
 
             SetHeader("dbpns", DGVdbpns)
 
             lblRow.Text = "Jumlah perubahan data: " & tbdbpns.Rows.Count
         Catch ex As Exception
             tbdbpns = Nothing
-            DGVdbpns = Nothing
+            DGVdbpns.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LoadOPD()
@@ -154,7 +161,8 @@ Public Class frm42_Presensi
 
         Catch ex As Exception
             tbOPD = Nothing
-            DGVopd = Nothing
+            DGVopd.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LoadUPT()
@@ -179,7 +187,8 @@ Public Class frm42_Presensi
 
         Catch ex As Exception
             tbUPT = Nothing
-            DGVupt = Nothing
+            DGVupt.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LoadMasterPeg()
@@ -205,7 +214,8 @@ Public Class frm42_Presensi
             SetHeader("masterpegawai", DGVmasterPeg)
         Catch ex As Exception
             tbMasterPeg = Nothing
-            DGVmasterPeg = Nothing
+            DGVmasterPeg.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LoadDepart()
@@ -218,7 +228,7 @@ Public Class frm42_Presensi
             BukaTabelMySql(tbDepart, Kueri)
             If tbDepart.Rows.Count = 0 Then
                 MsgBox("Data Departemen tidak dapat ditampilkan", MsgBoxStyle.Information, "Server Presensi?")
-                DGVmasterPeg.DataSource = Nothing
+                DGVdepart.DataSource = Nothing
                 Exit Sub
             End If
             sDepart = New BindingSource
@@ -239,7 +249,7 @@ Public Class frm42_Presensi
             BukaTabelMySql(tbDepartUnit, Kueri)
             If tbDepartUnit.Rows.Count = 0 Then
                 MsgBox("Data Unit tidak dapat ditampilkan", MsgBoxStyle.Information, "Server Presensi?")
-                DGVmasterPeg.DataSource = Nothing
+                DGVdepartUnit.DataSource = Nothing
                 Exit Sub
             End If
             sDepartUnit = New BindingSource
@@ -561,6 +571,10 @@ Public Class frm42_Presensi
 
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
         If lblCon.Text = "Tersambung.." Then
+            If Not bInaktif Then
+                MsgBox("Tampilkan daftar pegawai inaktif terlebih dahulu", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             ActInactive()
             LoadMasterPeg()
         Else
@@ -617,7 +631,8 @@ Public Class frm42_Presensi
 
             grdHasil.DataSource = tb
         Catch ex As Exception
-
+            grdHasil.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
