@@ -96,7 +96,10 @@ Partial Public Class frm43_Editor
         ' Rows are sorted newest first.
         SetTabelPG(tbTGSTAM, "SELECT x.tgs_id as a,x.tgs_jnsmts as b,y.induk as c,x.tgs_kdtgs as d,x.tgs_nmtgs as e,x.tgs_pejabat as f, x.tgs_lok As g,x.tgs_nosk As h,x.tgs_spmt As i,x.tgs_spp As j,x.tgs_tmttgs As k,x.tgs_tglsk As l,x.tgs_tmtspmt As m, x.tgs_tglspmt as n,x.tgs_tglspp as o,x.tgs_mtsd p FROM rwtgstam x LEFT JOIN (SELECT a.tam_kdtam,a.tam_namtam, a.tam_par, b.tam_namtam As induk FROM tgstam a, (SELECT tam_kdtam, tam_namtam FROM tgstam  WHERE tam_par IS NULL) b WHERE a.tam_par = b.tam_kdtam) y ON x.tgs_kdtgs = y.tam_kdtam WHERE x.tgs_pnsnip = '" & Replace(xNIP & "", "'", "''") & "' ORDER BY tgs_tmttgs DESC")
         If tbTGSTAM.Rows.Count = 0 Then
+            SetBindingTGSTAM(False)
+            KosongTGSTAM()
             DGVTgsTam.DataSource = Nothing
+            lblTgsTam.Text = "Jumlah : 0 baris"
             Me.Cursor = Cursors.Default
         Else
             SetBindingTGSTAM(True)
