@@ -86,7 +86,7 @@ Partial Public Class frm43_Editor
                 "', krj_updtdt='" & Format(Now, "yyyy-MM-dd") &
                 "' WHERE krj_id = " & idKerja
             If idValid AndAlso EksekusiPG(isi, "Update Riwayat Kerja NIP " & tKey.Text) = True Then
-                MsgBox(isi, vbInformation, "BERHASIL!!!")
+                MsgBox("Update Riwayat Kerja berhasil", vbInformation, "BERHASIL!!!")
             Else
                 MsgBox("Update Riwayat Kerja gagal", vbCritical, "GAGAL!!!")
             End If
@@ -99,7 +99,7 @@ Partial Public Class frm43_Editor
             Eksekusi(isi)
         End If
         setBtnRw(btRWKERJA, True)
-        KunciRWKERJA(True)
+        KunciRWKERJA(False)
         DGVRWKERJA.Enabled = True
         PlusRWKERJA = False
         LoadRWKERJA(tKey.Text)
@@ -110,6 +110,7 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub btRWKERJA3_Click(sender As Object, e As EventArgs) Handles btRwKerja3.Click
+        PlusRWKERJA = False
         LoadRWKERJA(tKey.Text)
         setBtnRw(btRWKERJA, True)
         DGVRWKERJA.Enabled = True
@@ -318,7 +319,7 @@ Partial Public Class frm43_Editor
         Next
         chkIstri.Enabled = Not Key
         cbI0.Enabled = Not Key
-        cbI0.Enabled = Not Key
+        cbI1.Enabled = Not Key
         dtI0.Enabled = Not Key
         dtI1.Enabled = Not Key
         dtI2.Enabled = Not Key
