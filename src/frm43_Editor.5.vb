@@ -10,7 +10,7 @@ Partial Public Class frm43_Editor
         Dim a As Integer
         Dim x As Boolean
 
-        If Len(xNip) <> 18 Then
+        If Len(xNip) <> 18 OrElse Not (xNip Like New String("#"c, 18)) Then
             MsgBox("NIP Salah!!!", MsgBoxStyle.Critical)
             tx00.Focus()
             Return False
@@ -29,7 +29,7 @@ Partial Public Class frm43_Editor
             ds = Nothing
         End If
 
-        If dt00.Value = Now Then
+        If DateValue(dt00.Value) = DateValue(Now) Then
             MsgBox("Tanggal lahir diisi dulu!!!", MsgBoxStyle.Information)
             dt00.Focus()
             Return False
@@ -47,7 +47,7 @@ Partial Public Class frm43_Editor
             Return False
         End If
 
-        If dt01.Value = Now Then
+        If DateValue(dt01.Value) = DateValue(Now) Then
             MsgBox("TMT CPNS diisi dulu!!!", MsgBoxStyle.Information)
             dt01.Focus()
             Return False
@@ -56,7 +56,7 @@ Partial Public Class frm43_Editor
         Tm = Int(Mid(xNip, 9, 4))
         Bm = Int(Mid(xNip, 13, 2))
 
-        x = (Year(dt01.Value) = Tm)
+        x = (Year(dt01.Value) = Tm And Month(dt01.Value) = Bm)
 
         If x = False Then
             MsgBox("NIP dan TMT CPNS tidak sesuai!!!", MsgBoxStyle.Information)
