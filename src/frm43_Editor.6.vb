@@ -81,8 +81,11 @@ Partial Public Class frm43_Editor
         SetTabelPG(tbDik, CSql)
 
         If tbDik.Rows.Count = 0 Then
+            SetBindingDik(False)
+            KosongTxt(txDik)
             DGVdik.DataSource = Nothing
             Me.Cursor = Cursors.Default
+            lblDik.Text = "Jumlah : 0 baris"
         Else
             SetBindingDik(True)
             Me.Cursor = Cursors.Default
@@ -317,6 +320,11 @@ Partial Public Class frm43_Editor
         ' 999.
         Dim idg As Integer = 999
         If lblDik0.Text = "D-IV" Or lblDik0.Text = "S.1" Or lblDik0.Text = "S.2" Or lblDik0.Text = "S.3" Then
+            If Trim(tDik4.Text) = "" Then
+                MsgBox("Universitas tidak boleh kosong !", vbCritical + vbOKOnly, "DATA KOSONG")
+                tDik4.Focus()
+                Exit Sub
+            End If
             idg = Int(tDik4.Text)
         Else
             idg = 999
@@ -334,7 +342,7 @@ Partial Public Class frm43_Editor
         End If
         ' A certificate date equal to today's date is refused as not filled in. New entries start
         ' at the current time.
-        If dtDik0.Value = DateValue(Now) Then
+        If dtDik0.Value.Date = DateValue(Now) Then
             MsgBox("Tanggal STTB tdk boleh kosong/salah !", vbCritical + vbOKOnly, "DATA KOSONG")
             dtDik0.Focus()
             Exit Sub
