@@ -147,11 +147,11 @@ Partial Public Class frm43_Editor
             If .RowCount <> 0 Then
                 .Columns(0).Visible = False : .Columns(1).Visible = False : .Columns(2).Visible = False : .Columns(3).Visible = False
                 .Columns(4).Width = 150 : .Columns(5).Visible = False : .Columns(6).Width = 250 : .Columns(7).Width = 60
-                .Columns(8).Width = 60 : .Columns(9).Visible = False : .Columns(10).Visible = False : .Columns(11).Width = 120
+                .Columns(8).Visible = False : .Columns(9).Width = 60 : .Columns(10).Visible = False : .Columns(11).Width = 120
                 .Columns(12).Visible = False : .Columns(13).Visible = False : .Columns(14).Width = 70 : .Columns(15).Width = 70
                 .Columns(16).Visible = False : .Columns(17).Visible = False : .Columns(18).Visible = False : .Columns(19).Visible = False
                 .Columns(4).HeaderText = "UNIT ORGANISASI" : .Columns(6).HeaderText = "JABATAN" : .Columns(7).HeaderText = "ESELON"
-                .Columns(8).HeaderText = "AK" : .Columns(11).HeaderText = "NO SK" : .Columns(14).HeaderText = "TMT"
+                .Columns(9).HeaderText = "AK" : .Columns(11).HeaderText = "NO SK" : .Columns(14).HeaderText = "TMT"
                 .Columns(15).HeaderText = "TGL"
                 GridColor(DGVjab, Color.FromArgb(56, 68, 79), Color.FromArgb(241, 242, 247), Color.FromArgb(56, 68, 79))
             End If
@@ -261,7 +261,7 @@ Partial Public Class frm43_Editor
         ' The row count is read before LoadJab runs, so it describes the history as it was before
         ' this save.
         If DGVjab.RowCount <> 0 Then
-            If dtJab(0).Value >= CDate(DGVjab(14, DGVjab.RowCount - 1).Value) Then
+            If dtJab(0).Value >= CDate(DGVjab(14, 0).Value) Then
                 UpdateDBPNSjab(tJnsJab.Text)
             End If
         Else
