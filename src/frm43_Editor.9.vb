@@ -32,6 +32,8 @@ Partial Public Class frm43_Editor
             Me.Cursor = Cursors.Default
 
             KosongLatTek()
+
+            lblLatTek.Text = "Jumlah : 0 baris"
         Else
             SetBindingLatTek(True)
 
@@ -203,7 +205,14 @@ Partial Public Class frm43_Editor
             End If
         Next
 
-        ' PlusLatTek is set only by the add button and is cleared after a successful save.
+        If Not IsNumeric(txLatTek(5).Text) Then
+            MsgBox("Jumlah jam harus angka !", MsgBoxStyle.Critical, "DATA SALAH")
+            txLatTek(5).Focus()
+            Exit Sub
+        End If
+
+        ' PlusLatTek is set only by the add button and is cleared after a successful save or a
+        ' cancel.
         If PlusLatTek = True Then
             If DGVlatTek.RowCount <> 0 Then
                 ' A new entry's target position is the row count before reload. For example, 4
@@ -215,7 +224,7 @@ Partial Public Class frm43_Editor
             End If
 
             ' Hours are sent unquoted as a whole number. "7.9" is stored as 7, and text that is
-            ' not a number throws before any SQL runs.
+            ' not a number is rejected above before any SQL runs.
             xSQL = "INSERT INTO rwdiklattek(lat_nip,lat_jns,lat_namlat,lat_lok,lat_instansi,lat_sttp,lat_jam,lat_tglsttp,lat_mulai,lat_selesai,lat_creaby,lat_creadt) " & _
                 "VALUES('" & SaveSQL(tKey.Text) & "'," & _
                 "'" & SaveSQL(cbLatTek.Text) & "'," & _
@@ -268,6 +277,8 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub btLatTek3_Click(sender As Object, e As EventArgs) Handles btLatTek3.Click
+        PlusLatTek = False
+
         Call LoadLatTek(tKey.Text)
 
         SetIsiLatek(True, False)
@@ -335,6 +346,8 @@ Partial Public Class frm43_Editor
             DGVLatPim.DataSource = Nothing
 
             KosongLatPim()
+
+            lblLatPim.Text = "Jumlah : 0 baris"
 
             Me.Cursor = Cursors.Default
         Else
