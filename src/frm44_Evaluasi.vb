@@ -61,12 +61,16 @@ Public Class frm44_Evaluasi
 
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), Image)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), Image)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.Click
@@ -134,6 +138,8 @@ Public Class frm44_Evaluasi
         ' redraws those values.
         If cb3.SelectedIndex = 0 Then
             LoadData()
+        ElseIf ArrData(10, 1) Is Nothing Then
+            Exit Sub
         End If
         SetChart()
     End Sub
