@@ -683,7 +683,7 @@ Partial Class frm45_Petajab
         Me.txtPim5.Location = New System.Drawing.Point(333, 97)
         Me.txtPim5.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.txtPim5.Name = "txtPim5"
-        Me.txtPim5.Size = New System.Drawing.Size(10, 24)
+        Me.txtPim5.Size = New System.Drawing.Size(116, 24)
         Me.txtPim5.TabIndex = 371
         '
         'txtPim4
