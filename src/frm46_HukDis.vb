@@ -253,7 +253,7 @@ Public Class frm46_HukDis
             ' Dates are written as yyyy-MM-dd text. The employee NIP comes from tHukDis1.
             SQL = "INSERT INTO rwdisiplin (hd_pnsnip,hd_jnshuk,hd_noskep,hd_pp,hd_ket,hd_tgskep,hd_tmthuk,hd_creaby,hd_creadt) VALUES ('" & SqlTeks(tHukDis1.Text) & "', '" & SqlTeks(cbHukDis.SelectedValue) & "', '" & SqlTeks(tHukDis6.Text) & "', '" & SqlTeks(tHukDis7.Text) & "', '" & SqlTeks(tHukDis8.Text) & "', '" & Format(dtHukDis0.Value, "yyyy-MM-dd") & "', '" & Format(dtHukDis1.Value, "yyyy-MM-dd") & "', '" & SqlTeks(Pengguna(1)) & "', '" & Format(Now, "yyyy-MM-dd") & "')"
         Else
-            PosHD = CInt(bsHukDis.Position)
+            If bsHukDis IsNot Nothing Then PosHD = CInt(bsHukDis.Position) Else PosHD = 0
             SQL = "UPDATE rwdisiplin SET hd_jnshuk='" & SqlTeks(cbHukDis.SelectedValue) & "', " &
             "hd_noskep='" & SqlTeks(tHukDis6.Text) & "', " &
             "hd_pp='" & SqlTeks(tHukDis7.Text) & "', " &
@@ -279,7 +279,7 @@ Public Class frm46_HukDis
             Eksekusi(SQL)
         End If
 
-        setBtn(True) : Kunci(True) : DGV.Enabled = True : PlusHD = False
+        setBtn(True) : Kunci(False) : DGV.Enabled = True : PlusHD = False
         MsgBox("Data berhasil tersimpan!", 0 + 64, "SUKSES!!!")
         LoadData()
         ' If LoadData found no rows, bsHukDis is Nothing; the empty Catch covers that.
@@ -295,7 +295,7 @@ Public Class frm46_HukDis
     ''' </summary>
     Private Sub btnb_Click(sender As Object, e As EventArgs) Handles BtnB.Click
         LoadData() : setBtn(True)
-        DGV.Enabled = True : Kunci(False)
+        DGV.Enabled = True : Kunci(False) : PlusHD = False
     End Sub
     Private Sub BtnH_Click(sender As Object, e As EventArgs) Handles BtnH.Click
         If CekOtoritas(Pengguna(1), "011203") = True Then
