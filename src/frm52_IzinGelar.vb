@@ -176,7 +176,7 @@ Public Class frm52_IzinGelar
                 setBinding(True)
             End If
         Catch ex As Exception
-            grd = Nothing
+            MsgBox("Kesalahan memuat data : " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -416,6 +416,7 @@ Public Class frm52_IzinGelar
             nDokumen = App_Path & "\report\IZINGLRS2.doc"
         End If
 
+        Try
         With oApp
 
             Dim oDoc As Word._Document = .Documents.Open(nDokumen)
@@ -436,6 +437,10 @@ Public Class frm52_IzinGelar
             ' Marks Normal.dot as saved, so quitting Word does not ask to save it.
             .NormalTemplate.Saved = True
         End With
+        Catch ex As Exception
+            oApp.Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
+            Throw
+        End Try
     End Sub
 
     Private Sub btnSelesai_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelesai.Click
@@ -591,8 +596,11 @@ Public Class frm52_IzinGelar
 
     Private Sub txtNama_TextChanged(sender As Object, e As EventArgs) Handles txtNama.TextChanged
         Try
-            ' The name search always keeps the level filter and replaces any year filter.
-            bsU.Filter = "j = '" & Cmb0.SelectedValue & "' AND c LIKE '%" & txtNama.Text & "%'"
+            ' The name search keeps the level and year filters of the combos.
+            Dim saring As String = "c LIKE '%" & SqlTeks(txtNama.Text) & "%'"
+            If Cmb0.Text <> "" Then saring = saring & " AND j = '" & Cmb0.SelectedValue & "'"
+            If Cmb1.Text <> "Semua" Then saring = saring & " AND w = '" & Cmb1.Text & "'"
+            bsU.Filter = saring
             grd.DataSource = bsU
             GridColorStat(grd, 14)
             lblHeader.Text = "| IZIN PENGGUNAAN GELAR DITAMPILKAN SEJUMLAH " & grd.RowCount & " PNS"
@@ -621,10 +629,10 @@ Public Class frm52_IzinGelar
         bar = 7
         rCell = "A7:N" & bar - 1
 
+        Try
         xlBuku = xlAppBaru.Workbooks.Open(App_Path & "\report\RekapGelar.xls")
         xlKerja = xlBuku.Worksheets("Sheet1")
         Cursor = Cursors.WaitCursor
-        Try
             xlKerja.Range("A2").Value = "Jenjang Pendidikan : " & Cmb0.Text
 
             With grd
@@ -702,6 +710,8 @@ Public Class frm52_IzinGelar
             xlAppBaru.Visible = True
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", 0 + 16)
+            xlAppBaru.DisplayAlerts = False
+            xlAppBaru.Quit()
             xlAppBaru = Nothing
             Cursor = Cursors.Default
         End Try

@@ -13,6 +13,10 @@ Namespace Microsoft.Office.Interop.Word
         wdFormatPDF = 17
     End Enum
 
+    Public Enum WdSaveOptions
+        wdDoNotSaveChanges = 0
+    End Enum
+
     Public Enum WdLineEndingType
         wdCRLF = 0
     End Enum
@@ -43,7 +47,7 @@ Namespace Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        Public Sub Quit()
+        Public Sub Quit(Optional SaveChanges As Object = Nothing)
         End Sub
     End Class
 
