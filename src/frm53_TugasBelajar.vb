@@ -96,7 +96,8 @@ Public Class frm53_TugasBelajar
                 setBinding(True)
             End If
         Catch nyem As Exception
-            grd = Nothing
+            MsgBox(nyem.Message, MsgBoxStyle.Critical, "TUGAS BELAJAR ?")
+            grd.DataSource = Nothing
         End Try
     End Sub
     Private Sub setBinding(ByVal Nyambung As Boolean)
@@ -405,7 +406,11 @@ Public Class frm53_TugasBelajar
         txt8.Text = "892/ " & txt17.Text & " /IB " & Cmb0.Text & "/" & Year(Now)
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNama.TextChanged
-        bsU.Filter = "l = '" & Cmb0.SelectedValue & "' AND c LIKE '%" & AmanSQL(txtNama.Text) & "%'"
+        If bsU Is Nothing Then Exit Sub
+        Dim strFilter As String = "c LIKE '%" & AmanSQL(txtNama.Text) & "%'"
+        If Cmb0.Text <> "" Then strFilter = strFilter & " AND l = '" & Cmb0.SelectedValue & "'"
+        If cmb1.Text <> "Semua" Then strFilter = strFilter & " AND t = '" & cmb1.Text & "'"
+        bsU.Filter = strFilter
         grd.DataSource = bsU
         GridStat(grd, 18)
         lblHeader.Text = "| TUGAS BELAJAR DITAMPILKAN SEJUMLAH " & grd.RowCount & " PNS"
@@ -505,7 +510,7 @@ Public Class frm53_TugasBelajar
     End Sub
     Private Sub KosongPBB()
         Dim x As Int32
-        For x = 0 To 19
+        For x = 0 To 20
             tIzin(x).Text = ""
         Next
         dt0.Value = Now
@@ -550,6 +555,7 @@ Public Class frm53_TugasBelajar
         Dim oApp As Word.Application
         Dim docname As String = ""
         oApp = CreateObject("Word.Application")
+        Try
         Eksekusi("UPDATE izinbelajar SET izin_stat = 3, izin_no = '" & AmanSQL(txt8.Text) & _
                  "', izin_tgl = '" & Format(DateValue(Dt1.Value), "yyyy-MM-dd") & _
                  "', izin_updtby = '" & Pengguna(1) & _
@@ -575,6 +581,10 @@ Public Class frm53_TugasBelajar
             End With
             .Close(False)
         End With
+        Catch ex As Exception
+            oApp.Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
+            Throw
+        End Try
         oApp.Visible = True
         oApp.NormalTemplate.Saved = True
     End Sub
@@ -586,10 +596,10 @@ Public Class frm53_TugasBelajar
         Dim strFirstName As String
         Dim strFind As String
         Dim xRow As Integer = 5
-        objBooks = objAppl.Workbooks.Open(App_Path & "\report\RekapIB.xls")
-        objSheet = objBooks.Worksheets("data")
         Me.Cursor = Cursors.WaitCursor
         Try
+            objBooks = objAppl.Workbooks.Open(App_Path & "\report\RekapIB.xls")
+            objSheet = objBooks.Worksheets("data")
             If grd.RowCount <> 0 Then
                 With objSheet
                     For x As Integer = 0 To grd.RowCount - 1
@@ -637,6 +647,8 @@ Public Class frm53_TugasBelajar
 
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            objAppl.DisplayAlerts = False
+            objAppl.Quit()
             objAppl = Nothing
             objBooks = Nothing
             Me.Cursor = Cursors.Default
