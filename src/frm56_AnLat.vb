@@ -264,8 +264,8 @@ Public Class frm56_AnLat
             .Columns(11).HeaderText = "Jabatan"
             .Columns(12).HeaderText = "Tmt str"
             .Columns(13).HeaderText = "Tmt Fun"
-            .Columns(15).HeaderText = "Mk Bl"
-            .Columns(16).HeaderText = "Mk Th"
+            .Columns(15).HeaderText = "Mk Th"
+            .Columns(16).HeaderText = "Mk Bl"
             .Columns(19).HeaderText = "Lat"
             .Columns(20).HeaderText = "Tgl Diklat"
             .Columns(21).HeaderText = "Jam"
@@ -368,10 +368,10 @@ Public Class frm56_AnLat
             Else
                 Me.tMain(3).Text = ""
             End If
-            Me.tMain(4).Text = .Item("pns_namjab", Rws).Value
-            Me.tMain(5).Text = .Item("nminsduk", Rws).Value
-            Me.tMain(6).Text = .Item("nm_penddk", Rws).Value
-            Me.tMain(7).Text = .Item("pns_thnlls", Rws).Value
+            Me.tMain(4).Text = Convert.ToString(.Item("pns_namjab", Rws).Value)
+            Me.tMain(5).Text = Convert.ToString(.Item("nminsduk", Rws).Value)
+            Me.tMain(6).Text = Convert.ToString(.Item("nm_penddk", Rws).Value)
+            Me.tMain(7).Text = Convert.ToString(.Item("pns_thnlls", Rws).Value)
             Me.tMain(8).Text = .Item("lat_namlat", Rws).Value
             Call SetFoto(Me.tMain(0).Text, pic)
 
@@ -395,10 +395,10 @@ Public Class frm56_AnLat
         ' Report data starts at row 5 of the template, and grid row i goes to sheet row i + 5.
         ' Example: 3 rows fill A5:K7.
         baris = 5
-        wb = excelApp.Workbooks.Open(App_Path & "\report\RekapDiklat.xls")
-        ws = wb.Worksheets("data")
         Cursor = Cursors.WaitCursor
         Try
+            wb = excelApp.Workbooks.Open(App_Path & "\report\RekapDiklat.xls")
+            ws = wb.Worksheets("data")
             If grd.RowCount <> 0 Then
                 With ws
                     prog.Visible = True
@@ -486,6 +486,8 @@ Public Class frm56_AnLat
 
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            excelApp.DisplayAlerts = False
+            excelApp.Quit()
             excelApp = Nothing
             wb = Nothing
             prog.Visible = False
