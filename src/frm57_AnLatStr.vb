@@ -250,8 +250,8 @@ Public Class frm57_AnLatStr
             .Columns(12).HeaderText = "Tmt str"
             .Columns(13).HeaderText = "Tmt Fun"
 
-            .Columns(15).HeaderText = "Mk Bl"
-            .Columns(16).HeaderText = "Mk Th"
+            .Columns(15).HeaderText = "Mk Th"
+            .Columns(16).HeaderText = "Mk Bl"
             .Columns(19).HeaderText = "Lat"
             .Columns(20).HeaderText = "Tgl Diklat"
             .Columns(21).HeaderText = "Jam"
@@ -325,10 +325,10 @@ Public Class frm57_AnLatStr
             tMain(1).Text = FullName(strDepan, strNama, strBelakang)
             tMain(2).Text = CStr(.Item("nm_gol", i).Value)
             If Not IsDBNull(.Item("pns_tmtgol", i).Value) Then tMain(3).Text = CStr(.Item("pns_tmtgol", i).Value) Else tMain(3).Text = ""
-            tMain(4).Text = CStr(.Item("pns_namjab", i).Value)
-            tMain(5).Text = CStr(.Item("nminsduk", i).Value)
-            tMain(6).Text = CStr(.Item("nm_penddk", i).Value)
-            tMain(7).Text = CStr(.Item("pns_thnlls", i).Value)
+            tMain(4).Text = Convert.ToString(.Item("pns_namjab", i).Value)
+            tMain(5).Text = Convert.ToString(.Item("nminsduk", i).Value)
+            tMain(6).Text = Convert.ToString(.Item("nm_penddk", i).Value)
+            tMain(7).Text = Convert.ToString(.Item("pns_thnlls", i).Value)
             tMain(8).Text = CStr(.Item("lat_namlat", i).Value)
             ' The photo is looked up by the NIP just placed in tMain(0).
             Call SetFoto(tMain(0).Text, pic)
@@ -349,13 +349,13 @@ Public Class frm57_AnLatStr
         ' The template's data starts at row 5. Grid row 0 goes to Excel row 5 with number 1.
         Dim index As Integer = 5
 
-        ' The template is opened in place and only saved under the name chosen below, so the file
-        ' in asset is not written to.
-        vBook = vLink.Workbooks.Open(App_Path & "\asset\RekapDiklat.xls")
-        vSheet = vBook.Worksheets("data")
         Me.Cursor = Cursors.WaitCursor
 
         Try
+            ' The template is opened in place and only saved under the name chosen below, so the file
+            ' in asset is not written to.
+            vBook = vLink.Workbooks.Open(App_Path & "\asset\RekapDiklat.xls")
+            vSheet = vBook.Worksheets("data")
             If grd.RowCount <> 0 Then
                 With vSheet
                     prog.Visible = True
@@ -364,9 +364,9 @@ Public Class frm57_AnLatStr
                     prog.Value = 0
 
                     For i As Integer = 0 To grd.RowCount - 1
-                        If Not IsDBNull(grd.Item("pns_glrdpn", i).Value) Then strDepan = CStr(grd.Item("pns_glrdpn", i).Value)
-                        If Not IsDBNull(grd.Item("pns_pnsnam", i).Value) Then strNama = CStr(grd.Item("pns_pnsnam", i).Value)
-                        If Not IsDBNull(grd.Item("pns_glrblk", i).Value) Then strBelakang = CStr(grd.Item("pns_glrblk", i).Value)
+                        If Not IsDBNull(grd.Item("pns_glrdpn", i).Value) Then strDepan = CStr(grd.Item("pns_glrdpn", i).Value) Else strDepan = ""
+                        If Not IsDBNull(grd.Item("pns_pnsnam", i).Value) Then strNama = CStr(grd.Item("pns_pnsnam", i).Value) Else strNama = ""
+                        If Not IsDBNull(grd.Item("pns_glrblk", i).Value) Then strBelakang = CStr(grd.Item("pns_glrblk", i).Value) Else strBelakang = ""
 
                         .Cells(i + index, 1) = i + 1
                         .Cells(i + index, 2) = FullName(strDepan, strNama, strBelakang)
@@ -428,6 +428,8 @@ Public Class frm57_AnLatStr
         Catch err As Exception
             ' On failure, the form's progress bar and cursor are reset.
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            vLink.DisplayAlerts = False
+            vLink.Quit()
             vLink = Nothing
             vBook = Nothing
             vSheet = Nothing
