@@ -97,6 +97,9 @@ Public Class frm58_univ
 
         Call SetTabel(tUniv, Query, "lima")
         If tUniv.Rows.Count = 0 Then
+            sUniv = New BindingSource
+            Call setBinding(False)
+            Kosong()
             DGV.DataSource = Nothing
             Me.Cursor = Cursors.Default
             Exit Sub
@@ -196,6 +199,7 @@ Public Class frm58_univ
     End Sub
 
     Private Sub BtnBatal_Click(sender As Object, e As EventArgs) Handles BtnBatal.Click
+        tUniv.RejectChanges()
         SetBtn(True)
         Kunci(True)
         xAdd = False
