@@ -358,7 +358,7 @@ Public Class frm62_Sekolah
     Private Sub pGridSMP_Resize(sender As Object, e As EventArgs) Handles pGridSMP.Resize
         SetGridPos(pGridSMP, grdSMP)
         Try
-            grdSMP.Columns(8).Width = (grdSMP.Width - 810)
+            grdSMP.Columns(8).Width = (grdSMP.Width - 860)
         Catch ex As Exception
         End Try
     End Sub
