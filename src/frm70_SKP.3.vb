@@ -326,9 +326,9 @@ Partial Public Class frm70_SKP
                 End If
             Next
             ratakas = ratakas / grdSkpDet.RowCount
-            ' The divisor is 6 when tSKP6 is non-zero, otherwise 5. All six fields are summed
+            ' The divisor is 6 when tSKP8 is non-zero, otherwise 5. All six fields are summed
             ' either way.
-            If Desimal(tSKP6.Text) <> 0 Then
+            If Desimal(tSKP8.Text) <> 0 Then
                 pem = 6
             Else
                 pem = 5
@@ -347,12 +347,12 @@ Partial Public Class frm70_SKP
             Dim SimPan As String
             ' tab_npk40 is the 40% behaviour part alone. tab_npk adds the 60% contract part.
             ' Example: ratakas 90 and rerata 80 give 54 + 32 = 86.
-            SimPan = "UPDATE skp_tabskp SET tab_nilskp = " & FormatNumber((ratakas), 2) & ", tab_nrr = " & FormatNumber((rerata), 2) & ", tab_npk40 = " & FormatNumber((rerata * 40 / 100), 2) & ", tab_npk = " & FormatNumber((ratakas * 60 / 100) + (rerata * 40 / 100), 2) & " WHERE tab_id = " & Int(tSKP0.Text)
+            SimPan = "UPDATE skp_tabskp SET tab_nilskp = " & ratakas.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & ", tab_nrr = " & rerata.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & ", tab_npk40 = " & (rerata * 40 / 100).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & ", tab_npk = " & ((ratakas * 60 / 100) + (rerata * 40 / 100)).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & " WHERE tab_id = " & Int(tSKP0.Text)
             Dim jj As Integer
             jj = 0
             ' Remembers the selected year row so the selection is restored after the reload. It
-            ' stays at row 0 when grdUrtugProg has no rows.
-            If grdUrtugProg.RowCount <> 0 Then
+            ' stays at row 0 when grdSKP has no current row.
+            If grdSKP.CurrentRow IsNot Nothing Then
                 jj = grdSKP.CurrentRow.Index()
             End If
             Eksekusi(SimPan)
@@ -382,6 +382,7 @@ Partial Public Class frm70_SKP
         If stat = False Then
             tSKPdetil = Nothing
             bsSKPdet = Nothing
+            grdSkpDet.DataSource = Nothing
             For I = 0 To 13
                 txtSKPdet(I).DataBindings.Clear()
                 txtSKPdet(I).Text = ""
