@@ -179,8 +179,9 @@ Partial Public Class frm70_SKP
             End If
 
         Catch ex As Exception
-            ' Lookup errors are discarded without a message.
+            ' Lookup errors are reported to the user with a message.
             tbl = Nothing
+            MsgBox("Data pejabat penilai tidak dapat dimuat: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
