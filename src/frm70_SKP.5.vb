@@ -15,10 +15,10 @@ Partial Public Class frm70_SKP
         If grdUrtug.RowCount = 0 And Mid(txtY5.Text.ToUpper, 1, 4) = "GURU" Then
             If NamaKS(Pengguna(0)) <> "" Then
                 guru = "1"
-                hSQL = "SELECT pak_spb as a,pak_stt as b FROM pak_guru WHERE pak_golru = '" & txtY4.Text.ToUpper & "' AND pak_stat = '1'"
+                hSQL = "SELECT pak_spb as a,pak_stt as b FROM pak_guru WHERE pak_golru = '" & SqlTeks(txtY4.Text.ToUpper) & "' AND pak_stat = '1'"
             Else
                 guru = "0"
-                hSQL = "SELECT pak_spb as a,pak_stt as b FROM pak_guru WHERE pak_golru = '" & txtY4.Text.ToUpper & "' AND pak_stat = '0'"
+                hSQL = "SELECT pak_spb as a,pak_stt as b FROM pak_guru WHERE pak_golru = '" & SqlTeks(txtY4.Text.ToUpper) & "' AND pak_stat = '0'"
             End If
             Dim tmpGuru As New DataTable
             SetTabelPG(tmpGuru, hSQL)
@@ -31,6 +31,13 @@ Partial Public Class frm70_SKP
             hSQL = "SELECT a.tgs_kdtgs as a,a.tgs_nmtugas as b,a.tgs_detil as c FROM skp_tugas a, skp_reltgs b  WHERE b.rel_jab = '" & Mid(KodeJab(MySelf(0)), 1, 3) & "' AND b.rel_tgs = a.tgs_kdtgs ORDER BY tgs_kdtgs LIMIT 4"
             Dim tmpTgs As New DataTable
             SetTabelPG(tmpTgs, hSQL)
+            Dim perlu As Integer = 1
+            If TugasGuru(Pengguna(0)) = "Guru BP/BK" Then perlu = 2
+            If guru = "1" Then perlu = 4
+            If tmpGuru.Rows.Count = 0 OrElse tmpTgs.Rows.Count < perlu Then
+                MsgBox("Data tugas guru tidak ditemukan!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                Exit Sub
+            End If
 
             If TugasGuru(Pengguna(0)) = "Guru BP/BK" Then
                 Tgs(0) = tmpTgs.Rows(1).Item("a")
@@ -134,23 +141,23 @@ Partial Public Class frm70_SKP
 
             If statUrtug = 1 Then
                 hSQl = "INSERT INTO skp_kontrak (kon_kdtgs,kon_nmtgs,kon_kredit,kon_kuanout,kon_satuankuan,kon_kualmut,kon_waktu,kon_satwaktu,kon_bea,kon_tab_id,kon_par,kon_kuanout_ubah,kon_waktu_ubah,kon_bea_ubah,kon_kegbln,kon_ubah) " &
-                                  "VALUES ('" & txtUrtug(1).Text & "','" & txtUrtug(2).Text & "','" & txtUrtug(3).Text & "','" & Desimal(txtUrtug(4).Text) & "','" & cmb1.Text & "','" & Desimal(txtUrtug(6).Text) & "','" & txtUrtug(7).Text & "','" & cmb2.Text & "'," & Desimal(txtUrtug(9).Text) & "," & Desimal(tIdTabDet.Text) & ",'1'," & nilaiUbah(0) & "," & nilaiUbah(1) & "," & nilaiUbah(2) & "," & cmb3.Text & "," & Desimal(tChk2.Text) & ")"
+                                  "VALUES ('" & SqlTeks(txtUrtug(1).Text) & "','" & SqlTeks(txtUrtug(2).Text) & "','" & SqlTeks(txtUrtug(3).Text) & "','" & Angka(Desimal(txtUrtug(4).Text)) & "','" & SqlTeks(cmb1.Text) & "','" & Angka(Desimal(txtUrtug(6).Text)) & "','" & SqlTeks(txtUrtug(7).Text) & "','" & SqlTeks(cmb2.Text) & "'," & Angka(Desimal(txtUrtug(9).Text)) & "," & Angka(Desimal(tIdTabDet.Text)) & ",'1'," & Angka(nilaiUbah(0)) & "," & Angka(nilaiUbah(1)) & "," & Angka(nilaiUbah(2)) & "," & cmb3.Text & "," & Angka(Desimal(tChk2.Text)) & ")"
             Else
                 hSQl = "UPDATE skp_kontrak SET " &
                     "kon_kdtgs = " & Desimal(txtUrtug(1).Text) & ", " &
-                    "kon_nmtgs = '" & txtUrtug(2).Text & "', " &
-                    "kon_kredit = '" & Replace(txtUrtug(3).Text, ",", ".") & "', " &
-                    "kon_kuanout = '" & Desimal(txtUrtug(4).Text) & "', " &
-                    "kon_satuankuan = '" & cmb1.Text & "', " &
-                    "kon_kualmut = '" & Desimal(txtUrtug(6).Text) & "', " &
-                    "kon_waktu = '" & Desimal(txtUrtug(7).Text) & "', " &
-                    "kon_satwaktu = '" & cmb2.Text & "', " &
-                    "kon_bea = '" & Desimal(txtUrtug(9).Text) & "', " &
+                    "kon_nmtgs = '" & SqlTeks(txtUrtug(2).Text) & "', " &
+                    "kon_kredit = '" & SqlTeks(Replace(txtUrtug(3).Text, ",", ".")) & "', " &
+                    "kon_kuanout = '" & Angka(Desimal(txtUrtug(4).Text)) & "', " &
+                    "kon_satuankuan = '" & SqlTeks(cmb1.Text) & "', " &
+                    "kon_kualmut = '" & Angka(Desimal(txtUrtug(6).Text)) & "', " &
+                    "kon_waktu = '" & Angka(Desimal(txtUrtug(7).Text)) & "', " &
+                    "kon_satwaktu = '" & SqlTeks(cmb2.Text) & "', " &
+                    "kon_bea = '" & Angka(Desimal(txtUrtug(9).Text)) & "', " &
                     "kon_tab_id = " & Desimal(tIdTabDet.Text) & ", " &
                     "kon_par = '" & ubah & "', " &
-                    "kon_kuanout_ubah = " & nilaiUbah(0) & ", " &
-                    "kon_waktu_ubah = " & nilaiUbah(1) & ", " &
-                    "kon_bea_ubah = " & nilaiUbah(2) & ", " &
+                    "kon_kuanout_ubah = " & Angka(nilaiUbah(0)) & ", " &
+                    "kon_waktu_ubah = " & Angka(nilaiUbah(1)) & ", " &
+                    "kon_bea_ubah = " & Angka(nilaiUbah(2)) & ", " &
                     "kon_kegbln = " & Desimal(cmb3.Text) & ", " &
                     "kon_ubah = " & Desimal(tChk2.Text) & " " &
                     "WHERE kon_idkon = " & txtUrtug(0).Text
@@ -161,6 +168,9 @@ Partial Public Class frm70_SKP
             MsgBox("Kesalahan entry data tidak dapat disimpan", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         End Try
     End Sub
+    Private Function Angka(ByVal nilai As Object) As String
+        Return Convert.ToString(nilai, System.Globalization.CultureInfo.InvariantCulture)
+    End Function
     Private Sub BtUrt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtUrt3.Click
         'hanya digunakan untuk tmbh dan ubah
 
@@ -177,9 +187,9 @@ Partial Public Class frm70_SKP
         Next
 
         If txtT2.Text = "" And statUrtug = 1 Then
-            Eksekusi("INSERT INTO skp_tugas(tgs_nmtugas) VALUES('" & txtT3.Text & "')")
+            Eksekusi("INSERT INTO skp_tugas(tgs_nmtugas) VALUES('" & SqlTeks(txtT3.Text) & "')")
             Dim tmpTgs As New DataTable
-            SetTabelPG(tmpTgs, "SELECT tgs_kdtgs,tgs_nmtugas FROM skp_tugas WHERE tgs_nmtugas = '" & txtT3.Text & "'")
+            SetTabelPG(tmpTgs, "SELECT tgs_kdtgs,tgs_nmtugas FROM skp_tugas WHERE tgs_nmtugas = '" & SqlTeks(txtT3.Text) & "'")
             If tmpTgs.Rows.Count <> 0 Then txtT2.Text = tmpTgs.Rows(0).Item(0).ToString()
             tmpTgs = Nothing
         End If
