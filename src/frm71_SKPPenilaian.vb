@@ -266,10 +266,10 @@ Public Class frm71_SKPPenilaian
                     frm72_SKPPrilaku.Show()
                     frm72_SKPPrilaku.Text = "PENILAIAN PRILAKU KERJA a.n. " & .Item("b", rowIndex).Value & " | JENIS JABATAN : " & Pegawai(2)
 
-                    ' ad is NULL when any behaviour score is NULL, so the score shown on the entry
+                    ' ac is NULL when any behaviour score is NULL, so the score shown on the entry
                     ' screen falls back to 0.
-                    If Not IsDBNull(.Item("ad", rowIndex).Value) Then
-                        frm72_SKPPrilaku.tNilai.Text = .Item("ad", rowIndex).Value
+                    If Not IsDBNull(.Item("ac", rowIndex).Value) Then
+                        frm72_SKPPrilaku.tNilai.Text = .Item("ac", rowIndex).Value
                     Else
                         frm72_SKPPrilaku.tNilai.Text = 0
                     End If
@@ -306,6 +306,7 @@ Public Class frm71_SKPPenilaian
         If CekOtoritas(Pengguna(1), "0701") = True Then
 
             Dim rowIndex As Integer
+            If grdUser.CurrentRow Is Nothing Then Exit Sub
             rowIndex = grdUser.CurrentRow.Index
 
             With grdUser
@@ -327,8 +328,8 @@ Public Class frm71_SKPPenilaian
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' The name filter is a contains match on column b. Quotes are doubled for the DataView
-        ' expression syntax.
-        Sourc.Filter = "b like '%" & Replace(TextBox1.Text, "'", "''") & "%'"
+        ' expression syntax, and wildcard and bracket characters are bracketed to match literally.
+        Sourc.Filter = "b like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBox1.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
 
     Private Sub btnExp_Click(sender As Object, e As EventArgs) Handles btnExp.Click
@@ -346,10 +347,19 @@ Public Class frm71_SKPPenilaian
         Dim excelWorkSheet As New Excel.Worksheet
         Dim brs As Integer = 5
 
-        ' The template is opened before the Try below, so a failure here is not reported by the
+        ' The template is opened before the Try below; a failure here closes Excel and shows the
         ' export message.
-        excelWorkBook = excelApp.Workbooks.Open(App_Path & "\asset\rekapSKP.xlsx")
-        excelWorkSheet = excelWorkBook.Worksheets("Sheet1")
+        Try
+            excelWorkBook = excelApp.Workbooks.Open(App_Path & "\asset\rekapSKP.xlsx")
+            excelWorkSheet = excelWorkBook.Worksheets("Sheet1")
+        Catch ex As Exception
+            excelApp.DisplayAlerts = False
+            excelApp.Quit()
+            ReleaseObject(excelApp)
+            excelApp = Nothing
+            MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
 
         Me.Cursor = Cursors.WaitCursor
         Try
@@ -426,8 +436,8 @@ Public Class frm71_SKPPenilaian
                 dialog.Title = "Save As"
                 dialog.OverwritePrompt = True
                 dialog.FileName = FileName1
-                dialog.DefaultExt = ".xls"
-                dialog.Filter = "Excel Workbook(*.xls)|"
+                dialog.DefaultExt = ".xlsx"
+                dialog.Filter = "Excel Workbook(*.xlsx)|*.xlsx"
                 dialog.AddExtension = True
 
                 ' If the dialog is cancelled nothing is saved, but Excel is still made visible
@@ -440,6 +450,9 @@ Public Class frm71_SKPPenilaian
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
             prog.Visible = False
+            excelApp.DisplayAlerts = False
+            excelApp.Quit()
+            ReleaseObject(excelApp)
             excelApp = Nothing
             excelWorkBook = Nothing
             excelWorkSheet = Nothing
@@ -484,6 +497,7 @@ Public Class frm71_SKPPenilaian
 
     Private Sub btnUbah_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUbah.Click
         Dim rowIndex As Integer
+        If grdUser.CurrentRow Is Nothing Then Exit Sub
         rowIndex = grdUser.CurrentRow.Index
         Dim b As String
         b = grdUser.Item("b", rowIndex).Value
