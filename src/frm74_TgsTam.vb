@@ -8,6 +8,7 @@ Public Class frm74_TgsTam
     Dim Ttgstam As New DataTable
     Private bs As BindingSource
     Private tSkpTabel As DataTable
+    Private simpanOk As Boolean = False
 
     Private m_WindowState As FormWindowState = FormWindowState.Normal
     Private m_MousePressed As Boolean
@@ -121,10 +122,16 @@ Public Class frm74_TgsTam
     Private Sub Simpan()
 
         Dim teks As String = ""
+        simpanOk = False
 
         If txt1.Text = "" Then
             MsgBox("Nama Tugas Tambahan tidak boleh kosong !", MsgBoxStyle.Information)
             txt1.Focus()
+            Exit Sub
+        End If
+
+        If Stat = 2 And txt0.Text = "" Then
+            MsgBox("Tidak ada Tugas terpilih !")
             Exit Sub
         End If
 
@@ -150,6 +157,7 @@ Public Class frm74_TgsTam
         End If
 
         Eksekusi(teks)
+        simpanOk = True
 
     End Sub
 
@@ -235,8 +243,9 @@ Public Class frm74_TgsTam
             SetGrdSKP()
 
         Catch ex As Exception
-            ' Any load failure shows an empty grid and no message.
+            ' Any load failure shows an empty grid and reports the error.
             grdSKP.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -266,13 +275,13 @@ Public Class frm74_TgsTam
 
         bs.DataSource = tSkpTabel
         cb.DataSource = bs
-        cb.ValueMember = "tab_id"
-        cb.DisplayMember = "tab_id"
+        cb.ValueMember = "a"
+        cb.DisplayMember = "a"
 
-        txtTabId.DataBindings.Add(New Binding("Text", bs, "tab_id", True))
-        txtNip.DataBindings.Add(New Binding("Text", bs, "tab_nip", True))
-        dt1.DataBindings.Add(New Binding("Text", bs, "tab_period1", True))
-        dt2.DataBindings.Add(New Binding("Text", bs, "tab_period2", True))
+        txtTabId.DataBindings.Add(New Binding("Text", bs, "a", True))
+        txtNip.DataBindings.Add(New Binding("Text", bs, "c", True))
+        dt1.DataBindings.Add(New Binding("Text", bs, "ag", True))
+        dt2.DataBindings.Add(New Binding("Text", bs, "ah", True))
         MySelf(0) = txtNip.Text
         MySelf(1) = txtTabId.Text
         MySelf(2) = JenisJabatan(txtNip.Text)
@@ -345,6 +354,7 @@ Public Class frm74_TgsTam
 
     Private Sub BtPBB3_Click(sender As System.Object, e As System.EventArgs) Handles BtPBB3.Click
         Simpan()
+        If Not simpanOk Then Exit Sub
         ' Returns to browse mode, so the next Simpan needs Tambah or Ubah first.
         Stat = 0
         setTgsTam(txtTabId.Text)
