@@ -119,10 +119,19 @@ Public Class frm8_Papan
         Suara(18) = LokasiSound & "kemeja.mp3"
         Dim playlist As WMPLib.IWMPPlaylist = Player.playlistCollection.newPlaylist("thePlaylist")
 
-        ' Numbers from 12 up are spoken from their first two digits. A tens digit of 1 gives
+        ' Numbers from 100 up are built by SuaraRatusan. Numbers from 12 to 99 are spoken from
+        ' their two digits. A tens digit of 1 gives
         ' "belas" (15 → 5, belas). A units digit of 0 gives "puluh" (20 → 2, puluh). Other numbers
         ' give tens, puluh, units (37 → 3, puluh, 7). Numbers 1 to 11 have their own clips.
-        If Int(Nom) > 11 Then
+        If CInt(Nom) > 99 Then
+            Dim urut As New List(Of String) From {Suara(16), Suara(Lay), Suara(17)}
+            urut.AddRange(SuaraRatusan(CInt(Nom)))
+            urut.Add(Suara(18))
+            urut.Add(Suara(Int(Mej)))
+            For Each s As String In urut
+                playlist.appendItem(Player.newMedia(s))
+            Next
+        ElseIf Int(Nom) > 11 Then
             If Mid(Nom, 1, 1) = "1" Then
                 ReDim a(6)
                 a(0) = Suara(16)
@@ -186,6 +195,28 @@ Public Class frm8_Papan
         ' This replaces any queued announcement with the new playlist.
         Player.currentPlaylist = playlist
     End Sub
+
+    Private Function SuaraRatusan(ByVal n As Integer) As List(Of String)
+        Dim h As New List(Of String)
+        If n \ 100 = 1 Then
+            h.Add(Suara(14))
+        Else
+            h.Add(Suara(n \ 100))
+            h.Add(Suara(15))
+        End If
+        Dim s As Integer = n Mod 100
+        If s >= 1 And s <= 11 Then
+            h.Add(Suara(s))
+        ElseIf s > 11 And s < 20 Then
+            h.Add(Suara(s Mod 10))
+            h.Add(Suara(13))
+        ElseIf s >= 20 Then
+            h.Add(Suara(s \ 10))
+            h.Add(Suara(12))
+            If s Mod 10 <> 0 Then h.Add(Suara(s Mod 10))
+        End If
+        Return h
+    End Function
    
     Private Sub PicX_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
@@ -194,12 +225,16 @@ Public Class frm8_Papan
 
     Private Sub PicX_MouseMove(sender As Object, e As System.EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_MouseLeave(sender As Object, e As System.EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_Click(sender As System.Object, e As System.EventArgs) Handles PicX.Click
@@ -214,10 +249,13 @@ Public Class frm8_Papan
         html &= "<iframe id='video' src= 'https://www.youtube.com/embed/{0}' width='420' height='250' frameborder='0' allowfullscreen></iframe>"
         html &= "</body></html>"
 
-        ' The video id is the text after the first "=". For example, "…watch?v=abc" gives "abc".
-        ' Input with no "=" throws here. Any literal braces added to html must be doubled for
-        ' String.Format.
-        WebBrowser1.DocumentText = String.Format(html, txtUrl.Text.Split("=")(1))
+        ' The video id is the text after "v=", or else after the last "/", up to any "&", "?" or
+        ' "#". For example, "…watch?v=abc" gives "abc". Any literal braces added to html must be
+        ' doubled for String.Format.
+        Dim vid As String = txtUrl.Text
+        If vid.Contains("v=") Then vid = vid.Substring(vid.IndexOf("v=") + 2) Else vid = vid.Substring(vid.LastIndexOf("/"c) + 1)
+        vid = vid.Split("&"c, "?"c, "#"c)(0)
+        WebBrowser1.DocumentText = String.Format(html, vid)
 
 
     End Sub
