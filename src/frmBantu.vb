@@ -159,6 +159,7 @@ Public Class frmBantu
     ''' on screen does not change what is copied.
     ''' </summary>
     Private Sub grdUnor_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellDoubleClick
+        If e.RowIndex < 0 OrElse DGV.CurrentRow Is Nothing Then Exit Sub
         Dim Rw As Integer = DGV.CurrentRow.Index
         Dim Glr0, Glr1, Glr2 As String
         Glr0 = ""
@@ -751,11 +752,11 @@ Public Class frmBantu
             Close()
 
         Catch ex As Exception
-            ' On failure the dialog closes and control goes to frm0_menu, not to the caller.
+            ' On failure the error is shown, the dialog closes and control returns to the caller.
             ' Fields copied before the failing line keep their new values.
-            Me.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             frm0_menu.Enabled = True
-            frm0_menu.Focus()
+            PicX_Click(PicX, EventArgs.Empty)
         End Try
 
     End Sub
@@ -946,11 +947,11 @@ Public Class frmBantu
 
     ''' <summary>
     ''' Filters the loaded rows as the user types. The filter uses DataColumn expression syntax,
-    ''' with single quotes doubled so the typed text stays inside the literal. Mode "01" is left out
-    ''' because it searches through btnC.
+    ''' with single quotes doubled so the typed text stays inside the literal, and *, %, [ and ]
+    ''' bracketed so they match as typed. Mode "01" is left out because it searches through btnC.
     ''' </summary>
     Private Sub txt1_TextChanged(sender As Object, e As System.EventArgs) Handles txt1.TextChanged
-        Dim Kata As String = Replace(txt1.Text, "'", "''")
+        Dim Kata As String = LikeText(txt1.Text)
         Select Case mSIPINTER.Cari
             Case "01"
 
@@ -1087,6 +1088,9 @@ Public Class frmBantu
             Case "ANAK"
                 frm12_Keluarga.Enabled = True
                 frm12_Keluarga.Focus()
+            Case "ORTUed", "ISTRIed", "ANAKed"
+                frm43_Editor.Enabled = True
+                frm43_Editor.Focus()
 
             Case "HukDis"
                 frm46_HukDis.Enabled = True
@@ -1206,5 +1210,17 @@ Public Class frmBantu
     ''' </summary>
     Private Function SqlText(ByVal value As Object) As String
         Return Convert.ToString(value).Replace("'", "''")
+    End Function
+
+    Private Function LikeText(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each ch As Char In Convert.ToString(value)
+            If ch = "*"c OrElse ch = "%"c OrElse ch = "["c OrElse ch = "]"c Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
     End Function
 End Class
