@@ -8,6 +8,7 @@ Public Class frmListTgs
     Dim query As String
     Dim Tbantu As New DataTable
     Dim Sourc As New BindingSource
+    Dim Ditandai As New HashSet(Of String)
     Dim RM As Resources.ResourceManager
     Dim m_WindowState As FormWindowState = FormWindowState.Normal
     Dim m_MousePressed As Boolean
@@ -130,8 +131,34 @@ Public Class frmListTgs
     Private Sub txt1_TextChanged(sender As Object, e As EventArgs) Handles txt1.TextChanged
         ' Column b is the duty name alias from the query. Doubling single quotes keeps a typed
         ' apostrophe from ending the filter's string literal.
-        Sourc.Filter = "b like '%" + Replace(txt1.Text, "'", "''") + "%'"
+        ' Wildcard and bracket characters are wrapped in brackets so they match literally.
+        Call SimpanTanda()
+        Sourc.Filter = "b like '%" + Replace(AmanLike(txt1.Text), "'", "''") + "%'"
+        Call PulihkanTanda()
         grdTugas.Refresh()
+    End Sub
+
+    Private Function AmanLike(s As String) As String
+        Dim hasil As New System.Text.StringBuilder
+        For Each c As Char In s
+            If "*%[]".IndexOf(c) >= 0 Then hasil.Append("[" & c & "]") Else hasil.Append(c)
+        Next
+        Return hasil.ToString()
+    End Function
+
+    Private Sub SimpanTanda()
+        If Not grdTugas.Columns.Contains("chk") Then Exit Sub
+        For i As Integer = 0 To grdTugas.Rows.Count - 1
+            Dim k As String = Convert.ToString(grdTugas.Item(0, i).Value)
+            If grdTugas.Item("chk", i).Value = True Then Ditandai.Add(k) Else Ditandai.Remove(k)
+        Next i
+    End Sub
+
+    Private Sub PulihkanTanda()
+        If Not grdTugas.Columns.Contains("chk") Then Exit Sub
+        For i As Integer = 0 To grdTugas.Rows.Count - 1
+            If Ditandai.Contains(Convert.ToString(grdTugas.Item(0, i).Value)) Then grdTugas.Item("chk", i).Value = True
+        Next i
     End Sub
 
     Private Sub InTgs()
@@ -190,6 +217,9 @@ Public Class frmListTgs
     Private Sub btn1_Click(sender As Object, e As EventArgs) Handles btn1.Click
         ' Rows are inserted before the form closes. Setting tBantu to "ON" last tells the target
         ' form to refresh once the entries exist.
+        Call SimpanTanda()
+        Sourc.RemoveFilter()
+        Call PulihkanTanda()
         Call InTgs()
         Tbantu = Nothing
         Me.Close()
