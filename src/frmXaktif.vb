@@ -35,11 +35,15 @@ Public Class frmXaktif
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = Me.PicX.Image
         Me.PicX.Image = DirectCast(RM.GetObject("LeftArrowGray"), Image)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = Me.PicX.Image
         Me.PicX.Image = DirectCast(RM.GetObject("LeftArrowWhite"), Image)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         Jendela = xJendela
@@ -73,7 +77,7 @@ Public Class frmXaktif
             ' shows or hides the agency fields.
             cmb.Text = tnpg.Rows(0)("b")
             txt0.Text = tnpg.Rows(0)("c")
-            txt1.Text = tnpg.Rows(0)("d")
+            txt1.Text = tnpg.Rows(0)("d").ToString()
             txt2.Text = tnpg.Rows(0)("e") & ""
             ' An empty or invalid stored date falls back to today, and saving then writes that
             ' date.
