@@ -61,12 +61,16 @@ Public Class frm12_Keluarga
 
     Private Sub PicX_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.Click
