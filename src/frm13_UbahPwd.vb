@@ -41,11 +41,15 @@ Public Class frm13_UbahPwd
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), System.Drawing.Image)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), System.Drawing.Image)
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         'ON LOAD FORM DASHBOARD
