@@ -50,11 +50,15 @@ Public Class frm14_Duk
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         frm0_menu.Visible = True
