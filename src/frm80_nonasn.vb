@@ -50,12 +50,16 @@ Public Class frm80_nonasn
 
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowGray")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim oldImg As Image = PicX.Image
         PicX.Image = RM.GetObject("LeftArrowWhite")
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
