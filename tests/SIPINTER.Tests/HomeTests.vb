@@ -207,6 +207,16 @@ Public Class PensiunTests
         Tutup(f)
     End Sub
 
+    ''' <summary>A JFT whose position has no jabfun row takes the general age of 58.</summary>
+    <Fact> Public Sub JftWithoutPositionRowTakesGeneralAge()
+        Siapkan4()
+        BuatPegawai("196703102000011005", "Tanpa Jabfun", "G2P", New Date(1967, 3, 10), "41", "2", "88", "G2JX")
+        Dim f = Tampil()
+        Dim i = Kolom(f.grdPensiun, "a").IndexOf("196703102000011005")
+        Assert.Equal("01-04-2025", Kolom(f.grdPensiun, "k")(i))
+        Tutup(f)
+    End Sub
+
     <Fact> Public Sub ListPrinted()
         Siapkan4()
         Dim f = Tampil()
@@ -364,6 +374,16 @@ Public Class IppTests
         f.tC0.Text = "198001012005011001"
         Klik(f.btnTampil0)
         Assert.Equal({"198001012005011001"}, Kolom(f.DGV0, 0))
+        Tutup(f)
+    End Sub
+
+    <Fact> Public Sub SearchWithoutRowsEmptiesTheGrid()
+        Siapkan5()
+        Dim f = Tampil()
+        f.tC0.Text = "199901012020011999"
+        Klik(f.btnTampil0)
+        Assert.Equal(0, f.DGV0.RowCount)
+        Assert.Equal("", f.lblSkor.Text)
         Tutup(f)
     End Sub
 
@@ -605,6 +625,16 @@ Public Class PersonalTests
         Dim r = Laporan(SIPINTER.My.MyProject.Forms.frmRptDRH, "DataSet1")
         Assert.Equal(1, r.Rows.Count)
         Assert.Contains(Nip, String.Join("|", r.Rows(0).ItemArray.Select(Function(x) x.ToString)))
+        SIPINTER.My.MyProject.Forms.frmRptDRH.Close()
+        Tutup(f)
+    End Sub
+
+    ''' <summary>A name with an apostrophe reaches the DRH print as typed.</summary>
+    <Fact> Public Sub DrhPrintedForNameWithApostrophe()
+        Dim f = Buka11()
+        f.txt3.Text = "Penguji Ma'ruf"
+        Klik(f.lblCetakDRH)
+        Assert.Equal("Penguji Ma'ruf", Laporan(SIPINTER.My.MyProject.Forms.frmRptDRH, "DataSet1").Rows(0)("a"))
         SIPINTER.My.MyProject.Forms.frmRptDRH.Close()
         Tutup(f)
     End Sub

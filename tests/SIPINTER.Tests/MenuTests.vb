@@ -342,6 +342,20 @@ Public Class EvaluasiTests
         End Try
     End Sub
 
+    ''' <summary>The personal report asked for before any count shows nothing.</summary>
+    <Fact> Public Sub PersonalReportBeforeAnyCountShowsNothing()
+        MasukSebagai("g1_eval", "197001012000011121", "50401", "1004")
+        Assert.Empty(Pilih(SIPINTER.My.MyProject.Forms.frm0_menu.lbl44))
+        Dim f = SIPINTER.My.MyProject.Forms.frm44_Evaluasi
+        Try
+            f.cb3.SelectedIndex = 1
+            Klik(f.btn0)
+            Assert.Null(f.grdEval.DataSource)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>frm80_nonasn and frm8_Papan, opened from the menu.</summary>
