@@ -246,11 +246,11 @@ Public Class frm12_Keluarga
     End Sub
 
     Private Sub btnPar1_Click(sender As Object, e As EventArgs) Handles btnPar1.Click
-        Eksekusi("UPDATE ortu SET par_nam = '" & tPar2.Text & "', par_sex = '" & cbPar1.Text _
-                     & "', par_nip = '" & tPar1.Text & "', par_pnddk = '" & tPar4.Text _
-                     & "', par_pekerjaan = '" & cbPar0.Text & "', par_ktp = '" & tPar5.Text & "', par_lok = '" _
-                     & tPar10.Text & "', par_tgllhr = '" & Format(DateValue(dtPar.Value), "yyyy-MM-dd") & "', par_tmplhr = '" _
-                     & tPar9.Text & "', par_stat = '" & cbPar2.Text & "' " _
+        Eksekusi("UPDATE ortu SET par_nam = '" & Replace(tPar2.Text, "'", "''") & "', par_sex = '" & Replace(cbPar1.Text, "'", "''") _
+                     & "', par_nip = '" & Replace(tPar1.Text, "'", "''") & "', par_pnddk = '" & Replace(tPar4.Text, "'", "''") _
+                     & "', par_pekerjaan = '" & Replace(cbPar0.Text, "'", "''") & "', par_ktp = '" & Replace(tPar5.Text, "'", "''") & "', par_lok = '" _
+                     & Replace(tPar10.Text, "'", "''") & "', par_tgllhr = '" & Format(DateValue(dtPar.Value), "yyyy-MM-dd") & "', par_tmplhr = '" _
+                     & Replace(tPar9.Text, "'", "''") & "', par_stat = '" & Replace(cbPar2.Text, "'", "''") & "' " _
                      & "WHERE par_id = " & Int(tPar0.Text))
         TompolPar(False)
         KunciPar(True)
@@ -478,36 +478,36 @@ Public Class frm12_Keluarga
         If TambahIs = True Then
             If cbI1.Text = "Suami/Istri" Then
                 Eks = "INSERT INTO istri (si_pnsnip,si_nip,si_namasi,si_ktp,si_posisi,si_aktnik,si_karis,si_job,si_kablhr,si_tgllhr,si_tglnik,si_creaby,si_creadt,si_pen) " & _
-                         "VALUES('" & NipTampil & "','" & tIs(1).Text & "','" & tIs(2).Text & "','" & tIs(4).Text & "'," & Desimal(tIs(5).Text) & ",'" & tIs(6).Text & "','" & tIs(7).Text & "','" & cbI0.Text & "','" & tKabLhr.Text & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & tIs(9).Text & "')"
+                         "VALUES('" & NipTampil & "','" & Replace(tIs(1).Text, "'", "''") & "','" & Replace(tIs(2).Text, "'", "''") & "','" & Replace(tIs(4).Text, "'", "''") & "'," & Desimal(tIs(5).Text) & ",'" & Replace(tIs(6).Text, "'", "''") & "','" & Replace(tIs(7).Text, "'", "''") & "','" & Replace(cbI0.Text, "'", "''") & "','" & Replace(tKabLhr.Text, "'", "''") & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tIs(9).Text, "'", "''") & "')"
             Else
                 Eks = "INSERT INTO istri (si_pnsnip,si_nip,si_namasi,si_ktp,si_posisi,si_aktnik,si_karis,si_iznnkk,si_job,si_iznrai,si_kablhr,si_tgllhr,si_tglnik,si_tglrai,si_creaby,si_creadt,si_pen)" & _
-                         "VALUES('" & NipTampil & "','" & tIs(1).Text & "','" & tIs(2).Text & "','" & tIs(4).Text & "'," & Desimal(tIs(5).Text) & ",'" & tIs(6).Text & "','" & tIs(7).Text & "','" & tIs(8).Text & "','" & cbI0.Text & "','" & cbI1.Text & "','" & tKabLhr.Text & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & tIs(9).Text & "')"
+                         "VALUES('" & NipTampil & "','" & Replace(tIs(1).Text, "'", "''") & "','" & Replace(tIs(2).Text, "'", "''") & "','" & Replace(tIs(4).Text, "'", "''") & "'," & Desimal(tIs(5).Text) & ",'" & Replace(tIs(6).Text, "'", "''") & "','" & Replace(tIs(7).Text, "'", "''") & "','" & Replace(tIs(8).Text, "'", "''") & "','" & Replace(cbI0.Text, "'", "''") & "','" & Replace(cbI1.Text, "'", "''") & "','" & Replace(tKabLhr.Text, "'", "''") & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tIs(9).Text, "'", "''") & "')"
             End If
         Else
             If cbI1.Text = "Suami/Istri" Then
-                Eks = "UPDATE istri SET si_nip = '" & tIs(1).Text & "', si_namasi = '" & tIs(2).Text & "', si_ktp = '" & tIs(4).Text & "', si_posisi = " & Int(tIs(5).Text) & ", " & _
-                    "si_aktnik = '" & tIs(6).Text & "', " & _
-                    "si_karis = '" & tIs(7).Text & "', " & _
-                    "si_job = '" & cbI0.Text & "', " & _
-                    "si_kablhr = '" & tKabLhr.Text & "', " & _
+                Eks = "UPDATE istri SET si_nip = '" & Replace(tIs(1).Text, "'", "''") & "', si_namasi = '" & Replace(tIs(2).Text, "'", "''") & "', si_ktp = '" & Replace(tIs(4).Text, "'", "''") & "', si_posisi = " & Int(tIs(5).Text) & ", " & _
+                    "si_aktnik = '" & Replace(tIs(6).Text, "'", "''") & "', " & _
+                    "si_karis = '" & Replace(tIs(7).Text, "'", "''") & "', " & _
+                    "si_job = '" & Replace(cbI0.Text, "'", "''") & "', " & _
+                    "si_kablhr = '" & Replace(tKabLhr.Text, "'", "''") & "', " & _
                     "si_tgllhr = '" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "', " & _
                     "si_tglnik = '" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "', " & _
-                    "si_pen = '" & tIs(9).Text & "', " & _
+                    "si_pen = '" & Replace(tIs(9).Text, "'", "''") & "', " & _
                     "si_updtby = '" & Pengguna(1) & "', " & _
                     "si_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
                     "WHERE si_id = " & Int(tIs(0).Text)
             Else
-                Eks = "UPDATE istri SET si_nip = '" & tIs(1).Text & "', si_namasi = '" & tIs(2).Text & "', si_ktp = '" & tIs(4).Text & "', si_posisi = " & Int(tIs(5).Text) & ", " & _
-                    "si_aktnik = '" & tIs(6).Text & "', " & _
-                    "si_karis = '" & tIs(7).Text & "', " & _
-                    "si_iznnkk = '" & tIs(8).Text & "', " & _
-                    "si_job = '" & cbI0.Text & "', " & _
-                    "si_iznrai = '" & cbI1.Text & "', " & _
-                    "si_kablhr = '" & tKabLhr.Text & "', " & _
+                Eks = "UPDATE istri SET si_nip = '" & Replace(tIs(1).Text, "'", "''") & "', si_namasi = '" & Replace(tIs(2).Text, "'", "''") & "', si_ktp = '" & Replace(tIs(4).Text, "'", "''") & "', si_posisi = " & Int(tIs(5).Text) & ", " & _
+                    "si_aktnik = '" & Replace(tIs(6).Text, "'", "''") & "', " & _
+                    "si_karis = '" & Replace(tIs(7).Text, "'", "''") & "', " & _
+                    "si_iznnkk = '" & Replace(tIs(8).Text, "'", "''") & "', " & _
+                    "si_job = '" & Replace(cbI0.Text, "'", "''") & "', " & _
+                    "si_iznrai = '" & Replace(cbI1.Text, "'", "''") & "', " & _
+                    "si_kablhr = '" & Replace(tKabLhr.Text, "'", "''") & "', " & _
                     "si_tgllhr = '" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "', " & _
                     "si_tglnik = '" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "', " & _
                     "si_tglrai = '" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "', " & _
-                    "si_pen = '" & tIs(9).Text & "', " & _
+                    "si_pen = '" & Replace(tIs(9).Text, "'", "''") & "', " & _
                     "si_updtby = '" & Pengguna(1) & "', " & _
                     "si_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
                     "WHERE si_id = " & Int(tIs(0).Text)
@@ -697,19 +697,19 @@ Public Class frm12_Keluarga
         End If
         If TambahAnak = True Then
             Eks = "INSERT INTO anak (ank_pnsnip,ank_istri,ank_posisi,ank_anknam,ank_temlhr,ank_tgllhr,ank_status,ank_anksex,ank_pnddk,ank_job,ank_anknip,ank_creaby,ank_creadt,ank_pen) " & _
-                    "VALUES('" & NipTampil & "'," & cAnak0.SelectedIndex + 1 & ",'" & tAnk(4).Text & "','" & tAnk(0).Text & "','" & tAnk(1).Text & "','" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "','" & cAnak2.SelectedIndex + 1 & "','" & Mid(cAnak1.Text, 1, 1) & "','" & cAnak3.Text & "','" & cAnak4.Text & "','" & a & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & tAnk(6).Text & "')"
+                    "VALUES('" & NipTampil & "'," & cAnak0.SelectedIndex + 1 & ",'" & Replace(tAnk(4).Text, "'", "''") & "','" & Replace(tAnk(0).Text, "'", "''") & "','" & Replace(tAnk(1).Text, "'", "''") & "','" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "','" & cAnak2.SelectedIndex + 1 & "','" & Mid(cAnak1.Text, 1, 1) & "','" & Replace(cAnak3.Text, "'", "''") & "','" & Replace(cAnak4.Text, "'", "''") & "','" & a & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tAnk(6).Text, "'", "''") & "')"
         Else
             Eks = "UPDATE anak SET ank_istri = " & cAnak0.SelectedIndex + 1 & ", " &
-                  "ank_posisi = '" & tAnk(4).Text & "', " &
-                  "ank_anknam = '" & tAnk(0).Text & "', " &
-                  "ank_temlhr = '" & tAnk(1).Text & "', " &
+                  "ank_posisi = '" & Replace(tAnk(4).Text, "'", "''") & "', " &
+                  "ank_anknam = '" & Replace(tAnk(0).Text, "'", "''") & "', " &
+                  "ank_temlhr = '" & Replace(tAnk(1).Text, "'", "''") & "', " &
                   "ank_tgllhr = '" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "', " &
                   "ank_status = '" & cAnak2.SelectedIndex + 1 & "', " &
                   "ank_anksex = '" & Mid(cAnak1.Text, 1, 1) & "', " &
-                  "ank_pnddk = '" & cAnak3.Text & "', " &
-                  "ank_job = '" & cAnak4.Text & "', " &
+                  "ank_pnddk = '" & Replace(cAnak3.Text, "'", "''") & "', " &
+                  "ank_job = '" & Replace(cAnak4.Text, "'", "''") & "', " &
                   "ank_anknip = '" & a & "', " &
-                  "ank_pen = '" & tAnk(6).Text & "', " &
+                  "ank_pen = '" & Replace(tAnk(6).Text, "'", "''") & "', " &
                   "ank_updtby = '" & Pengguna(1) & "', " &
                   "ank_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " &
                   "WHERE ank_id = " & Int(tAnak5.Text)
