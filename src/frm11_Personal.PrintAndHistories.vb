@@ -384,9 +384,9 @@ Partial Public Class frm11_Personal
                 .Columns(2).DefaultCellStyle.WrapMode = DataGridViewTriState.[True]
                 .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
 
-                GridColor(grdJab, Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)),
-                     Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(247, Byte), Integer)),
-                     Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)))
+                GridColor(grdJab, Color.FromArgb(56, 68, 79),
+                     Color.FromArgb(241, 242, 247),
+                     Color.FromArgb(56, 68, 79))
 
             End If
         End With
@@ -475,9 +475,9 @@ Partial Public Class frm11_Personal
                 .Columns(9).DefaultCellStyle.WrapMode = DataGridViewTriState.[True]
                 .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
 
-                GridColor(grdGol, Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)),
-                     Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(247, Byte), Integer)),
-                     Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)))
+                GridColor(grdGol, Color.FromArgb(56, 68, 79),
+                     Color.FromArgb(241, 242, 247),
+                     Color.FromArgb(56, 68, 79))
 
             End If
         End With
@@ -567,9 +567,9 @@ Partial Public Class frm11_Personal
                 .Columns(10).HeaderText = "GLR BK"
                 .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
 
-                GridColor(grdDik, Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)),
-                     Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(247, Byte), Integer)),
-                     Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)))
+                GridColor(grdDik, Color.FromArgb(56, 68, 79),
+                     Color.FromArgb(241, 242, 247),
+                     Color.FromArgb(56, 68, 79))
             End If
         End With
 
@@ -649,9 +649,9 @@ Partial Public Class frm11_Personal
                 .Columns(7).DefaultCellStyle.WrapMode = DataGridViewTriState.[True]
                 .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
 
-                GridColor(grdLat, Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)),
-                     Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(247, Byte), Integer)),
-                     Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)))
+                GridColor(grdLat, Color.FromArgb(56, 68, 79),
+                     Color.FromArgb(241, 242, 247),
+                     Color.FromArgb(56, 68, 79))
             End If
         End With
 
