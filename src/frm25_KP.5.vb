@@ -259,7 +259,7 @@ Partial Public Class frm25_KP
             pUsulTop.Enabled = True
             grdUsul.Enabled = True
             pCtrl.Enabled = True
-            tDetil = Nothing
+            tDetil = New DataTable
             setBindingDet(False)
             KosongDetil()
             lblFile.Text = ""
