@@ -453,9 +453,13 @@ SELESAI:
             IO.File.Delete(LokP + "\" & xNam)
         End If
 
-        Using Client As New System.Net.WebClient()
-            Client.DownloadFile("https://files.example/s1p1nt3r/upload/" & xNam, LokP + "\" & xNam)
-        End Using
+        Try
+            Using Client As New System.Net.WebClient()
+                Client.DownloadFile("https://files.example/s1p1nt3r/upload/" & xNam, LokP + "\" & xNam)
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
         If IO.File.Exists(LokP + "\" & xNam) = True Then
             xHsl = True
         End If
