@@ -338,6 +338,22 @@ Public Class LayananTests
             Klik(f.PicX)
         End Using
     End Sub
+    ''' <summary>Back from the all-data view, sending the batch shows a message instead of failing.</summary>
+    <Fact> Public Sub HargaSendAfterTheAllDataView()
+        Masuk("h2_har2", "198101012006041592", "0209", "020901")
+        Pegawai("197001012000031592", "Calon Kembali")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            f.txt1.Text = "H2/HAR/2"
+            Klik(f.BtnS)
+            Calon(f, "197001012000031592", "202")
+            Klik(f.btnTampil) : Klik(f.btnTampil)
+            Klik(f.BtnK)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("silahkan isi detail usulan"))
+            Klik(f.PicX)
+        End Using
+    End Sub
 #End Region
 
 #Region "frm24_Fasilitasi"

@@ -307,6 +307,26 @@ Public Class HukDisTests
         f.Close()
     End Sub
 
+    ''' <summary>Tambah then Batal leaves Ubah and Simpan updating the row shown.</summary>
+    <Fact> Public Sub EditAfterACancelledAddUpdatesTheRow()
+        Dim f = Buka("h2_huk4", "0112", "011201", "011202")
+        Baca("INSERT INTO rwdisiplin (hd_pnsnip, hd_jnshuk, hd_noskep, hd_tgskep, hd_tmthuk) VALUES (@p0, '1', 'SK/H2/1', '2021-05-01', '2021-05-02')", NipHuk)
+        f.tCariNama.Text = "HUKDIS G4"
+        Klik(f.BtnT)
+        Klik(f.BtnB)
+        f.tCariNama.Text = ""
+        f.tCariNama.Text = "HUKDIS G4"
+        Klik(f.BtnU)
+        f.tHukDis6.Text = "SK/H2/1-B"
+        Using j As New Jawab
+            Klik(f.BtnS)
+        End Using
+        Dim t = Baca("SELECT hd_noskep FROM rwdisiplin WHERE hd_pnsnip = @p0", NipHuk)
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("SK/H2/1-B", t.Rows(0)(0))
+        f.Close()
+    End Sub
+
     ''' <summary>Rights: adding, editing and deleting each need their own code.</summary>
     <Fact> Public Sub ChangesNeedTheirRights()
         Dim f = Buka("g4_huk3", "0112")

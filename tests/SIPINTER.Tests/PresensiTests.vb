@@ -282,6 +282,21 @@ Public Class PresensiTests
         Assert.Equal("OLD", s.Select("bln = '" & Format(awal.AddMonths(-1).Month, "00") & "'")(0)("kd_skpd"))
     End Sub
 
+    <Fact> Public Sub InactivatingLeavesTheChangedEmployeesList()
+        Unit()
+        Pegawai(NipPindah, "Pindah G10", "01", Today)
+        PegawaiAbsen(NipPindah, Today)
+        Dim f = Buka("h2_pr13")
+        Sambung(f)
+        f.dt0.Value = Today
+        f.dt1.Value = Today
+        Using j As New Jawab
+            Klik(f.btn0T)
+            Klik(f.Button2)
+        End Using
+        Assert.Equal("OLD", Absen("SELECT kd_skpd FROM com_master_pegawai WHERE nip = @p0", NipPindah).Rows(0)(0))
+    End Sub
+
     <Fact> Public Sub SyncWaitsForAConnectionAndAWrongPasswordIsRefused()
         Pegawai(NipPindah, "Pindah G10", "01", Today)
         PegawaiAbsen(NipPindah, Today)
