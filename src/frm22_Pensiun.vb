@@ -145,6 +145,8 @@ Public Class frm22_Pensiun
             sUsul = New BindingSource
             setBinding(True)
             LoadDetil()
+        ElseIf sUsul IsNot Nothing Then
+            setBinding(False) : txt0.Text = "" : statU.Text = "" : KosongUsul()
         End If
     End Sub
     Public Sub setCmbU()
