@@ -142,12 +142,13 @@ Public Class frm24_Fasilitasi
         End If
         tUsul = New DataTable
         SetTabelPG(tUsul, MyQ)
-        ' With no rows, sUsul and the current bindings are left as they were and the detail is not
-        ' reloaded.
+        ' With no rows, the fields are unbound and emptied, which empties the detail too.
         If tUsul.Rows.Count <> 0 Then
             sUsul = New BindingSource
             setBinding(True)
             LoadDetil()
+        ElseIf sUsul IsNot Nothing Then
+            setBinding(False) : txt0.Text = "" : statU.Text = "" : KosongUsul()
         End If
     End Sub
 
