@@ -96,7 +96,7 @@ Partial Public Class frm23_Penghargaan
         GridColor(myGrd, Color.FromArgb(50, 103, 158), Color.FromArgb(198, 214, 232), Color.SteelBlue)
     End Sub
 
-    Private Sub frm13_Penghargaan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm23_Penghargaan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadStat()
         MYt = {txtU0, txtU1, txtU2, txtU3, txtU4, txtU5, txtU6, txtU7}
         sa = {sa0, sa1, sa2, sa3, sa4, sa5, sa6}

@@ -72,7 +72,7 @@ Partial Public Class frm45_Petajab
     Private Sub frm45_Petajab_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
         tPetaJab = Nothing
     End Sub
-    Private Sub frmBaperjakat_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm45_Petajab_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         FillTestTable()
         CreateTree()
         ' "0" means no panel is open, and the arrow handlers read this value.
