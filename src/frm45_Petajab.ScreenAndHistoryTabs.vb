@@ -73,7 +73,7 @@ Partial Public Class frm45_Petajab
         tPetaJab = Nothing
     End Sub
     Private Sub frm45_Petajab_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        FillTestTable()
+        LoadPositionTable()
         CreateTree()
         ' "0" means no panel is open, and the arrow handlers read this value.
         xRW = "0"
@@ -380,7 +380,7 @@ Partial Public Class frm45_Petajab
         End If
     End Sub
 
-    Private Sub FillTestTable()
+    Private Sub LoadPositionTable()
         tPetaJab = New DataTable()
         ' FindLevel and the level loop read the aliases a to d by name, so renaming them here
         ' means changing those reads too.
