@@ -355,7 +355,7 @@ Partial Public Class frm23_Penghargaan
         If tDetil.Rows.Count <> 0 Then
             sDetil = New BindingSource
             setBindingDet(True)
-            Me.Text = "Menampilkan Data Usul Penghargaan Sejumlah: " & CType(grdDetil.RowCount, String)
+            Me.Text = "Menampilkan Data Usul Penghargaan Sejumlah: " & grdDetil.RowCount
         Else
             Me.Text = "Menampilkan Data Usul Penghargaan Sejumlah: ---"
             sDetil = New BindingSource

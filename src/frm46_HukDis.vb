@@ -246,14 +246,14 @@ Public Class frm46_HukDis
         Dim SQL As String = ""
         If PlusHD = True Then
             If DGV.RowCount <> Nothing Then
-                PosHD = CInt(DGV.RowCount)
+                PosHD = DGV.RowCount
             Else
                 PosHD = 0
             End If
             ' Dates are written as yyyy-MM-dd text. The employee NIP comes from tHukDis1.
             SQL = "INSERT INTO rwdisiplin (hd_pnsnip,hd_jnshuk,hd_noskep,hd_pp,hd_ket,hd_tgskep,hd_tmthuk,hd_creaby,hd_creadt) VALUES ('" & SqlTeks(tHukDis1.Text) & "', '" & SqlTeks(cbHukDis.SelectedValue) & "', '" & SqlTeks(tHukDis6.Text) & "', '" & SqlTeks(tHukDis7.Text) & "', '" & SqlTeks(tHukDis8.Text) & "', '" & Format(dtHukDis0.Value, "yyyy-MM-dd") & "', '" & Format(dtHukDis1.Value, "yyyy-MM-dd") & "', '" & SqlTeks(Pengguna(1)) & "', '" & Format(Now, "yyyy-MM-dd") & "')"
         Else
-            If bsHukDis IsNot Nothing Then PosHD = CInt(bsHukDis.Position) Else PosHD = 0
+            If bsHukDis IsNot Nothing Then PosHD = bsHukDis.Position Else PosHD = 0
             SQL = "UPDATE rwdisiplin SET hd_jnshuk='" & SqlTeks(cbHukDis.SelectedValue) & "', " &
             "hd_noskep='" & SqlTeks(tHukDis6.Text) & "', " &
             "hd_pp='" & SqlTeks(tHukDis7.Text) & "', " &
