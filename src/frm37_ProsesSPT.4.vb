@@ -10,24 +10,24 @@ Partial Public Class frm37_ProsesSPT
         ElseIf txtU7.Text = "" Then
             MsgBox("Nomor SK belum diisi!", MsgBoxStyle.Question) : txtU7.Focus()
         ElseIf MsgBox("Data akan dikirim ke simpeg ?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Ok Then
-            Eksekusi("UPDATE mts_fun SET mtsfun_stat = 6, mtsfun_unker = '" & MYt(10).Text & "', mtsfun_unitnam = '" & MYt(9).Text & "', mtsfun_skfun = '" & MYt(7).Text & "', mtsfun_kdjbfnew = '" & cbU.SelectedValue & "', " & _
-                     "mtsfun_jbfnew = '" & cbU.Text & "', " & _
+            Eksekusi("UPDATE mts_fun SET mtsfun_stat = 6, mtsfun_unker = '" & SqlTeks(MYt(10).Text) & "', mtsfun_unitnam = '" & SqlTeks(MYt(9).Text) & "', mtsfun_skfun = '" & SqlTeks(MYt(7).Text) & "', mtsfun_kdjbfnew = '" & SqlTeks(cbU.SelectedValue) & "', " & _
+                     "mtsfun_jbfnew = '" & SqlTeks(cbU.Text) & "', " & _
                      "mtsfun_tglnew = '" & Format(dtU.Value, "yyyy-MM-dd") & "', " & _
                      "mtsfun_updtby = '" & Pengguna(1) & "', " & _
                      "mtsfun_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' " & _
                      "WHERE mtsfun_id = " & MYt(0).Text)
 
             Eksekusi("INSERT INTO rwkerja (krj_nip,krj_kdunker,krj_nmunker,krj_tmt,krj_sktugas,krj_tglsk,krj_kdjab,krj_namjab,kjr_creaby,krj_creadt) " & _
-             " VALUES ('" & txtU1.Text & "','" & txtU10.Text & "','" & txtU9.Text & "','" & Format(dtU.Value, "yyyy-MM-dd") & "','" & txtU7.Text & "','" & Format(dtU.Value, "yyyy-MM-dd") & "','" & cbU.SelectedValue & "','" & cbU.Text & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')")
+             " VALUES ('" & SqlTeks(txtU1.Text) & "','" & SqlTeks(txtU10.Text) & "','" & SqlTeks(txtU9.Text) & "','" & Format(dtU.Value, "yyyy-MM-dd") & "','" & SqlTeks(txtU7.Text) & "','" & Format(dtU.Value, "yyyy-MM-dd") & "','" & SqlTeks(cbU.SelectedValue) & "','" & SqlTeks(cbU.Text) & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')")
 
             Eksekusi("UPDATE dbpns SET " & _
-            "pns_unitor = '" & txtU10.Text & "'," & _
-            "pns_namunor = '" & txtU9.Text & "'," & _
-            "pns_jabfum = '" & cbU.SelectedValue & "'," & _
-            "pns_namjab = '" & cbU.Text & "'," & _
+            "pns_unitor = '" & SqlTeks(txtU10.Text) & "'," & _
+            "pns_namunor = '" & SqlTeks(txtU9.Text) & "'," & _
+            "pns_jabfum = '" & SqlTeks(cbU.SelectedValue) & "'," & _
+            "pns_namjab = '" & SqlTeks(cbU.Text) & "'," & _
             "pns_updtby = '" & Pengguna(1) & "'," & _
             "pns_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' " & _
-            "WHERE pns_pnsnip = '" & txtU1.Text & "'")
+            "WHERE pns_pnsnip = '" & SqlTeks(txtU1.Text) & "'")
 
             MsgBox("Data telah masuk ke simpeg !", MsgBoxStyle.Information)
             LoadJFU(cbTahun.Text)
@@ -70,14 +70,14 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub grdJFU_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles grdJFU.DataError
-        bsD.Filter = "m = '" & cmbStatP.Text & "'"
+        bsD.Filter = If(cmbStatP.Text = "", "", "m = '" & cmbStatP.Text & "'")
     End Sub
 
     Private Sub dtU_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtU.ValueChanged
         If btnUt.Enabled = True Then Exit Sub
         If DateValue(dtU.Value).Day > 5 Then
             MsgBox("Maaf tanggal/TMT SPT tidak boleh lebih dari tanggal 5", 1 & 64, "TANGGAL " & DateValue(dtU.Value).Day & "TIDAK SESUAI")
-            dtU.Value = New DateTime(DateTime.Now.Year, DateTime.Now.Month, 1)
+            dtU.Value = New DateTime(dtU.Value.Year, dtU.Value.Month, 1)
             Exit Sub
         End If
     End Sub
