@@ -150,7 +150,7 @@ Public Class frm31_Cuti
             t3.DataBindings.Add(New Binding("Text", Bsf, "b", True))
             t2.DataBindings.Add(New Binding("Text", Bsf, "d", True))
             TxStat.DataBindings.Add(New Binding("Text", Bsf, "g", True))
-            txtJenis.DataBindings.Add(New Binding("Text", Bsf, "e", True))
+            txtJenis.DataBindings.Add(New Binding("Text", Bsf, "f", True))
             tU2.DataBindings.Add(New Binding("Text", Bsf, "j", True))
 
             dtU2.DataBindings.Add(New Binding("Text", Bsf, "k", True))
@@ -478,7 +478,6 @@ Public Class frm31_Cuti
                         xA = CreateObject("Excel.Application")
                         xB = xA.Workbooks.Open(App_Path & "\asset\TandaTerima.xls")
                         xC = xB.Worksheets("BKD")
-                        ' txtJenis is bound to column e, the leave type id, not its name.
                         xC.Cells(1, 2) = txtJenis.Text.ToUpper
                         xC.Cells(5, 4) = "Nomor: " & tU2.Text
                         xC.Cells(5, 5) = "Tanggal: " & SebutTanggal(dtU3.Value)
