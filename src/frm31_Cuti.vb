@@ -596,6 +596,10 @@ Public Class frm31_Cuti
 
         ' Fills tDataCuti with the mts_temb lookup rows for this NIP.
         SetTabel(tDataCuti, sSqlC, "delapan")
+        If tDataCuti.Rows.Count = 0 Then
+            MsgBox("Template surat untuk unit kerja ini tidak ditemukan !", vbInformation, "DATA?")
+            Exit Sub
+        End If
 
         With myGrd
             ' Uses the grid's current row, the same row the bound text boxes show.
@@ -605,7 +609,7 @@ Public Class frm31_Cuti
             ' day count and 10 letter date. ct_jmlhr holds the count followed by its wording in
             ' brackets, for example 12 becomes "12 (" & LCase(Trim(Terbilang(12))) & ")". Commas
             ' in temb_1 to temb_6 become semicolons. In temb_3 to temb_7, "Ybs" becomes "Ybs.
-            ' (name)". Rows(0) assumes the lookup returned at least one row.
+            ' (name)".
             EntryData("INSERT INTO mtsct(ct_barcode,ct_no,ct_nama,ct_nip,ct_pangkat,ct_jab,ct_unor,ct_mulai,ct_sampai,ct_jmlhr,ct_tgl,ct_tmb1,ct_tmb2,ct_tmb3,ct_tmb4,ct_tmb5,ct_tmb6,ct_tmb7) VALUES('" & EscSql(t3.Text) & "','" & EscSql(tU2.Text) & "','" & EscSql(t1.Text) & "','" & EscSql(PisahNIP(t3.Text)) & "','" & EscSql(.Item(17, xRow).Value.ToString()) & "','" & EscSql(.Item(8, xRow).Value.ToString()) & "','" & EscSql(.Item(3, xRow).Value.ToString()) & "','" & SebutTanggal(CDate(.Item(12, xRow).Value)) & "','" & SebutTanggal(CDate(.Item(13, xRow).Value)) & "','" & .Item(11, xRow).Value & " (" & LCase(Trim(Terbilang(.Item(11, xRow).Value))) & ")','" & SebutTanggal(CDate(.Item(10, xRow).Value)) & "','" & EscSql(Replace(tDataCuti.Rows(0).Item(1).ToString, ",", ";")) & "','" & EscSql(Replace(tDataCuti.Rows(0).Item(2).ToString, ",", ";")) & "','" & Replace(EscSql(Replace(tDataCuti.Rows(0).Item(3).ToString, ",", ";")), "Ybs", "Ybs. (" & EscSql(t1.Text) & ")") & "','" & Replace(EscSql(Replace(tDataCuti.Rows(0).Item(4).ToString, ",", ";")), "Ybs", "Ybs. (" & EscSql(t1.Text) & ")") & "','" & Replace(EscSql(Replace(tDataCuti.Rows(0).Item(5).ToString, ",", ";")), "Ybs", "Ybs. (" & EscSql(t1.Text) & ")") & "','" & Replace(EscSql(Replace(tDataCuti.Rows(0).Item(6).ToString, ",", ";")), "Ybs", "Ybs. (" & EscSql(t1.Text) & ")") & "','" & Replace(EscSql(tDataCuti.Rows(0).Item(7).ToString), "Ybs", "Ybs. (" & EscSql(t1.Text) & ")") & "')")
         End With
         tDataCuti = Nothing
