@@ -730,6 +730,8 @@ Public Class frm31_Cuti
             xlApp.Visible = True
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            xlWB.Close(False)
+            xlApp.Quit()
             xlApp = Nothing
             xlWB = Nothing
 
