@@ -121,6 +121,7 @@ Public Class frm31_Cuti
         Else
             Bsf = New BindingSource
             setBinding(False)
+            lblCuti.Text = "Jumlah data dalam tabel : 0"
         End If
     End Sub
     Private Sub setBinding(Nyambung As Boolean)
