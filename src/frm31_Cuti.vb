@@ -222,7 +222,7 @@ Public Class frm31_Cuti
             Next
         End With
     End Sub
-    Private Sub frmLayanan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm31_Cuti_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The current year is typed into the combo even when it is not among the listed years.
         cmbTh.Text = Year(Now())
         setCombo()

@@ -184,7 +184,7 @@ Public Class frm31_CutiProses
         End With
     End Sub
 
-    Private Sub frmLayanan_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm31_CutiProses_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Setting cmbTh.Text to the current year works even when that year is not in the designer
         ' list, because LoadData reads the text, not the selected item.
         cmbTh.Text = (Year(Now))

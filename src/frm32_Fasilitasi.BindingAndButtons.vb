@@ -186,7 +186,7 @@ Partial Public Class frm32_Fasilitasi
         End If
     End Sub
 
-    Private Sub frmLayanan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm32_Fasilitasi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' setCombo must run before the combos are set to "Semua", so that the text can match a
         ' loaded item. The row count is read after LoadData has filled the grid.
         cbTH.Text = Year(Now())

@@ -31,12 +31,12 @@ Public Class frm34_RekapJFT
     ''' <summary>
     ''' The Handles clauses bind these handlers to this form, whatever their names say.
     ''' </summary>
-    Private Sub frm33_RekapStr_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub frm34_RekapJFT_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         tRJAB = Nothing
         sRJAB = Nothing
     End Sub
 
-    Private Sub frm33_RekapStr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm34_RekapJFT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadCombo()
         cb1.Text = ""
     End Sub

@@ -149,11 +149,11 @@ Public Class frm35_RekapTgsTam
         GridColor(DGV, Color.FromArgb(141, 68, 171), Color.FromArgb(236, 255, 255), Color.FromArgb(141, 68, 171))
         lblRekap.Text = "Menampilkan " & DGV.RowCount & " Jabatan"
     End Sub
-    Private Sub frm33_RekapStr_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub frm35_RekapTgsTam_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         tRJAB = Nothing
         sRJAB = Nothing
     End Sub
-    Private Sub frm33_RekapStr_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frm35_RekapTgsTam_Load(sender As Object, e As EventArgs) Handles Me.Load
         LoadCombo()
         cb0.Text = "Total" : cb1.Text = ""
     End Sub

@@ -76,7 +76,7 @@ Partial Public Class frm37_ProsesSPT
         frm0_menu.Focus()
     End Sub
 
-    Private Sub frmCetakSK_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm37_ProsesSPT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The arrays hold the fields in the order of the digit in their names: MYt has indexes 0
         ' to 10 and MYf has 0 to 12.
