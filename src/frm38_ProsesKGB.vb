@@ -117,9 +117,6 @@ Public Class frm38_ProsesKGB
     End Sub
 
     Private Sub SetBindingKGB(ByVal stat As Boolean)
-        For i As Integer = 0 To 6
-        Next
-
         sBerkala = New BindingSource
 
         sBerkala.DataSource = Nothing
