@@ -133,6 +133,7 @@ Partial Public Class frm43_Editor
     ''' </summary>
     Private Sub btTGSTAM3_Click(sender As Object, e As EventArgs) Handles btTgsTam3.Click
         'Batal edit tugas tambahan
+        PlusTGSTAM = False
         LoadTGSTAM(tKey.Text)
         setBtnRw(btTGSTAM, True)
         DGVTgsTam.Enabled = True
