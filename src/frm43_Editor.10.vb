@@ -84,6 +84,7 @@ Partial Public Class frm43_Editor
 
 
     Private Sub btLatPim3_Click(sender As System.Object, e As System.EventArgs) Handles btLatPim3.Click
+        PlusLatPIM = False
         LoadLatPim(tKey.Text)
 
         setBtnRw(btLatPim, True)
@@ -488,6 +489,7 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub btKGB3_Click(sender As System.Object, e As System.EventArgs) Handles btKGB3.Click
+        PlusKGB = False
         LoadKGB(tKey.Text)
 
         setBtnRw(btKGB, True)
