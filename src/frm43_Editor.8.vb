@@ -399,6 +399,7 @@ Partial Public Class frm43_Editor
 
     End Sub
     Private Sub btGol3_Click(sender As Object, e As EventArgs) Handles btGol3.Click
+        PlusGol = False
         LoadGol(tKey.Text)
         setBtnRw(btGol, True)
         DGVgol.Enabled = True
