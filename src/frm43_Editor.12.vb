@@ -197,10 +197,13 @@ Partial Public Class frm43_Editor
         ' grid columns use. The newest TMT comes first.
         Dim qy As String = "SELECT krj_id as a,krj_jnsjab as b,krj_kdunker as c,krj_nmunker as d,krj_kdjab as e,krj_namjab as f,krj_sktugas as g,krj_tmt as h,krj_tglsk as i FROM rwkerja WHERE krj_nip = '" & MySqlHelper.EscapeString(If(xNIP, "")) & "' ORDER BY krj_tmt DESC"
         mSIPINTER.SetTabelPG(tbRWKERJA, qy)
-        ' With no rows the grid is emptied and SetBindingRWKERJA is not called.
+        ' With no rows the fields are unbound and emptied.
         If tbRWKERJA.Rows.Count = 0 Then
+            SetBindingRWKERJA(False)
+            KosongRWKERJA()
             DGVRWKERJA.DataSource = Nothing
             Me.Cursor = Cursors.Default
+            lblRWKERJA.Text = "Jumlah : 0 baris"
         Else
             SetBindingRWKERJA(True)
             Me.Cursor = Cursors.Default
