@@ -290,8 +290,11 @@ Partial Public Class frm43_Editor
         Dim bpes As String = "SELECT x.idbrkl AS a,y.nm_gol as b,x.gol as c,y.nm_pkt as d,x.skbrkl as e,x.tmtbrkl as f,x.tglbrkl as g,x.mkth as h,x.mkbl as i,x.pokokbrkl as j,x.pejabat as k FROM rwberkala x LEFT JOIN golru y ON x.gol = y.kd_gol WHERE x.nip =  '" & SaveSQL(xNIP) & "' ORDER BY gol,tmtbrkl"
         SetTabelPG(tbKGB, bpes)
         If tbKGB.Rows.Count = 0 Then
+            SetBindingKGB(False)
+            KosongTxt(txKGB)
             DGVkgb.DataSource = Nothing
             Cursor = Cursors.Default
+            lblKGB.Text = "Jumlah : 0 baris"
 
         Else
             SetBindingKGB(True)
