@@ -66,8 +66,11 @@ Partial Public Class frm43_Editor
 
         If tbGol.Rows.Count = 0 Then
             ' Tidak ada baris, kosongkan DGV
+            SetBindingGol(False)
+            KosongGol()
             DGVgol.DataSource = Nothing
             Me.Cursor = Cursors.Default
+            lblGol.Text = "Jumlah : 0 baris"
         Else
             ' Bindings are only rebuilt when there are rows.
             SetBindingGol(True)
