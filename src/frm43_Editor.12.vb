@@ -36,7 +36,7 @@ Partial Public Class frm43_Editor
             mSIPINTER.Eksekusi(qy)
             'Jika mutasi terakhir diupdate maka data utama harus diupdate juga
             setBtnRw(btTGSTAM, True)
-            KunciTGSTAM(True)
+            KunciTGSTAM(False)
             DGVTgsTam.Enabled = True
             PlusTGSTAM = False
             MsgBox("Data berhasil tersimpan!", MsgBoxStyle.Information, "SUKSES!!!")
@@ -113,7 +113,7 @@ Partial Public Class frm43_Editor
                 MsgBox("Update RW Tugas tambahan gagal", vbOKOnly + vbCritical, "GAGAL!!!")
             End If
             setBtnRw(btTGSTAM, True)
-            KunciTGSTAM(True)
+            KunciTGSTAM(False)
             DGVTgsTam.Enabled = True
             PlusTGSTAM = False
             MsgBox("Data berhasil tersimpan!", MsgBoxStyle.Information, "SUKSES!!!")
