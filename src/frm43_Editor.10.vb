@@ -71,7 +71,6 @@ Partial Public Class frm43_Editor
         MsgBox("Data berhasil tersimpan!", MsgBoxStyle.Information, "SUKSES!!!")
         LoadLatPim(tKey.Text)
 
-        SetIsiPim(False)
         LoadPer(tKey.Text)
         Try
             ' The position is restored only after reloading, because the reload replaces the bound
@@ -85,13 +84,12 @@ Partial Public Class frm43_Editor
 
     Private Sub btLatPim3_Click(sender As System.Object, e As System.EventArgs) Handles btLatPim3.Click
         PlusLatPIM = False
+        SetIsiPim(True)
         LoadLatPim(tKey.Text)
 
         setBtnRw(btLatPim, True)
         DGVLatPim.Enabled = True
         tLatPim1.Focus()
-
-        SetIsiPim(False)
     End Sub
 
     Private Sub btLatPim4_Click(sender As System.Object, e As System.EventArgs) Handles btLatPim4.Click
