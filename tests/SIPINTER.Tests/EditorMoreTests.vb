@@ -371,4 +371,58 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub TechnicalTrainingEditAfterACancelledAddUpdatesTheRow()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h4_tekbtl", "198601012010041631", "010901", "010902")
+            Baca("INSERT INTO rwdiklattek (lat_nip, lat_jns, lat_namlat, lat_lok, lat_instansi, lat_sttp, lat_jam, lat_tglsttp, lat_mulai, lat_selesai) VALUES (@p0, 'Teknis', 'Diklat Arsip', 'Lanrivik', 'BKPSDM', 'STTPL-3', 40, '2018-06-30', '2018-06-25', '2018-06-30')", Nip)
+            Klik(f.PicL1)
+            Klik(f.btLatTek0)
+            Klik(f.btLatTek3)
+            Klik(f.btLatTek1)
+            f.tLatTek1.Text = "Diklat Kearsipan"
+            Klik(f.btLatTek2)
+            Dim r = Baca("SELECT lat_namlat FROM rwdiklattek WHERE lat_nip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("Diklat Kearsipan", r.Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub TechnicalTrainingHoursInWordsAreRefused()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h4_tekjam", "198601012010041632", "010901")
+            Klik(f.PicL1)
+            Klik(f.btLatTek0)
+            f.cbLatTek.Text = "Teknis"
+            f.tLatTek1.Text = "Diklat Arsip" : f.tLatTek2.Text = "Lanrivik" : f.tLatTek3.Text = "BKPSDM" : f.tLatTek4.Text = "STTPL-3" : f.tLatTek5.Text = "empat puluh"
+            f.dtLatTek0.Value = New Date(2018, 6, 30)
+            f.dtLatTek1.Value = New Date(2018, 6, 25)
+            Klik(f.btLatTek2)
+            Assert.Contains(j.Pesan, Function(p) p.Contains("angka"))
+            Assert.Equal(0, Baca("SELECT 1 FROM rwdiklattek WHERE lat_nip = @p0", Nip).Rows.Count)
+            Tutup()
+        End Using
+    End Sub
+
+    <Fact> Public Sub ExtraDutyEditForAnEmployeeWithoutDutiesLeavesThePreviousOnesRow()
+        Const Lain As String = "198404042009041017"
+        BuatTugas()
+        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h4_tgslain", "198601012010041633", "010702")
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_kdtgs, tgs_nmtgs, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Pengangkatan Pertama', '02916', 'Kepala Sekolah Uji', 'SK-TGS-9', '2021-01-04' FROM rwtgstam", Nip)
+            Klik(f.PicL1)
+            Assert.Equal("SK-TGS-9", f.tTgsTam3.Text)
+            f.tKey.Text = Lain
+            Klik(f.PicL1)
+            Klik(f.btTgsTam1)
+            f.tTgsTam3.Text = "SK-LAIN"
+            Klik(f.btTgsTam2)
+            Assert.Equal("SK-TGS-9", Baca("SELECT tgs_nosk FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+    End Sub
+
 End Class

@@ -364,4 +364,21 @@ Public Class EditorTests
         Baca("DELETE FROM rwdisiplin WHERE hd_pnsnip = @p0", Nip)
     End Sub
 
+    <Fact> Public Sub OlderPositionLeavesTheCurrentPosition()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h4_jab", "198101012006041013", "010501")
+            Baca("INSERT INTO rwjabatan (jab_pnsnip, jab_nmjab, jab_tmtjab, jab_tgskep) VALUES (@p0, 'Pengadministrasi', '2016-01-01', '2016-01-01'), (@p0, 'Analis', '2021-01-01', '2021-01-01')", Nip)
+            Klik(f.PicL1)
+            Klik(f.btJab0)
+            f.cbJab0.Text = "Jabatan Fungsional Umum"
+            f.tJnsJab.Text = "3"
+            f.tJab3.Text = "JFU02" : f.tJab4.Text = "Pengelola Data" : f.tJab8.Text = "SK-JAB-6"
+            f.dtJab0.Value = New Date(2018, 2, 1)
+            Klik(f.btJab2)
+            Assert.Equal(3, Baca("SELECT 1 FROM rwjabatan WHERE jab_pnsnip = @p0", Nip).Rows.Count)
+            Assert.Equal("Analis", Baca("SELECT pns_namjab FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
 End Class
