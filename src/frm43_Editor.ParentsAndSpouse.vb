@@ -57,9 +57,9 @@ Partial Public Class frm43_Editor
                         "'" & AmanSql(tKey.Text) & "'" &
                         ",'" & AmanSql(txRWKERJA(1).Text) & "'" &
                         ",'" & AmanSql(txRWKERJA(2).Text) & "'" &
-                        ",'" & Format(CDate(dtRWKERJA(0).Value), "yyyy-MM-dd") & "'" &
+                        ",'" & Format(dtRWKERJA(0).Value, "yyyy-MM-dd") & "'" &
                         ",'" & AmanSql(txRWKERJA(5).Text) & "'" &
-                        ",'" & Format(CDate(dtRWKERJA(1).Value), "yyyy-MM-dd") & "'" &
+                        ",'" & Format(dtRWKERJA(1).Value, "yyyy-MM-dd") & "'" &
                         ",'" & cbKerja0.SelectedIndex + 1 & "'" &
                         ",'" & AmanSql(txRWKERJA(3).Text) & "'" &
                         ",'" & AmanSql(txRWKERJA(4).Text) & "'" &
@@ -77,8 +77,8 @@ Partial Public Class frm43_Editor
             isi = "UPDATE rwkerja SET krj_kdunker='" & AmanSql(txRWKERJA(1).Text) &
                 "', krj_nmunker='" & AmanSql(txRWKERJA(2).Text) &
                 "', krj_sktugas='" & AmanSql(txRWKERJA(5).Text) &
-                "', krj_tmt='" & Format(CDate(dtRWKERJA(0).Value), "yyyy-MM-dd") &
-                "', krj_tglsk='" & Format(CDate(dtRWKERJA(1).Value), "yyyy-MM-dd") &
+                "', krj_tmt='" & Format(dtRWKERJA(0).Value, "yyyy-MM-dd") &
+                "', krj_tglsk='" & Format(dtRWKERJA(1).Value, "yyyy-MM-dd") &
                 "', krj_jnsjab='" & cbKerja0.SelectedIndex + 1 &
                 "', krj_kdjab='" & AmanSql(txRWKERJA(3).Text) &
                 "', krj_namjab='" & AmanSql(txRWKERJA(4).Text) &

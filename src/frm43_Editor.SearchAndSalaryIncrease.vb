@@ -297,7 +297,7 @@ Partial Public Class frm43_Editor
         Else
             SetBindingKGB(True)
             Cursor = Cursors.Default
-            lblKGB.Text = "Jumlah : " & CStr(DGVkgb.RowCount) & " baris"
+            lblKGB.Text = "Jumlah : " & DGVkgb.RowCount & " baris"
         End If
 
 
