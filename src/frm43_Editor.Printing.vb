@@ -8,8 +8,7 @@ Partial Public Class frm43_Editor
     ''' single-quoted SQL literal.
     ''' </summary>
     Private Function SqlStr(ByVal v As Object) As String
-        Dim s As String = "" & v
-        Return MySqlHelper.EscapeString(s)
+        Return MySqlHelper.EscapeString("" & v)
     End Function
 
     Private Sub RptDataUtama()
