@@ -4,7 +4,7 @@ Partial Public Class frm43_Editor
 #Region "Riwayat Diklat_Struktural(9)"
     '========RIWAYAT DIKLATSTRUKTURAL
     Private Sub btLatPim2_Click(sender As System.Object, e As System.EventArgs) Handles btLatPim2.Click
-        Dim bpes As String = ""
+        Dim Query As String = ""
         '**** CEK KEKOSONGAN ***
         For s = 0 To 5
             ' Index 0 holds the record id (used in the UPDATE's WHERE), which is empty for new
@@ -40,14 +40,14 @@ Partial Public Class frm43_Editor
 
             ' cbLatPim lists refdiklatstr's names in code order, so the chosen item's position
             ' plus one is its lat_kodlat code.
-            bpes = "INSERT INTO rwdiklat (lat_pnsnip,lat_kodlat,lat_lokasi,lat_instansi,lat_angkat,lat_sttpp,lat_jmljam,lat_tmtlat,lat_mulai,lat_selesai,lat_creaby,lat_creadt) " & _
+            Query = "INSERT INTO rwdiklat (lat_pnsnip,lat_kodlat,lat_lokasi,lat_instansi,lat_angkat,lat_sttpp,lat_jmljam,lat_tmtlat,lat_mulai,lat_selesai,lat_creaby,lat_creadt) " & _
                               "VALUES('" & SaveSQL(tKey.Text) & "','" & SaveSQL(CStr(cbLatPim.Items.IndexOf(cbLatPim.Text) + 1)) & "','" & SaveSQL(txLatPim(1).Text) & "','" & SaveSQL(txLatPim(2).Text) & "','" & SaveSQL(txLatPim(3).Text) & "','" & SaveSQL(txLatPim(4).Text) & "'," & Desimal(txLatPim(5).Text) & "," & _
                               "'" & Format(dtLatPim0.Value, "yyyy-MM-dd") & "','" & Format(dtLatPim1.Value, "yyyy-MM-dd") & "','" & Format(dtLatPim2.Value, "yyyy-MM-dd") & "','" & SaveSQL(Pengguna(1)) & "','" & Format(Now, "yyyy-MM-dd") & "')"
         Else
             ' On edit, the current position is kept so the same row is reselected after the
             ' reload.
             PosLatpIM = bsLatPim.Position
-            bpes = "UPDATE rwdiklat SET lat_kodlat = '" & SaveSQL(CStr(cbLatPim.Items.IndexOf(cbLatPim.Text) + 1)) & "', " & _
+            Query = "UPDATE rwdiklat SET lat_kodlat = '" & SaveSQL(CStr(cbLatPim.Items.IndexOf(cbLatPim.Text) + 1)) & "', " & _
                    "lat_lokasi = '" & SaveSQL(txLatPim(1).Text) & "', " & _
                    "lat_instansi = '" & SaveSQL(txLatPim(2).Text) & "', " & _
                    "lat_angkat = '" & SaveSQL(txLatPim(3).Text) & "', " & _
@@ -61,7 +61,7 @@ Partial Public Class frm43_Editor
                    "WHERE lat_id = " & Desimal(txLatPim(0).Text)
         End If
 
-        Eksekusi(bpes)
+        Eksekusi(Query)
 
         setBtnRw(btLatPim, True)
         SetIsiPim(True)
@@ -115,12 +115,12 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub CariData()
-        Dim bpes As String = ""
-        Dim bqok As String = ""
+        Dim Query As String = ""
+        Dim Saringan As String = ""
         ' A search by NIP ignores the unit criteria and disables the name filter, since at most
         ' one employee is expected.
         If tC0.Text <> "" Then
-            bqok = "AND pns_pnsnip = '" & SaveSQL(tC0.Text) & "'"
+            Saringan = "AND pns_pnsnip = '" & SaveSQL(tC0.Text) & "'"
             tC1.Text = ""
             tC2.Text = ""
             TC3.Text = ""
@@ -130,10 +130,10 @@ Partial Public Class frm43_Editor
             If tC1.Text = "" Then
                 ' Without a NIP, only employees whose pns_kedhuk starts with '0' are listed,
                 ' optionally narrowed to one unit.
-                bqok = "AND substring(pns_kedhuk from 1 for 1) = '0'"
+                Saringan = "AND substring(pns_kedhuk from 1 for 1) = '0'"
 
             Else
-                bqok = "AND substring(pns_kedhuk from 1 for 1) = '0' AND b.kdinsduk = '" & SaveSQL(tC1.Text) & "'"
+                Saringan = "AND substring(pns_kedhuk from 1 for 1) = '0' AND b.kdinsduk = '" & SaveSQL(tC1.Text) & "'"
             End If
             TC3.Text = ""
             TC3.Enabled = True
@@ -141,9 +141,9 @@ Partial Public Class frm43_Editor
 
         ' Column aliases a–e are relied on elsewhere: "a" binds tKey and "b" is the name used by
         ' the TC3 filter.
-        bpes = "SELECT a.pns_pnsnip as a,fullname(a.pns_glrdpn,a.pns_pnsnam,a.pns_glrblk) as b,a.pns_namjab as c,b.nminsduk as d,b.kdinsduk as e FROM dbpns a,refunkerdetil b where a.pns_unitor = b.kdunker " & bqok & " Order by b.kdinsduk, pns_golru desc, pns_statpn desc,pns_tmtgol asc,pns_kodesl asc, pns_thnker desc, pns_blnker desc,pns_jnsjab asc, pns_tgllhrdt asc"
+        Query = "SELECT a.pns_pnsnip as a,fullname(a.pns_glrdpn,a.pns_pnsnam,a.pns_glrblk) as b,a.pns_namjab as c,b.nminsduk as d,b.kdinsduk as e FROM dbpns a,refunkerdetil b where a.pns_unitor = b.kdunker " & Saringan & " Order by b.kdinsduk, pns_golru desc, pns_statpn desc,pns_tmtgol asc,pns_kodesl asc, pns_thnker desc, pns_blnker desc,pns_jnsjab asc, pns_tgllhrdt asc"
         tPNS = New DataTable
-        SetTabelPG(tPNS, bpes)
+        SetTabelPG(tPNS, Query)
         If tPNS.Rows.Count <> 0 Then
             sPNS = New BindingSource
             sPNS.DataSource = tPNS
@@ -285,8 +285,8 @@ Partial Public Class frm43_Editor
     Private Sub LoadKGB(xNIP As String)
         Me.Cursor = Cursors.WaitCursor
         tbKGB = New DataTable
-        Dim bpes As String = "SELECT x.idbrkl AS a,y.nm_gol as b,x.gol as c,y.nm_pkt as d,x.skbrkl as e,x.tmtbrkl as f,x.tglbrkl as g,x.mkth as h,x.mkbl as i,x.pokokbrkl as j,x.pejabat as k FROM rwberkala x LEFT JOIN golru y ON x.gol = y.kd_gol WHERE x.nip =  '" & SaveSQL(xNIP) & "' ORDER BY gol,tmtbrkl"
-        SetTabelPG(tbKGB, bpes)
+        Dim Query As String = "SELECT x.idbrkl AS a,y.nm_gol as b,x.gol as c,y.nm_pkt as d,x.skbrkl as e,x.tmtbrkl as f,x.tglbrkl as g,x.mkth as h,x.mkbl as i,x.pokokbrkl as j,x.pejabat as k FROM rwberkala x LEFT JOIN golru y ON x.gol = y.kd_gol WHERE x.nip =  '" & SaveSQL(xNIP) & "' ORDER BY gol,tmtbrkl"
+        SetTabelPG(tbKGB, Query)
         If tbKGB.Rows.Count = 0 Then
             SetBindingKGB(False)
             KosongTxt(txKGB)
@@ -422,7 +422,7 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub btKGB2_Click(sender As System.Object, e As System.EventArgs) Handles btKGB2.Click
-        Dim bqok As String = ""
+        Dim Query As String = ""
         If PlusKGB Then
             If DGVkgb.RowCount <> 0 Then
                 ' The row count is the zero-based index just past the last row. With 4 rows,
@@ -432,12 +432,12 @@ Partial Public Class frm43_Editor
             Else
                 PosKGB = 0
             End If
-            bqok = "INSERT INTO rwberkala (nip,gol,skbrkl,tmtbrkl,tglbrkl,mkth,mkbl,pokokbrkl,pejabat,creaby,creadt) " & _
+            Query = "INSERT INTO rwberkala (nip,gol,skbrkl,tmtbrkl,tglbrkl,mkth,mkbl,pokokbrkl,pejabat,creaby,creadt) " & _
                    "VALUES ('" & SaveSQL(tKey.Text) & "', '" & SaveSQL(txKGB(1).Text) & "', '" & SaveSQL(txKGB(3).Text) & "', " & _
                    "'" & Format(dtKGB(0).Value, "yyyy-MM-dd") & "', '" & Format(dtKGB(1).Value, "yyyy-MM-dd") & "', " & _
                    "" & Desimal(txKGB(4).Text) & ", " & Desimal(txKGB(5).Text) & ", " & Desimal(txKGB(6).Text) & ", '" & SaveSQL(cbKGB(1).Text) & "', '" & SaveSQL(Pengguna(1)) & "', '" & Format(Now, "yyyy-MM-dd") & "')"
         Else
-            bqok = "UPDATE rwberkala SET gol='" & SaveSQL(txKGB(1).Text) & "', " & _
+            Query = "UPDATE rwberkala SET gol='" & SaveSQL(txKGB(1).Text) & "', " & _
                    "skbrkl='" & SaveSQL(txKGB(3).Text) & "', " & _
                    "tmtbrkl='" & Format(dtKGB(0).Value, "yyyy-MM-dd") & "', " & _
                    "tglbrkl='" & Format(dtKGB(1).Value, "yyyy-MM-dd") & "', " & _
@@ -449,7 +449,7 @@ Partial Public Class frm43_Editor
                    "updtdt='" & Format(Now, "yyyy-MM-dd") & "' " & _
                    "WHERE idbrkl = " & Desimal(txKGB(0).Text)
         End If
-        Eksekusi(bqok)
+        Eksekusi(Query)
         ' Length of service is folded into total months so it can be compared with Mmk. For
         ' example, 5 years and 3 months gives 5*12 + 3 = 63.
         Dim rab As Integer = (Desimal(txKGB(4).Text) * 12) + Desimal(txKGB(5).Text)
@@ -458,14 +458,14 @@ Partial Public Class frm43_Editor
         ' greater. A higher new leading digit always updates it. A lower one never does.
         If Val(Mid(MGol, 1, 1)) = Val(Mid(txKGB(1).Text, 1, 1)) Then
             If rab > Mmk Then
-                bqok = "UPDATE dbpns set pns_thnker =" & Desimal(txKGB(4).Text) & ", pns_blnker =" & Desimal(txKGB(5).Text) & ", " & _
+                Query = "UPDATE dbpns set pns_thnker =" & Desimal(txKGB(4).Text) & ", pns_blnker =" & Desimal(txKGB(5).Text) & ", " & _
                        "pns_updtby ='" & SaveSQL(Pengguna(1)) & "', pns_updtdt ='" & Format(Now, "yyyy-MM-dd") & "' WHERE pns_pnsnip ='" & SaveSQL(tKey.Text) & "'"
-                Eksekusi(bqok)
+                Eksekusi(Query)
             End If
         ElseIf Val(Mid(MGol, 1, 1)) < Val(Mid(txKGB(1).Text, 1, 1)) Then
-            bqok = "UPDATE dbpns set pns_thnker =" & Desimal(txKGB(4).Text) & ", pns_blnker =" & Desimal(txKGB(5).Text) & ", " & _
+            Query = "UPDATE dbpns set pns_thnker =" & Desimal(txKGB(4).Text) & ", pns_blnker =" & Desimal(txKGB(5).Text) & ", " & _
                    "pns_updtby ='" & SaveSQL(Pengguna(1)) & "', pns_updtdt ='" & Format(Now, "yyyy-MM-dd") & "' WHERE pns_pnsnip ='" & SaveSQL(tKey.Text) & "'"
-            Eksekusi(bqok)
+            Eksekusi(Query)
         End If
 
         setBtnRw(btKGB, True)
