@@ -219,7 +219,7 @@ Public Class frm55_AnDik
             .Columns(0).HeaderText = "NIP" : .Columns(1).HeaderText = "Glr Dp" : .Columns(2).HeaderText = "NAMA" : .Columns(3).HeaderText = "Glr Bk"
             .Columns(4).HeaderText = "Tmp Lahir" : .Columns(5).HeaderText = "Tgl Lahir" : .Columns(6).HeaderText = "Gol" : .Columns(7).HeaderText = "Tmt Gol"
             .Columns(9).HeaderText = "Unit Kerja" : .Columns(10).HeaderText = "Jabatan" : .Columns(11).HeaderText = "Tmt str" : .Columns(12).HeaderText = "Tmt Fun"
-            .Columns(14).HeaderText = "Mk Bl" : .Columns(15).HeaderText = "Mk Th" : .Columns(18).HeaderText = "Lat" : .Columns(19).HeaderText = "Tgl Diklat"
+            .Columns(14).HeaderText = "Mk Th" : .Columns(15).HeaderText = "Mk Bl" : .Columns(18).HeaderText = "Lat" : .Columns(19).HeaderText = "Tgl Diklat"
             .Columns(20).HeaderText = "Jam" : .Columns(21).HeaderText = "Pendidikan Akhir" : .Columns(22).HeaderText = "Thn"
             .ColumnHeadersDefaultCellStyle.ForeColor = Color.Gold
             .ColumnHeadersDefaultCellStyle.BackColor = Color.DarkRed
