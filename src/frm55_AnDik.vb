@@ -488,10 +488,10 @@ Public Class frm55_AnDik
             tMain(1).Text = FullName(dpn, tgh, blk)
             tMain(2).Text = .Item("nm_gol", i).Value
             If Not IsDBNull(.Item(7, i).Value) Then tMain(3).Text = .Item(7, i).Value Else tMain(3).Text = ""
-            tMain(4).Text = .Item(10, i).Value
-            tMain(5).Text = .Item(9, i).Value
-            tMain(6).Text = .Item(21, i).Value
-            tMain(7).Text = .Item(22, i).Value
+            tMain(4).Text = Convert.ToString(.Item(10, i).Value)
+            tMain(5).Text = Convert.ToString(.Item(9, i).Value)
+            tMain(6).Text = Convert.ToString(.Item(21, i).Value)
+            tMain(7).Text = Convert.ToString(.Item(22, i).Value)
             SetFoto(tMain(0).Text, pic)
         End With
     End Sub
