@@ -301,10 +301,10 @@ Public Class frm55_AnDik
         dpn = "" : tgh = "" : blk = ""
         ' Data rows start at sheet row 5 of the "data" sheet, one row per grid row, at row i + 5.
         x = 5
-        xWB = xApp.Workbooks.Open(App_Path & "\report\RekapPnddkB.xls")
-        xWS = xWB.Worksheets("data")
         Cursor = Cursors.WaitCursor
         Try
+            xWB = xApp.Workbooks.Open(App_Path & "\report\RekapPnddkB.xls")
+            xWS = xWB.Worksheets("data")
             If grd.RowCount = 0 Then GoTo 10
 
             With xWS
@@ -365,6 +365,8 @@ Public Class frm55_AnDik
             xApp.Visible = True
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            xApp.DisplayAlerts = False
+            xApp.Quit()
             xApp = Nothing
             xWB = Nothing
             Cursor = Cursors.Default
@@ -383,10 +385,10 @@ Public Class frm55_AnDik
         Dim dpn, tgh, blk As String
 
         dpn = "" : tgh = "" : blk = ""
-        xWB = xApp.Workbooks.Open(App_Path & "\report\RekapPnddkA.xls")
-        xWS = xWB.Worksheets("data")
         Cursor = Cursors.WaitCursor
         Try
+            xWB = xApp.Workbooks.Open(App_Path & "\report\RekapPnddkA.xls")
+            xWS = xWB.Worksheets("data")
             If grd.RowCount = 0 Then GoTo 10
 
             With xWS
@@ -462,6 +464,8 @@ Public Class frm55_AnDik
             xApp.Visible = True
         Catch ex As Exception
             MsgBox("Maaf data tidak dapat diexport !", MsgBoxStyle.Critical)
+            xApp.DisplayAlerts = False
+            xApp.Quit()
             xApp = Nothing
             xWB = Nothing
             prog.Visible = False
