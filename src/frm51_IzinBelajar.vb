@@ -397,6 +397,7 @@ Public Class frm51_IzinBelajar
         Dim oApp As Microsoft.Office.Interop.Word.Application
         Dim docname As String = ""
         oApp = CreateObject("Word.Application")
+        Try
         Eksekusi("UPDATE izinbelajar SET izin_stat = 3, izin_no = @p0, izin_tgl = @p1, izin_updtby = @p2, izin_updtdt = @p3 WHERE izin_id = @p4", _
                       txt8.Text, Dt1.Value.Date, Pengguna(1), Now.Date, CInt(txt0.Text))
         SetPBB()
@@ -420,6 +421,10 @@ Public Class frm51_IzinBelajar
             End With
             .Close(False)
         End With
+        Catch ex As Exception
+            oApp.Quit(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            Throw
+        End Try
         oApp.Visible = True
         oApp.NormalTemplate.Saved = True
     End Sub
