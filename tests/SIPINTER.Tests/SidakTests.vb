@@ -191,6 +191,25 @@ Public Class SidakTests
         End Using
     End Sub
 
+    <Fact> Public Sub UnivCancelOfAddKeepsShownSchool()
+        Dim id = UnivBaru("Universitas Uji Batal Tambah", "2")
+        Using j As New Jawab(DialogResult.OK)
+            BukaTile("g7_univ6", "197701012005011106", "504", "0304", Function(m) m.sidak_pic_3)
+            Dim f = Univ()
+            Try
+                Pilih(f.DGV, "a", id)
+                Klik(f.btnTambah)
+                ' Leaving the cleared name box writes it back into the shown row, as a Tab does.
+                f.txt2.Focus()
+                Application.DoEvents()
+                Klik(f.BtnBatal)
+                Assert.Equal("Universitas Uji Batal Tambah", f.DGV.CurrentRow.Cells("b").Value)
+            Finally
+                Tutup(f, f.PicX)
+            End Try
+        End Using
+    End Sub
+
     <Fact> Public Sub UnivDeleteRemovesSchool()
         Dim id = UnivBaru("Universitas Uji Hapus", "2")
         Using j As New Jawab(DialogResult.Yes)
@@ -306,6 +325,25 @@ Public Class SidakTests
                 f.txt15.Text = "Perihal diubah"
                 Klik(f.BtPBB3)
                 Assert.Equal("Perihal diubah", Baca("SELECT izin_hal FROM izinbelajar WHERE izin_id = @p0", a).Rows(0)(0))
+            Finally
+                Tutup(f, f.PicX)
+            End Try
+        End Using
+    End Sub
+
+    <Fact> Public Sub TubelAddClearsRemarksOfShownAssignment()
+        UnitUji()
+        Pegawai("197702022006041210", "Pegawai Tubel Catatan", "97701", "4000")
+        Dim a = Usul("197702022006041210", "Pegawai Tubel Catatan", "2", 3, "G7S1")
+        Baca("UPDATE izinbelajar SET izin_ket = 'Catatan lama' WHERE izin_id = @p0", a)
+        Using j As New Jawab(DialogResult.OK)
+            BukaTubel("g7_tb9", "197701012005011209")
+            Dim f = Tubel()
+            Try
+                Pilih(f.grd, "a", a)
+                Assert.Equal("Catatan lama", f.txt20.Text)
+                Klik(f.BtPBB1)
+                Assert.Equal("", f.txt20.Text)
             Finally
                 Tutup(f, f.PicX)
             End Try
