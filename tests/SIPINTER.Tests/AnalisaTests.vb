@@ -343,6 +343,22 @@ Public Class AnalisaTests
         End Try
     End Sub
 
+    <Fact> Public Sub AnLatRowClickShowsEmptyPosition()
+        BukaTile("g12_lat6", "198001012005011316", "030202", Function(m) m.sidak_pic_6)
+        Baca("UPDATE dbpns SET pns_namjab = NULL WHERE pns_pnsnip = @p0", NipC)
+        Dim f = AnLat()
+        Try
+            f.txtF0.Text = "979"
+            f.txtF2.Text = "Auditor"
+            Tekan(f.btn1)
+            KlikBaris(f.grd, NipC)
+            Assert.Equal(NipC, f.txt0.Text)
+            Assert.Equal("", f.txt4.Text)
+        Finally
+            Tutup(f, f.PicX)
+        End Try
+    End Sub
+
     <Fact> Public Sub AnLatExportWritesShownRows()
         BukaTile("g12_lat5", "198001012005011315", "030202", Function(m) m.sidak_pic_6)
         Dim f = AnLat()
