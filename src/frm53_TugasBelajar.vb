@@ -592,9 +592,9 @@ Public Class frm53_TugasBelajar
         Dim objAppl As New Excel.Application
         Dim objBooks As Object
         Dim objSheet As New Excel.Worksheet
-        Dim strYears As String
-        Dim strFirstName As String
-        Dim strFind As String
+        Dim strFolder As String
+        Dim strFile As String
+        Dim strRange As String
         Dim xRow As Integer = 5
         Me.Cursor = Cursors.WaitCursor
         Try
@@ -618,22 +618,22 @@ Public Class frm53_TugasBelajar
                     Next
                 End With
             End If
-            strFind = "A5:K" & CStr(xRow + grd.RowCount - 1)
-            objSheet(strFind).Borders(Excel.XlBordersIndex.xlEdgeTop).LineStyle = Excel.XlLineStyle.xlContinuous
-            objSheet(strFind).Borders(Excel.XlBordersIndex.xlEdgeBottom).LineStyle = Excel.XlLineStyle.xlContinuous
-            objSheet(strFind).Borders(Excel.XlBordersIndex.xlInsideHorizontal).LineStyle = Excel.XlLineStyle.xlContinuous
-            objSheet(strFind).Borders(Excel.XlBordersIndex.xlInsideVertical).LineStyle = Excel.XlLineStyle.xlContinuous
-            objSheet(strFind).Borders(Excel.XlBordersIndex.xlEdgeLeft).LineStyle = Excel.XlLineStyle.xlContinuous
-            objSheet(strFind).Borders(Excel.XlBordersIndex.xlEdgeRight).LineStyle = Excel.XlLineStyle.xlContinuous
+            strRange = "A5:K" & CStr(xRow + grd.RowCount - 1)
+            objSheet(strRange).Borders(Excel.XlBordersIndex.xlEdgeTop).LineStyle = Excel.XlLineStyle.xlContinuous
+            objSheet(strRange).Borders(Excel.XlBordersIndex.xlEdgeBottom).LineStyle = Excel.XlLineStyle.xlContinuous
+            objSheet(strRange).Borders(Excel.XlBordersIndex.xlInsideHorizontal).LineStyle = Excel.XlLineStyle.xlContinuous
+            objSheet(strRange).Borders(Excel.XlBordersIndex.xlInsideVertical).LineStyle = Excel.XlLineStyle.xlContinuous
+            objSheet(strRange).Borders(Excel.XlBordersIndex.xlEdgeLeft).LineStyle = Excel.XlLineStyle.xlContinuous
+            objSheet(strRange).Borders(Excel.XlBordersIndex.xlEdgeRight).LineStyle = Excel.XlLineStyle.xlContinuous
 
-            strYears = "C:\"
-            strFirstName = "Book1"
+            strFolder = "C:\"
+            strFile = "Book1"
             Using dlgSimpan As New SaveFileDialog
                 With dlgSimpan
-                    .InitialDirectory = strYears
+                    .InitialDirectory = strFolder
                     .Title = "Save As"
                     .OverwritePrompt = True
-                    .FileName = strFirstName
+                    .FileName = strFile
                     .DefaultExt = ".xls"
                     .Filter = "Excel Workbook(*.xls)|"
                     .AddExtension = True
