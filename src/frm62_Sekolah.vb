@@ -6,7 +6,7 @@ Public Class frm62_Sekolah
     Dim tSmp() As TextBox
     Private WithEvents bsSmp As BindingSource
     Dim RM As Resources.ResourceManager
-    Const CS_DropSHADOW = &H200
+    Const CS_NOCLOSE = &H200
 
     'Perset_mouse
     Dim m_WindowState As FormWindowState = FormWindowState.Normal
@@ -15,12 +15,12 @@ Public Class frm62_Sekolah
     Private m_OldY As Integer            'Posisi y dari puncak kiri form sebelum mouse digerakkan
 
     ''' <summary>
-    ''' The CS_DROPSHADOW class style makes Windows draw a shadow around the form.
+    ''' The CS_NOCLOSE class style disables Close on the window menu; the form is left through PicX.
     ''' </summary>
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
             Dim cp As CreateParams = MyBase.CreateParams
-            cp.ClassStyle = cp.ClassStyle Or CS_DropSHADOW
+            cp.ClassStyle = cp.ClassStyle Or CS_NOCLOSE
             Return cp
         End Get
     End Property
