@@ -591,7 +591,7 @@ Public Class frm53_TugasBelajar
     Private Sub ExpExcl()
         Dim objAppl As New Excel.Application
         Dim objBooks As Object
-        Dim objSheet As New Excel.Worksheet
+        Dim objSheet As Excel.Worksheet
         Dim strFolder As String
         Dim strFile As String
         Dim strRange As String

@@ -291,7 +291,7 @@ Public Class frm55_AnDik
     Private Sub ExpExcl()
         Dim xApp As New Excel.Application
         Dim xWB As Object
-        Dim xWS As New Excel.Worksheet
+        Dim xWS As Excel.Worksheet
         Dim jdl1 As String
 
         Dim i, x As Integer
@@ -376,7 +376,7 @@ Public Class frm55_AnDik
     Private Sub ExpExclA()
         Dim xApp As New Excel.Application
         Dim xWB As Object
-        Dim xWS As New Excel.Worksheet
+        Dim xWS As Excel.Worksheet
         Dim jdl1 As String
 
         Dim tk, rh As DataTable

@@ -386,7 +386,7 @@ Public Class frm56_AnLat
     Private Sub ExpExcl()
         Dim excelApp As New Excel.Application
         Dim wb As Object
-        Dim ws As New Excel.Worksheet
+        Dim ws As Excel.Worksheet
         Dim t, glr1, nama, glr2 As String
         Dim baris As Integer
 

@@ -342,7 +342,7 @@ Public Class frm57_AnLatStr
     Private Sub ExpExcl()
         Dim vLink As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application()
         Dim vBook As Object
-        Dim vSheet As Microsoft.Office.Interop.Excel.Worksheet = New Microsoft.Office.Interop.Excel.Worksheet()
+        Dim vSheet As Microsoft.Office.Interop.Excel.Worksheet
         Dim strDepan As String = ""
         Dim strNama As String = ""
         Dim strBelakang As String = ""
