@@ -236,10 +236,10 @@ Partial Public Class frm70_SKP
                     ProgPBB = SumPer / 4
                 End If
 
-                Eksekusi("UPDATE skp_kontrak SET kon_rkredit = " & sum & ", kon_rkuan = " & sumx _
-                    & ", kon_rkual = " & sumy & ", kon_rwaktu = " & thitung & ", kon_rbea = " & Er _
-                    & ", kon_hitung = " & Format(SumPer, "#.##") _
-                    & ", kon_capaian = " & Format(ProgPBB, "#.##") _
+                Eksekusi("UPDATE skp_kontrak SET kon_rkredit = " & Angka(sum) & ", kon_rkuan = " & Angka(sumx) _
+                    & ", kon_rkual = " & Angka(sumy) & ", kon_rwaktu = " & thitung & ", kon_rbea = " & Angka(Er) _
+                    & ", kon_hitung = " & SumPer.ToString("#.##", System.Globalization.CultureInfo.InvariantCulture) _
+                    & ", kon_capaian = " & ProgPBB.ToString("#.##", System.Globalization.CultureInfo.InvariantCulture) _
                     & " WHERE kon_idkon = " & ufa)
                 ' lola collects achievements only from targets that have activity rows.
                 lola = lola + ProgPBB
@@ -274,7 +274,7 @@ Partial Public Class frm70_SKP
         UAmbil = (lola / tUrtug.Rows.Count) + Potongan
 
         Eksekusi("UPDATE skp_tabdetil SET kon_tab_nilskp = " &
-                 FormatNumber(UAmbil, 2) &
+                 UAmbil.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) &
                  "  WHERE kon_idtabdetil = " &
                  Int(tIdTabDet.Text))
 
