@@ -124,9 +124,9 @@ Public Class frm72_SKPPrilaku
             Next : j = myTot / x : tNilai.Text = Math.Round(j, 2)
             tSebut.Text = Kriteria(Desimal(tNilai.Text))
             dt = Nothing
-            Eksekusi("UPDATE skp_tabskp SET tab_op = " & idx & ", tab_int = " & ind & ", tab_kom = " & iok & ", tam_dis = " & ikom & _
-            ", tab_kjs = " & idis & ", tab_kep = " & ikjs & ", tab_jum = " & myTot & ", tab_nrr = " & tNilai.Text & _
-            ", tab_npk40 = " & Math.Round(Desimal(tNilai.Text) * 40 / 100, 2) & " WHERE tab_id = " & Pegawai(1))
+            Eksekusi("UPDATE skp_tabskp SET tab_op = " & NilaiAngka(idx) & ", tab_int = " & NilaiAngka(ind) & ", tab_kom = " & NilaiAngka(iok) & ", tam_dis = " & NilaiAngka(ikom) & _
+            ", tab_kjs = " & NilaiAngka(idis) & ", tab_kep = " & NilaiAngka(ikjs) & ", tab_jum = " & NilaiAngka(myTot) & ", tab_nrr = " & NilaiAngka(tNilai.Text) & _
+            ", tab_npk40 = " & NilaiAngka(Math.Round(Desimal(tNilai.Text) * 40 / 100, 2)) & " WHERE tab_id = " & Pegawai(1))
         Catch ex As Exception
             dt = Nothing : tNilai.Text = "" : tSebut.Text = ""
         End Try
