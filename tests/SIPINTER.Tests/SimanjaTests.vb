@@ -441,6 +441,27 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub DutiesTickedBeforeASearchStayTicked()
+        BuatPenilai("197001011995031841", "Atasan Cari")
+        Dim f = BukaSkp("g8_cari", "198501012010011841")
+        BuatKatalog("198501012010011841")
+        BuatKontrak(f, "197001011995031841")
+        Klik(f.lblUrtug)
+        Klik(f.btnTampilUrt)
+        Dim l = Layar.frmListTgs
+        l.grdTugas("chk", 1).Value = True
+        l.txt1.Text = "10% arsip"
+        Assert.Equal(0, l.grdTugas.RowCount)
+        l.txt1.Text = "arsip"
+        l.grdTugas("chk", 0).Value = True
+        Using j As New Jawab
+            Klik(l.btn1)
+        End Using
+        Dim k = Baca("SELECT kon_kdtgs FROM skp_kontrak WHERE kon_tab_id = @p0 ORDER BY kon_kdtgs", CInt(f.tIdTabDet.Text))
+        Assert.Equal({"G8T1", "G8T2"}, k.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+        f.Close()
+    End Sub
+
     <Fact> Public Sub AppraiserSeesOnlyHisStaffAndFiltersByName()
         BuatStaf("199001012015011820", "Staf Anggrek", "198501012010011820", 80, 85)
         BuatStaf("199001012015011821", "Staf Bougenvil", "198501012010011820", 70, 75)
@@ -554,6 +575,20 @@ Public Class SimanjaTests
         p.Close()
     End Sub
 
+    <Fact> Public Sub BehaviourScreenShowsTheBehaviourAverage()
+        BuatStaf("199001012015011842", "Staf Rerata", "198501012010011842", 80, 85)
+        Dim p = BukaPenilaian("g8_rerata", "198501012010011842")
+        p.cmbPnl.SelectedIndex = 0
+        Using j As New Jawab
+            SelKlik(p.grdUser, 1, 0, "OnCellDoubleClick")
+            Dim r = Layar.frm72_SKPPrilaku
+            Assert.Equal(80D, Desimal(r.tNilai.Text))
+            Assert.Equal("Baik", r.tSebut.Text)
+            r.Close()
+        End Using
+        p.Close()
+    End Sub
+
     <Fact> Public Sub BehaviourScoreIsDeleted()
         Dim id = BuatStaf("199001012015011829", "Staf Hapus Nilai", "198501012010011829", 0, 85)
         Dim p = BukaPenilaian("g8_prih", "198501012010011829")
@@ -595,6 +630,26 @@ Public Class SimanjaTests
         Dim r = Baca("SELECT tgstam_ver, tgstam_tglver FROM skp_tgstam WHERE tgstam_tab_id = @p0", id)
         Assert.Equal(1, CInt(r.Rows(0)(0)))
         Assert.Equal(Today, r.Rows(0)(1))
+        p.Close()
+    End Sub
+
+    <Fact> Public Sub ExtraTaskEditWithoutAPickedRowIsRefused()
+        Dim id = BuatStaf("199001012015011843", "Staf Tanpa Pilih", "198501012010011843", 80, 85)
+        Baca("INSERT INTO skp_tgstam (tgstam_tab_id, tgstam_jenis, tgstam_nam, tgstam_tgl, tgstam_ver) VALUES (@p0, 'SURAT TUGAS', 'Panitia Lomba', @p1, 0)", id, New Date(Year(Now), 8, 1))
+        Dim p = BukaPenilaian("g8_tanpa", "198501012010011843")
+        p.cmbPnl.SelectedIndex = 1
+        Using j As New Jawab
+            SelKlik(p.grdUser, 1, 0, "OnCellDoubleClick")
+            Dim t = Layar.frm74_TgsTam
+            Klik(t.BtPBB2)
+            t.txt1.Text = "Panitia Lomba"
+            Klik(t.BtPBB3)
+            Assert.Contains(j.Pesan, Function(m) m.Contains("Tidak ada Tugas terpilih"))
+            Assert.True(t.BtPBB3.Enabled)
+            Klik(t.BtPBB4)
+            Klik(t.PicX)
+        End Using
+        Assert.Equal(0, CInt(Baca("SELECT tgstam_ver FROM skp_tgstam WHERE tgstam_tab_id = @p0", id).Rows(0)(0)))
         p.Close()
     End Sub
 
