@@ -108,67 +108,63 @@ Partial Public Class frm70_SKP
         Application.CurrentCulture = New System.Globalization.CultureInfo("EN-US")
         SetLayar(Me)
         ' txtSKP(k) holds tSKPk for k = 0 to 10.
-        Dim obnot(10) As TextBox
-        obnot(0) = tSKP0
-        obnot(1) = tSKP1
-        obnot(2) = tSKP2
-        obnot(3) = tSKP3
-        obnot(4) = tSKP4
-        obnot(5) = tSKP5
-        obnot(6) = tSKP6
-        obnot(7) = tSKP7
-        obnot(8) = tSKP8
-        obnot(9) = tSKP9
-        obnot(10) = tSKP10
-        txtSKP = obnot
+        ReDim txtSKP(10)
+        txtSKP(0) = tSKP0
+        txtSKP(1) = tSKP1
+        txtSKP(2) = tSKP2
+        txtSKP(3) = tSKP3
+        txtSKP(4) = tSKP4
+        txtSKP(5) = tSKP5
+        txtSKP(6) = tSKP6
+        txtSKP(7) = tSKP7
+        txtSKP(8) = tSKP8
+        txtSKP(9) = tSKP9
+        txtSKP(10) = tSKP10
 
         ' Index 0 is the detail id, 1 to 6 are txtY1 to txtY6, 7 to 12 are txtP1 to txtP6, and 13
         ' is tCapSKP.
-        Dim pobnot(13) As TextBox
-        pobnot(0) = tIdTabDet
-        pobnot(1) = txtY1
-        pobnot(2) = txtY2
-        pobnot(3) = txtY3
-        pobnot(4) = txtY4
-        pobnot(5) = txtY5
-        pobnot(6) = txtY6
-        pobnot(7) = txtP1
-        pobnot(8) = txtP2
-        pobnot(9) = txtP3
-        pobnot(10) = txtP4
-        pobnot(11) = txtP5
-        pobnot(12) = txtP6
-        pobnot(13) = tCapSKP
-        txtSKPdet = pobnot
+        ReDim txtSKPdet(13)
+        txtSKPdet(0) = tIdTabDet
+        txtSKPdet(1) = txtY1
+        txtSKPdet(2) = txtY2
+        txtSKPdet(3) = txtY3
+        txtSKPdet(4) = txtY4
+        txtSKPdet(5) = txtY5
+        txtSKPdet(6) = txtY6
+        txtSKPdet(7) = txtP1
+        txtSKPdet(8) = txtP2
+        txtSKPdet(9) = txtP3
+        txtSKPdet(10) = txtP4
+        txtSKPdet(11) = txtP5
+        txtSKPdet(12) = txtP6
+        txtSKPdet(13) = tCapSKP
 
         ' txtUrtug(k) holds txtT(k+1), which is one off from the control names.
-        Dim totnot(10) As TextBox
-        totnot(0) = txtT1
-        totnot(1) = txtT2
-        totnot(2) = txtT3
-        totnot(3) = txtT4
-        totnot(4) = txtT5
-        totnot(5) = txtT6
-        totnot(6) = txtT7
-        totnot(7) = txtT8
-        totnot(8) = txtT9
-        totnot(9) = txtT10
-        totnot(10) = txtT11
-        txtUrtug = totnot
+        ReDim txtUrtug(10)
+        txtUrtug(0) = txtT1
+        txtUrtug(1) = txtT2
+        txtUrtug(2) = txtT3
+        txtUrtug(3) = txtT4
+        txtUrtug(4) = txtT5
+        txtUrtug(5) = txtT6
+        txtUrtug(6) = txtT7
+        txtUrtug(7) = txtT8
+        txtUrtug(8) = txtT9
+        txtUrtug(9) = txtT10
+        txtUrtug(10) = txtT11
 
         ' txtprog(k) holds txtk for k = 0 to 9.
-        Dim prebnot(9) As TextBox
-        prebnot(0) = txt0
-        prebnot(1) = txt1
-        prebnot(2) = txt2
-        prebnot(3) = txt3
-        prebnot(4) = txt4
-        prebnot(5) = txt5
-        prebnot(6) = txt6
-        prebnot(7) = txt7
-        prebnot(8) = txt8
-        prebnot(9) = txt9
-        txtprog = prebnot
+        ReDim txtprog(9)
+        txtprog(0) = txt0
+        txtprog(1) = txt1
+        txtprog(2) = txt2
+        txtprog(3) = txt3
+        txtprog(4) = txt4
+        txtprog(5) = txt5
+        txtprog(6) = txt6
+        txtprog(7) = txt7
+        txtprog(8) = txt8
+        txtprog(9) = txt9
 
         CariTabelSkp(nipPns)
 
