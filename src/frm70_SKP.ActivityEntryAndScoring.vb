@@ -100,11 +100,11 @@ Partial Public Class frm70_SKP
         Dim paramCPwaktu As Double = 0
         Dim paramBBL As Double = 0
         Dim thitung As Integer = 0
-        Dim father As Integer = 0
+        Dim bulanMulai As Integer = 0
         Dim Er As Double = 0
         Dim JmRt As Double = 0
         Dim tpbb As DataTable
-        Dim lola As Double = 0
+        Dim totalCapaian As Double = 0
         Dim SPButir As String
         Dim ProgPBB As Double = 0
         If tUrtug Is Nothing OrElse tUrtug.Rows.Count = 0 Then
@@ -114,23 +114,23 @@ Partial Public Class frm70_SKP
         prog.Visible = True
         prog.Minimum = 0
         prog.Maximum = tUrtug.Rows.Count
-        Dim ufa As Integer
+        Dim idKontrak As Integer
         Dim s As String
         Dim fb As DataTable
         For urut = 0 To tUrtug.Rows.Count - 1
-            ufa = 0
-            ufa = tUrtug.Rows(urut)("a")
+            idKontrak = 0
+            idKontrak = tUrtug.Rows(urut)("a")
             fb = New DataTable
             s = "SELECT det_tab_id as a,det_idkondetil as b,det_idkon as c,kon_nmtgs as d,det_kegiatan as e," _
                 & "det_ak as f,det_kuanout as g,det_kualmut as h,det_bea as i,det_tgl as j," _
                 & "det_dstak as k,det_dstout as l,det_dstmut as m,det_dstbea as n,det_tglok as o" _
                 & " FROM skp_kondetil,skp_kontrak" _
                 & " where skp_kondetil.det_idkon = skp_kontrak.kon_idkon" _
-                & " and skp_kondetil.det_idkon = " & ufa _
+                & " and skp_kondetil.det_idkon = " & idKontrak _
                 & " ORDER BY det_idkon, det_tgl"
             SetTabelPG(fb, s)
             If fb.Rows.Count = 0 Then
-                Eksekusi("UPDATE skp_kontrak SET kon_rkredit = 0, kon_rkuan = 0, kon_rkual = 0, kon_rwaktu = 0, kon_rbea = 0, kon_hitung = 0, kon_capaian = 0 WHERE kon_idkon = " & ufa)
+                Eksekusi("UPDATE skp_kontrak SET kon_rkredit = 0, kon_rkuan = 0, kon_rkual = 0, kon_rwaktu = 0, kon_rbea = 0, kon_hitung = 0, kon_capaian = 0 WHERE kon_idkon = " & idKontrak)
             Else
                 sum = 0
                 sumx = 0
@@ -178,11 +178,11 @@ Partial Public Class frm70_SKP
                 ' = 6. A 0 in column 13 is treated as 1.
                 hitung0 = Month(DateValue(fb.Rows(fb.Rows.Count - 1)("j")))
                 If Desimal(tUrtug.Rows(urut)(13)) <> 0 Then
-                    father = Desimal(tUrtug.Rows(urut)(13))
+                    bulanMulai = Desimal(tUrtug.Rows(urut)(13))
                 Else
-                    father = 1
+                    bulanMulai = 1
                 End If
-                thitung = hitung0 + 1 - father
+                thitung = hitung0 + 1 - bulanMulai
                 JmRt = 0
                 BBL = 0
                 ' Column 5 takes precedence over column 4 whenever it is nonzero. The same rule
@@ -240,9 +240,9 @@ Partial Public Class frm70_SKP
                     & ", kon_rkual = " & Angka(sumy) & ", kon_rwaktu = " & thitung & ", kon_rbea = " & Angka(Er) _
                     & ", kon_hitung = " & SumPer.ToString("#.##", System.Globalization.CultureInfo.InvariantCulture) _
                     & ", kon_capaian = " & ProgPBB.ToString("#.##", System.Globalization.CultureInfo.InvariantCulture) _
-                    & " WHERE kon_idkon = " & ufa)
-                ' lola collects achievements only from targets that have activity rows.
-                lola = lola + ProgPBB
+                    & " WHERE kon_idkon = " & idKontrak)
+                ' totalCapaian collects achievements only from targets that have activity rows.
+                totalCapaian = totalCapaian + ProgPBB
             End If
             prog.Value = urut + 1
         Next
@@ -269,9 +269,9 @@ Partial Public Class frm70_SKP
         Dim UAmbil As Double = 0
 
         ' The divisor counts every target, including those with no activity rows, which add
-        ' nothing to lola. Example: targets at 88 and 0 with two verified extra duties give 88 / 2
+        ' nothing to totalCapaian. Example: targets at 88 and 0 with two verified extra duties give 88 / 2
         ' + 1 = 45.
-        UAmbil = (lola / tUrtug.Rows.Count) + Potongan
+        UAmbil = (totalCapaian / tUrtug.Rows.Count) + Potongan
 
         Eksekusi("UPDATE skp_tabdetil SET kon_tab_nilskp = " &
                  UAmbil.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) &
@@ -433,21 +433,21 @@ Partial Public Class frm70_SKP
             Exit Sub
         End If
 
-        Dim sata As Integer = 0
-        If chkTgsTam.Checked = True Then sata = 1 Else sata = 0
+        Dim verif As Integer = 0
+        If chkTgsTam.Checked = True Then verif = 1 Else verif = 0
 
         ' statTgsTam = 1 inserts a new extra duty. The check box sets tgstam_ver to 1 or 0.
         If statTgsTam = 1 Then
             s = "INSERT INTO skp_tgstam(tgstam_tab_id,tgstam_jenis,tgstam_nam,tgstam_tgl,tgstam_ver) VALUES(" _
                 & Int(tSKP0.Text) & ",'" & MySqlHelper.EscapeString(cmbTgs.Text) & "','" & MySqlHelper.EscapeString(txtTgsTam1.Text) _
-                & "','" & Format(dtKeg.Value, "yyyy-MM-dd") & "'," & sata & ")"
+                & "','" & Format(dtKeg.Value, "yyyy-MM-dd") & "'," & verif & ")"
         Else
             If JendelaUser = "PNS" Then
                 s = "UPDATE skp_tgstam SET tgstam_jenis = '" & MySqlHelper.EscapeString(cmbTgs.Text) & "', tgstam_nam = '" & MySqlHelper.EscapeString(txtTgsTam1.Text) _
                     & "', tgstam_tgl = '" & Format(dtKeg.Value, "yyyy-MM-dd") _
                     & "' WHERE tgstam_id = " & Int(txtTgsTam0.Text)
             Else
-                s = "UPDATE skp_tgstam SET tgstam_ver =" & sata & ", tgstam_tglver = '" & Format(Now, "yyyy-MM-dd") _
+                s = "UPDATE skp_tgstam SET tgstam_ver =" & verif & ", tgstam_tglver = '" & Format(Now, "yyyy-MM-dd") _
                     & "' WHERE tgstam_id = " & Int(txtTgsTam0.Text)
             End If
         End If
