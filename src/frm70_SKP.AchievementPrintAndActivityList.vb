@@ -317,7 +317,7 @@ Partial Public Class frm70_SKP
 
             .Columns(10).HeaderText = "TGL KEGIATAN"
             .Columns(11).HeaderText = "TGL VERIFIKASI"
-            GridColor(grdUrtugProgDetil, Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)), Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(247, Byte), Integer)), Color.FromArgb(CType(CType(56, Byte), Integer), CType(CType(68, Byte), Integer), CType(CType(79, Byte), Integer)))
+            GridColor(grdUrtugProgDetil, Color.FromArgb(56, 68, 79), Color.FromArgb(241, 242, 247), Color.FromArgb(56, 68, 79))
         End With
     End Sub
     Private Sub PgrdUrtugProgDetil_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles PgrdUrtugProgDetil.Resize
