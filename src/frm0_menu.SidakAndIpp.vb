@@ -326,16 +326,19 @@ Partial Public Class frm0_menu
     ''' </summary>
     Private Sub picSidak_MouseDown(sender As Object, e As MouseEventArgs) Handles picSidak.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If picSidak.Image IsNot Nothing Then picSidak.Image.Dispose()
         picSidak.Image = CType(RM.GetObject("sidak_down"), System.Drawing.Image)
     End Sub
 
     Private Sub picSidak_MouseLeave(sender As Object, e As EventArgs) Handles picSidak.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If picSidak.Image IsNot Nothing Then picSidak.Image.Dispose()
         picSidak.Image = CType(RM.GetObject("siDAK"), System.Drawing.Image)
     End Sub
 
     Private Sub picSidak_MouseMove(sender As Object, e As MouseEventArgs) Handles picSidak.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If picSidak.Image IsNot Nothing Then picSidak.Image.Dispose()
         picSidak.Image = CType(RM.GetObject("sidak_up"), System.Drawing.Image)
     End Sub
 

@@ -35,15 +35,19 @@ Partial Public Class frm0_menu
                     ' section and the down arrow an open one, and the hover handlers keep to the
                     ' same pairing.
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
                     picLeft11.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
                     PicLeft21.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
                     PicLeft31.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
                     PicLeft41.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     '======================
@@ -67,20 +71,25 @@ Partial Public Class frm0_menu
                         ' sections below with no other edit.
                         pLeft1.Height = 250
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
                         picLeft11.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
                     Else
                         pLeft1.Height = 50
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
                         picLeft11.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                     End If
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
                     PicLeft21.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
                     PicLeft31.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
                     PicLeft41.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     '======================
@@ -95,20 +104,25 @@ Partial Public Class frm0_menu
                     If pLeft2.Height = 50 Then
                         pLeft2.Height = 330
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
                         PicLeft21.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
                     Else
                         pLeft2.Height = 50
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
                         PicLeft21.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                     End If
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
                     picLeft11.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
                     PicLeft31.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
                     PicLeft41.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     '======================
@@ -123,20 +137,25 @@ Partial Public Class frm0_menu
                     If pLeft3.Height = 50 Then
                         pLeft3.Height = 330
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
                         PicLeft31.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
                     Else
                         pLeft3.Height = 50
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
                         PicLeft31.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                     End If
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
                     picLeft11.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
                     PicLeft21.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
                     PicLeft41.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                 ' Section 4 follows the same rule as the sections above. The other three are
@@ -150,20 +169,25 @@ Partial Public Class frm0_menu
                     If pLeft4.Height = 50 Then
                         pLeft4.Height = 330
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
                         PicLeft41.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
                     Else
                         pLeft4.Height = 50
                         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                        If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
                         PicLeft41.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                     End If
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
                     picLeft11.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
                     PicLeft21.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
 
                     RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+                    If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
                     PicLeft31.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
             End Select
 
@@ -195,8 +219,10 @@ Partial Public Class frm0_menu
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
 
         If pLeft1.Height = 50 Then
+            If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
             picLeft11.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         Else
+            If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
             picLeft11.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -209,8 +235,10 @@ Partial Public Class frm0_menu
     Private Sub picLeft11_MouseMove(sender As Object, e As MouseEventArgs) Handles picLeft11.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft1.Height = 50 Then
+            If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
             picLeft11.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         Else
+            If picLeft11.Image IsNot Nothing Then picLeft11.Image.Dispose()
             picLeft11.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         End If
     End Sub
@@ -221,8 +249,10 @@ Partial Public Class frm0_menu
     Private Sub picLeft21_MouseLeave(sender As Object, e As EventArgs) Handles PicLeft21.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft2.Height = 50 Then
+            If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
             PicLeft21.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         Else
+            If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
             PicLeft21.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -230,8 +260,10 @@ Partial Public Class frm0_menu
     Private Sub picLeft21_MouseMove(sender As Object, e As MouseEventArgs) Handles PicLeft21.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft2.Height = 50 Then
+            If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
             PicLeft21.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         Else
+            If PicLeft21.Image IsNot Nothing Then PicLeft21.Image.Dispose()
             PicLeft21.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         End If
     End Sub
@@ -239,8 +271,10 @@ Partial Public Class frm0_menu
     Private Sub PicLeft31_MouseLeave(sender As Object, e As EventArgs) Handles PicLeft31.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft3.Height = 50 Then
+            If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
             PicLeft31.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         Else
+            If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
             PicLeft31.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -248,8 +282,10 @@ Partial Public Class frm0_menu
     Private Sub PicLeft31_MouseMove(sender As Object, e As MouseEventArgs) Handles PicLeft31.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft3.Height = 50 Then
+            If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
             PicLeft31.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         Else
+            If PicLeft31.Image IsNot Nothing Then PicLeft31.Image.Dispose()
             PicLeft31.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         End If
     End Sub
@@ -257,8 +293,10 @@ Partial Public Class frm0_menu
     Private Sub PicLeft41_MouseLeave(sender As Object, e As EventArgs) Handles PicLeft41.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft4.Height = 50 Then
+            If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
             PicLeft41.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         Else
+            If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
             PicLeft41.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -266,8 +304,10 @@ Partial Public Class frm0_menu
     Private Sub PicLeft41_MouseMove(sender As Object, e As MouseEventArgs) Handles PicLeft41.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft4.Height = 50 Then
+            If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
             PicLeft41.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         Else
+            If PicLeft41.Image IsNot Nothing Then PicLeft41.Image.Dispose()
             PicLeft41.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         End If
     End Sub

@@ -40,6 +40,7 @@ Partial Public Class frm11_Personal
     ''' </summary>
     Private Sub PicX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowBlack")
     End Sub
     ''' <summary>
@@ -48,102 +49,121 @@ Partial Public Class frm11_Personal
     ''' </summary>
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowWhite")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowGray")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicP1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicP1.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicP1.Image IsNot Nothing Then PicP1.Image.Dispose()
         PicP1.Image = RM.GetObject("personal2")
     End Sub
     Private Sub PicP1_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicP1.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicP1.Image IsNot Nothing Then PicP1.Image.Dispose()
         PicP1.Image = RM.GetObject("personal1")
     End Sub
     Private Sub PicP1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicP1.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicP1.Image IsNot Nothing Then PicP1.Image.Dispose()
         PicP1.Image = RM.GetObject("personal0")
     End Sub
 
     Private Sub PicR1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicR1.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR1.Image IsNot Nothing Then PicR1.Image.Dispose()
         PicR1.Image = RM.GetObject("jab2")
     End Sub
     Private Sub PicR1_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR1.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR1.Image IsNot Nothing Then PicR1.Image.Dispose()
         PicR1.Image = RM.GetObject("jab1")
     End Sub
     Private Sub PicR1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR1.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR1.Image IsNot Nothing Then PicR1.Image.Dispose()
         PicR1.Image = RM.GetObject("jab0")
     End Sub
 
     Private Sub PicR2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicR2.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR2.Image IsNot Nothing Then PicR2.Image.Dispose()
         PicR2.Image = RM.GetObject("gol2")
     End Sub
     Private Sub PicR2_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR2.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR2.Image IsNot Nothing Then PicR2.Image.Dispose()
         PicR2.Image = RM.GetObject("gol1")
     End Sub
     Private Sub PicR2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR2.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR2.Image IsNot Nothing Then PicR2.Image.Dispose()
         PicR2.Image = RM.GetObject("gol0")
     End Sub
 
     Private Sub PicR3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicR3.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR3.Image IsNot Nothing Then PicR3.Image.Dispose()
         PicR3.Image = RM.GetObject("dik2")
     End Sub
     Private Sub PicR3_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR3.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR3.Image IsNot Nothing Then PicR3.Image.Dispose()
         PicR3.Image = RM.GetObject("dik1")
     End Sub
     Private Sub PicR3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR3.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR3.Image IsNot Nothing Then PicR3.Image.Dispose()
         PicR3.Image = RM.GetObject("dik0")
     End Sub
 
     Private Sub PicR4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicR4.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR4.Image IsNot Nothing Then PicR4.Image.Dispose()
         PicR4.Image = RM.GetObject("lat2")
     End Sub
     Private Sub PicR4_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR4.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR4.Image IsNot Nothing Then PicR4.Image.Dispose()
         PicR4.Image = RM.GetObject("lat1")
     End Sub
     Private Sub PicR4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR4.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR4.Image IsNot Nothing Then PicR4.Image.Dispose()
         PicR4.Image = RM.GetObject("lat0")
     End Sub
     Private Sub PicR5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicR5.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR5.Image IsNot Nothing Then PicR5.Image.Dispose()
         PicR5.Image = RM.GetObject("tam2")
     End Sub
     Private Sub PicR5_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR5.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR5.Image IsNot Nothing Then PicR5.Image.Dispose()
         PicR5.Image = RM.GetObject("tam1")
     End Sub
     Private Sub PicR5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR5.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR5.Image IsNot Nothing Then PicR5.Image.Dispose()
         PicR5.Image = RM.GetObject("tam0")
     End Sub
     Private Sub PicR6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicR6.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR6.Image IsNot Nothing Then PicR6.Image.Dispose()
         PicR6.Image = RM.GetObject("har2")
     End Sub
     Private Sub PicR6_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR6.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR6.Image IsNot Nothing Then PicR6.Image.Dispose()
         PicR6.Image = RM.GetObject("har1")
     End Sub
     Private Sub PicR6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicR6.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicR6.Image IsNot Nothing Then PicR6.Image.Dispose()
         PicR6.Image = RM.GetObject("har0")
     End Sub
     Private Sub PicP1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicP1.Click

@@ -56,21 +56,20 @@ Public Class frm12_Keluarga
 
     Private Sub PicX_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowBlack")
     End Sub
 
     Private Sub PicX_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowGray")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowWhite")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.Click

@@ -37,19 +37,18 @@ Public Class frm13_UbahPwd
 
     Private Sub PicX_MouseDown(sender As Object, e As MouseEventArgs) Handles PicX.MouseDown
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), System.Drawing.Image)
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), System.Drawing.Image)
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), System.Drawing.Image)
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         'ON LOAD FORM DASHBOARD

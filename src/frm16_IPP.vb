@@ -41,19 +41,18 @@ Public Class frm16_IPP
     End Sub
     Private Sub PicX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowBlack")
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowGray")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowWhite")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         frm0_menu.Visible = True

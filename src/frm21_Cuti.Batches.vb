@@ -55,16 +55,19 @@ Partial Public Class frm21_Cuti
     ''' </summary>
     Private Sub PicX_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = DirectCast(RM.GetObject("LeftArrowBlack"), System.Drawing.Image)
     End Sub
 
     Private Sub PicX_MouseMove(sender As Object, e As System.EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = DirectCast(RM.GetObject("LeftArrowGray"), System.Drawing.Image)
     End Sub
 
     Private Sub PicX_MouseLeave(sender As Object, e As System.EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = DirectCast(RM.GetObject("LeftArrowWhite"), System.Drawing.Image)
     End Sub
 

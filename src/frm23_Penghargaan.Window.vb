@@ -51,14 +51,17 @@ Partial Public Class frm23_Penghargaan
         ' Black while pressed, gray on hover and white on leave. The image is reloaded from
         ' resources on every event.
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), System.Drawing.Image)
     End Sub
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), System.Drawing.Image)
     End Sub
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), System.Drawing.Image)
     End Sub
     Private Sub PicX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.Click

@@ -88,16 +88,19 @@ Public Class frm24_Fasilitasi
 
     Private Sub PicX_MouseDown(sender As Object, e As MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), Image)
     End Sub
 
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), Image)
     End Sub
 
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), Image)
     End Sub
 

@@ -22,16 +22,19 @@ Partial Public Class frm25_KP
 
     Private Sub PicX_MouseDown(sender As Object, e As MouseEventArgs) Handles PicX.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = DirectCast(RM.GetObject("LeftArrowBlack"), Image)
     End Sub
 
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = DirectCast(RM.GetObject("LeftArrowGray"), Image)
     End Sub
 
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = DirectCast(RM.GetObject("LeftArrowWhite"), Image)
     End Sub
 
@@ -49,9 +52,11 @@ Partial Public Class frm25_KP
         ' The two panels are exclusive: expanding pAtasan collapses pUpload.
         If pAtasan.Height = 24 Then
             FrameUpload(True)
+            If PicA.Image IsNot Nothing Then PicA.Image.Dispose()
             PicA.Image = DirectCast(RM.GetObject("BlueDownArrow"), Image)
         Else
             FrameUpload(False)
+            If PicA.Image IsNot Nothing Then PicA.Image.Dispose()
             PicA.Image = DirectCast(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
@@ -59,8 +64,10 @@ Partial Public Class frm25_KP
     Private Sub PicA_MouseMove(sender As Object, e As EventArgs) Handles PicA.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pAtasan.Height = 24 Then
+            If PicA.Image IsNot Nothing Then PicA.Image.Dispose()
             PicA.Image = DirectCast(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicA.Image IsNot Nothing Then PicA.Image.Dispose()
             PicA.Image = DirectCast(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
@@ -68,8 +75,10 @@ Partial Public Class frm25_KP
     Private Sub PicA_MouseLeave(sender As Object, e As EventArgs) Handles PicA.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pAtasan.Height = 24 Then
+            If PicA.Image IsNot Nothing Then PicA.Image.Dispose()
             PicA.Image = DirectCast(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicA.Image IsNot Nothing Then PicA.Image.Dispose()
             PicA.Image = DirectCast(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -79,9 +88,11 @@ Partial Public Class frm25_KP
         ' A collapsed pUpload is expanded by FrameUpload(False), which also collapses pAtasan.
         If pUpload.Height = 24 Then
             FrameUpload(False)
+            If PicU.Image IsNot Nothing Then PicU.Image.Dispose()
             PicU.Image = DirectCast(RM.GetObject("BlueDownArrow"), Image)
         Else
             FrameUpload(True)
+            If PicU.Image IsNot Nothing Then PicU.Image.Dispose()
             PicU.Image = DirectCast(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
@@ -89,8 +100,10 @@ Partial Public Class frm25_KP
     Private Sub PicU_MouseMove(sender As Object, e As EventArgs) Handles PicU.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pUpload.Height = 24 Then
+            If PicU.Image IsNot Nothing Then PicU.Image.Dispose()
             PicU.Image = DirectCast(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicU.Image IsNot Nothing Then PicU.Image.Dispose()
             PicU.Image = DirectCast(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
@@ -98,8 +111,10 @@ Partial Public Class frm25_KP
     Private Sub PicU_MouseLeave(sender As Object, e As EventArgs) Handles PicU.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pUpload.Height = 24 Then
+            If PicU.Image IsNot Nothing Then PicU.Image.Dispose()
             PicU.Image = DirectCast(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicU.Image IsNot Nothing Then PicU.Image.Dispose()
             PicU.Image = DirectCast(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub

@@ -71,14 +71,17 @@ Public Class frm31_Cuti
         ' The arrow image comes from the embedded SIPINTER.Resources and changes with the mouse
         ' state.
         RM = New ResourceManager("SIPINTER.Resources", Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowBlack")
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseMove
         RM = New ResourceManager("SIPINTER.Resources", Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowGray")
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As System.EventArgs) Handles PicX.MouseLeave
         RM = New ResourceManager("SIPINTER.Resources", Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowWhite")
     End Sub
     Private Sub PicX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.Click

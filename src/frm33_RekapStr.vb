@@ -37,14 +37,17 @@ Public Class frm33_RekapStr
     End Sub
     Private Sub PicX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), Drawing.Image)
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As System.EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), Drawing.Image)
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As System.EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), Drawing.Image)
     End Sub
     Private Sub PicX_Click(sender As Object, e As System.EventArgs) Handles PicX.Click

@@ -37,21 +37,20 @@ Public Class frm41_Otoritas
 
     Private Sub PicX_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowBlack")
     End Sub
 
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowGray")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = PicX.Image
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = RM.GetObject("LeftArrowWhite")
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub PicX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PicX.Click

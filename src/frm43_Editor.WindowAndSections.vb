@@ -47,14 +47,17 @@ Partial Public Class frm43_Editor
         ' The pressed, hover and normal states each load their own arrow image from the executing
         ' assembly's resources.
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), Image)
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), Image)
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), Image)
     End Sub
     Private Sub PicP1_Click(sender As Object, e As EventArgs) Handles PicC.Click
@@ -63,9 +66,11 @@ Partial Public Class frm43_Editor
         ' so the collapsed width must stay 24.
         If pLeft0.Width = 24 Then
             pLeft0.Width = 350
+            If PicC.Image IsNot Nothing Then PicC.Image.Dispose()
             PicC.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
             pLeft0.Width = 24
+            If PicC.Image IsNot Nothing Then PicC.Image.Dispose()
             PicC.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -74,16 +79,20 @@ Partial Public Class frm43_Editor
         ' The hover image is chosen from the current width, so it matches the panel's state rather
         ' than the last click.
         If pLeft0.Width = 24 Then
+            If PicC.Image IsNot Nothing Then PicC.Image.Dispose()
             PicC.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         Else
+            If PicC.Image IsNot Nothing Then PicC.Image.Dispose()
             PicC.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         End If
     End Sub
     Private Sub PicP1_MouseLeave(sender As Object, e As EventArgs) Handles PicC.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLeft0.Width = 24 Then
+            If PicC.Image IsNot Nothing Then PicC.Image.Dispose()
             PicC.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         Else
+            If PicC.Image IsNot Nothing Then PicC.Image.Dispose()
             PicC.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
@@ -150,9 +159,11 @@ Partial Public Class frm43_Editor
         ' handlers test for this value.
         If p0Personal.Height = 24 Then
             SetPanel("personal", True)
+            If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
             PicL0.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         Else
             SetPanel("personal", False)
+            If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
             PicL0.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
@@ -161,16 +172,20 @@ Partial Public Class frm43_Editor
         If p0Personal.Height = 24 Then
             ' The darker "Tua" image shows while hovering, and MouseLeave restores the plain arrow
             ' for the same state.
+            If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
             PicL0.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
             PicL0.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
     Private Sub PicL0_MouseLeave(sender As Object, e As EventArgs) Handles PicL0.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Personal.Height = 24 Then
+            If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
             PicL0.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
             PicL0.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -180,6 +195,7 @@ Partial Public Class frm43_Editor
         ' opens. Collapsing it loads nothing.
         If p0Riwayat.Height = 24 Then
             SetPanel("riwayat", True)
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueDownArrow"), Image)
             ' Both training sub-panels start collapsed whenever the history section opens,
             ' whatever state they were left in.
@@ -195,22 +211,27 @@ Partial Public Class frm43_Editor
             LoadRWKERJA(tKey.Text)
         Else
             SetPanel("riwayat", False)
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
     Private Sub PicL1_MouseMove(sender As Object, e As EventArgs) Handles PicL1.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Riwayat.Height = 24 Then
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
     Private Sub PicL1_MouseLeave(sender As Object, e As EventArgs) Handles PicL1.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Riwayat.Height = 24 Then
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -220,27 +241,34 @@ Partial Public Class frm43_Editor
         ' height tracks TabPage4's height minus 50.
         If pLatPim.Height = 24 Then
             pLatPim.Height = TabPage4.Height - 50
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueDownArrow"), Image)
             pLatTek.Height = 24
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
             pLatPim.Height = 24
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
     Private Sub PicLatPim_MouseMove(sender As Object, e As EventArgs) Handles picLatPim.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLatPim.Height = 24 Then
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
     Private Sub PicLatPim_MouseLeave(sender As Object, e As EventArgs) Handles picLatPim.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLatPim.Height = 24 Then
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -250,27 +278,34 @@ Partial Public Class frm43_Editor
             ' This mirrors the other training sub-panel: opening one collapses the other and
             ' resets that panel's arrow.
             pLatTek.Height = TabPage4.Height - 50
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueDownArrow"), Image)
             pLatPim.Height = 24
+            If picLatPim.Image IsNot Nothing Then picLatPim.Image.Dispose()
             picLatPim.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
             pLatTek.Height = 24
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
     Private Sub PicLatTek_MouseMove(sender As Object, e As EventArgs) Handles PicLatTek.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLatTek.Height = 24 Then
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
     Private Sub PicLatTek_MouseLeave(sender As Object, e As EventArgs) Handles PicLatTek.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pLatTek.Height = 24 Then
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicLatTek.Image IsNot Nothing Then PicLatTek.Image.Dispose()
             PicLatTek.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -280,28 +315,34 @@ Partial Public Class frm43_Editor
         ' The family lists are reloaded from tKey each time this section opens.
         If p0Keluarga.Height = 24 Then
             SetPanel("keluarga", True)
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueDownArrow"), Image)
             TampilPar(tKey.Text)
             TampilIstri(tKey.Text)
             TampilAnak(tKey.Text)
         Else
             SetPanel("keluarga", False)
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
     Private Sub PicL2_MouseMove(sender As Object, e As EventArgs) Handles PicL2.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Keluarga.Height = 24 Then
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
     Private Sub PicL2_MouseLeave(sender As Object, e As EventArgs) Handles PicL2.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Keluarga.Height = 24 Then
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -309,25 +350,31 @@ Partial Public Class frm43_Editor
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Disiplin.Height = 24 Then
             SetPanel("disiplin", True)
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         Else
             SetPanel("keluarga", False)
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         End If
     End Sub
     Private Sub PicL3_MouseMove(sender As Object, e As EventArgs) Handles PicL3.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Disiplin.Height = 24 Then
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueRightArrowTua"), Image)
         Else
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueDownArrowTua"), Image)
         End If
     End Sub
     Private Sub PicL3_MouseLeave(sender As Object, e As EventArgs) Handles PicL3.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If p0Disiplin.Height = 24 Then
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         Else
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueDownArrow"), Image)
         End If
     End Sub
@@ -404,15 +451,19 @@ Partial Public Class frm43_Editor
         pLeft0.Width = 350
         p0Personal.Height = 24
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicL0.Image IsNot Nothing Then PicL0.Image.Dispose()
         PicL0.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         p0Riwayat.Height = 24
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
         PicL1.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         p0Keluarga.Height = 24
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
         PicL2.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         p0Disiplin.Height = 24
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
         PicL3.Image = CType(RM.GetObject("BlueRightArrow"), Image)
         ' The field arrays are built last, at load, so they exist before any section handler or
         ' loader uses them.

@@ -46,16 +46,19 @@ Partial Public Class frm45_Petajab
     End Sub
     Private Sub PicX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), System.Drawing.Image)
     End Sub
 
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), System.Drawing.Image)
     End Sub
 
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), System.Drawing.Image)
     End Sub
     ''' <summary>
@@ -159,16 +162,26 @@ Partial Public Class frm45_Petajab
 
         Select Case Hys
             Case "0"
+                If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
                 PicL1.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
                 PicL2.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
                 PicL3.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
                 PicL4.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
                 PicL5.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
             Case "1"
+                If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
                 PicL1.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
+                If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
                 PicL2.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
                 PicL3.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
                 PicL4.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
                 PicL5.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                 ' The loop grows the panel one pixel at a time to animate it opening. This margin
                 ' is 12 pixels while Resize uses 10, so a resize makes the open panel 2 pixels
@@ -183,10 +196,15 @@ Partial Public Class frm45_Petajab
                     TampilJabatan(txt0.Text)
                 End If
             Case "2"
+                If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
                 PicL1.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
                 PicL2.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
+                If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
                 PicL3.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
                 PicL4.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
                 PicL5.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                 For i = 1 To pRiwayat.Height - (pHeadRw.Height + 12)
                     P2.Height = i
@@ -195,10 +213,15 @@ Partial Public Class frm45_Petajab
                     Tampildik(txt0.Text)
                 End If
             Case "3"
+                If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
                 PicL1.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
                 PicL2.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
                 PicL3.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
+                If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
                 PicL4.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
                 PicL5.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                 For i = 1 To pRiwayat.Height - (pHeadRw.Height + 12)
                     P3.Height = i
@@ -207,10 +230,15 @@ Partial Public Class frm45_Petajab
                     TampilLatPim(txt0.Text)
                 End If
             Case "4"
+                If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
                 PicL1.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
                 PicL2.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
                 PicL3.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
                 PicL4.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
+                If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
                 PicL5.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
                 For i = 1 To pRiwayat.Height - (pHeadRw.Height + 12)
                     P4.Height = i
@@ -219,10 +247,15 @@ Partial Public Class frm45_Petajab
                     TampilLat(txt0.Text)
                 End If
             Case "5"
+                If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
                 PicL1.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
                 PicL2.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
                 PicL3.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
                 PicL4.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
+                If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
                 PicL5.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
                 ' Only half the space is used, which matches the half height Resize gives P5.
                 For i As Integer = 1 To (pRiwayat.Height - (pHeadRw.Height + 12)) / 2
@@ -254,8 +287,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL1_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL1.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "1" Then
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         Else
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         End If
 
@@ -267,8 +302,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL1.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "1" Then
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         Else
+            If PicL1.Image IsNot Nothing Then PicL1.Image.Dispose()
             PicL1.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -284,8 +321,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL2_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL2.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "2" Then
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         Else
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         End If
 
@@ -294,8 +333,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL2.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "2" Then
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         Else
+            If PicL2.Image IsNot Nothing Then PicL2.Image.Dispose()
             PicL2.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -311,8 +352,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL3_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL3.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "3" Then
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         Else
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         End If
 
@@ -321,8 +364,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL3.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "3" Then
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         Else
+            If PicL3.Image IsNot Nothing Then PicL3.Image.Dispose()
             PicL3.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -338,8 +383,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL4_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL4.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "4" Then
+            If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
             PicL4.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         Else
+            If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
             PicL4.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         End If
 
@@ -348,8 +395,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL4.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "4" Then
+            If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
             PicL4.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         Else
+            If PicL4.Image IsNot Nothing Then PicL4.Image.Dispose()
             PicL4.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         End If
     End Sub
@@ -365,8 +414,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL5_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL5.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "5" Then
+            If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
             PicL5.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Image)
         Else
+            If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
             PicL5.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Image)
         End If
     End Sub
@@ -374,8 +425,10 @@ Partial Public Class frm45_Petajab
     Private Sub PicL5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicL5.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If xRW = "5" Then
+            If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
             PicL5.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Image)
         Else
+            If PicL5.Image IsNot Nothing Then PicL5.Image.Dispose()
             PicL5.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Image)
         End If
     End Sub

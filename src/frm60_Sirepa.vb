@@ -47,12 +47,14 @@ Public Class frm60_Sirepa
 
     Private Sub PicX_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowBlack"), System.Drawing.Bitmap)
     End Sub
 
     Private Sub PicX_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
 
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowGray"), System.Drawing.Bitmap)
     End Sub
 
@@ -60,6 +62,7 @@ Public Class frm60_Sirepa
     Private Sub PicX_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
 
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If PicX.Image IsNot Nothing Then PicX.Image.Dispose()
         PicX.Image = CType(RM.GetObject("LeftArrowWhite"), System.Drawing.Bitmap)
     End Sub
 
@@ -353,8 +356,10 @@ Public Class frm60_Sirepa
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         ' A pTool width of 40 is the collapsed state; any other width is treated as expanded.
         If pTool.Width = 40 Then
+            If picRepa.Image IsNot Nothing Then picRepa.Image.Dispose()
             picRepa.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Bitmap)
         Else
+            If picRepa.Image IsNot Nothing Then picRepa.Image.Dispose()
             picRepa.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Bitmap)
         End If
 
@@ -363,8 +368,10 @@ Public Class frm60_Sirepa
     Private Sub picRepa_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRepa.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pTool.Width = 40 Then
+            If picRepa.Image IsNot Nothing Then picRepa.Image.Dispose()
             picRepa.Image = CType(RM.GetObject("BlueDownArrowTua"), System.Drawing.Bitmap)
         Else
+            If picRepa.Image IsNot Nothing Then picRepa.Image.Dispose()
             picRepa.Image = CType(RM.GetObject("BlueRightArrowTua"), System.Drawing.Bitmap)
         End If
     End Sub
@@ -373,6 +380,7 @@ Public Class frm60_Sirepa
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         If pTool.Width = 40 Then
             pTool.Width = 160
+            If picRepa.Image IsNot Nothing Then picRepa.Image.Dispose()
             picRepa.Image = CType(RM.GetObject("BlueDownArrow"), System.Drawing.Bitmap)
             pMenulbl.Visible = True
             ' The menu labels are not docked, so their widths are set to follow the panel.
@@ -385,6 +393,7 @@ Public Class frm60_Sirepa
         Else
             pTool.Width = 40
             pMenulbl.Visible = False
+            If picRepa.Image IsNot Nothing Then picRepa.Image.Dispose()
             picRepa.Image = CType(RM.GetObject("BlueRightArrow"), System.Drawing.Bitmap)
         End If
     End Sub

@@ -44,16 +44,19 @@ Public Class frm61_Formasi
     End Sub
     Private Sub PicX_MouseDown(sender As Object, e As MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = CType(RM.GetObject("LeftArrowBlack"), Image)
     End Sub
 
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = CType(RM.GetObject("LeftArrowGray"), Image)
     End Sub
 
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = CType(RM.GetObject("LeftArrowWhite"), Image)
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click

@@ -42,14 +42,17 @@ Public Class frmPreprint
     End Sub
     Private Sub PicX_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicX.MouseDown
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = CType(RM.GetObject("LeftArrowBlack"), Image)
     End Sub
     Private Sub PicX_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.MouseMove
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = CType(RM.GetObject("LeftArrowGray"), Image)
     End Sub
     Private Sub PicX_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.MouseLeave
         RM = New System.Resources.ResourceManager("SIPINTER.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = CType(RM.GetObject("LeftArrowWhite"), Image)
     End Sub
     Private Sub PicX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicX.Click

@@ -31,19 +31,18 @@ Public Class frmXaktif
     End Sub
     Private Sub PicX_MouseDown(sender As Object, e As MouseEventArgs) Handles PicX.MouseDown
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = DirectCast(RM.GetObject("LeftArrowBlack"), Image)
     End Sub
     Private Sub PicX_MouseMove(sender As Object, e As EventArgs) Handles PicX.MouseMove
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = Me.PicX.Image
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = DirectCast(RM.GetObject("LeftArrowGray"), Image)
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_MouseLeave(sender As Object, e As EventArgs) Handles PicX.MouseLeave
         RM = New Resources.ResourceManager("SIPINTER.Resources", Reflection.Assembly.GetExecutingAssembly())
-        Dim oldImg As Image = Me.PicX.Image
+        If Me.PicX.Image IsNot Nothing Then Me.PicX.Image.Dispose()
         Me.PicX.Image = DirectCast(RM.GetObject("LeftArrowWhite"), Image)
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PicX_Click(sender As Object, e As EventArgs) Handles PicX.Click
         Jendela = xJendela
