@@ -230,7 +230,7 @@ Public Class frm16_IPP
             Else
                 ' Quotes are doubled and *, %, [ and ] are bracketed to fit the DataView filter
                 ' syntax. The match is a substring of the full name.
-                sIPP.Filter = "b LIKE '%" & System.Text.RegularExpressions.Regex.Replace(TC3.Text, "[*%\[\]]", "[$0]").Replace("'", "''") & "%'"
+                sIPP.Filter = "b LIKE '%" & LikeText(TC3.Text) & "%'"
             End If
             ' The filter rebuilds the rows, which empties the unbound skor and kat columns.
             For i As Integer = 0 To DGV0.RowCount - 1

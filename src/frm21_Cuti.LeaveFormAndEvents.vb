@@ -98,7 +98,7 @@ Partial Public Class frm21_Cuti
     Private Sub txtFnam_TextChanged(sender As Object, e As EventArgs) Handles txtFnam.TextChanged
         If Me.txtFnam.Text <> "" Then
             ' This replaces the status filter, because the two filters share one Filter property.
-            Me.sDetil.Filter = "d LIKE '%" & Me.txtFnam.Text.Replace("'", "''") & "%'"
+            Me.sDetil.Filter = "d LIKE '%" & LikeText(Me.txtFnam.Text) & "%'"
         Else
             Me.sDetil.Filter = ""
         End If

@@ -312,7 +312,7 @@ Partial Public Class frm23_Penghargaan
             ' Single quotes are doubled so a name containing a quote still forms a valid filter
             ' expression. This filter replaces the status filter instead of combining with it, and
             ' clearing the box shows every row whatever cbStat says.
-            sDetil.Filter = "d LIKE '%" & txtFnam.Text.Replace("'", "''") & "%'"
+            sDetil.Filter = "d LIKE '%" & LikeText(txtFnam.Text) & "%'"
         Else
             sDetil.Filter = ""
         End If

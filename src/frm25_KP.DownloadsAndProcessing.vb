@@ -356,7 +356,7 @@ Partial Public Class frm25_KP
         If Me.txtFnam.Text <> "" Then
             ' The name search replaces any status filter. Clearing the box removes all filtering
             ' rather than restoring the cbStat choice.
-            sDetil.Filter = "d LIKE '%" + Replace(Me.txtFnam.Text, "'", "''") + "%'"
+            sDetil.Filter = "d LIKE '%" + LikeText(Me.txtFnam.Text) + "%'"
         Else
             sDetil.Filter = ""
         End If

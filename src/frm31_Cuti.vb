@@ -367,7 +367,7 @@ Public Class frm31_Cuti
         If txtNama.Text <> "" Then
             ' Filters the loaded rows on column c (name) with a contains match. It runs on the
             ' in-memory table without querying again.
-            Bsf.Filter = "c LIKE '%" & System.Text.RegularExpressions.Regex.Replace(EscSql(txtNama.Text), "[*%\[\]]", "[$0]") & "%'"
+            Bsf.Filter = "c LIKE '%" & LikeText(txtNama.Text) & "%'"
         Else
             Bsf.Filter = ""
         End If

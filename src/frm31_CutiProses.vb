@@ -307,7 +307,7 @@ Public Class frm31_CutiProses
         If cari <> "" Then
             ' Quotes are doubled for the DataView filter syntax. The filter applies to the name
             ' column c and changes what ExpExcl exports.
-            Bsf.Filter = "c LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(cari, "'", "''"), "[*%\[\]]", "[$0]") & "%'"
+            Bsf.Filter = "c LIKE '%" & LikeText(cari) & "%'"
         Else
             Bsf.Filter = ""
         End If

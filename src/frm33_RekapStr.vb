@@ -176,7 +176,7 @@ Public Class frm33_RekapStr
         If TextBox1.Text = "" Then
             sRJAB.Filter = ""
         Else
-            sRJAB.Filter = "d LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(TextBox1.Text, "'", "''"), "[*%\[\]]", "[$0]") & "%'"
+            sRJAB.Filter = "d LIKE '%" & LikeText(TextBox1.Text) & "%'"
         End If
         DGV.Refresh()
         lblRekap.Text = "Menampilkan " & DGV.RowCount & " Jabatan"

@@ -185,7 +185,7 @@ Public Class frm35_RekapTgsTam
         If TextBox1.Text = "" Then
             sRJAB.Filter = ""
         Else
-            Dim vCari As String = System.Text.RegularExpressions.Regex.Replace(Replace(TextBox1.Text, "'", "''"), "[*%\[\]]", "[$0]")
+            Dim vCari As String = LikeText(TextBox1.Text)
             ' The text filter matches the job (d) or the name (b) anywhere in the value.
             sRJAB.Filter = "d LIKE '%" & vCari & "%' OR b LIKE '%" & vCari & "%'"
         End If

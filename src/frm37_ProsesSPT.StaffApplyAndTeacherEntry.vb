@@ -55,7 +55,7 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub txtCariNama_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCariNama.TextChanged
-        bsD.Filter = "c Like '%" & System.Text.RegularExpressions.Regex.Replace(SqlTeks(txtCariNama.Text), "[*%\[\]]", "[$0]") & "%'"
+        bsD.Filter = "c Like '%" & LikeText(txtCariNama.Text) & "%'"
     End Sub
 
     Private Sub BtnExpP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUExp.Click

@@ -42,7 +42,7 @@ Partial Public Class frm37_ProsesSPT
     End Sub
 
     Private Sub txtCariNamaF_TextChanged(sender As Object, e As EventArgs) Handles txtCariNamaF.TextChanged
-        bsF.Filter = ("c LIKE '%" & System.Text.RegularExpressions.Regex.Replace(txtCariNamaF.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "%'")
+        bsF.Filter = ("c LIKE '%" & LikeText(txtCariNamaF.Text) & "%'")
 
     End Sub
 

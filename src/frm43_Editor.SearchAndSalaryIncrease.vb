@@ -196,7 +196,7 @@ Partial Public Class frm43_Editor
             Else
                 ' Single quotes are doubled so the typed text stays inside the RowFilter string
                 ' literal.
-                sPNS.Filter = "b LIKE '%" & Replace(TC3.Text, "'", "''") & "%'"
+                sPNS.Filter = "b LIKE '%" & LikeText(TC3.Text) & "%'"
             End If
 
             DGV0.DataSource = sPNS

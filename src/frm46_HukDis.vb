@@ -324,7 +324,7 @@ Public Class frm46_HukDis
         If tCariNama.Text = "" Then
             bsHukDis.Filter = ""
         Else
-            bsHukDis.Filter = "d LIKE '%" + SqlTeks(tCariNama.Text) + "%'"
+            bsHukDis.Filter = "d LIKE '%" + LikeText(tCariNama.Text) + "%'"
         End If
         DGV.DataSource = bsHukDis
         Try

@@ -159,7 +159,7 @@ Public Class frm51_IzinBelajar
         Dim f As String = ""
         If Cmb0.Text <> "" And Cmb0.SelectedValue IsNot Nothing Then f = "l = '" & Replace(Cmb0.SelectedValue.ToString, "'", "''") & "'"
         If cmb1.Text <> "Semua" And IsNumeric(cmb1.Text) Then f = f & IIf(f = "", "", " AND ") & "t = " & Int(cmb1.Text)
-        If txtNama.Text <> "" Then f = f & IIf(f = "", "", " AND ") & "c LIKE '%" & Replace(txtNama.Text, "'", "''") & "%'"
+        If txtNama.Text <> "" Then f = f & IIf(f = "", "", " AND ") & "c LIKE '%" & LikeText(txtNama.Text) & "%'"
         bsU.Filter = f
         GridStat(grd, 18)
         lblHeader.Text = "| IZIN BELAJAR DITAMPILKAN SEJUMLAH " & grd.RowCount & " PNS"

@@ -600,7 +600,7 @@ Public Class frm52_IzinGelar
     Private Sub txtNama_TextChanged(sender As Object, e As EventArgs) Handles txtNama.TextChanged
         Try
             ' The name search keeps the level and year filters of the combos.
-            Dim saring As String = "c LIKE '%" & SqlTeks(txtNama.Text) & "%'"
+            Dim saring As String = "c LIKE '%" & LikeText(txtNama.Text) & "%'"
             If Cmb0.Text <> "" Then saring = saring & " AND j = '" & Cmb0.SelectedValue & "'"
             If Cmb1.Text <> "Semua" Then saring = saring & " AND w = '" & Cmb1.Text & "'"
             bsU.Filter = saring

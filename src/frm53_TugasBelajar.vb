@@ -410,7 +410,7 @@ Public Class frm53_TugasBelajar
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNama.TextChanged
         If bsU Is Nothing Then Exit Sub
-        Dim strFilter As String = "c LIKE '%" & AmanSQL(txtNama.Text) & "%'"
+        Dim strFilter As String = "c LIKE '%" & LikeText(txtNama.Text) & "%'"
         If Cmb0.Text <> "" Then strFilter = strFilter & " AND l = '" & Cmb0.SelectedValue & "'"
         If cmb1.Text <> "Semua" Then strFilter = strFilter & " AND t = '" & cmb1.Text & "'"
         bsU.Filter = strFilter

@@ -241,7 +241,7 @@ Public Class frm58_univ
     End Sub
 
     Private Sub txt3_TextChanged(sender As Object, e As EventArgs) Handles txt3.TextChanged
-        sUniv.Filter = "b LIKE '%" & txt3.Text.Replace("'", "''") & "%'"
+        sUniv.Filter = "b LIKE '%" & LikeText(txt3.Text) & "%'"
         DGV.DataSource = sUniv
     End Sub
 

@@ -337,7 +337,7 @@ Public Class frm60_Sirepa
             Exit Sub
         End If
         ' Field i is nminsduk, the unit name shown as UNIT KERJA.
-        sFormasi.Filter = "i like '%" & Replace(txt0.Text, "'", "''") & "%'"
+        sFormasi.Filter = "i like '%" & LikeText(txt0.Text) & "%'"
 
     End Sub
 
@@ -348,7 +348,7 @@ Public Class frm60_Sirepa
         End If
         ' Field e is nmjab. Setting it replaces any filter from txt0, and clearing either box
         ' clears both.
-        sFormasi.Filter = "e like '%" & Replace(txt1.Text, "'", "''") & "%'"
+        sFormasi.Filter = "e like '%" & LikeText(txt1.Text) & "%'"
     End Sub
 #End Region
 

@@ -177,9 +177,9 @@ Public Class frm65_FormasiGuru
                 If cmb0.Text = "SD" Then
                     ' For SD the row key is a school id matched against the teacher's unit (h).
                     ' For SMP it is a subject id matched against the task code (e).
-                    sGuru.Filter = "h LIKE '" & SqlText(txtMapel.Text) & "%'"
+                    sGuru.Filter = "h LIKE '" & LikeText(txtMapel.Text) & "%'"
                 Else
-                    sGuru.Filter = "e LIKE '" & SqlText(txtMapel.Text) & "%'"
+                    sGuru.Filter = "e LIKE '" & LikeText(txtMapel.Text) & "%'"
                 End If
             End If
             DGV1.Refresh()

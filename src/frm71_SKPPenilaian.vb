@@ -332,7 +332,7 @@ Public Class frm71_SKPPenilaian
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' The name filter is a contains match on column b. Quotes are doubled for the DataView
         ' expression syntax, and wildcard and bracket characters are bracketed to match literally.
-        Sourc.Filter = "b like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(TextBox1.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+        Sourc.Filter = "b like '%" & LikeText(TextBox1.Text) & "%'"
     End Sub
 
     Private Sub btnExp_Click(sender As Object, e As EventArgs) Handles btnExp.Click

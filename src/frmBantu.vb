@@ -1214,16 +1214,4 @@ Public Class frmBantu
     Private Function SqlText(ByVal value As Object) As String
         Return Convert.ToString(value).Replace("'", "''")
     End Function
-
-    Private Function LikeText(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each ch As Char In Convert.ToString(value)
-            If ch = "*"c OrElse ch = "%"c OrElse ch = "["c OrElse ch = "]"c Then
-                sb.Append("[").Append(ch).Append("]")
-            Else
-                sb.Append(ch)
-            End If
-        Next
-        Return sb.ToString().Replace("'", "''")
-    End Function
 End Class

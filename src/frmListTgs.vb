@@ -136,18 +136,10 @@ Public Class frmListTgs
         ' apostrophe from ending the filter's string literal.
         ' Wildcard and bracket characters are wrapped in brackets so they match literally.
         Call SimpanTanda()
-        Sourc.Filter = "b like '%" + Replace(AmanLike(txt1.Text), "'", "''") + "%'"
+        Sourc.Filter = "b like '%" + LikeText(txt1.Text) + "%'"
         Call PulihkanTanda()
         grdTugas.Refresh()
     End Sub
-
-    Private Function AmanLike(s As String) As String
-        Dim hasil As New System.Text.StringBuilder
-        For Each c As Char In s
-            If "*%[]".IndexOf(c) >= 0 Then hasil.Append("[" & c & "]") Else hasil.Append(c)
-        Next
-        Return hasil.ToString()
-    End Function
 
     Private Sub SimpanTanda()
         If Not grdTugas.Columns.Contains("chk") Then Exit Sub

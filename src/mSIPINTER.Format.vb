@@ -210,6 +210,22 @@ Partial Public Module mSIPINTER
     End Function
 
     ''' <summary>
+    ''' Text typed into a search box, for a DataView LIKE filter: *, %, [ and ] are bracketed so
+    ''' they match as typed, and single quotes are doubled so the text stays inside the literal.
+    ''' </summary>
+    Public Function LikeText(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each ch As Char In Convert.ToString(value)
+            If ch = "*"c OrElse ch = "%"c OrElse ch = "["c OrElse ch = "]"c Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
+    End Function
+
+    ''' <summary>
     ''' A number from text, a cell or a field. Nothing, DBNull, "" and text that is no number give 0.
     ''' </summary>
     Public Function Desimal(ByVal nilai As Object) As Decimal
