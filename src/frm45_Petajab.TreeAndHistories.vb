@@ -132,16 +132,21 @@ Partial Public Class frm45_Petajab
             grdJab.DataSource = Nothing
         Else
             grdJab.DataSource = tJabatan
-            ' Rows are sorted newest TMT first, so the last row is the oldest position. A DBNull
+            ' Rows are sorted newest TMT first, so the first row is the current position. A DBNull
             ' cell leaves that box's earlier text in place, unlike the click handler, which clears
             ' it.
             For a As Integer = 0 To 5
-                If Not IsDBNull(grdJab.Item(a, tJabatan.Rows.Count - 1).Value) Then
+                If Not IsDBNull(grdJab.Item(a, 0).Value) Then
                     ' The assignment relies on implicit conversion of the cell value to String,
                     ' which Option Strict On would reject.
-                    tJab(a).Text = grdJab.Item(a, tJabatan.Rows.Count - 1).Value
+                    tJab(a).Text = grdJab.Item(a, 0).Value
                 End If
             Next
+            Select Case tJab(0).Text
+                Case "1" : tJab(0).Text = "Struktural"
+                Case "2" : tJab(0).Text = "Jabatan Fungsional Tertentu"
+                Case "3" : tJab(0).Text = "Jabatan Fungsional Umum"
+            End Select
             lblJabatan.Text = "Jumlah Riwayat Jabatan : " & tJabatan.Rows.Count
 
             Call SetHeadJabatan()

@@ -431,7 +431,7 @@ Public Class PetajabTests
         KlikPanah(f.PicL1)
         Assert.Equal(2, f.grdJab.RowCount)
         Assert.Equal("Jumlah Riwayat Jabatan : 2", f.lblJabatan.Text)
-        Assert.Equal("Pelaksana Uji G10", f.tJab1.Text)
+        Assert.Equal("Sekretaris Uji G10", f.tJab1.Text)
         Assert.True(f.p1.Height > 1)
         KlikPanah(f.PicL2)
         Assert.Equal("Universitas Uji G10", f.grdDik.Item(4, 0).Value)
