@@ -24,7 +24,7 @@ Partial Public Class frm11_Personal
         ' Hapus Dulu Isi File Temp Crystal Report
         '-----------------------------------------
 
-        SetTabelPG(dtab, "SELECT pns_thnker as a, pns_blnker as b FROM dbpns WHERE pns_pnsnip = '" & Replace(txt0.Text, "'", "''") & "'")
+        SetTabelPG(dtab, "SELECT pns_thnker as a, pns_blnker as b FROM dbpns WHERE pns_pnsnip = '" & SqlTeks(txt0.Text) & "'")
 
         EntryData("DELETE FROM temp")
         EntryData("DELETE FROM temp2")
@@ -96,19 +96,19 @@ Partial Public Class frm11_Personal
 
 
         Dim Qtemp As String = "INSERT INTO temp(a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q) VALUES(" & _
-                              "'" & Replace(txt3.Text, "'", "''") & "'," & _
-                              "'" & Replace(txt0.Text, "'", "''") & "'," & _
-                              "'" & Replace(Mid(txt5.Text, 1, txt5.Text.IndexOf(",")) & ", " & SebutTanggal(DtPik1.Value), "'", "''") & "'," & _
-                              "'" & Replace(cb02.Text, "'", "''") & "'," & _
-                              "'" & Replace(cb10.Text, "'", "''") & "'," & _
-                              "'" & Replace(txt10.Text & " (" & cb08.Text & ")", "'", "''") & "'," & _
-                              "'" & Replace(cb09.Text, "'", "''") & "'," & _
+                              "'" & SqlTeks(txt3.Text) & "'," & _
+                              "'" & SqlTeks(txt0.Text) & "'," & _
+                              "'" & SqlTeks(Mid(txt5.Text, 1, txt5.Text.IndexOf(",")) & ", " & SebutTanggal(DtPik1.Value)) & "'," & _
+                              "'" & SqlTeks(cb02.Text) & "'," & _
+                              "'" & SqlTeks(cb10.Text) & "'," & _
+                              "'" & SqlTeks(txt10.Text & " (" & cb08.Text & ")") & "'," & _
+                              "'" & SqlTeks(cb09.Text) & "'," & _
                               "'" & tMK & "'," & _
                               "'" & tPensiun & "'," & _
-                              "'" & Replace(unitkerja, "'", "''") & "'," & _
-                              "'" & Replace(txt9.Text, "'", "''") & "'," & _
-                              "'" & Replace(cb04.Text, "'", "''") & "'," & _
-                              "'" & Replace(Trim(txt14.Text) & Chr(13) & Chr(10) & ToProperCase(txt15.Text) & " - " & ToProperCase(txt16.Text) & " - " & ToProperCase(txt17.Text), "'", "''") & "'," & _
+                              "'" & SqlTeks(unitkerja) & "'," & _
+                              "'" & SqlTeks(txt9.Text) & "'," & _
+                              "'" & SqlTeks(cb04.Text) & "'," & _
+                              "'" & SqlTeks(Trim(txt14.Text) & Chr(13) & Chr(10) & ToProperCase(txt15.Text) & " - " & ToProperCase(txt16.Text) & " - " & ToProperCase(txt17.Text)) & "'," & _
                               "'Lanrivik, " & SebutTanggal(DateValue(Now)) & "'," & _
                               "'" & ArrPLT(0) & "'," & _
                               "'" & ArrPLT(1) & "'," & _
@@ -167,7 +167,6 @@ Partial Public Class frm11_Personal
         Dim jenis As String
         With tTempJab
             If .Rows.Count <> 0 Then
-                jenis = ""
                 For i As Integer = 0 To .Rows.Count - 1
                     jenis = ""
                     If .Rows(i).Item(0).ToString() <> "" Then
