@@ -12,9 +12,9 @@ Partial Public Class frm37_ProsesSPT
             MsgBox("Nomor SK belum diisi!", MsgBoxStyle.Critical)
             tG10.Focus()
         ElseIf MsgBox("Data akan dikirim ke simpeg ?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Ok Then
-            Eksekusi("UPDATE mts_fun SET mtsfun_stat = 6, mtsfun_unker = '" & MYf(7).Text.Replace("'", "''") & "', mtsfun_unitnam = '" & MYf(8).Text.Replace("'", "''") & "', mtsfun_skfun = '" & MYf(10).Text.Replace("'", "''") & "', mtsfun_tglnew = '" & Format(dtF.Value, "yyyy-MM-dd") & "', mtsfun_updtby = '" & Pengguna(1) & "', mtsfun_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE mtsfun_id = " & MYf(0).Text)
-            Eksekusi("INSERT INTO rwkerja (krj_nip,krj_kdunker,krj_nmunker,krj_tmt,krj_sktugas,krj_tglsk,krj_namjab,kjr_creaby,krj_creadt) VALUES ('" & tG1.Text.Replace("'", "''") & "','" & tG7.Text.Replace("'", "''") & "','" & tG8.Text.Replace("'", "''") & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & tG10.Text.Replace("'", "''") & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & tG3.Text.Replace("'", "''") & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')")
-            Eksekusi("UPDATE dbpns SET pns_unitor = '" & tG7.Text.Replace("'", "''") & "',pns_updtby = '" & Pengguna(1) & "',pns_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE pns_pnsnip = '" & tG1.Text.Replace("'", "''") & "'")
+            Eksekusi("UPDATE mts_fun SET mtsfun_stat = 6, mtsfun_unker = '" & SqlTeks(MYf(7).Text) & "', mtsfun_unitnam = '" & SqlTeks(MYf(8).Text) & "', mtsfun_skfun = '" & SqlTeks(MYf(10).Text) & "', mtsfun_tglnew = '" & Format(dtF.Value, "yyyy-MM-dd") & "', mtsfun_updtby = '" & Pengguna(1) & "', mtsfun_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE mtsfun_id = " & MYf(0).Text)
+            Eksekusi("INSERT INTO rwkerja (krj_nip,krj_kdunker,krj_nmunker,krj_tmt,krj_sktugas,krj_tglsk,krj_namjab,kjr_creaby,krj_creadt) VALUES ('" & SqlTeks(tG1.Text) & "','" & SqlTeks(tG7.Text) & "','" & SqlTeks(tG8.Text) & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & SqlTeks(tG10.Text) & "','" & Format(dtF.Value, "yyyy-MM-dd") & "','" & SqlTeks(tG3.Text) & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')")
+            Eksekusi("UPDATE dbpns SET pns_unitor = '" & SqlTeks(tG7.Text) & "',pns_updtby = '" & Pengguna(1) & "',pns_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' WHERE pns_pnsnip = '" & SqlTeks(tG1.Text) & "'")
 
             MsgBox("Data telah masuk ke simpeg !", MsgBoxStyle.Information)
             LoadJFT(cbTahun.Text)
@@ -232,7 +232,7 @@ Partial Public Class frm37_ProsesSPT
         End If
 
         For k As Integer = 0 To 14
-            dbase(k) = Replace(dbase(k), "'", "''")
+            dbase(k) = SqlTeks(dbase(k))
         Next
 
         EntryData("INSERT INTO skMts (nama,nip,golru,jabold,unorold,jabnew,unornew,pnddk,nosk,tglsk,temb5,temb6,temb7,temb8,temb9) VALUES('" & dbase(0) & "','" & dbase(1) & "','" & dbase(2) & "','" & dbase(3) & "','" & dbase(4) & "','" & dbase(5) & "','" & dbase(6) & "','" & dbase(7) & "','" & dbase(8) & "','" & dbase(9) & "','" & dbase(10) & "','" & dbase(11) & "','" & dbase(12) & "','" & dbase(13) & "','" & dbase(14) & "')")
