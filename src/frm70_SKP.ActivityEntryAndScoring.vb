@@ -238,8 +238,8 @@ Partial Public Class frm70_SKP
 
                 Eksekusi("UPDATE skp_kontrak SET kon_rkredit = " & Angka(sum) & ", kon_rkuan = " & Angka(sumx) _
                     & ", kon_rkual = " & Angka(sumy) & ", kon_rwaktu = " & thitung & ", kon_rbea = " & Angka(Er) _
-                    & ", kon_hitung = " & SumPer.ToString("#.##", System.Globalization.CultureInfo.InvariantCulture) _
-                    & ", kon_capaian = " & ProgPBB.ToString("#.##", System.Globalization.CultureInfo.InvariantCulture) _
+                    & ", kon_hitung = " & Angka(SumPer, "#.##") _
+                    & ", kon_capaian = " & Angka(ProgPBB, "#.##") _
                     & " WHERE kon_idkon = " & idKontrak)
                 ' totalCapaian collects achievements only from targets that have activity rows.
                 totalCapaian = totalCapaian + ProgPBB
@@ -274,7 +274,7 @@ Partial Public Class frm70_SKP
         UAmbil = (totalCapaian / tUrtug.Rows.Count) + Potongan
 
         Eksekusi("UPDATE skp_tabdetil SET kon_tab_nilskp = " &
-                 UAmbil.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) &
+                 Angka(UAmbil, "0.00") &
                  "  WHERE kon_idtabdetil = " &
                  Int(tIdTabDet.Text))
 

@@ -350,7 +350,7 @@ Partial Public Class frm70_SKP
             Dim SimPan As String
             ' tab_npk40 is the 40% behaviour part alone. tab_npk adds the 60% contract part.
             ' Example: ratakas 90 and rerata 80 give 54 + 32 = 86.
-            SimPan = "UPDATE skp_tabskp SET tab_nilskp = " & ratakas.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & ", tab_nrr = " & rerata.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & ", tab_npk40 = " & (rerata * 40 / 100).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & ", tab_npk = " & ((ratakas * 60 / 100) + (rerata * 40 / 100)).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & " WHERE tab_id = " & Int(tSKP0.Text)
+            SimPan = "UPDATE skp_tabskp SET tab_nilskp = " & Angka(ratakas, "0.00") & ", tab_nrr = " & Angka(rerata, "0.00") & ", tab_npk40 = " & Angka(rerata * 40 / 100, "0.00") & ", tab_npk = " & Angka((ratakas * 60 / 100) + (rerata * 40 / 100), "0.00") & " WHERE tab_id = " & Int(tSKP0.Text)
             Dim jj As Integer
             jj = 0
             ' Remembers the selected year row so the selection is restored after the reload. It

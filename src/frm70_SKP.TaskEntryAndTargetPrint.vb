@@ -168,8 +168,8 @@ Partial Public Class frm70_SKP
             MsgBox("Kesalahan entry data tidak dapat disimpan", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         End Try
     End Sub
-    Private Function Angka(ByVal nilai As Object) As String
-        Return Convert.ToString(nilai, System.Globalization.CultureInfo.InvariantCulture)
+    Private Function Angka(ByVal nilai As Object, Optional ByVal pola As String = "") As String
+        Return String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:" & pola & "}", nilai)
     End Function
     Private Sub BtUrt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtUrt3.Click
         'hanya digunakan untuk tmbh dan ubah
