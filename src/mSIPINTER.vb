@@ -121,12 +121,13 @@ Partial Public Module mSIPINTER
 
     ''' <summary>
     ''' Runs a statement on the main database: True when it ran. On a failure Err holds the
-    ''' exception. keterangan describes the change for the reader of the call.
+    ''' exception. keterangan describes the change for the reader of the call. values, when given,
+    ''' are the statement's parameters @p0, @p1 ...
     ''' </summary>
-    Public Function EksekusiPG(ByVal sql As String, ByVal keterangan As String) As Boolean
+    Public Function EksekusiPG(ByVal sql As String, ByVal keterangan As String, ByVal ParamArray nilai() As Object) As Boolean
         Dim gagal As Exception = Nothing
         Try
-            Eksekusi(sql)
+            Eksekusi(sql, nilai)
         Catch ex As Exception
             gagal = ex
         End Try
