@@ -276,7 +276,7 @@ Partial Public Class frm23_Penghargaan
                         LokeFile(3) = ""
                     End If
 
-                    Dim R4 As DataRow() = Lacak.Select("b = '40'")
+                    Dim R4 As DataRow() = Lacak.Select("b = '50'")
                     If R4.Count > 0 Then
                         LokeFile(4) = R4(0).Item("c")
                     Else

@@ -354,6 +354,24 @@ Public Class LayananTests
             Klik(f.PicX)
         End Using
     End Sub
+
+    ''' <summary>The DRH is stored under code 50 on upload, so the file lookup finds it and keeps its box ticked.</summary>
+    <Fact> Public Sub HargaDrhFileIsFoundUnderItsUploadCode()
+        Pegawai("197001012000031593", "Calon Berkas")
+        Baca("DELETE FROM efiling WHERE pns_pnsnip = '197001012000031593'")
+        Baca("INSERT INTO efiling (pns_pnsnip, idjendok, nmfile) VALUES ('197001012000031593', '50', '197001012000031593_50.pdf')")
+        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H5/HAR/1', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
+        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat, kar_sa5) VALUES (@p0, '197001012000031593', 'Calon Berkas', '076', '202', 2, '1')", id)
+        Masuk("h5_har1", "198101012006041593", "0209", "020901")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.btnTampil)
+            f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Berkas").Cells(2)
+            Klik(f.btnDownload)
+            Assert.True(f.Chk4.Checked)
+            Klik(f.PicX)
+        End Using
+    End Sub
 #End Region
 
 #Region "frm24_Fasilitasi"
