@@ -226,7 +226,7 @@ Partial Public Class frm23_Penghargaan
     End Sub
     Private Sub btnSelesai_Click(sender As Object, e As EventArgs) Handles btnSelesai.Click
         Cursor = Cursors.WaitCursor
-        If txNo.Text = "" Or dtNo.Value = Now Then
+        If txNo.Text = "" Or dtNo.Value.Date = Now.Date Then
             MsgBox("Nomor & Tgl Sertifikat wajib diisi", vbInformation)
             txNo.Focus()
         Else

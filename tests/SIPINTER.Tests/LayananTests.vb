@@ -372,6 +372,24 @@ Public Class LayananTests
             Klik(f.PicX)
         End Using
     End Sub
+
+    ''' <summary>Finishing with a number but the date picker left at today asks for the certificate date.</summary>
+    <Fact> Public Sub HargaFinishNeedsTheCertificateDate()
+        Pegawai("197001012000031594", "Calon Tanpa Tanggal")
+        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H5/HAR/2', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
+        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat) VALUES (@p0, '197001012000031594', 'Calon Tanpa Tanggal', '076', '202', 2)", id)
+        Masuk("h5_har2", "198101012006041594", "0209", "020901")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.btnTampil)
+            f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Tanpa Tanggal").Cells(2)
+            f.txNo.Text = "SLKS/H5/2"
+            Klik(f.btnSelesai)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Nomor & Tgl Sertifikat wajib diisi"))
+            Assert.Equal(2, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_nip = '197001012000031594'").Rows(0)(0))
+            Klik(f.PicX)
+        End Using
+    End Sub
 #End Region
 
 #Region "frm24_Fasilitasi"
