@@ -114,8 +114,8 @@ SELESAI:
 
         If statU.Text = "1" Then
             If MsgBox("Usulan atas nama : " & txtU2.Text & " akan dihapus ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "KONVIRMASI PENGHAPUSAN") = MsgBoxResult.Yes Then
-                xNam = "DELETE FROM mts_kartu WHERE kar_id = " + txtU0.Text
-                Eksekusi(xNam)
+                xNam = "DELETE FROM mts_kartu WHERE kar_id = @p0"
+                Eksekusi(xNam, CInt(Desimal(txtU0.Text)))
             End If
         Else
             MsgBox("Maaf data sudah terkirim", MsgBoxStyle.Information)

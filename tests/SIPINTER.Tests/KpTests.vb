@@ -277,6 +277,23 @@ Public Class KpTests
         End Using
     End Sub
 
+    ''' <summary>Deleting in a batch without nominees, whose id box is empty, deletes nothing and goes on.</summary>
+    <Fact> Public Sub KpNomineeDeleteInAnEmptyBatchDeletesNothing()
+        Dim id = BatchLama("G13/KP/13", "197001012000031313", "Calon Kosong KP", 1)
+        Baca("DELETE FROM mts_kartu WHERE kar_id_mts = @p0", id)
+        Masuk("g13_kp9", "198201012006041309", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            PilihUsul(f, "G13/KP/13")
+            Assert.Equal("", f.txtU0.Text)
+            Dim jumlah = Baca("SELECT count(*) FROM mts_kartu").Rows(0)(0)
+            Klik(f.btnUh)
+            Assert.Equal(jumlah, Baca("SELECT count(*) FROM mts_kartu").Rows(0)(0))
+            Assert.Equal(0, f.grdDetil.RowCount)
+            f.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A looked-up nominee: the batch keeps its date, the new rank's salary is that of the service
     ''' years just computed, his last-rank e-file is found, and he is saved with his position, unit and grade.
