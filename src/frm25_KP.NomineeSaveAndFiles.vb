@@ -41,8 +41,8 @@ Partial Public Class frm25_KP
             End If
 
             tDbPNS = New DataTable
-            MyQ = "SELECT a.hd_jnshuk,a.hd_tmthuk FROM rwdisiplin a WHERE a.hd_pnsnip = '" & txtU1.Text & "' ORDER BY hd_jnshuk DESC"
-            SetTabel(tDbPNS, MyQ, "dua")
+            MyQ = "SELECT a.hd_jnshuk,a.hd_tmthuk FROM rwdisiplin a WHERE a.hd_pnsnip = @p0 ORDER BY hd_jnshuk DESC"
+            SetTabelPG(tDbPNS, MyQ, txtU1.Text)
             If tDbPNS.Rows.Count <> 0 Then
                 Dim Prkk As Integer = Int(tDbPNS.Rows(0).Item(0).ToString)
                 If Prkk > 3 Then 'bukan ringan
@@ -64,8 +64,8 @@ Partial Public Class frm25_KP
             End If
 
             tDbPNS = New DataTable
-            MyQ = "SELECT y.stat_nam as a, x.kar_creadt as b FROM mts_kartu x, mts_stat y WHERE x.kar_stat = y.stat_id AND x.kar_nip = '" & txtU1.Text & "' AND x.kar_jns = '076' AND x.kar_stat < 4"
-            SetTabelPG(tDbPNS, MyQ)
+            MyQ = "SELECT y.stat_nam as a, x.kar_creadt as b FROM mts_kartu x, mts_stat y WHERE x.kar_stat = y.stat_id AND x.kar_nip = @p0 AND x.kar_jns = '076' AND x.kar_stat < 4"
+            SetTabelPG(tDbPNS, MyQ, txtU1.Text)
             If tDbPNS.Rows.Count <> 0 Then
                 MsgBox("Sedang diusulkan dari tanggal: " & SebutTanggal(tDbPNS.Rows(0).Item("b")) & vbCrLf & "dengan status " & tDbPNS.Rows(0).Item("a"), MsgBoxStyle.Information, "SUDAH ADA")
                 KosongDetil()
