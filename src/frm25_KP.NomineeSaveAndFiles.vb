@@ -54,8 +54,8 @@ Partial Public Class frm25_KP
             End If
 
             tDbPNS = New DataTable
-            MyQ = "SELECT a.har_jnshar as a,b.nm_pharga as b,a.har_tahun as c,a.har_nosk as d,a.har_tglsk as e FROM rwharga a, phargaan b WHERE a.har_jnshar = b.kd_pharga AND a.har_pnsnip = '" & txtU1.Text & "' AND nm_pharga = '" & cb1.Text & "' ORDER BY har_jnshar"
-            SetTabelPG(tDbPNS, MyQ)
+            MyQ = "SELECT a.har_jnshar as a,b.nm_pharga as b,a.har_tahun as c,a.har_nosk as d,a.har_tglsk as e FROM rwharga a, phargaan b WHERE a.har_jnshar = b.kd_pharga AND a.har_pnsnip = @p0 AND nm_pharga = @p1 ORDER BY har_jnshar"
+            SetTabelPG(tDbPNS, MyQ, txtU1.Text, cb1.Text)
             If tDbPNS.Rows.Count <> 0 Then
                 MsgBox("Sudah mendapat Penghargaan " & cb1.Text & " dengan Nomor: " & tDbPNS.Rows(0).Item(3).ToString & " Tanggal:" & tDbPNS.Rows(0).Item(4).ToString, MsgBoxStyle.Information, "SUDAH ADA")
                 KosongDetil()
