@@ -381,8 +381,8 @@ SELESAI:
                 If myChk(v).Checked = False Then
                     Dim jendok As String = xNam.Replace(".pdf", "") : jendok = jendok.Replace(txtU1.Text & "_", "")
 
-                    Dim qUp As String = "INSERT INTO efiling (pns_pnsnip,idjendok,nmfile,refdok,creaby,creadt) VALUES('" & txtU1.Text & "','" & jendok & "','" & xNam & "','" & RefDok(v) & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')"
-                    Dim xx As Boolean = EksekusiPG(qUp, "Upload " & myChk(v).Text & " dari usul penghargaan")
+                    Dim qUp As String = "INSERT INTO efiling (pns_pnsnip,idjendok,nmfile,refdok,creaby,creadt) VALUES(@p0,@p1,@p2,@p3,@p4,@p5)"
+                    Dim xx As Boolean = EksekusiPG(qUp, "Upload " & myChk(v).Text & " dari usul penghargaan", txtU1.Text, jendok, xNam, RefDok(v), Pengguna(1), Format(Now, "yyyy-MM-dd"))
                     If xx = False Then
                         MsgBox("Simpan kedatabase gagal", MsgBoxStyle.Critical, "GAGAL SIMPAN")
                         Me.Cursor = Cursors.Default
