@@ -137,7 +137,7 @@ SELESAI:
         If txtU2.Text <> "" Then
             If btnUt.Enabled = False Then 'hanya pada saat edit
                 Dim dt As New DataTable : Dim dr() As DataRow
-                SetTabelPG(dt, "SELECT id as a,idjendok as b,nmfile as c FROM efiling WHERE pns_pnsnip = '" + xNip + "' ORDER BY idjendok")
+                SetTabelPG(dt, "SELECT id as a,idjendok as b,nmfile as c FROM efiling WHERE pns_pnsnip = @p0 ORDER BY idjendok", xNip)
                 If dt.Rows.Count <> 0 Then
 
                     dr = dt.Select("b = '02'")
@@ -305,7 +305,7 @@ SELESAI:
                 Case "SK CPNS"
                     Xfile = txtU1.Text + "_02.pdf"
                     dr = New DataTable
-                    SetTabelPG(dr, "SELECT gol_idgol as a FROM rwgolru WHERE gol_pnsnip = '" & txtU1.Text & "' AND gol_jeniskp = '01'")
+                    SetTabelPG(dr, "SELECT gol_idgol as a FROM rwgolru WHERE gol_pnsnip = @p0 AND gol_jeniskp = '01'", txtU1.Text)
                     If dr.Rows.Count <> 0 Then
                         RefDok(0) = dr.Rows(0).Item(0).ToString
                     End If
@@ -313,7 +313,7 @@ SELESAI:
                 Case "KP Terakhir"
                     Xfile = txtU1.Text + "_" + gol + ".pdf"
                     dr = New DataTable
-                    SetTabelPG(dr, "SELECT gol_idgol as a FROM rwgolru WHERE gol_pnsnip = '" & txtU1.Text & "' AND gol_kodgol = '" + Mid(gol, 4, 2) + "' ORDER BY gol_tmtgol DESC")
+                    SetTabelPG(dr, "SELECT gol_idgol as a FROM rwgolru WHERE gol_pnsnip = @p0 AND gol_kodgol = @p1 ORDER BY gol_tmtgol DESC", txtU1.Text, Mid(gol, 4, 2))
                     If dr.Rows.Count <> 0 Then
                         RefDok(1) = dr.Rows(0).Item(0).ToString
                     End If
@@ -323,7 +323,7 @@ SELESAI:
                 Case "Jabatan Terakhir"
                     Xfile = txtU1.Text + "_07.pdf"
                     dr = New DataTable
-                    SetTabelPG(dr, "SELECT jab_id as a FROM rwjabatan WHERE jab_pnsnip = '" & txtU1.Text & "' AND jab_nmjab = '" & txtU3.Text & "' ORDER BY jab_tmtjab DESC")
+                    SetTabelPG(dr, "SELECT jab_id as a FROM rwjabatan WHERE jab_pnsnip = @p0 AND jab_nmjab = @p1 ORDER BY jab_tmtjab DESC", txtU1.Text, txtU3.Text)
                     If dr.Rows.Count <> 0 Then
                         RefDok(3) = dr.Rows(0).Item(0).ToString
                     End If
@@ -333,7 +333,7 @@ SELESAI:
                 Case "SKP th " + xTh(0)
                     Xfile = txtU1.Text + "_30_" + xTh(0) + ".pdf"
                     dr = New DataTable
-                    SetTabelPG(dr, "SELECT tab_id as a FROM skp_tabskp WHERE tab_nip = '" & txtU1.Text & "' AND tab_periodth = '" & xTh(0) & "' ORDER BY tab_id DESC")
+                    SetTabelPG(dr, "SELECT tab_id as a FROM skp_tabskp WHERE tab_nip = @p0 AND tab_periodth = @p1 ORDER BY tab_id DESC", txtU1.Text, xTh(0))
                     If dr.Rows.Count <> 0 Then
                         RefDok(5) = dr.Rows(0).Item(0).ToString
                     End If
@@ -341,7 +341,7 @@ SELESAI:
                 Case "SKP th " + xTh(1)
                     Xfile = txtU1.Text + "_30_" + xTh(1) + ".pdf"
                     dr = New DataTable
-                    SetTabelPG(dr, "SELECT tab_id as a FROM skp_tabskp WHERE tab_nip = '" & txtU1.Text & "' AND tab_periodth = '" & xTh(1) & "' ORDER BY tab_id DESC")
+                    SetTabelPG(dr, "SELECT tab_id as a FROM skp_tabskp WHERE tab_nip = @p0 AND tab_periodth = @p1 ORDER BY tab_id DESC", txtU1.Text, xTh(1))
                     If dr.Rows.Count <> 0 Then
                         RefDok(6) = dr.Rows(0).Item(0).ToString
                     End If
