@@ -129,7 +129,7 @@ SELESAI:
 
     Private Sub CariEfile(xNip As String, xGol As String)
         For i As Integer = 0 To 6 Step 1
-            LokeFile(0) = ""
+            LokeFile(i) = ""
         Next
 
         gol = "14_" + KodeGol(xGol)
