@@ -190,11 +190,11 @@ Public Class frm22_Pensiun
         Dim MyQ = ""
         Dim usrkode = InsDuk(Pengguna(4))
         If Tmb = True Then
-            MyQ = "INSERT INTO mts_usul (usul_nosk,usul_tglsk,usul_idjenis,usul_stat,creaby,creadt,usul_idunitor,usul_unitor) VALUES ('" &
-                   txt1.Text & "','" & Format(DateValue(dt0.Value), "yyyy-MM-dd") & "','" & cb0.SelectedValue & "',1,'" & Pengguna(1) & "','" & Format(Now(), "yyyy-MM-dd") & "','" & Pengguna(4) & "','" & usrkode & "')"
+            MyQ = "INSERT INTO mts_usul (usul_nosk,usul_tglsk,usul_idjenis,usul_stat,creaby,creadt,usul_idunitor,usul_unitor) VALUES (@p0,'" &
+                   Format(DateValue(dt0.Value), "yyyy-MM-dd") & "','" & cb0.SelectedValue & "',1,'" & Pengguna(1) & "','" & Format(Now(), "yyyy-MM-dd") & "','" & Pengguna(4) & "','" & usrkode & "')"
 
-        Else : MyQ = "UPDATE mts_usul SET usul_nosk = '" & txt1.Text &
-                       "', usul_tglsk = '" & Format(dt0.Value, "yyyy-MM-dd") &
+        Else : MyQ = "UPDATE mts_usul SET usul_nosk = @p0, " &
+                       "usul_tglsk = '" & Format(dt0.Value, "yyyy-MM-dd") &
                        "', usul_idjenis = '" & cb0.SelectedValue & "', " &
                        "usul_stat = 1, " &
                        "updtby = '" & Pengguna(1) & "', " &
@@ -202,7 +202,7 @@ Public Class frm22_Pensiun
                        "WHERE usul_id = " & txt0.Text
             Eksekusi("UPDATE mts_pensiun SET pen_stat = 1 WHERE pen_id_mts = " & txt0.Text)
         End If
-        Eksekusi(MyQ)
+        Eksekusi(MyQ, txt1.Text)
     End Sub
 
     Private Sub BtnT_Click(sender As Object, e As EventArgs) Handles BtnT.Click
