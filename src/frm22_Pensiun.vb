@@ -307,9 +307,9 @@ Public Class frm22_Pensiun
                          "(select w.kd_tktdik,w.nm_penddk,v.dik_thnlls,v.dik_pnsnip from rwpendik v, penddk w where w.kd_penddk = v.dik_dikkod) z " &
                          "WHERE a.pns_temlhr = b.lhr_kodkab AND a.pns_unitor = d.kdunker " &
                          "AND a.pns_golru = e.kd_gol AND a.pns_kodalm = f.lok_nokel AND z.dik_pnsnip = a.pns_pnsnip AND z.kd_tktdik = a.pns_tktdik " &
-                         "AND a.pns_golru = g.gol AND a.pns_thnker = g.mk AND g.tahun = '" & ThGaji & "' AND a.pns_pnsnip = '" & txtU1.Text & "'"
+                         "AND a.pns_golru = g.gol AND a.pns_thnker = g.mk AND g.tahun = '" & ThGaji & "' AND a.pns_pnsnip = @p0"
 
-                SetTabel(xTbl, xMyQ, "25")
+                SetTabelPG(xTbl, xMyQ, txtU1.Text)
                 If xTbl.Rows.Count > 0 Then
                     With xTbl
                         MYt(1).Text = .Rows(0)(0) 'nip
@@ -377,7 +377,7 @@ Public Class frm22_Pensiun
     Private Sub LoadIstri(ByVal xNp As String)
         Dim MyQ As String = ""
         MyQ = "SELECT a.si_namasi,a.si_tgllhr,a.si_tglnik,a.si_posisi FROM istri a " &
-              "WHERE a.si_pnsnip = '" & xNp & "' AND a.si_pen = '1' ORDER BY a.si_posisi"
+              "WHERE a.si_pnsnip = '" & SaveSQL(xNp) & "' AND a.si_pen = '1' ORDER BY a.si_posisi"
 
         tIstri = New DataTable
         SetTabel(tIstri, MyQ, "lima")
@@ -404,12 +404,12 @@ Public Class frm22_Pensiun
         Dim MyQ As String = ""
         MyQ = "select a.ank_anknam as a,a.ank_tgllhr as b,a.nama_stat as c,b.si_namasi as d FROM " &
                      "(select z.ank_pnsnip,z.ank_istri,z.ank_anknam,z.ank_tgllhr,y.nama_stat from anak z, anak_stat y" &
-                     " where z.ank_status = y.id_stat and z.ank_pen = '1' and ank_pnsnip = '" & xNp & "') a LEFT JOIN" &
-                     " (select si_pnsnip,si_namasi,si_posisi from istri where si_pnsnip = '" & xNp & "' order by si_posisi) b ON a.ank_istri = b.si_posisi order by ank_tgllhr"
+                     " where z.ank_status = y.id_stat and z.ank_pen = '1' and ank_pnsnip = @p0) a LEFT JOIN" &
+                     " (select si_pnsnip,si_namasi,si_posisi from istri where si_pnsnip = @p0 order by si_posisi) b ON a.ank_istri = b.si_posisi order by ank_tgllhr"
         tAnak = New DataTable
         grdAnak.DataSource = Nothing
         grdAnak.Rows.Clear()
-        SetTabelPG(tAnak, MyQ)
+        SetTabelPG(tAnak, MyQ, xNp)
         If tAnak.Rows.Count <> 0 Then
             With grdAnak
                 .DataSource = tAnak
@@ -569,8 +569,8 @@ Public Class frm22_Pensiun
                 Dim sTbl As New DataTable
                 MyQ = "SELECT a.pen_nip,a.pen_nama,d.stat_nam,b.usul_nosk,b.usul_tglsk " &
                 "FROM mts_pen a,mts_usul b, mts_stat d " &
-                "WHERE a.pen_id_mts = b.usul_id AND a.pen_stat = d.stat_id AND a.kar_nip = '" & txtU1.Text & "'"
-                SetTabel(sTbl, MyQ, "lima")
+                "WHERE a.pen_id_mts = b.usul_id AND a.pen_stat = d.stat_id AND a.kar_nip = @p0"
+                SetTabelPG(sTbl, MyQ, txtU1.Text)
                 If sTbl.Rows.Count <> 0 Then
                     MsgBox("Sudah diusulkan dengan Nomor Usulan: " & sTbl.Rows(0)(3).ToString & " tanggal: " & SebutTanggal(sTbl.Rows(0)(4).ToString) & " dengan status: " & sTbl.Rows(0)(2).ToString, MsgBoxStyle.Information, "SUDAH DIUSULKAN")
                     KosongDetil()
