@@ -615,25 +615,24 @@ Public Class frm22_Pensiun
             MyQ = "INSERT INTO mts_pensiun (pen_id_mts,pen_nip,pen_nama,pen_ttl,pen_jabatan,pen_gol,pen_gapok," &
                 "pen_golmkth,pen_golmkbl,pen_penmkth,pen_penmkbl,pen_spnmkth,pen_spnmkbl,pen_pendikawal," &
                 "pen_alamatx,pen_alamaty,pen_unitor,pen_atnip,pen_atnam,pen_atjab,pen_stat,pen_tmtcp,pen_creaby,pen_creadt,pen_bup,pen_tgllhr,pen_tmtpen) " &
-                "VALUES (" & Int(txt0.Text) & ",'" & MYt(1).Text & "','" & MYt(2).Text & "','" & MYt(3).Text & "','" &
-                MYt(4).Text & "','" & MYt(5).Text & "','" & MYt(6).Text & "','" & MYt(7).Text & "','" & MYt(8).Text & "','" &
-                MYt(9).Text & "','" & MYt(10).Text & "','" & MYt(11).Text & "','" & MYt(12).Text & "','" & MYt(13).Text & "','" & MYt(14).Text & "','" &
-                MYt(15).Text & "','" & MYt(16).Text & "','" & MYt(17).Text & "','" & MYt(18).Text & "','" & MYt(19).Text & "',1,'" & Format(dtU0.Value, "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(Now(), "yyyy-MM-dd") & "','" & MYt(24).Text & "','" & Format(dtU2.Value, "yyyy-MM-dd") & "','" & Format(dtU1.Value, "yyyy-MM-dd") & "')"
-        Else : MyQ = "UPDATE mts_pensiun SET pen_penmkth = '" & MYt(9).Text &
-            "', pen_penmkbl = '" & MYt(10).Text &
-            "', pen_spnmkth = '" & MYt(11).Text &
-            "', pen_spnmkbl = '" & MYt(12).Text &
-            "', pen_alamaty = '" & MYt(15).Text &
-            "', pen_atnip = '" & MYt(17).Text &
-            "', pen_atnam = '" & MYt(18).Text &
-            "', pen_atjab = '" & MYt(19).Text &
-            "', pen_bup = '" & MYt(24).Text &
-            "', pen_tmtpen = '" & Format(dtU1.Value, "yyyy-MM-dd") &
+                "VALUES (" & Int(txt0.Text) & ",@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14," &
+                "@p15,@p16,@p17,@p18,@p19,1,'" & Format(dtU0.Value, "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(Now(), "yyyy-MM-dd") & "',@p24,'" & Format(dtU2.Value, "yyyy-MM-dd") & "','" & Format(dtU1.Value, "yyyy-MM-dd") & "')"
+        Else : MyQ = "UPDATE mts_pensiun SET pen_penmkth = @p9" &
+            ", pen_penmkbl = @p10" &
+            ", pen_spnmkth = @p11" &
+            ", pen_spnmkbl = @p12" &
+            ", pen_alamaty = @p15" &
+            ", pen_atnip = @p17" &
+            ", pen_atnam = @p18" &
+            ", pen_atjab = @p19" &
+            ", pen_bup = @p24" &
+            ", pen_tmtpen = '" & Format(dtU1.Value, "yyyy-MM-dd") &
             "', pen_updtby = '" & Pengguna(1) &
             "', pen_updtdt = '" & Format(Now(), "yyyy-MM-dd") &
             "' WHERE pen_id = " & MYt(0).Text
         End If
-        Eksekusi(MyQ)
+        ' @p0 to @p24 are the texts of MYt(0) to MYt(24).
+        Eksekusi(MyQ, MYt.Select(Function(t) t.Text).ToArray)
     End Sub
     Private Sub btnUc_Click(sender As Object, e As EventArgs) Handles btnUc.Click
         Dim foto As String = App_Path & "\asset\foto"
