@@ -672,11 +672,11 @@ Public Class frm22_Pensiun
         Dim atNIP = txtU17.Text
         Dim TGLsekarang = "LANRIVIK, " & UCase(SebutTanggal(dt0.Value))
         MyQ = "INSERT INTO temp(a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s) " &
-              "VALUES('" & sUnit & "','" & sBup & "','" & sNama & "','" & sNip & "','" & sTtl & "','" &
-              sJabatan & "','" & sPangkat & "','" & sGapok & "','" & kerjUK & "','" & kerjB & "','" &
-              MasakerjB & "','" & kerjJ & "','" & tmtC & "','" & AlmtS & "','" & AlmtP & "','" & atJab & "','" &
-              atNama & "','" & atNIP & "','" & TGLsekarang & "')"
-        EntryData(MyQ)
+              "VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18)"
+        EntryData(MyQ, sUnit, sBup, sNama, sNip, sTtl,
+                  sJabatan, sPangkat, sGapok, kerjUK, kerjB,
+                  MasakerjB, kerjJ, tmtC, AlmtS, AlmtP, atJab,
+                  atNama, atNIP, TGLsekarang)
 
         With grdIstri
             If .Rows.Count <> 0 Then
@@ -684,12 +684,12 @@ Public Class frm22_Pensiun
                 Dim i As Integer
                 For i = 0 To n
                     MyQ = "INSERT INTO temp2(a,b,c,d,e) " &
-                          "VALUES('" & i + 1 & "','" &
-                                       .Item(0, i).Value & "','" &
-                               Format(DateValue(.Item(1, i).Value), "dd-MM-yyyy") & "','" &
-                                Format(DateValue(.Item(2, i).Value), "dd-MM-yyyy") & "','" &
-                                       .Item(3, i).Value & "')"
-                    EntryData(MyQ)
+                          "VALUES(@p0,@p1,@p2,@p3,@p4)"
+                    EntryData(MyQ, i + 1 & "",
+                                       .Item(0, i).Value & "",
+                               Format(DateValue(.Item(1, i).Value), "dd-MM-yyyy"),
+                                Format(DateValue(.Item(2, i).Value), "dd-MM-yyyy"),
+                                       .Item(3, i).Value & "")
                 Next
             End If
         End With
@@ -701,12 +701,12 @@ Public Class frm22_Pensiun
                 Dim i As Integer
                 For i = 0 To n
                     MyQ = "INSERT INTO temp3(a,b,c,d,e) " &
-                          "VALUES('" & i + 1 & "','" &
-                                       .Item(0, i).Value & "','" &
-                               Format(DateValue(.Item(1, i).Value), "dd-MM-yyyy") & "','" &
-                                UCase(.Item(2, i).Value) & "','" &
-                                       .Item(3, i).Value & "')"
-                    EntryData(MyQ)
+                          "VALUES(@p0,@p1,@p2,@p3,@p4)"
+                    EntryData(MyQ, i + 1 & "",
+                                       .Item(0, i).Value & "",
+                               Format(DateValue(.Item(1, i).Value), "dd-MM-yyyy"),
+                                UCase(.Item(2, i).Value),
+                                       .Item(3, i).Value & "")
                 Next
             End If
         End With

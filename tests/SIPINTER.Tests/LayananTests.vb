@@ -209,6 +209,46 @@ Public Class LayananTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Apostrophes, as in a name like O'Neil, go through as typed: in the cover letter number, the
+    ''' retiree's name, the pension address and the superior's name, when saved, edited and printed.
+    ''' </summary>
+    <Fact> Public Sub PensiunApostrophesAreSavedAndPrinted()
+        Masuk("h1_pen8", "198101012006041508", "0208")
+        Pegawai("196608082000031515", "Pensiunan O'Neil")
+        Baca("INSERT INTO istri (si_pnsnip, si_namasi, si_posisi, si_tgllhr, si_tglnik, si_pen) VALUES (@p0, 'Siti Nur''aini', 1, '1968-05-05', '1990-06-06', '1')", "196608082000031515")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/PEN/8/'24"
+            f.cb0.SelectedValue = "0901"
+            Klik(f.BtnS)
+            Klik(f.BtnU)
+            f.txt1.Text = "G5/PEN/8/'25"
+            Klik(f.BtnS)
+            Dim id = Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = @p0", "G5/PEN/8/'25").Rows(0)(0)
+            Klik(f.btnUt)
+            f.txtU1.Text = "196608082000031515"
+            Klik(f.btnUr)
+            f.txtU15.Text = "Gang Ma'ruf 2"
+            f.txtU18.Text = "Drs. Ma'ruf"
+            Klik(f.btnUs)
+            Klik(f.btnUu)
+            f.txtU15.Text = "Gang Ma'ruf 3"
+            Klik(f.btnUs)
+            Dim t = Baca("SELECT pen_nama, pen_alamaty, pen_atnam FROM mts_pensiun WHERE pen_id_mts = @p0", id)
+            Assert.Equal({"Pensiunan O'Neil", "Gang Ma'ruf 3", "Drs. Ma'ruf"}, {t.Rows(0)(0), t.Rows(0)(1), t.Rows(0)(2)})
+            f.grdDetil.GetType.GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grdDetil, {New DataGridViewCellEventArgs(0, 0)})
+            Klik(f.btnUc)
+            Dim r = SIPINTER.My.MyProject.Forms.fRptUsulPensiun
+            Dim utama = GridLaporan(r.ReportViewer1, "DataSet1").Rows(0)
+            Assert.Equal({"Pensiunan O'Neil", "Gang Ma'ruf 3", "Drs. Ma'ruf"}, {utama.Cells("c").Value, utama.Cells("o").Value, utama.Cells("q").Value})
+            Assert.Equal("Siti Nur'aini", GridLaporan(r.ReportViewer1, "DataSet2").Rows(0).Cells("b").Value)
+            r.Close()
+            Klik(f.PicX)
+        End Using
+    End Sub
+
 #End Region
 
 #Region "frm23_Penghargaan"
