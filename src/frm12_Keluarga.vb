@@ -174,14 +174,14 @@ Public Class frm12_Keluarga
                 "x.par_tmplhr,x.par_lok,x.par_pekerjaan,x.par_sex,x.par_stat,x.par_tgllhr " & _
                 "FROM ortu x,(SELECT a.par_id as lhrid, b.lhr_namkab FROM ortu a left join kablahir b on a.par_tmplhr = b.lhr_kodkab) y," & _
                 "(SELECT d.par_id as lokid, e.lok_nmkel, e.lok_nmkec,e.lok_nmkab FROM ortu d left join lokasi e  on d.par_lok =  e.lok_nokel) z " & _
-                "WHERE x.par_id = y.lhrid AND x.par_id = z.lokid AND par_pnsnip = '" & xNip & "' ORDER BY par_id"
+                "WHERE x.par_id = y.lhrid AND x.par_id = z.lokid AND par_pnsnip = @p0 ORDER BY par_id"
         tParents = New DataTable
-        SetTabelPG(tParents, strQry)
+        SetTabelPG(tParents, strQry, xNip)
         If tParents.Rows.Count = 0 Then
-            Eksekusi("INSERT INTO ortu (par_pnsnip,par_sex) VALUES('" & NipTampil & "','AYAH')")
-            Eksekusi("INSERT INTO ortu (par_pnsnip,par_sex) VALUES('" & NipTampil & "','IBU')")
+            Eksekusi("INSERT INTO ortu (par_pnsnip,par_sex) VALUES(@p0,'AYAH')", NipTampil)
+            Eksekusi("INSERT INTO ortu (par_pnsnip,par_sex) VALUES(@p0,'IBU')", NipTampil)
             tParents = New DataTable
-            SetTabel(tParents, strQry, "Ortu")
+            SetTabelPG(tParents, strQry, xNip)
         End If
 
         grdPar.DataSource = tParents
@@ -356,9 +356,9 @@ Public Class frm12_Keluarga
         strQry = "SELECT x.si_id as a,x.si_nip as b,x.si_namasi as c,y.lhr_namkab as d,x.si_ktp as e,x.si_posisi as f,x.si_aktnik as g," & _
                 "x.si_karis as h,x.si_iznnkk as i,x.si_job as j, x.si_iznrai as k, x.si_kablhr as l, x.si_tgllhr as m, x.si_tglnik as n, x.si_tglrai as o,x.si_pen as p " & _
                 "FROM istri x, (SELECT a.si_id as lhrid, b.lhr_namkab FROM istri a left join kablahir b on a.si_kablhr = b.lhr_kodkab) y " & _
-                "where x.si_id = y.lhrid AND si_pnsnip = '" & xNip & "' ORDER BY si_posisi"
+                "where x.si_id = y.lhrid AND si_pnsnip = @p0 ORDER BY si_posisi"
         tIstri = New DataTable
-        SetTabelPG(tIstri, strQry)
+        SetTabelPG(tIstri, strQry, xNip)
         If tIstri.Rows.Count = 0 Then
             MsgBox("Istri belum terentri !", MsgBoxStyle.Critical, "Kosong")
             grdIstri.DataSource = Nothing
@@ -477,10 +477,10 @@ Public Class frm12_Keluarga
         If TambahIs = True Then
             If cbI1.Text = "Suami/Istri" Then
                 Eks = "INSERT INTO istri (si_pnsnip,si_nip,si_namasi,si_ktp,si_posisi,si_aktnik,si_karis,si_job,si_kablhr,si_tgllhr,si_tglnik,si_creaby,si_creadt,si_pen) " & _
-                         "VALUES('" & NipTampil & "','" & Replace(tIs(1).Text, "'", "''") & "','" & Replace(tIs(2).Text, "'", "''") & "','" & Replace(tIs(4).Text, "'", "''") & "'," & Desimal(tIs(5).Text) & ",'" & Replace(tIs(6).Text, "'", "''") & "','" & Replace(tIs(7).Text, "'", "''") & "','" & Replace(cbI0.Text, "'", "''") & "','" & Replace(tKabLhr.Text, "'", "''") & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tIs(9).Text, "'", "''") & "')"
+                         "VALUES(@p0,'" & Replace(tIs(1).Text, "'", "''") & "','" & Replace(tIs(2).Text, "'", "''") & "','" & Replace(tIs(4).Text, "'", "''") & "'," & Desimal(tIs(5).Text) & ",'" & Replace(tIs(6).Text, "'", "''") & "','" & Replace(tIs(7).Text, "'", "''") & "','" & Replace(cbI0.Text, "'", "''") & "','" & Replace(tKabLhr.Text, "'", "''") & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tIs(9).Text, "'", "''") & "')"
             Else
                 Eks = "INSERT INTO istri (si_pnsnip,si_nip,si_namasi,si_ktp,si_posisi,si_aktnik,si_karis,si_iznnkk,si_job,si_iznrai,si_kablhr,si_tgllhr,si_tglnik,si_tglrai,si_creaby,si_creadt,si_pen)" & _
-                         "VALUES('" & NipTampil & "','" & Replace(tIs(1).Text, "'", "''") & "','" & Replace(tIs(2).Text, "'", "''") & "','" & Replace(tIs(4).Text, "'", "''") & "'," & Desimal(tIs(5).Text) & ",'" & Replace(tIs(6).Text, "'", "''") & "','" & Replace(tIs(7).Text, "'", "''") & "','" & Replace(tIs(8).Text, "'", "''") & "','" & Replace(cbI0.Text, "'", "''") & "','" & Replace(cbI1.Text, "'", "''") & "','" & Replace(tKabLhr.Text, "'", "''") & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tIs(9).Text, "'", "''") & "')"
+                         "VALUES(@p0,'" & Replace(tIs(1).Text, "'", "''") & "','" & Replace(tIs(2).Text, "'", "''") & "','" & Replace(tIs(4).Text, "'", "''") & "'," & Desimal(tIs(5).Text) & ",'" & Replace(tIs(6).Text, "'", "''") & "','" & Replace(tIs(7).Text, "'", "''") & "','" & Replace(tIs(8).Text, "'", "''") & "','" & Replace(cbI0.Text, "'", "''") & "','" & Replace(cbI1.Text, "'", "''") & "','" & Replace(tKabLhr.Text, "'", "''") & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tIs(9).Text, "'", "''") & "')"
             End If
         Else
             If cbI1.Text = "Suami/Istri" Then
@@ -513,7 +513,7 @@ Public Class frm12_Keluarga
             End If
 
         End If
-        Eksekusi(Eks)
+        Eksekusi(Eks, NipTampil)
         TombolIs(False)
         KunciIs(True)
         TampilIstri(NipTampil)
@@ -629,11 +629,11 @@ Public Class frm12_Keluarga
                                 "a.ank_pnddk as k,a.ank_job as l,a.ank_anknip as m,a.ank_id as n,a.ank_pen as o FROM " & _
                                 "(select z.ank_pnsnip,z.ank_istri,z.ank_posisi,z.ank_anknam,z.ank_temlhr,y.lhr_namkab," & _
                                 "z.ank_tgllhr,z.ank_status,z.ank_tanggn,z.ank_anksex,z.ank_pnddk,z.ank_job,z.ank_anknip," & _
-                                "z.ank_id,z.ank_pen from anak z, kablahir y where z.ank_temlhr = y.lhr_kodkab and ank_pnsnip = '" & Xnip & "') a " & _
-                                "LEFT JOIN (select si_pnsnip,si_namasi,si_posisi from istri where si_pnsnip = '" & Xnip & "' " & _
+                                "z.ank_id,z.ank_pen from anak z, kablahir y where z.ank_temlhr = y.lhr_kodkab and ank_pnsnip = @p0) a " & _
+                                "LEFT JOIN (select si_pnsnip,si_namasi,si_posisi from istri where si_pnsnip = @p0 " & _
                                 "order by si_posisi) b ON a.ank_istri = b.si_posisi order by ank_tgllhr"
         tAnak = New DataTable
-        SetTabelPG(tAnak, Qy)
+        SetTabelPG(tAnak, Qy, Xnip)
         If tAnak.Rows.Count = 0 Then
             lblAnak.Text = "Data Anak Tidak ada!"
             grdAnak.DataSource = Nothing
@@ -696,7 +696,7 @@ Public Class frm12_Keluarga
         End If
         If TambahAnak = True Then
             Eks = "INSERT INTO anak (ank_pnsnip,ank_istri,ank_posisi,ank_anknam,ank_temlhr,ank_tgllhr,ank_status,ank_anksex,ank_pnddk,ank_job,ank_anknip,ank_creaby,ank_creadt,ank_pen) " & _
-                    "VALUES('" & NipTampil & "'," & cAnak0.SelectedIndex + 1 & ",'" & Replace(tAnk(4).Text, "'", "''") & "','" & Replace(tAnk(0).Text, "'", "''") & "','" & Replace(tAnk(1).Text, "'", "''") & "','" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "','" & cAnak2.SelectedIndex + 1 & "','" & Mid(cAnak1.Text, 1, 1) & "','" & Replace(cAnak3.Text, "'", "''") & "','" & Replace(cAnak4.Text, "'", "''") & "','" & a & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tAnk(6).Text, "'", "''") & "')"
+                    "VALUES(@p0," & cAnak0.SelectedIndex + 1 & ",'" & Replace(tAnk(4).Text, "'", "''") & "','" & Replace(tAnk(0).Text, "'", "''") & "','" & Replace(tAnk(1).Text, "'", "''") & "','" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "','" & cAnak2.SelectedIndex + 1 & "','" & Mid(cAnak1.Text, 1, 1) & "','" & Replace(cAnak3.Text, "'", "''") & "','" & Replace(cAnak4.Text, "'", "''") & "','" & a & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & Replace(tAnk(6).Text, "'", "''") & "')"
         Else
             Eks = "UPDATE anak SET ank_istri = " & cAnak0.SelectedIndex + 1 & ", " &
                   "ank_posisi = '" & Replace(tAnk(4).Text, "'", "''") & "', " &
@@ -713,7 +713,7 @@ Public Class frm12_Keluarga
                   "ank_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " &
                   "WHERE ank_id = " & Int(tAnak5.Text)
         End If
-        Eksekusi(Eks)
+        Eksekusi(Eks, NipTampil)
         TombolAnak(False)
         KunciAnak(True)
         TampilAnak(NipTampil)

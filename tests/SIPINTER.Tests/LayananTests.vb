@@ -249,6 +249,28 @@ Public Class LayananTests
         End Using
     End Sub
 
+    ''' <summary>frm22: a NIP typed with a stray apostrophe still opens the family screen.</summary>
+    <Fact> Public Sub PensiunFamilyOfANipWithApostrophe()
+        Const Nip As String = "19660909200003'516"
+        Masuk("h1_pen9", "198101012006041509", "0208")
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Nip)
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Klik(f.BtnT)
+            f.txt1.Text = "G5/PEN/9"
+            f.cb0.SelectedValue = "0901"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = Nip
+            Klik(f.btnKeluarga)
+            Dim k = SIPINTER.My.MyProject.Forms.frm12_Keluarga
+            Assert.True(k.Visible)
+            Klik(k.PicX)
+            Klik(f.PicX)
+        End Using
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Nip)
+    End Sub
+
 #End Region
 
 #Region "frm23_Penghargaan"
