@@ -2,52 +2,56 @@ Partial Public Class frm43_Editor
     Inherits System.Windows.Forms.Form
 
     Private Sub bI2_Click(sender As System.Object, e As System.EventArgs) Handles bI2.Click
-        Dim ins As String = ""
+        Dim ins As String = "" : Dim nilai() As Object
         If TambahIs = True Then
             If cbI1.Text = "Suami/Istri" Then
                 ins = "INSERT INTO istri (si_pnsnip,si_nip,si_namasi,si_ktp,si_posisi,si_aktnik,si_karis,si_job,si_kablhr,si_tgllhr,si_tglnik,si_creaby,si_creadt,si_pen) " & _
-            "VALUES('" & tKey.Text & "','" & tIs(1).Text & "','" & tIs(2).Text & "','" & tIs(4).Text & "'," & _
-                Desimal(tIs(5).Text) & ",'" & tIs(6).Text & "','" & tIs(7).Text & "','" & cbI0.Text & "','" & tKabLhr.Text & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & _
-                Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & tIs(9).Text & "')"
+            "VALUES(@p0,@p1,@p2,@p3," & _
+                Desimal(tIs(5).Text) & ",@p4,@p5,@p6,@p7,'" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & _
+                Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "',@p8,'" & Format(DateValue(Now), "yyyy-MM-dd") & "',@p9)"
+                nilai = {tKey.Text, tIs(1).Text, tIs(2).Text, tIs(4).Text, tIs(6).Text, tIs(7).Text, cbI0.Text, tKabLhr.Text, Pengguna(1), tIs(9).Text}
             Else
                 ins = "INSERT INTO istri (si_pnsnip,si_nip,si_namasi,si_ktp,si_posisi,si_aktnik,si_karis,si_iznnkk,si_job,si_iznrai,si_kablhr,si_tgllhr,si_tglnik,si_tglrai,si_creaby,si_creadt,si_pen)" & _
-                    "VALUES('" & tKey.Text & "','" & tIs(1).Text & "','" & tIs(2).Text & "','" & tIs(4).Text & "'," & _
-                     Desimal(tIs(5).Text) & ",'" & tIs(6).Text & "','" & tIs(7).Text & "','" & tIs(8).Text & "','" & cbI0.Text & "','" & cbI1.Text & "','" & tKabLhr.Text & "','" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & _
-                     Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & tIs(9).Text & "')"
+                    "VALUES(@p0,@p1,@p2,@p3," & _
+                     Desimal(tIs(5).Text) & ",@p4,@p5,@p6,@p7,@p8,@p9,'" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "','" & _
+                     Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "','" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "',@p10,'" & Format(DateValue(Now), "yyyy-MM-dd") & "',@p11)"
+                nilai = {tKey.Text, tIs(1).Text, tIs(2).Text, tIs(4).Text, tIs(6).Text, tIs(7).Text, tIs(8).Text, cbI0.Text, cbI1.Text, tKabLhr.Text, Pengguna(1), tIs(9).Text}
             End If
 
         Else
             If cbI1.Text = "Suami/Istri" Then
-                ins = "UPDATE istri SET si_nip = '" & tIs(1).Text & "', si_namasi = '" & tIs(2).Text & "', si_ktp = '" & tIs(4).Text & "', si_posisi = " & Int(tIs(5).Text) & ", " & _
-                                       "si_aktnik = '" & tIs(6).Text & "', " & _
-                                       "si_karis = '" & tIs(7).Text & "', " & _
-                                       "si_job = '" & cbI0.Text & "', " & _
-                                       "si_kablhr = '" & tKabLhr.Text & "', " & _
+                ins = "UPDATE istri SET si_nip = @p0, si_namasi = @p1, si_ktp = @p2, si_posisi = " & Int(tIs(5).Text) & ", " & _
+                                       "si_aktnik = @p3, " & _
+                                       "si_karis = @p4, " & _
+                                       "si_job = @p5, " & _
+                                       "si_kablhr = @p6, " & _
                                        "si_tgllhr = '" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "', " & _
                                        "si_tglnik = '" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "', " & _
-                                       "si_pen = '" & tIs(9).Text & "', " & _
-                                       "si_updtby = '" & Pengguna(1) & "', " & _
+                                       "si_pen = @p7, " & _
+                                       "si_updtby = @p8, " & _
                                        "si_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
                     "WHERE si_id = " & Int(tIs(0).Text)
+                nilai = {tIs(1).Text, tIs(2).Text, tIs(4).Text, tIs(6).Text, tIs(7).Text, cbI0.Text, tKabLhr.Text, tIs(9).Text, Pengguna(1)}
             Else
-                ins = "UPDATE istri SET si_nip = '" & tIs(1).Text & "', si_namasi = '" & tIs(2).Text & "', si_ktp = '" & tIs(4).Text & "', si_posisi = " & Int(tIs(5).Text) & ", " & _
-                                      "si_aktnik = '" & tIs(6).Text & "', " & _
-                                       "si_karis = '" & tIs(7).Text & "', " & _
-                                       "si_iznnkk = '" & tIs(8).Text & "', " & _
-                                       "si_job = '" & cbI0.Text & "', " & _
-                                       "si_iznrai = '" & cbI1.Text & "', " & _
-                                       "si_kablhr = '" & tKabLhr.Text & "', " & _
+                ins = "UPDATE istri SET si_nip = @p0, si_namasi = @p1, si_ktp = @p2, si_posisi = " & Int(tIs(5).Text) & ", " & _
+                                      "si_aktnik = @p3, " & _
+                                       "si_karis = @p4, " & _
+                                       "si_iznnkk = @p5, " & _
+                                       "si_job = @p6, " & _
+                                       "si_iznrai = @p7, " & _
+                                       "si_kablhr = @p8, " & _
                                        "si_tgllhr = '" & Format(DateValue(dtI0.Value), "yyyy-MM-dd") & "', " & _
                                        "si_tglnik = '" & Format(DateValue(dtI1.Value), "yyyy-MM-dd") & "', " & _
                                        "si_tglrai = '" & Format(DateValue(dtI2.Value), "yyyy-MM-dd") & "', " & _
-                                       "si_pen = '" & tIs(9).Text & "', " & _
-                                       "si_updtby = '" & Pengguna(1) & "', " & _
+                                       "si_pen = @p9, " & _
+                                       "si_updtby = @p10, " & _
                                        "si_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
                     "WHERE si_id = " & Int(tIs(0).Text)
+                nilai = {tIs(1).Text, tIs(2).Text, tIs(4).Text, tIs(6).Text, tIs(7).Text, tIs(8).Text, cbI0.Text, cbI1.Text, tKabLhr.Text, tIs(9).Text, Pengguna(1)}
             End If
 
         End If
-        If EksekusiPG(ins, "Tambah/ubah data suami/istri NIP " & tKey.Text) Then
+        If EksekusiPG(ins, "Tambah/ubah data suami/istri NIP " & tKey.Text, nilai) Then
             MsgBox("Update/tambah data suami/istri berhasil", MsgBoxStyle.Information, "BERHASIL")
         Else
             MsgBox("Update/tambah data suami/istri gagal", MsgBoxStyle.Critical, "GAGAL")
@@ -148,9 +152,9 @@ Partial Public Class frm43_Editor
         s = "select b.si_namasi as a,b.si_posisi as b,a.ank_anknam as c,a.ank_temlhr as d,a.lhr_namkab as e,a.ank_tgllhr as f," & _
                         "a.ank_anksex as g,a.ank_status as h,a.ank_tanggn as i,a.ank_posisi as j,a.ank_pnddk as k,a.ank_job as l," & _
                     "a.ank_anknip as m,a.ank_id as n,a.ank_pen as o " & _
-            "FROM (select z.ank_pnsnip,z.ank_istri,z.ank_posisi,z.ank_anknam,z.ank_temlhr,y.lhr_namkab,z.ank_tgllhr,z.ank_status,z.ank_tanggn,z.ank_anksex,z.ank_pnddk,z.ank_job,z.ank_anknip,z.ank_id,z.ank_pen from anak z, kablahir y where z.ank_temlhr = y.lhr_kodkab and ank_pnsnip = '" & Xnip & "') a LEFT JOIN (select si_pnsnip,si_namasi,si_posisi from istri where si_pnsnip = '" & Xnip & "' order by si_posisi) b ON a.ank_istri = b.si_posisi order by ank_tgllhr"
+            "FROM (select z.ank_pnsnip,z.ank_istri,z.ank_posisi,z.ank_anknam,z.ank_temlhr,y.lhr_namkab,z.ank_tgllhr,z.ank_status,z.ank_tanggn,z.ank_anksex,z.ank_pnddk,z.ank_job,z.ank_anknip,z.ank_id,z.ank_pen from anak z, kablahir y where z.ank_temlhr = y.lhr_kodkab and ank_pnsnip = @p0) a LEFT JOIN (select si_pnsnip,si_namasi,si_posisi from istri where si_pnsnip = @p0 order by si_posisi) b ON a.ank_istri = b.si_posisi order by ank_tgllhr"
         tAnak = New DataTable
-        SetTabelPG(tAnak, s)
+        SetTabelPG(tAnak, s, Xnip)
         If tAnak.Rows.Count = 0 Then
             lblAnak.Text = "Data Anak Tidak ada!"
             grdAnak.DataSource = Nothing
@@ -199,7 +203,7 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub bA2_Click(sender As System.Object, e As System.EventArgs) Handles bA2.Click
-        Dim nipmo As String = "" : Dim ins As String = ""
+        Dim nipmo As String = "" : Dim ins As String = "" : Dim nilai() As Object
 
         If cAnak4.Text = "PNS" Then nipmo = tAnak3.Text Else nipmo = ""
         If cAnak1.Text = "" Then MsgBox("Jenis kelamin wajib dipilih!", vbInformation + vbOKOnly, "GAGAL") : cAnak1.Focus() : Exit Sub
@@ -209,27 +213,29 @@ Partial Public Class frm43_Editor
 
         If TambahAnak = True Then
             ins = "INSERT INTO anak (ank_pnsnip,ank_istri,ank_posisi,ank_anknam,ank_temlhr,ank_tgllhr,ank_status,ank_anksex,ank_pnddk,ank_job,ank_anknip,ank_creaby,ank_creadt,ank_pen) " & _
-                "VALUES('" & tKey.Text & "'," & (cAnak0.SelectedIndex + 1) & ",'" & tAnk(4).Text & "','" & tAnk(0).Text & "','" & tAnk(1).Text & "','" & _
-                Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "','" & (cAnak2.SelectedIndex + 1) & "','" & Mid(cAnak1.Text, 1, 1) & "','" & _
-                cAnak3.Text & "','" & cAnak4.Text & "','" & nipmo & "','" & _
-                Pengguna(1) & "','" & Format(DateValue(Now), "yyyy-MM-dd") & "','" & tAnk(6).Text & "')"
+                "VALUES(@p0," & (cAnak0.SelectedIndex + 1) & ",@p1,@p2,@p3,'" & _
+                Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "','" & (cAnak2.SelectedIndex + 1) & "',@p4," & _
+                "@p5,@p6,@p7," & _
+                "@p8,'" & Format(DateValue(Now), "yyyy-MM-dd") & "',@p9)"
+            nilai = {tKey.Text, tAnk(4).Text, tAnk(0).Text, tAnk(1).Text, Mid(cAnak1.Text, 1, 1), cAnak3.Text, cAnak4.Text, nipmo, Pengguna(1), tAnk(6).Text}
         Else
             ins = "UPDATE anak SET ank_istri = " & (cAnak0.SelectedIndex + 1) & ", " & _
-                      "ank_posisi = '" & tAnk(4).Text & "', " & _
-                      "ank_anknam = '" & tAnk(0).Text & "', " & _
-                      "ank_temlhr = '" & tAnk(1).Text & "', " & _
+                      "ank_posisi = @p0, " & _
+                      "ank_anknam = @p1, " & _
+                      "ank_temlhr = @p2, " & _
                       "ank_tgllhr = '" & Format(DateValue(dAnak.Value), "yyyy-MM-dd") & "', " & _
                       "ank_status = '" & (cAnak2.SelectedIndex + 1) & "', " & _
-                       "ank_anksex = '" & Mid(cAnak1.Text, 1, 1) & "', " & _
-                       "ank_pnddk = '" & cAnak3.Text & "', " & _
-                       "ank_job = '" & cAnak4.Text & "', " & _
-                       "ank_anknip = '" & nipmo & "', " & _
-                       "ank_pen = '" & tAnk(6).Text & "', " & _
-                       "ank_updtby = '" & Pengguna(1) & "', " & _
+                       "ank_anksex = @p3, " & _
+                       "ank_pnddk = @p4, " & _
+                       "ank_job = @p5, " & _
+                       "ank_anknip = @p6, " & _
+                       "ank_pen = @p7, " & _
+                       "ank_updtby = @p8, " & _
                        "ank_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
                "WHERE ank_id = " & Int(tAnak5.Text)
+            nilai = {tAnk(4).Text, tAnk(0).Text, tAnk(1).Text, Mid(cAnak1.Text, 1, 1), cAnak3.Text, cAnak4.Text, nipmo, tAnk(6).Text, Pengguna(1)}
         End If
-        Eksekusi(ins)
+        Eksekusi(ins, nilai)
         TombolAnak(False) : KunciAnak(True)
         TampilAnak(tKey.Text)
     End Sub

@@ -170,6 +170,31 @@ Public Class EditorTests
         End Using
     End Sub
 
+    <Fact> Public Sub SpouseAndChildNamedWithApostropheAreSavedAndEdited()
+        Using j As New Jawab(DialogResult.OK)
+            Dim f = Buka("h3_petik", "198803032012041301")
+            Klik(f.PicL2)
+            Klik(f.bI0)
+            f.tIs2.Text = "Siti O'Neil" : f.cbI1.Text = "Suami/Istri" : f.tIs5.Text = "1"
+            Klik(f.bI2)
+            Assert.Equal("Siti O'Neil", Baca("SELECT si_namasi FROM istri WHERE si_pnsnip = @p0", Nip).Rows(0)(0))
+            Klik(f.bI1)
+            f.tIs2.Text = "Siti D'Arcy"
+            Klik(f.bI2)
+            Assert.Equal("Siti D'Arcy", Baca("SELECT si_namasi FROM istri WHERE si_pnsnip = @p0", Nip).Rows(0)(0))
+            Klik(f.bA0)
+            f.tAnak0.Text = "Anak O'Neil" : f.tAnak1.Text = "0001" : f.cAnak1.Text = "Perempuan" : f.cAnak2.SelectedIndex = 0
+            Klik(f.bA2)
+            Assert.Equal("Anak O'Neil", Baca("SELECT ank_anknam FROM anak WHERE ank_pnsnip = @p0", Nip).Rows(0)(0))
+            Klik(f.bA1)
+            f.tAnak0.Text = "Anak D'Arcy"
+            Klik(f.bA2)
+            Assert.Equal("Anak D'Arcy", Baca("SELECT ank_anknam FROM anak WHERE ank_pnsnip = @p0", Nip).Rows(0)(0))
+            Assert.Equal("Anak D'Arcy", f.tAnak0.Text)
+            Tutup()
+        End Using
+    End Sub
+
     <Fact> Public Sub LookupsFillTheEditorsFields()
         Baca("DELETE FROM lokasi WHERE lok_nokel = '9901001'")
         Baca("INSERT INTO lokasi (lok_nokel, lok_nmkel, lok_nmkec, lok_nmkab, lok_noprop) VALUES ('9901001', 'Kelurahan Uji', 'Kecamatan Uji', 'LANRIVIK', '33')")
