@@ -91,7 +91,8 @@ Partial Public Class frm43_Editor
                 "tgs_updtdt='" & Format(Now, "yyyy-MM-dd") & "' " &
                 "WHERE tgs_id = " & Val(txTGSTAM(0).Text)
             End If
-            If mSIPINTER.EksekusiPG(qy, "Update RW TgsTamb Nip: " & tKey.Text & "'") Then
+            Dim tersimpan As Boolean = mSIPINTER.EksekusiPG(qy, "Update RW TgsTamb Nip: " & tKey.Text & "'")
+            If tersimpan Then
                 MsgBox("Update RW Tugas tambahan berhasil", vbOKOnly + vbInformation, "BERHASIL!!!")
                 LoadTGSTAM(tKey.Text)
                 ' The main record takes the code, TMT and unit of the entry just saved, whether or
@@ -116,7 +117,7 @@ Partial Public Class frm43_Editor
             KunciTGSTAM(False)
             DGVTgsTam.Enabled = True
             PlusTGSTAM = False
-            MsgBox("Data berhasil tersimpan!", MsgBoxStyle.Information, "SUKSES!!!")
+            If tersimpan Then MsgBox("Data berhasil tersimpan!", MsgBoxStyle.Information, "SUKSES!!!")
         End If
         ' Any failure moving to the saved row is ignored, and the grid stays where the reload left
         ' it.

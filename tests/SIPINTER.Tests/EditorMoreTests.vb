@@ -332,6 +332,31 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub RefusedExtraDutyIsNotReportedSaved()
+        BuatTugas()
+        Baca("ALTER TABLE rwtgstam DROP CONSTRAINT IF EXISTS uji_tolak")
+        Baca("ALTER TABLE rwtgstam ADD CONSTRAINT uji_tolak CHECK (tgs_nosk <> 'SK-TOLAK') NOT VALID")
+        Try
+            Using j As New Jawab(DialogResult.Yes)
+                Dim f = Buka("h3_tgstolak", "198803032012041303", "010701")
+                Klik(f.PicL1)
+                Klik(f.btTgsTam0)
+                f.cbTgsTam0.Text = "Pengangkatan Pertama"
+                f.cbTgsTam1.SelectedIndex = -1
+                f.cbTgsTam1.SelectedValue = "02"
+                f.cbTgsTam2.SelectedValue = "02916"
+                f.tTgsTam3.Text = "SK-TOLAK"
+                Klik(f.btTgsTam2)
+                Assert.Contains(j.Pesan, Function(p) p.Contains("gagal"))
+                Assert.DoesNotContain(j.Pesan, Function(p) p.Contains("berhasil"))
+                Assert.Equal(0, Baca("SELECT 1 FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows.Count)
+                Tutup()
+            End Using
+        Finally
+            Baca("ALTER TABLE rwtgstam DROP CONSTRAINT IF EXISTS uji_tolak")
+        End Try
+    End Sub
+
     <Fact> Public Sub OpensWithTheExtraDutyKinds()
         Using j As New Jawab(DialogResult.OK)
             Dim f = Buka("h2_tgs", "198602022010041622")
