@@ -224,6 +224,19 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub WorkUnitLetterNumberKeepsItsBackslashes()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h3_krjbs", "198803032012041302", "010802")
+            Baca("INSERT INTO rwkerja (krj_nip, krj_kdunker, krj_nmunker, krj_jnsjab, krj_sktugas, krj_tmt, krj_tglsk) VALUES (@p0, '50401', 'Unit Uji', '3', 'ST-01', '2019-07-01', '2019-07-01')", Nip)
+            Klik(f.PicL1)
+            Klik(f.btRwKerja1)
+            f.tRwKerja5.Text = "800\12\BKD"
+            Klik(f.btRwKerja2)
+            Assert.Equal("800\12\BKD", Baca("SELECT krj_sktugas FROM rwkerja WHERE krj_nip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
     <Fact> Public Sub ParentEditedWithBirthplaceLookupAndCancelled()
         Using j As New Jawab(DialogResult.Yes)
             Dim f = Buka("g16_ortu", "198601012010041606")
