@@ -42,7 +42,7 @@ Partial Public Class frm25_KP
     End Sub
     Private Sub Prev4_Click(sender As System.Object, e As System.EventArgs) Handles Prev4.Click
         Cursor = Cursors.WaitCursor
-        Dim aKdFrm As String = "40"
+        Dim aKdFrm As String = "50"
         Dim xLok As String
         xLok = Lokasi_eFile_jen(txtU1.Text, aKdFrm)
 

@@ -168,7 +168,7 @@ SELESAI:
                         LokeFile(3) = ""
                     End If
 
-                    dr = dt.Select("b = '40'")
+                    dr = dt.Select("b = '50'")
                     If dr.Count > 0 Then
                         LokeFile(4) = dr(0)("c")
                     Else
@@ -330,6 +330,8 @@ SELESAI:
                     dr = Nothing
                 Case "Bebas Hukdis"
                     Xfile = txtU1.Text + "_40.pdf"
+                Case "DRH sesuai edaran"
+                    Xfile = txtU1.Text + "_50.pdf"
                 Case "SKP th " + xTh(0)
                     Xfile = txtU1.Text + "_30_" + xTh(0) + ".pdf"
                     dr = New DataTable

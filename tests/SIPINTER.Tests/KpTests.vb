@@ -296,12 +296,13 @@ Public Class KpTests
 
     ''' <summary>
     ''' A looked-up nominee: the batch keeps its date, the new rank's salary is that of the service
-    ''' years just computed, his last-rank e-file is found, and he is saved with his position, unit and grade.
+    ''' years just computed, his last-rank e-file and his DRH (stored under code 50, as its upload names it) are found, and he is saved with his position, unit and grade.
     ''' </summary>
     <Fact> Public Sub KpLookedUpNomineeKeepsBatchDateSalaryAndRank()
         Pegawai("197001012000031307", "Calon Cari KP")
         Baca("DELETE FROM efiling WHERE pns_pnsnip = '197001012000031307'")
         Baca("INSERT INTO efiling (pns_pnsnip, idjendok, nmfile) VALUES ('197001012000031307', '14_33', '197001012000031307_14_33.pdf')")
+        Baca("INSERT INTO efiling (pns_pnsnip, idjendok, nmfile) VALUES ('197001012000031307', '50', '197001012000031307_50.pdf')")
         BatchLama("G13/KP/7", "197001012000031308", "Calon Lain KP", 1)
         Masuk("g13_kp6", "198201012006041306", "0207")
         Using j As New Jawab(DialogResult.Yes)
@@ -322,6 +323,7 @@ Public Class KpTests
                 ' The e-file server is not here: the check marks the files found before the download.
             End Try
             Assert.True(f.Chk1.Checked)
+            Assert.True(f.Chk4.Checked)
             Assert.False(f.Chk0.Checked)
 
             For Each c In pilihSemua : c.Checked = True : Next
