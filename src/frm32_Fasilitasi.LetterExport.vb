@@ -89,22 +89,22 @@ Partial Public Class frm32_Fasilitasi
                                     .Cells(rc, 6) = dt(0)(3).ToString
                                 End If
                                 ' Grid flag columns 17 to 20 map to sheet columns G to J.
-                                If myGrd.Item(17, i).Value = "1" Then
+                                If myGrd.Item(17, i).Value.ToString = "1" Then
                                     .Cells(rc, 7) = s
                                 Else
                                     .Cells(rc, 7) = "-"
                                 End If
-                                If myGrd.Item(18, i).Value = "1" Then
+                                If myGrd.Item(18, i).Value.ToString = "1" Then
                                     .Cells(rc, 8) = s
                                 Else
                                     .Cells(rc, 8) = "-"
                                 End If
-                                If myGrd.Item(19, i).Value = "1" Then
+                                If myGrd.Item(19, i).Value.ToString = "1" Then
                                     .Cells(rc, 9) = s
                                 Else
                                     .Cells(rc, 9) = "-"
                                 End If
-                                If myGrd.Item(20, i).Value = "1" Then
+                                If myGrd.Item(20, i).Value.ToString = "1" Then
                                     .Cells(rc, 10) = s
                                 Else
                                     .Cells(rc, 10) = "-"
@@ -145,8 +145,9 @@ Partial Public Class frm32_Fasilitasi
                             dt = New System.Data.DataTable
                             ' The query is rebuilt per row. ORDER BY si_tglnik DESC puts the
                             ' spouse record with the latest si_tglnik first, and that is the only
-                            ' row read. An employee with no istri row has no dt(0).
-                            sp = "SELECT a.pns_pnsnam,a.pns_pnsnip,a.pns_pnssex,e.nm_gol,b.si_namasi,b.si_aktnik,b.si_tglnik,d.nminsduk FROM dbpns a, istri b, refunkerdetil d, golru e WHERE a.pns_unitor = d.kdunker And a.pns_pnsnip = b.si_pnsnip And a.pns_golru = e.kd_gol AND b.si_pnsnip = '" & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "' ORDER BY si_tglnik DESC"
+                            ' row read. An employee with no istri row still has dt(0), with the
+                            ' spouse columns null.
+                            sp = "SELECT a.pns_pnsnam,a.pns_pnsnip,a.pns_pnssex,e.nm_gol,b.si_namasi,b.si_aktnik,b.si_tglnik,d.nminsduk FROM dbpns a LEFT JOIN istri b ON a.pns_pnsnip = b.si_pnsnip, refunkerdetil d, golru e WHERE a.pns_unitor = d.kdunker And a.pns_golru = e.kd_gol AND a.pns_pnsnip = '" & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "' ORDER BY si_tglnik DESC"
                             SetTabel(dt, sp, "delapan")
                             If Not IsDBNull(myGrd.Item(3, i)) Then
                                 .Cells(rc, 2) = myGrd.Item(2, i).Value
@@ -169,32 +170,32 @@ Partial Public Class frm32_Fasilitasi
                                 .Cells(rc, 7) = dt(0)(6).ToString
                             End If
                             ' Grid flag columns 17 to 22 map to sheet columns H to M.
-                            If myGrd.Item(17, i).Value = "1" Then
+                            If myGrd.Item(17, i).Value.ToString = "1" Then
                                 .Cells(rc, 8) = s
                             Else
                                 .Cells(rc, 8) = "-"
                             End If
-                            If myGrd.Item(18, i).Value = "1" Then
+                            If myGrd.Item(18, i).Value.ToString = "1" Then
                                 .Cells(rc, 9) = s
                             Else
                                 .Cells(rc, 9) = "-"
                             End If
-                            If myGrd.Item(19, i).Value = "1" Then
+                            If myGrd.Item(19, i).Value.ToString = "1" Then
                                 .Cells(rc, 10) = s
                             Else
                                 .Cells(rc, 10) = "-"
                             End If
-                            If myGrd.Item(20, i).Value = "1" Then
+                            If myGrd.Item(20, i).Value.ToString = "1" Then
                                 .Cells(rc, 11) = s
                             Else
                                 .Cells(rc, 11) = "-"
                             End If
-                            If myGrd.Item(21, i).Value = "1" Then
+                            If myGrd.Item(21, i).Value.ToString = "1" Then
                                 .Cells(rc, 12) = s
                             Else
                                 .Cells(rc, 12) = "-"
                             End If
-                            If myGrd.Item(22, i).Value = "1" Then
+                            If myGrd.Item(22, i).Value.ToString = "1" Then
                                 .Cells(rc, 13) = s
                             Else
                                 .Cells(rc, 13) = "-"
@@ -228,7 +229,7 @@ Partial Public Class frm32_Fasilitasi
                         If myGrd.Item("chk", i).Value = True Then
                             .Cells(rc, 1) = rc - 9
                             dt = New System.Data.DataTable
-                            sp = "SELECT a.pns_pnsnam,a.pns_pnsnip,a.pns_pnssex,e.nm_gol,b.si_namasi,b.si_aktnik,b.si_tglnik,d.nminsduk FROM dbpns a, istri b, refunkerdetil d, golru e WHERE a.pns_unitor = d.kdunker And a.pns_pnsnip = b.si_pnsnip And a.pns_golru = e.kd_gol AND b.si_pnsnip = '" & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "' ORDER BY si_tglnik DESC"
+                            sp = "SELECT a.pns_pnsnam,a.pns_pnsnip,a.pns_pnssex,e.nm_gol,b.si_namasi,b.si_aktnik,b.si_tglnik,d.nminsduk FROM dbpns a LEFT JOIN istri b ON a.pns_pnsnip = b.si_pnsnip, refunkerdetil d, golru e WHERE a.pns_unitor = d.kdunker And a.pns_golru = e.kd_gol AND a.pns_pnsnip = '" & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "' ORDER BY si_tglnik DESC"
                             SetTabel(dt, sp, "delapan")
                             If Not IsDBNull(myGrd.Item(3, i)) Then
                                 .Cells(rc, 2) = myGrd.Item(2, i).Value
@@ -248,32 +249,32 @@ Partial Public Class frm32_Fasilitasi
                             If Not IsDBNull(dt(0)(6)) Then
                                 .Cells(rc, 7) = dt(0)(6).ToString
                             End If
-                            If myGrd.Item(17, i).Value = "1" Then
+                            If myGrd.Item(17, i).Value.ToString = "1" Then
                                 .Cells(rc, 8) = s
                             Else
                                 .Cells(rc, 8) = "-"
                             End If
-                            If myGrd.Item(18, i).Value = "1" Then
+                            If myGrd.Item(18, i).Value.ToString = "1" Then
                                 .Cells(rc, 9) = s
                             Else
                                 .Cells(rc, 9) = "-"
                             End If
-                            If myGrd.Item(19, i).Value = "1" Then
+                            If myGrd.Item(19, i).Value.ToString = "1" Then
                                 .Cells(rc, 10) = s
                             Else
                                 .Cells(rc, 10) = "-"
                             End If
-                            If myGrd.Item(20, i).Value = "1" Then
+                            If myGrd.Item(20, i).Value.ToString = "1" Then
                                 .Cells(rc, 11) = s
                             Else
                                 .Cells(rc, 11) = "-"
                             End If
-                            If myGrd.Item(21, i).Value = "1" Then
+                            If myGrd.Item(21, i).Value.ToString = "1" Then
                                 .Cells(rc, 12) = s
                             Else
                                 .Cells(rc, 12) = "-"
                             End If
-                            If myGrd.Item(22, i).Value = "1" Then
+                            If myGrd.Item(22, i).Value.ToString = "1" Then
                                 .Cells(rc, 13) = s
                             Else
                                 .Cells(rc, 13) = "-"
