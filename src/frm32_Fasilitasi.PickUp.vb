@@ -84,10 +84,10 @@ Partial Public Class frm32_Fasilitasi
 
                 xWs.cells(xRow, 1) = xHitung
                 ' Empty grid cells are skipped, leaving the template cell as it is.
-                If myGrd(2, i).Value <> "" Then xWs.cells(xRow, 2) = myGrd(2, i).Value
-                If myGrd(1, i).Value <> "" Then xWs.cells(xRow, 3) = myGrd(1, i).Value
-                If myGrd(11, i).Value <> "" Then xWs.cells(xRow, 4) = myGrd(11, i).Value
-                If myGrd(3, i).Value <> "" Then xWs.cells(xRow, 5) = myGrd(3, i).Value
+                If Convert.ToString(myGrd(2, i).Value) <> "" Then xWs.cells(xRow, 2) = myGrd(2, i).Value
+                If Convert.ToString(myGrd(1, i).Value) <> "" Then xWs.cells(xRow, 3) = myGrd(1, i).Value
+                If Convert.ToString(myGrd(11, i).Value) <> "" Then xWs.cells(xRow, 4) = myGrd(11, i).Value
+                If Convert.ToString(myGrd(3, i).Value) <> "" Then xWs.cells(xRow, 5) = myGrd(3, i).Value
 
                 xRow = xRow + 1
             End If
