@@ -337,7 +337,7 @@ Public Class frm31_Cuti
                     For i As Integer = 0 To .RowCount - 1
                         ' Checked rows with an empty letter number are skipped, so the saved count
                         ' can be lower than the confirmed count.
-                        If .Item("chk", i).Value = True And .Item("j", i).Value <> "" Then
+                        If .Item("chk", i).Value = True And .Item("j", i).Value.ToString <> "" Then
                             Eksekusi("UPDATE mts_cuti SET " &
                                      "mcuti_nosurat = '" & EscSql(.Item("j", i).Value.ToString()) & "', " &
                                      "mcuti_tglsrt = '" & Format(CDate(.Item("k", i).Value), "yyyy-MM-dd") & "', " &
@@ -503,16 +503,16 @@ Public Class frm31_Cuti
                                 xC.Cells(iRow, 1) = no
                                 ' Grid columns 2, 1, 11 and 3 hold name, NIP, day count and unit;
                                 ' they go to receipt columns B to E.
-                                If Not .Item(2, i).Value = "" Then
+                                If Not .Item(2, i).Value.ToString = "" Then
                                     xC.cells(iRow, 2) = .Item(2, i).Value
                                 End If
-                                If Not .Item(1, i).Value = "" Then
+                                If Not .Item(1, i).Value.ToString = "" Then
                                     xC.cells(iRow, 3) = .Item(1, i).Value
                                 End If
                                 If Not .Item(11, i).Value.ToString = "" Then
                                     xC.cells(iRow, 4) = .Item(11, i).Value
                                 End If
-                                If Not .Item(3, i).Value = "" Then
+                                If Not .Item(3, i).Value.ToString = "" Then
                                     xC.cells(iRow, 5) = .Item(3, i).Value
                                 End If
                                 iRow += 1
