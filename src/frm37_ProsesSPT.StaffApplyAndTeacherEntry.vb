@@ -167,23 +167,23 @@ Partial Public Class frm37_ProsesSPT
         Dim Data As New DataTable, sSQL As String = ""
         If Mid(tG12.Text, 1, 1) = "2" Then
             If Mid(tG12.Text, 1, 3) = "201" Then
-                sSQL = "SELECT COUNT(pns_pnsnip) AS a, (SELECT sd_rbl from dbsd WHERE sd_idsd ='" & tG7.Text & "') as b FROM dbpns WHERE pns_unitor = '" & tG7.Text & "' AND pns_kedhuk ='01' AND pns_tgsgrds LIKE '201%'"
+                sSQL = "SELECT COUNT(pns_pnsnip) AS a, (SELECT sd_rbl from dbsd WHERE sd_idsd = @p0) as b FROM dbpns WHERE pns_unitor = @p0 AND pns_kedhuk ='01' AND pns_tgsgrds LIKE '201%'"
             ElseIf tG12.Text = "203" Then
-                sSQL = "SELECT COUNT(pns_pnsnip) AS a, 1 as b FROM dbpns WHERE pns_unitor = '" & tG7.Text & "' AND pns_kedhuk ='01' AND pns_tgsgrds = '203'"
+                sSQL = "SELECT COUNT(pns_pnsnip) AS a, 1 as b FROM dbpns WHERE pns_unitor = @p0 AND pns_kedhuk ='01' AND pns_tgsgrds = '203'"
             ElseIf Mid(tG12.Text, 1, 3) = "204" Then
-                sSQL = "SELECT COUNT(pns_pnsnip) AS a, 1 as b FROM dbpns WHERE pns_unitor = '" & tG7.Text & "' AND pns_kedhuk ='01' AND pns_tgsgrds LIKE '204%'"
+                sSQL = "SELECT COUNT(pns_pnsnip) AS a, 1 as b FROM dbpns WHERE pns_unitor = @p0 AND pns_kedhuk ='01' AND pns_tgsgrds LIKE '204%'"
             End If
         ElseIf Mid(tG12.Text, 1, 1) = "3" Then
             If Mid(tG12.Text, 1, 3) = "313" Then
-                sSQL = "SELECT (SELECT count(pns_pnsnip) from dbpns WHERE pns_unitor LIKE '" & tG7.Text & "%' AND pns_tgsgrds LIKE '313%' AND pns_kedhuk ='01') as a, ((smp_sisa + smp_sisb + smp_sisc)/150) as b FROM dbsmp WHERE smp_idsmp LIKE '" & tG7.Text & "%'"
+                sSQL = "SELECT (SELECT count(pns_pnsnip) from dbpns WHERE pns_unitor LIKE @p0 || '%' AND pns_tgsgrds LIKE '313%' AND pns_kedhuk ='01') as a, ((smp_sisa + smp_sisb + smp_sisc)/150) as b FROM dbsmp WHERE smp_idsmp LIKE @p0 || '%'"
             Else
-                sSQL = "SELECT (SELECT count(pns_pnsnip) from dbpns WHERE pns_unitor LIKE '" & tG7.Text & "%' AND pns_tgsgrds LIKE '" & tG12.Text & "%' AND pns_kedhuk ='01') as a,((((smp_rbla + smp_rblb + smp_rblc)/3) * ((SELECT (smp_1 + smp_2 + smp_3) from kursmp WHERE smp_idmapel LIKE '" & tG12.Text & "%')))/24) as b FROM dbsmp WHERE smp_idsmp LIKE '" & tG7.Text & "%'"
+                sSQL = "SELECT (SELECT count(pns_pnsnip) from dbpns WHERE pns_unitor LIKE @p0 || '%' AND pns_tgsgrds LIKE @p1 || '%' AND pns_kedhuk ='01') as a,((((smp_rbla + smp_rblb + smp_rblc)/3) * ((SELECT (smp_1 + smp_2 + smp_3) from kursmp WHERE smp_idmapel LIKE @p1 || '%')))/24) as b FROM dbsmp WHERE smp_idsmp LIKE @p0 || '%'"
             End If
         Else
-            sSQL = "SELECT COUNT(pns_pnsnip) AS a, 5 as b FROM dbpns WHERE pns_unitor LIKE '" & tG7.Text & "%' AND pns_kedhuk ='01' AND pns_tgsgrds LIKE '11%'"
+            sSQL = "SELECT COUNT(pns_pnsnip) AS a, 5 as b FROM dbpns WHERE pns_unitor LIKE @p0 || '%' AND pns_kedhuk ='01' AND pns_tgsgrds LIKE '11%'"
         End If
 
-        SetTabelPG(Data, sSQL)
+        SetTabelPG(Data, sSQL, tG7.Text, tG12.Text)
         If Data.Rows.Count <> 0 Then
             tGfor.Text = Desimal(Data.Rows(0).Item("b")) : tGbezz.Text = Desimal(Data.Rows(0).Item("a"))
         Else
@@ -195,24 +195,24 @@ Partial Public Class frm37_ProsesSPT
         Dim sSQL As String = ""
         If Tmb = True Then
             sSQL = "INSERT INTO mts_fun (mtsfun_nip,mtsfun_nama,mtsfun_jbfold,mtsfun_unitold,mtsfun_golru,mtsfun_skfun,mtsfun_unitnam,mtsfun_unker,mtsfun_usul_id,mtsfun_stat,mtsfun_tglnew,mtsfun_creaby,mtsfun_creadt,mtsfun_pendik) " & _
-                    "VALUES ('" & MYf(1).Text & "','" & MYf(2).Text & "','" & MYf(3).Text & "','" & MYf(5).Text & "','" & MYf(6).Text & "','" & MYf(10).Text & "','" & MYf(8).Text & "','" & MYf(7).Text & "',39,2,'" & Format(dtF.Value, "yyyy-MM-dd") & "', '" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "','" & MYf(11).Text & "')"
+                    "VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,39,2,'" & Format(dtF.Value, "yyyy-MM-dd") & "', '" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "',@p8)"
         Else
             sSQL = "UPDATE mts_fun SET " & _
-            "mtsfun_nip = '" & MYf(1).Text & "', " & _
-            "mtsfun_nama = '" & MYf(2).Text & "', " & _
-            "mtsfun_jbfold = '" & MYf(3).Text & "', " & _
-            "mtsfun_unitold = '" & MYf(5).Text & "', " & _
-            "mtsfun_unker = '" & MYf(7).Text & "', " & _
-            "mtsfun_unitnam = '" & MYf(8).Text & "', " & _
-            "mtsfun_golru = '" & MYf(6).Text & "', " & _
-            "mtsfun_skfun = '" & MYf(10).Text & "', " & _
+            "mtsfun_nip = @p0, " & _
+            "mtsfun_nama = @p1, " & _
+            "mtsfun_jbfold = @p2, " & _
+            "mtsfun_unitold = @p3, " & _
+            "mtsfun_unker = @p7, " & _
+            "mtsfun_unitnam = @p6, " & _
+            "mtsfun_golru = @p4, " & _
+            "mtsfun_skfun = @p5, " & _
             "mtsfun_tglnew = '" & Format(dtF.Value, "yyyy-MM-dd") & "', " & _
             "mtsfun_updtby = '" & Pengguna(1) & "', " & _
-            "mtsfun_pendik = '" & MYf(11).Text & "', " & _
+            "mtsfun_pendik = @p8, " & _
             "mtsfun_updtdt = '" & Format(Now, "yyyy-MM-dd") & "' " & _
             "WHERE mtsfun_id = " & MYf(0).Text
         End If
-        Eksekusi(sSQL)
+        Eksekusi(sSQL, MYf(1).Text, MYf(2).Text, MYf(3).Text, MYf(5).Text, MYf(6).Text, MYf(10).Text, MYf(8).Text, MYf(7).Text, MYf(11).Text)
     End Sub
 
     Private Sub btnFt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFt.Click
@@ -268,7 +268,7 @@ Partial Public Class frm37_ProsesSPT
         Dim Data As New DataTable
         Try
             If Len(tG1.Text) = 18 Then
-                SetTabelPG(Data, "SELECT a.pns_tgsgrds as a,b.guru_nmtgs as b FROM dbpns a, tgsguru b WHERE a.pns_pnsnip = '" & tG1.Text & "' AND a.pns_tgsgrds = b.guru_idtgs")
+                SetTabelPG(Data, "SELECT a.pns_tgsgrds as a,b.guru_nmtgs as b FROM dbpns a, tgsguru b WHERE a.pns_pnsnip = @p0 AND a.pns_tgsgrds = b.guru_idtgs", tG1.Text)
                 If Data.Rows.Count = 0 Then : Guru(0) = "" : Guru(1) = "" : tG9.Text = "" : Else : Guru(0) = Data(0).Item(0).ToString : Guru(1) = Data(0).Item(1).ToString : tG9.Text = Guru(1) : End If
             End If
             Data = Nothing
