@@ -90,12 +90,12 @@ Public Class frm38_ProsesKGB
         ' The LEFT JOINs keep employees with no increase or rank record, leaving those columns
         ' null.
         strQuery = "SELECT z.a,z.b,z.c,z.d,z.e,z.f,z.g,z.h,z.i,z.j,y.gol_tmtgol AS k,y.gol_noskep AS l,
-            y.gol_tgskep AS m,y.gol_mkth AS n,y.gol_mkbl AS o,y.gol_pejabat, z.pejabat,z.tmtbrkl,z.skbrkl,z.tglbrkl,z.mkth,z.mkbl 
+            y.gol_tgskep AS m,y.gol_mkth AS n,y.gol_mkbl AS o,y.gol_pejabat, z.pejabat,z.tmtbrkl,z.skbrkl,z.tglbrkl,z.mkth,z.mkbl,z.pokokbrkl 
             FROM (SELECT m.pns_pnsnip as a, fullname(m.pns_glrdpn,m.pns_pnsnam,m.pns_glrblk) as b,
             m.lhr_namkab AS c,m.pns_tgllhrdt AS d,m.nm_gol AS e,m.pns_tmtgol AS f,m.pns_thnker AS g,
-            m.pns_blnker AS h,m.jab AS i,m.nminsduk AS j,n.pejabat,n.tmtbrkl,n.skbrkl,n.tglbrkl,n.mkth,n.mkbl,
+            m.pns_blnker AS h,m.jab AS i,m.nminsduk AS j,n.pejabat,n.tmtbrkl,n.skbrkl,n.tglbrkl,n.mkth,n.mkbl,n.pokokbrkl,
             m.pns_golru,m.pns_unitor,m.pns_jnsjab 
-            FROM dukpns m LEFT JOIN (SELECT DISTINCT ON(nip) pejabat,nip,tmtbrkl,skbrkl,tglbrkl,mkth,mkbl 
+            FROM dukpns m LEFT JOIN (SELECT DISTINCT ON(nip) pejabat,nip,tmtbrkl,skbrkl,tglbrkl,mkth,mkbl,pokokbrkl 
             FROM rwberkala ORDER BY nip, tmtbrkl DESC) n ON m.pns_pnsnip = n.nip 
             WHERE CAST(SUBSTRING(m.pns_pnsnip FROM 9 FOR 4) AS INTEGER) % 2 = " & ket & " AND 
             CAST(SUBSTRING(m.pns_pnsnip FROM 13 FOR 2) AS INTEGER) = " & bl & ") z 
@@ -140,24 +140,24 @@ Public Class frm38_ProsesKGB
             ' shifts these widths and headers.
             If .RowCount <> 0 Then
                 .Columns(0).Visible = False
-                .Columns(1).Width = 40
+                .Columns(4).Width = 40
                 .Columns(2).Visible = False
                 .Columns(3).Visible = False
-                .Columns(4).Width = 120
-                .Columns(5).Width = 70
-                .Columns(6).Width = 70
-                .Columns(7).Width = 30
-                .Columns(8).Width = 30
-                .Columns(9).Width = 80
-                .Columns(10).Width = 150
-                .Columns(1).HeaderText = "GOL"
-                .Columns(4).HeaderText = "NO SK"
-                .Columns(5).HeaderText = "TMT"
-                .Columns(6).HeaderText = "TGL"
-                .Columns(7).HeaderText = "TH"
-                .Columns(8).HeaderText = "BK"
-                .Columns(9).HeaderText = "GAJI POKOK"
-                .Columns(10).HeaderText = "PEJABAT TTD"
+                .Columns(18).Width = 120
+                .Columns(17).Width = 70
+                .Columns(19).Width = 70
+                .Columns(20).Width = 30
+                .Columns(21).Width = 30
+                .Columns(22).Width = 80
+                .Columns(16).Width = 150
+                .Columns(4).HeaderText = "GOL"
+                .Columns(18).HeaderText = "NO SK"
+                .Columns(17).HeaderText = "TMT"
+                .Columns(19).HeaderText = "TGL"
+                .Columns(20).HeaderText = "TH"
+                .Columns(21).HeaderText = "BK"
+                .Columns(22).HeaderText = "GAJI POKOK"
+                .Columns(16).HeaderText = "PEJABAT TTD"
 
                 GridColor(grdBerkala, Color.FromArgb(56, 68, 79), Color.FromArgb(241, 242, 247), Color.FromArgb(56, 68, 79))
             End If
