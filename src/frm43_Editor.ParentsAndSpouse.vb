@@ -3,7 +3,7 @@ Partial Public Class frm43_Editor
     Inherits System.Windows.Forms.Form
 
     Private Function AmanSql(ByVal teks As String) As String
-        Return Replace(Replace(teks, "\", "\\"), "'", "''")
+        Return SaveSQL(teks)
     End Function
 
     Private Sub btRWKERJA0_Click(sender As Object, e As EventArgs) Handles btRwKerja0.Click
