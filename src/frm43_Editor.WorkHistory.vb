@@ -94,21 +94,25 @@ Partial Public Class frm43_Editor
             Dim tersimpan As Boolean = mSIPINTER.EksekusiPG(qy, "Update RW TgsTamb Nip: " & tKey.Text & "'")
             If tersimpan Then
                 MsgBox("Update RW Tugas tambahan berhasil", vbOKOnly + vbInformation, "BERHASIL!!!")
+                Dim idTersimpan As Double = If(PlusTGSTAM, tgs_id, Val(txTGSTAM(0).Text))
                 LoadTGSTAM(tKey.Text)
-                ' The main record takes the code, TMT and unit of the entry just saved, whether or
-                ' not it is the newest one. This step runs only when the history write above
+                ' The reload puts the newest entry in the fields. The main record takes its code,
+                ' TMT and unit only when it is the entry just saved, so saving an older entry
+                ' leaves the main record alone. This step runs only when the history write above
                 ' succeeded.
-                qy = "UPDATE dbpns Set pns_tgstam = '" & MySqlHelper.EscapeString(Convert.ToString(cbTGSTAM(2).SelectedValue)) & "'," &
-                "pns_tmttgstam='" & Format(dtTGSTAM(0).Value, "yyyy-MM-dd") & "'," &
-                "pns_unitor='" & MySqlHelper.EscapeString(txTGSTAM(1).Text) & "'," &
-                "pns_namunor='" & MySqlHelper.EscapeString(txTGSTAM(2).Text) & "'," &
-                "pns_updtby='" & mSIPINTER.Pengguna(1) & "'," &
-                "pns_updtdt='" & Format(Now, "yyyy-MM-dd") & "'" &
-                " Where pns_pnsnip= '" & MySqlHelper.EscapeString(tKey.Text) & "'"
-                If mSIPINTER.EksekusiPG(qy, "Update Data Utama dari RW Tugas Tambahan Nip: " & tKey.Text & "'") Then
-                    MsgBox("Update data utama berhasil", vbOKOnly + vbInformation, "BERHASIL!!!")
-                Else
-                    MsgBox("Update data utama gagal", vbOKOnly + vbCritical, "GAGAL!!!")
+                If Val(txTGSTAM(0).Text) = idTersimpan Then
+                    qy = "UPDATE dbpns Set pns_tgstam = '" & MySqlHelper.EscapeString(Convert.ToString(cbTGSTAM(2).SelectedValue)) & "'," &
+                    "pns_tmttgstam='" & Format(dtTGSTAM(0).Value, "yyyy-MM-dd") & "'," &
+                    "pns_unitor='" & MySqlHelper.EscapeString(txTGSTAM(1).Text) & "'," &
+                    "pns_namunor='" & MySqlHelper.EscapeString(txTGSTAM(2).Text) & "'," &
+                    "pns_updtby='" & mSIPINTER.Pengguna(1) & "'," &
+                    "pns_updtdt='" & Format(Now, "yyyy-MM-dd") & "'" &
+                    " Where pns_pnsnip= '" & MySqlHelper.EscapeString(tKey.Text) & "'"
+                    If mSIPINTER.EksekusiPG(qy, "Update Data Utama dari RW Tugas Tambahan Nip: " & tKey.Text & "'") Then
+                        MsgBox("Update data utama berhasil", vbOKOnly + vbInformation, "BERHASIL!!!")
+                    Else
+                        MsgBox("Update data utama gagal", vbOKOnly + vbCritical, "GAGAL!!!")
+                    End If
                 End If
             Else
                 MsgBox("Update RW Tugas tambahan gagal", vbOKOnly + vbCritical, "GAGAL!!!")

@@ -463,4 +463,22 @@ Public Class EditorMoreTests
         Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
     End Sub
 
+    <Fact> Public Sub OlderExtraDutyEditLeavesTheMainRecord()
+        BuatTugas()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h1_tgslama", "198701012011041508", "010702")
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_kdtgs, tgs_nmtgs, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Mutasi', '02916', 'Kepala Sekolah Uji', 'SK-TGS-8', '2021-01-04' FROM rwtgstam", Nip)
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Pemberhentian', 'SK-BHT-1', '2022-01-04' FROM rwtgstam", Nip)
+            Klik(f.PicL1)
+            SelKlik(f.DGVTgsTam, 4, 1, "OnCellClick")
+            Klik(f.btTgsTam1)
+            f.tTgsTam3.Text = "SK-TGS-9"
+            Klik(f.btTgsTam2)
+            Assert.Equal("SK-TGS-9", Baca("SELECT tgs_nosk FROM rwtgstam WHERE tgs_pnsnip = @p0 AND tgs_jnsmts = 'Mutasi'", Nip).Rows(0)(0))
+            Dim p = Baca("SELECT pns_tgstam, pns_tmttgstam, pns_unitor FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)
+            Assert.Equal({"", "", "50401"}, p.ItemArray.Select(Function(x) x.ToString))
+            Tutup()
+        End Using
+    End Sub
+
 End Class
