@@ -226,6 +226,11 @@ Partial Public Class frm43_Editor
                 setBtnRw(btTGSTAM, False)
                 DGVTgsTam.Enabled = False
                 KunciTGSTAM(True)
+                ' The shown parent's duty list is loaded and the shown duty picked in it, as a pick
+                ' would, so a save that keeps the duty keeps its code and unit.
+                Dim tugas As String = cbTgsTam2.Text
+                cbTgsTam1_SelectedIndexChanged(cbTgsTam1, EventArgs.Empty)
+                cbTgsTam2.Text = tugas
                 cbTgsTam0.Focus()
             Else
                 MsgBox("Maaf anda tidak memiliki kewenangan !", MsgBoxStyle.Information)

@@ -481,4 +481,20 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub ExtraDutyEditKeepsItsCodeAndUnit()
+        BuatTugas()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h1_tgskode", "198701012011041509", "010702")
+            Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_kdtgs, tgs_nmtgs, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Mutasi', '02916', 'Kepala Sekolah Uji', 'SK-TGS-8', '2021-01-04' FROM rwtgstam", Nip)
+            Baca("UPDATE dbpns SET pns_tgstam = '02916', pns_tmttgstam = '2021-01-04' WHERE pns_pnsnip = @p0", Nip)
+            Klik(f.PicL1)
+            Klik(f.btTgsTam1)
+            f.tTgsTam3.Text = "SK-TGS-9"
+            Klik(f.btTgsTam2)
+            Assert.Equal({"02916", "SK-TGS-9"}, Baca("SELECT tgs_kdtgs, tgs_nosk FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows(0).ItemArray.Select(Function(x) x.ToString))
+            Assert.Equal({"02916", "50401"}, Baca("SELECT pns_tgstam, pns_unitor FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0).ItemArray.Select(Function(x) x.ToString))
+            Tutup()
+        End Using
+    End Sub
+
 End Class
