@@ -440,7 +440,7 @@ Partial Public Class frm43_Editor
     End Sub
 
     Private Sub KosongLatTek()
-        For a = 0 To 4
+        For a = 0 To 5
             txLatTek(a).Text = ""
         Next
     End Sub

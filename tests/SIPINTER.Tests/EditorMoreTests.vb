@@ -497,4 +497,21 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub TechnicalTrainingFieldsEmptyForAnEmployeeWithout()
+        Const Lain As String = "198404042009041017"
+        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h1_tekkosong", "198701012011041510")
+            Baca("INSERT INTO rwdiklattek (lat_nip, lat_jns, lat_namlat, lat_jam, lat_tglsttp) VALUES (@p0, 'Teknis', 'Diklat Arsip', 40, '2018-06-30')", Nip)
+            Klik(f.PicL1)
+            Assert.Equal("40", f.tLatTek5.Text)
+            f.tKey.Text = Lain
+            Klik(f.PicL1)
+            Assert.Equal({"", ""}, {f.tLatTek1.Text, f.tLatTek5.Text})
+            Tutup()
+        End Using
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+    End Sub
+
 End Class
