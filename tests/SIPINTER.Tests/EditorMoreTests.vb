@@ -514,4 +514,25 @@ Public Class EditorMoreTests
         Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
     End Sub
 
+    <Fact> Public Sub RankEditForAnEmployeeWithoutRanksLeavesThePreviousOnesRow()
+        Const Lain As String = "198404042009041017"
+        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h1_gollain", "198701012011041511", "010402")
+            Baca("INSERT INTO rwgolru (gol_pnsnip, gol_kodgol, gol_noskep, gol_tmtgol, gol_mkth, gol_mkbl) VALUES (@p0, '32', 'SK-KP-32', '2016-04-01', 4, 0)", Nip)
+            Klik(f.PicL1)
+            Assert.Equal("SK-KP-32", f.tGol3.Text)
+            f.tKey.Text = Lain
+            Klik(f.PicL1)
+            Assert.Equal({"", "Jumlah : 0 baris"}, {f.tGol3.Text, f.lblGol.Text})
+            Klik(f.btGol1)
+            f.tGol3.Text = "SK-LAIN"
+            Klik(f.btGol2)
+            Assert.Equal("SK-KP-32", Baca("SELECT gol_noskep FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+    End Sub
+
 End Class

@@ -406,4 +406,21 @@ Public Class EditorTests
         End Using
     End Sub
 
+    <Fact> Public Sub KgbEditAfterACancelledAddUpdatesTheRow()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h1_kgbbtl", "198101012006041014", "010601", "010602")
+            Baca("INSERT INTO rwberkala (nip, gol, skbrkl, tmtbrkl, tglbrkl, mkth, mkbl, pokokbrkl) VALUES (@p0, '32', 'KGB-1', '2018-04-01', '2018-03-01', 4, 0, 2900000)", Nip)
+            Klik(f.PicL1)
+            Klik(f.btKGB0)
+            Klik(f.btKGB3)
+            Klik(f.btKGB1)
+            f.tKGB3.Text = "KGB-2"
+            Klik(f.btKGB2)
+            Dim r = Baca("SELECT skbrkl FROM rwberkala WHERE nip = @p0", Nip)
+            Assert.Equal(1, r.Rows.Count)
+            Assert.Equal("KGB-2", r.Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
 End Class
