@@ -92,11 +92,14 @@ Partial Public Class frm43_Editor
             End If
         End If
         If PlusRWKERJA = True Then
+            ' The main record takes the new unit only when no work unit of the employee has a
+            ' later TMT, so adding an older entry leaves the current unit alone.
             isi = "UPDATE dbpns SET pns_unitor = '" & AmanSql(txRWKERJA(1).Text) &
                     "',pns_updtby = '" & AmanSql(Pengguna(1)) &
                     "',pns_updtdt = '" & Format(Now, "yyyy-MM-dd") &
-                    "' WHERE pns_pnsnip = '" & AmanSql(tKey.Text) & "'"
-            Eksekusi(isi)
+                    "' WHERE pns_pnsnip = '" & AmanSql(tKey.Text) & "'" &
+                    " AND NOT EXISTS (SELECT 1 FROM rwkerja WHERE krj_nip = pns_pnsnip AND krj_tmt > @p0)"
+            Eksekusi(isi, DateValue(dtRWKERJA(0).Value))
         End If
         setBtnRw(btRWKERJA, True)
         KunciRWKERJA(False)

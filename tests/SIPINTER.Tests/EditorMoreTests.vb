@@ -535,4 +535,20 @@ Public Class EditorMoreTests
         Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
     End Sub
 
+    <Fact> Public Sub OlderWorkUnitAddLeavesTheCurrentUnit()
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = Buka("h1_krjlama", "198701012011041512", "010801")
+            Baca("INSERT INTO rwkerja (krj_nip, krj_kdunker, krj_nmunker, krj_jnsjab, krj_sktugas, krj_tmt, krj_tglsk) VALUES (@p0, '50401', 'Unit Uji', '3', 'ST-01', '2019-07-01', '2019-07-01')", Nip)
+            Klik(f.PicL1)
+            Klik(f.btRwKerja0)
+            f.tRwKerja1.Text = "401" : f.tRwKerja2.Text = "Dinas Pendidikan" : f.tRwKerja4.Text = "Guru" : f.tRwKerja5.Text = "ST-00"
+            f.cbKerja0.SelectedIndex = 2
+            f.dtRwKerja0.Value = New Date(2015, 1, 5)
+            Klik(f.btRwKerja2)
+            Assert.Equal(2, Baca("SELECT 1 FROM rwkerja WHERE krj_nip = @p0", Nip).Rows.Count)
+            Assert.Equal("50401", Baca("SELECT pns_unitor FROM dbpns WHERE pns_pnsnip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+    End Sub
+
 End Class
