@@ -47,11 +47,11 @@ Partial Public Class frm70_SKP
             ' If the user refuses an over-target realisation, the quantity saved is reduced by
             ' KlebihanRealisasi and the credit is recomputed from the unit value in txtT4.
             ' Example: 12 entered, 2 over, unit 0.5 gives a quantity of 10 and a credit of 5.
-            If OverTarget(Int(txtT1.Text), Int(txt4.Text)) > 0 Then
+            If OverTarget(Int(txtT1.Text), Int(isi(1))) > 0 Then
                 If MsgBox("Realisasi " & KlebihanRealisasi & " melebihi target !, apakah anda yakin terealisasi?", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    hasiladd = Int(txt4.Text)
+                    hasiladd = Int(isi(1))
                 Else
-                    hasiladd = Int(txt4.Text) - KlebihanRealisasi
+                    hasiladd = Int(isi(1)) - KlebihanRealisasi
                     isi(0) = hasiladd * Desimal(txtT4.Text)
                 End If
             Else

@@ -256,6 +256,25 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub ActivityWithAnEmptyQuantityIsSavedAsZero()
+        BuatPenilai("197001011995031844", "Atasan Kosong")
+        Dim f = BukaSkp("h2_kosong", "198501012010011844")
+        BuatKontrak(f, "197001011995031844")
+        TambahTugas(f, "Tugas Kosong H2", "12")
+        Dim kon = CInt(f.txtT1.Text)
+        Using j As New Jawab
+            Klik(f.lblProgres)
+            Klik(f.btnKeg1)
+            f.txt1.Text = "Rapat koordinasi"
+            f.txt6.Text = "100"
+            Klik(f.btnKeg3)
+        End Using
+        Dim d = Baca("SELECT det_kuanout FROM skp_kondetil WHERE det_idkon = @p0", kon)
+        Assert.Equal(1, d.Rows.Count)
+        Assert.Equal(0D, CDec(d.Rows(0)(0)))
+        f.Close()
+    End Sub
+
     <Fact> Public Sub ActivityIsEditedAndDeleted()
         BuatPenilai("197001011995031812", "Atasan Sepuluh")
         Dim f = BukaSkp("g8_kegh", "198501012010011812")
