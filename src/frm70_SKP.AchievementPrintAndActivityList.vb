@@ -19,15 +19,14 @@ Partial Public Class frm70_SKP
         Dim sdrBea As Double = 0
         Dim ArKegProg(10, 24) As String
         Try
+            ' temp is emptied first, so an empty grid opens the report with no rows instead of the
+            ' last print's.
+            EntryData("DELETE FROM temp")
             With grdUrtug
                 If .Rows.Count <> 0 Then
                 ' VB bounds are upper indexes, so this gives rows 0 to Rows.Count and slots 0 to
                 ' 24. Only slots 0 to 22 are written to temp.
                 ReDim ArKegProg(.Rows.Count, 24)
-                ' temp is emptied only when the grid has rows. With an empty grid nothing is
-                ' deleted or added, and the report below still opens on whatever temp already
-                ' holds.
-                EntryData("DELETE FROM temp")
 
                 For i = 0 To grdUrtug.Rows.Count - 1
                     ' The header fields are repeated on every row rather than written once.

@@ -256,6 +256,22 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub AchievementPrintOfAnEmptyBreakdownShowsNoEarlierRows()
+        BuatPenilai("197001011995031845", "Atasan Cetak Ulang")
+        Dim f = BukaSkp("h2_ctk", "198501012010011845")
+        BuatKontrak(f, "197001011995031845")
+        TambahTugas(f, "Tugas Cetak Ulang H2", "12")
+        Using j As New Jawab(DialogResult.Yes)
+            Klik(f.BtUrt7)
+            Layar.fRptSKP2.Close()
+            Klik(f.BtUrt5)
+            Klik(f.BtUrt7)
+        End Using
+        Assert.Equal(0, GridLaporan(Layar.fRptSKP2, "DataSet1").RowCount)
+        Layar.fRptSKP2.Close()
+        f.Close()
+    End Sub
+
     <Fact> Public Sub ActivityWithAnEmptyQuantityIsSavedAsZero()
         BuatPenilai("197001011995031844", "Atasan Kosong")
         Dim f = BukaSkp("h2_kosong", "198501012010011844")
