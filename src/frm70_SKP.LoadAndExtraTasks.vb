@@ -301,6 +301,10 @@ Partial Public Class frm70_SKP
     ''' users cannot.
     ''' </summary>
     Private Sub BtPBB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtPBB2.Click
+        If txtTgsTam0.Text = "" Then
+            MsgBox("Tidak ada Tugas terpilih !")
+            Exit Sub
+        End If
         If JendelaUser = "PNS" Then
             SetBtnDet(False)
             LockTgsTam(False)

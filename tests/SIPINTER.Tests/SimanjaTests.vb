@@ -343,6 +343,18 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub ExtraTaskEditWithNothingPickedIsRefused()
+        Dim f = BukaSkp("h2_tamubah", "198501012010011846")
+        Using j As New Jawab
+            Klik(f.lbltgsTam)
+            Klik(f.BtPBB2)
+            f.txtTgsTam1.Text = "Panitia Tanpa Pilih"
+            If f.BtPBB3.Enabled Then Klik(f.BtPBB3)
+            Assert.Contains(j.Pesan, Function(m) m.Contains("Tidak ada Tugas terpilih"))
+        End Using
+        f.Close()
+    End Sub
+
     <Fact> Public Sub AppraisalScreenOpensFromTheSkp()
         Dim f = BukaSkp("g8_pkp", "198501012010011814")
         Klik(f.lblPkp)
