@@ -343,27 +343,27 @@ Partial Public Class frm70_SKP
                     End With
 
                     EntryData("INSERT INTO temp (a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u) VALUES ('" &
-                                 tmpText(i, 0) & "','" &
-                                 tmpText(i, 1) & "','" &
-                                 tmpText(i, 2) & "','" &
-                                 tmpText(i, 3) & "','" &
-                                 tmpText(i, 4) & "','" &
-                                 tmpText(i, 5) & "','" &
-                                 tmpText(i, 6) & "','" &
-                                 tmpText(i, 7) & "','" &
-                                 tmpText(i, 8) & "','" &
-                                 tmpText(i, 9) & "','" &
-                                 tmpText(i, 10) & "','" &
-                                 tmpText(i, 11) & "','" &
-                                 tmpText(i, 12) & "','" &
-                                 tmpText(i, 13) & "','" &
-                                 tmpText(i, 14) & "','" &
-                                 tmpText(i, 15) & "','" &
-                                 tmpText(i, 16) & "','" &
-                                 tmpText(i, 17) & "','" &
-                                 tmpText(i, 18) & "','" &
-                                 tmpText(i, 19) & "','" &
-                                 tmpText(i, 20) & "')")
+                                 SqlTeks(tmpText(i, 0)) & "','" &
+                                 SqlTeks(tmpText(i, 1)) & "','" &
+                                 SqlTeks(tmpText(i, 2)) & "','" &
+                                 SqlTeks(tmpText(i, 3)) & "','" &
+                                 SqlTeks(tmpText(i, 4)) & "','" &
+                                 SqlTeks(tmpText(i, 5)) & "','" &
+                                 SqlTeks(tmpText(i, 6)) & "','" &
+                                 SqlTeks(tmpText(i, 7)) & "','" &
+                                 SqlTeks(tmpText(i, 8)) & "','" &
+                                 SqlTeks(tmpText(i, 9)) & "','" &
+                                 SqlTeks(tmpText(i, 10)) & "','" &
+                                 SqlTeks(tmpText(i, 11)) & "','" &
+                                 SqlTeks(tmpText(i, 12)) & "','" &
+                                 SqlTeks(tmpText(i, 13)) & "','" &
+                                 SqlTeks(tmpText(i, 14)) & "','" &
+                                 SqlTeks(tmpText(i, 15)) & "','" &
+                                 SqlTeks(tmpText(i, 16)) & "','" &
+                                 SqlTeks(tmpText(i, 17)) & "','" &
+                                 SqlTeks(tmpText(i, 18)) & "','" &
+                                 SqlTeks(tmpText(i, 19)) & "','" &
+                                 SqlTeks(tmpText(i, 20)) & "')")
                 Next
             End If
 

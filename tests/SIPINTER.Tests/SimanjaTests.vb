@@ -210,6 +210,20 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub TargetPrintTakesAnAppraiserNameWithAnApostrophe()
+        BuatPenilai("197001011995031847", "Ma'ruf Amin")
+        Dim f = BukaSkp("h2_ctk1", "198501012010011847")
+        BuatKontrak(f, "197001011995031847")
+        TambahTugas(f, "Tugas Cetak H2", "12")
+        Using j As New Jawab
+            Klik(f.BtUrt6)
+            Assert.Empty(j.Pesan)
+        End Using
+        Assert.Equal("Ma'ruf Amin", GridLaporan(Layar.fRptSKP1, "DataSet1")("a", 0).Value)
+        Layar.fRptSKP1.Close()
+        f.Close()
+    End Sub
+
     <Fact> Public Sub PrintingTheAchievementFillsTheScoreReport()
         BuatPenilai("197001011995031810", "Atasan Delapan")
         Dim f = BukaSkp("g8_ctk2", "198501012010011810")
