@@ -139,7 +139,7 @@ Partial Public Class frm70_SKP
     Private Sub btnKon5_Click(sender As Object, e As EventArgs) Handles btnKon5.Click
         ' The prompt shows tIdTabDet, but the DELETE uses txtSKPdet(0).
         If MsgBox("Nomor SKP " & tIdTabDet.Text & " akan dihapus?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            Call Eksekusi("DELETE FROM skp_tabdetil WHERE kon_idtabdetil = " & Int(txtSKPdet(0).Text))
+            Call Eksekusi("DELETE FROM skp_tabdetil WHERE kon_idtabdetil = " & GoInt(txtSKPdet(0).Text))
             SetSKPdetil(True)
         End If
     End Sub

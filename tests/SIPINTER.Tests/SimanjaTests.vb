@@ -117,6 +117,16 @@ Public Class SimanjaTests
         f.Close()
     End Sub
 
+    <Fact> Public Sub ContractDeleteWithNoContractDeletesNothing()
+        Dim f = BukaSkp("h2_konh", "198501012010011848")
+        Using j As New Jawab(DialogResult.Yes)
+            Klik(f.btnKon5)
+        End Using
+        Assert.Equal("", f.tIdTabDet.Text)
+        Assert.True(f.btnKon1.Enabled)
+        f.Close()
+    End Sub
+
     <Fact> Public Sub SectionLabelsSwitchThePanels()
         Dim f = BukaSkp("g8_menu", "198501012010011805")
         Klik(f.lblUrtug)
