@@ -77,7 +77,7 @@ Public Class frm60_Sirepa
 #Region "FORMASI"
 
     Private tFormasi As System.Data.DataTable
-    Private sFormasi As BindingSource
+    Private sFormasi As New BindingSource
 
     Private Sub LoadFormasi(ByVal xJns As String)
         Dim aSQL As String, yKdJab As String = ""
@@ -107,13 +107,22 @@ Public Class frm60_Sirepa
             tFormasi = New DataTable
             Call SetTabel(tFormasi, aSQL, "sepuluh")
 
-            ' With no rows, the grid, the bindings and the detail keep the previous result. Errors
-            ' are swallowed and leave the screen unchanged as well.
+            ' Errors are swallowed and leave the screen unchanged.
             If tFormasi.Rows.Count <> 0 Then
                 sFormasi = New BindingSource
                 sFormasi.DataSource = tFormasi
                 DGVformasi.DataSource = sFormasi
                 SetBinding(sFormasi, "A")
+            Else
+                ' As in LoadDetil, no match unbinds the grids and clears the detail. sFormasi gets
+                ' an empty source, so the search boxes no longer filter the previous result, and
+                ' tBind3 is emptied so that the next load reloads the detail; the old detail that
+                ' this emptying reloads is cleared by the lines after it.
+                sFormasi = New BindingSource
+                tBind3.Text = ""
+                DGVformasi.DataSource = Nothing
+                DGVdetil.DataSource = Nothing
+                Kosong()
             End If
 
         Catch ex As Exception

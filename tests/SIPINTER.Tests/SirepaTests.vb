@@ -146,6 +146,45 @@ Public Class SirepaTests
         End Using
     End Sub
 
+    <Fact> Public Sub SearchTypedBeforeLoadIsKept()
+        Formasi()
+        Using j As New Jawab
+            Try
+                Dim f = Sirepa("g9_cari", "197903032007031007", Kantor)
+                f.txt1.Text = "Pranata"
+                f.txt1.Text = ""
+                Klik(f.btn0)
+                Assert.Equal(2, f.DGVformasi.Rows.Count)
+            Finally
+                Tutup()
+            End Try
+        End Using
+    End Sub
+
+    <Fact> Public Sub SearchWithNoMatchClearsRecapAndDetail()
+        Formasi()
+        Using j As New Jawab
+            Try
+                Dim f = Sirepa("g9_kosong", "197903032007031008", Kantor)
+                Klik(f.btn0)
+                Assert.Equal("197902022006021101", f.tD0.Text)
+                f.cb0.Text = "Struktural"
+                Klik(f.btn0)
+                Assert.Equal(0, f.DGVformasi.Rows.Count)
+                Assert.Equal(0, f.DGVdetil.Rows.Count)
+                Assert.Equal("", f.tD0.Text)
+                ' The search boxes no longer reach the previous result, and the same load shows it again.
+                f.txt1.Text = "Analis"
+                Assert.Equal("", f.tD0.Text)
+                f.cb0.Text = "Semua"
+                Klik(f.btn0)
+                Assert.Equal("197902022006021101", f.tD0.Text)
+            Finally
+                Tutup()
+            End Try
+        End Using
+    End Sub
+
     <Fact> Public Sub UnitPickedInLookup()
         Formasi()
         Using j As New Jawab
