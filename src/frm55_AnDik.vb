@@ -401,13 +401,14 @@ Public Class frm55_AnDik
                 prog.Visible = True
                 prog.Value = 0
                 For i = 0 To grd.RowCount - 1
-                    dpn = "" : tgh = "" : blk = ""
+                    dpn = "" : tgh = "" : blk = "" : n = 0 : z = 0
                     If Not IsDBNull(grd.Item("pns_glrdpn", i).Value) Then dpn = grd.Item("pns_glrdpn", i).Value
                     If Not IsDBNull(grd.Item("pns_pnsnam", i).Value) Then tgh = grd.Item("pns_pnsnam", i).Value
                     If Not IsDBNull(grd.Item("pns_glrblk", i).Value) Then blk = grd.Item("pns_glrblk", i).Value
 
-                    ' Each employee gets a block of rows starting at x. Training rows go in
-                    ' columns 8 to 10 and education rows in columns 11 to 13.
+                    ' Each employee gets a block of rows starting at x, as many as his longer list
+                    ' and at least one. Training rows go in columns 8 to 10 and education rows in
+                    ' columns 11 to 13.
                     .Cells(x, 1) = i + 1
                     .Cells(x, 2) = FullName(dpn, tgh, blk)
                     If Not IsDBNull(grd.Item("pns_pnsnip", i).Value) Then .Cells(x, 3) = PisahNIP(grd.Item("pns_pnsnip", i).Value)
@@ -433,7 +434,7 @@ Public Class frm55_AnDik
                         If Not IsDBNull(tk.Rows(n)("nm_penddk").ToString) Then .Cells(x + n, 12) = tk.Rows(n)("nm_penddk").ToString
                         If Not IsDBNull(tk.Rows(n)("dik_thnlls").ToString) Then .Cells(x + n, 13) = tk.Rows(n)("dik_thnlls").ToString
                     Next
-100:                If n > z Then x = x + n Else x = x + z
+100:                If n > z Then x = x + n Else x = x + Math.Max(z, 1)
                     prog.Value = prog.Value + 1
                 Next
             End With

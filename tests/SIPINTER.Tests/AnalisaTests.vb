@@ -262,6 +262,23 @@ Public Class AnalisaTests
             Tutup(f, f.PicX)
         End Try
     End Sub
+
+    <Fact> Public Sub AnDikHistoryExportGivesEmployeeWithoutHistoryHisOwnRow()
+        BukaTile("g12_dik8", "198001012005011308", "030201", Function(m) m.sidak_pic_5)
+        Baca("DELETE FROM rwpendik WHERE dik_pnsnip = @p0", NipB)
+        Dim f = AnDik()
+        Try
+            f.txtF0.Text = "979"
+            CariDik(f)
+            Dim sel = Ekspor(f.Btn4, "dikA0").Select(Function(b) b.Split(ControlChars.Tab)).ToArray
+            ' B has neither training nor education and still takes one row before A.
+            Assert.Contains("Bunga Analisa", sel(4)(1))
+            Assert.Contains("Andi Analisa", sel(5)(1))
+            Assert.Contains("Candra Analisa", sel(7)(1))
+        Finally
+            Tutup(f, f.PicX)
+        End Try
+    End Sub
 #End Region
 
 #Region "frm56_AnLat"
