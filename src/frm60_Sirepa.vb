@@ -114,10 +114,8 @@ Public Class frm60_Sirepa
                 DGVformasi.DataSource = sFormasi
                 SetBinding(sFormasi, "A")
             Else
-                ' As in LoadDetil, no match unbinds the grids and clears the detail. sFormasi gets
-                ' an empty source, so the search boxes no longer filter the previous result, and
-                ' tBind3 is emptied so that the next load reloads the detail; the old detail that
-                ' this emptying reloads is cleared by the lines after it.
+                ' As in LoadDetil, no match unbinds the grids and clears the detail; tBind3 is
+                ' emptied so that the next load reloads its detail.
                 sFormasi = New BindingSource
                 tBind3.Text = ""
                 DGVformasi.DataSource = Nothing
