@@ -280,9 +280,9 @@ Partial Public Class frm45_Petajab
                 .Columns(10).Visible = False
 
                 .Columns(1).HeaderText = "DIKLAT"
-                .Columns(2).HeaderText = "ANGKATAN"
-                .Columns(3).HeaderText = "LOKASI"
-                .Columns(4).HeaderText = "INSTANSI"
+                .Columns(2).HeaderText = "LOKASI"
+                .Columns(3).HeaderText = "INSTANSI"
+                .Columns(4).HeaderText = "ANGKATAN"
                 .Columns(5).HeaderText = "MULAI"
                 .Columns(6).HeaderText = "SAMPAI"
                 .Columns(7).HeaderText = "JML JAM"

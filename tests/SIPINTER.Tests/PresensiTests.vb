@@ -448,6 +448,20 @@ Public Class PetajabTests
         Assert.Equal(1, f.P4.Height)
     End Sub
 
+    ''' <summary>The leadership training grid shows location, agency and batch under their own headers.</summary>
+    <Fact> Public Sub LeadershipTrainingColumnsUnderTheirHeaders()
+        Jabatan()
+        Pemangku()
+        Baca("DELETE FROM rwdiklat WHERE lat_pnsnip = @p0", Pejabat)
+        Baca("INSERT INTO rwdiklat (lat_pnsnip, lat_kodlat, lat_lokasi, lat_instansi, lat_angkat, lat_sttpp, lat_jmljam, lat_tmtlat) VALUES (@p0, '3', 'Lanrivik', 'BPSDM', 'II', 'STTPL-3', 360, '2018-05-05')", Pejabat)
+        Dim f = Buka("g10_pj8")
+        Pilih(f, "G10B")
+        KlikPanah(f.PicL3)
+        Dim g = f.DGVLatPim
+        Dim kolom = Function(judul As String) g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = judul).Index
+        Assert.Equal({"Lanrivik", "BPSDM", "II"}, {g.Item(kolom("LOKASI"), 0).Value, g.Item(kolom("INSTANSI"), 0).Value, g.Item(kolom("ANGKATAN"), 0).Value})
+    End Sub
+
     <Fact> Public Sub ClickingAHistoryRowShowsItsDetails()
         Jabatan()
         Pemangku()
