@@ -79,11 +79,13 @@ Partial Public Class frm11_Personal
                 tChart = Nothing
                 lblPresensi.Text = "Rekap Presensi Elektronik Bulan " & NamaBulan(tMon)
             End If
-            ' ConnMySql is called again with the second settings whether or not the first
-            ' connection succeeded, but an exception above skips this call.
-            ConnMySql(My.Settings.PresensiAdminHost, "db_user", "<password_admin>", My.Settings.PresensiAdminPort, "daerah_absensi", True)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             tAbsen = Nothing
+        Finally
+            ' ConnMySql is called again with the second settings whether or not the first
+            ' connection succeeded, and also after an exception above.
+            ConnMySql(My.Settings.PresensiAdminHost, "db_user", "<password_admin>", My.Settings.PresensiAdminPort, "daerah_absensi", True)
         End Try
         tAbsen = Nothing
     End Sub
