@@ -240,7 +240,7 @@ Public Class frm22_Pensiun
         LockUsul(True)
         x = False
         LoadUsul()
-        sUsul.Filter = "h = '" & cbTh.Text & "'"
+        If sUsul IsNot Nothing Then sUsul.Filter = "h = '" & cbTh.Text & "'"
     End Sub
 
     Private Sub BtnH_Click(sender As Object, e As EventArgs) Handles BtnH.Click

@@ -271,6 +271,18 @@ Public Class LayananTests
         Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Nip)
     End Sub
 
+    ''' <summary>frm22: Batal after Tambah, while no batch exists yet, goes back to the empty list.</summary>
+    <Fact> Public Sub PensiunCancelWithoutAnyBatch()
+        Masuk("h5_pen1", "198101012006041516", "0208")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Klik(f.BtnT)
+            Klik(f.BtnB)
+            Assert.True(f.BtnT.Enabled)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
 #End Region
 
 #Region "frm23_Penghargaan"
