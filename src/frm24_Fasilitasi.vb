@@ -351,7 +351,7 @@ Public Class frm24_Fasilitasi
             x = False
             LoadUsul()
         End If
-        sUsul.Filter = "h = '" & cb0.Text & "'"
+        If sUsul IsNot Nothing Then sUsul.Filter = "h = '" & cb0.Text & "'"
     End Sub
 
     Private Sub BtnB_Click(sender As Object, e As EventArgs) Handles BtnB.Click
@@ -359,7 +359,7 @@ Public Class frm24_Fasilitasi
         LockUsul(True)
         x = False
         LoadUsul()
-        sUsul.Filter = "h = '" & cb0.Text & "'"
+        If sUsul IsNot Nothing Then sUsul.Filter = "h = '" & cb0.Text & "'"
     End Sub
 
     ''' <summary>
@@ -377,7 +377,7 @@ Public Class frm24_Fasilitasi
             MsgBox("Maaf data yang sudah terkirim tidak dapat dihapus")
         End If
         LoadUsul()
-        sUsul.Filter = "h = '" & cb0.Text & "'"
+        If sUsul IsNot Nothing Then sUsul.Filter = "h = '" & cb0.Text & "'"
     End Sub
 
     ''' <summary>

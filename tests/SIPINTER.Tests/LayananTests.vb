@@ -545,6 +545,21 @@ Public Class LayananTests
             Klik(f.PicX)
         End Using
     End Sub
+
+    ''' <summary>Simpan with an empty number, Batal and Hapus while no batch exists yet only show their messages.</summary>
+    <Fact> Public Sub FasilitasiWithoutAnyBatch()
+        Masuk("h5_fas1", "198101012006041524", "0210")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            Klik(f.BtnT)
+            Klik(f.BtnS)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Nomor Pengantar tidak boleh kosong"))
+            Klik(f.BtnB)
+            Klik(f.BtnH)
+            Assert.Contains(j.Pesan, Function(s) s = "Data tidak ada")
+            Klik(f.PicX)
+        End Using
+    End Sub
 #End Region
 
 #Region "frm25_KP"
