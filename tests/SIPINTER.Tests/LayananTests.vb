@@ -464,6 +464,23 @@ Public Class LayananTests
             Klik(f.PicX)
         End Using
     End Sub
+
+    ''' <summary>The nominee grid narrowed below the width its columns take keeps the position column at its minimum.</summary>
+    <Fact> Public Sub HargaNomineeGridIsNarrowed()
+        Masuk("h5_har3", "198101012006041595", "0209")
+        Pegawai("197001012000031595", "Calon Sempit")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            f.txt1.Text = "H5/HAR/3"
+            Klik(f.BtnS)
+            Calon(f, "197001012000031595", "202")
+            Assert.Equal(1, f.grdDetil.RowCount)
+            f.Width = 900
+            Assert.Equal(f.grdDetil.Columns(4).MinimumWidth, f.grdDetil.Columns(4).Width)
+            Klik(f.PicX)
+        End Using
+    End Sub
 #End Region
 
 #Region "frm24_Fasilitasi"
