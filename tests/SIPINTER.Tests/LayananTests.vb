@@ -465,6 +465,25 @@ Public Class LayananTests
         End Using
     End Sub
 
+    ''' <summary>Deleting a batch removes its nominees, which would otherwise count as still proposed.</summary>
+    <Fact> Public Sub HargaBatchDeleteRemovesItsNominees()
+        Masuk("h5_har5", "198101012006041597", "0209")
+        Pegawai("197001012000031597", "Calon Hapus Usul")
+        Baca("DELETE FROM mts_kartu WHERE kar_nip = '197001012000031597'")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaHarga()
+            Klik(f.BtnT)
+            f.txt1.Text = "H5/HAR/5"
+            Klik(f.BtnS)
+            Dim id = Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = 'H5/HAR/5'").Rows(0)(0)
+            Calon(f, "197001012000031597", "202")
+            Assert.Equal(1, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Klik(f.BtnH)
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
     ''' <summary>The nominee grid narrowed below the width its columns take keeps the position column at its minimum.</summary>
     <Fact> Public Sub HargaNomineeGridIsNarrowed()
         Masuk("h5_har3", "198101012006041595", "0209")
