@@ -257,10 +257,11 @@ Partial Public Class frm23_Penghargaan
         If txStat.Text = "Sudah diambil" Then
             MsgBox("Data telah diproses!!", vbCritical)
         Else
+            ' The status and the history row are written in one transaction, so a failed insert
+            ' undoes the status 6 too and the award can be collected again.
+            EksekusiPG("BEGIN", "Mulai ambil penghargaan a.n. " & txtU2.Text)
             If EksekusiPG("UPDATE mts_kartu SET kar_stat = 6 WHERE kar_id = '" & MySqlHelper.EscapeString(MYt(0).Text) & "'", "Proses ambil penghargaan a.n. " & txtU2.Text) Then
-                ' The status is already 6 when this insert runs, and the two statements are
-                ' separate calls, so a failed insert leaves the proposal at 6 with no history row.
-                If EksekusiPG("INSERT INTO rwharga (har_pnsnip,har_jnshar,har_tahun,har_nosk,har_tglsk,har_creaby,har_creadt) VALUES ('" & MySqlHelper.EscapeString(txtU1.Text) & "','" & MySqlHelper.EscapeString(Convert.ToString(cbH.SelectedValue)) & "','" & Year(dtNo.Value) & "','" & MySqlHelper.EscapeString(txNo.Text) & "','" & Format(dtNo.Value, "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')", "Insert rwharga a.n. " & txtU2.Text) Then
+                If EksekusiPG("INSERT INTO rwharga (har_pnsnip,har_jnshar,har_tahun,har_nosk,har_tglsk,har_creaby,har_creadt) VALUES ('" & MySqlHelper.EscapeString(txtU1.Text) & "','" & MySqlHelper.EscapeString(Convert.ToString(cbH.SelectedValue)) & "','" & Year(dtNo.Value) & "','" & MySqlHelper.EscapeString(txNo.Text) & "','" & Format(dtNo.Value, "yyyy-MM-dd") & "','" & Pengguna(1) & "','" & Format(Now, "yyyy-MM-dd") & "')", "Insert rwharga a.n. " & txtU2.Text) AndAlso EksekusiPG("COMMIT", "Ambil penghargaan a.n. " & txtU2.Text) Then
                     LoadSemua()
                     If grdDetil.RowCount <> 0 Then
                         If cbStat.Text = "Proses Usul" Then
@@ -273,9 +274,11 @@ Partial Public Class frm23_Penghargaan
                     End If
                     MsgBox("Penyelesaian berhasil", vbInformation, "BERHASIL")
                 Else
+                    EksekusiPG("ROLLBACK", "Batal ambil penghargaan a.n. " & txtU2.Text)
                     MsgBox("Gagal menyimpan ke simpeg", vbCritical, "GAGAL")
                 End If
             Else
+                EksekusiPG("ROLLBACK", "Batal ambil penghargaan a.n. " & txtU2.Text)
                 MsgBox("Gagal menyelesaikan proses", vbCritical, "GAGAL")
             End If
         End If

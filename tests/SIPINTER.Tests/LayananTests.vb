@@ -500,6 +500,29 @@ Public Class LayananTests
             Klik(f.PicX)
         End Using
     End Sub
+
+    ''' <summary>An award whose history row the database refuses stays finished, so it can be collected again.</summary>
+    <Fact> Public Sub HargaRefusedHistoryLeavesTheAwardFinished()
+        Pegawai("197001012000031596", "Calon Tolak Simpeg")
+        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H5/HAR/4', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
+        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat, kar_nokar, kar_tgl) VALUES (@p0, '197001012000031596', 'Calon Tolak Simpeg', '076', '202', 5, 'SLKS-TOLAK', '2024-08-17')", id)
+        Baca("ALTER TABLE rwharga DROP CONSTRAINT IF EXISTS uji_tolak")
+        Baca("ALTER TABLE rwharga ADD CONSTRAINT uji_tolak CHECK (har_nosk <> 'SLKS-TOLAK') NOT VALID")
+        Masuk("h5_har4", "198101012006041596", "0209", "020901")
+        Try
+            Using j As New Jawab(DialogResult.Yes)
+                Dim f = BukaHarga()
+                Klik(f.btnTampil)
+                f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Tolak Simpeg").Cells(2)
+                Klik(f.btnSimpeg)
+                Assert.Contains("Gagal menyimpan ke simpeg", j.Pesan)
+                Assert.Equal(5, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_nip = '197001012000031596'").Rows(0)(0))
+                Klik(f.PicX)
+            End Using
+        Finally
+            Baca("ALTER TABLE rwharga DROP CONSTRAINT IF EXISTS uji_tolak")
+        End Try
+    End Sub
 #End Region
 
 #Region "frm24_Fasilitasi"
