@@ -67,7 +67,7 @@ Partial Public Class frm25_KP
             xMK_null = 5
         End If
 
-        Dim Thn As Integer = DateDiff(DateInterval.Year, dtU5.Value, dtU6.Value)
+        Dim Thn As Integer = DateDiff(DateInterval.Month, dtU5.Value, dtU6.Value) \ 12
         Dim Bln As Integer = DateDiff(DateInterval.Month, dtU5.Value, dtU6.Value)
 
         Bln = Bln Mod 12

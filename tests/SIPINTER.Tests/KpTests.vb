@@ -385,4 +385,25 @@ Public Class KpTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Rank since November 2015: up to the period (April or October) the service years are whole
+    ''' years, one less than the calendar years between, and the months those left over.
+    ''' </summary>
+    <Fact> Public Sub KpServiceYearsAreWholeYears()
+        Pegawai("197001012000031315", "Calon Masa Kerja KP")
+        Baca("UPDATE dbpns SET pns_tmtgol = '2015-11-01' WHERE pns_pnsnip = '197001012000031315'")
+        BatchLama("G13/KP/15", "197001012000031316", "Calon Lain KP", 1)
+        Masuk("h5_kp11", "198201012006041312", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            PilihUsul(f, "G13/KP/15")
+            Klik(f.btnUt)
+            f.txtU1.Text = "197001012000031315"
+            Klik(f.btnUr)
+            Assert.Equal(CStr(CInt(Mid(Periode(), 1, 4)) - 2016), f.txtU27.Text)
+            Assert.Equal(If(Periode().EndsWith("April"), "5", "11"), f.txtU28.Text)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
