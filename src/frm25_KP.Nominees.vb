@@ -270,7 +270,7 @@ Partial Public Class frm25_KP
     Private Sub pBot_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles pBot.Resize
         SetGridPos(pBot, grdDetil)
         If grdDetil.RowCount <> 0 Then
-            grdDetil.Columns(4).Width = grdDetil.Width - 1100
+            grdDetil.Columns(4).Width = Math.Max(grdDetil.Columns(4).MinimumWidth, grdDetil.Width - 1100)
         End If
     End Sub
 

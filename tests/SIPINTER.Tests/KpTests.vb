@@ -406,4 +406,18 @@ Public Class KpTests
         End Using
     End Sub
 
+    ''' <summary>The nominee grid narrowed below the width its columns take keeps the position column at its minimum.</summary>
+    <Fact> Public Sub KpNomineeGridIsNarrowed()
+        BatchLama("G13/KP/16", "197001012000031317", "Calon Sempit KP", 1)
+        Masuk("h5_kp12", "198201012006041313", "0207")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaKp()
+            PilihUsul(f, "G13/KP/16")
+            Assert.Equal(1, f.grdDetil.RowCount)
+            f.Width = 900
+            Assert.Equal(f.grdDetil.Columns(4).MinimumWidth, f.grdDetil.Columns(4).Width)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
