@@ -218,9 +218,11 @@ Partial Public Class frm25_KP
         If txStat.Text = "Sudah diambil" Then
             MsgBox("Data telah diproses!!", vbCritical)
         Else
-            ' The status becomes 6 before the history row is inserted. If the insert then fails,
-            ' the status stays 6 and this method does not undo it.
+            ' The status becomes 6 and the history row is inserted in one transaction, so a failed
+            ' insert undoes the status too and the record can be collected again.
+            EksekusiPG("BEGIN", "Mulai ambil penghargaan a.n. " & txtU2.Text)
             If EksekusiPG("UPDATE mts_kartu SET kar_stat = 6 WHERE kar_id = " & MYt(0).Text, "Proses ambil penghargaan a.n. " & txtU2.Text) = False Then
+                EksekusiPG("ROLLBACK", "Batal ambil penghargaan a.n. " & txtU2.Text)
                 MsgBox("Gagal menyelesaikan proses", vbCritical, "GAGAL")
                 Cursor = Cursors.Default
                 Exit Sub
@@ -232,7 +234,9 @@ Partial Public Class frm25_KP
                 Eksekusi("INSERT INTO rwgolru (gol_pnsnip,gol_kodgol,gol_noskep,gol_tmtgol,gol_tgskep,gol_creaby,gol_creadt) SELECT kar_nip,kar_tipe,@p1," &
                          "(substring(usul_periode,1,4) || CASE WHEN usul_periode LIKE '%April' THEN '-04-01' ELSE '-10-01' END)::date,@p2,@p3,@p4 " &
                          "FROM mts_kartu, mts_usul WHERE kar_id_mts = usul_id AND kar_id = @p0", CInt(MYt(0).Text), txtU8.Text, Format(dtU0.Value, "yyyy-MM-dd"), Pengguna(1), Format(Now, "yyyy-MM-dd"))
+                Eksekusi("COMMIT")
             Catch ex As Exception
+                EksekusiPG("ROLLBACK", "Batal ambil penghargaan a.n. " & txtU2.Text)
                 MsgBox("Gagal menyimpan ke simpeg", vbCritical, "GAGAL")
                 Cursor = Cursors.Default
                 Exit Sub

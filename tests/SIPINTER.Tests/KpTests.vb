@@ -385,6 +385,29 @@ Public Class KpTests
         End Using
     End Sub
 
+    ''' <summary>A promotion whose rank history row the database refuses stays finished, so it can be collected again.</summary>
+    <Fact> Public Sub KpRefusedRankHistoryLeavesTheRecordFinished()
+        Pegawai("197001012000031314", "Calon Tolak Simpeg KP")
+        Dim id = BatchLama("G13/KP/14", "197001012000031314", "Calon Tolak Simpeg KP", 5)
+        Baca("UPDATE mts_kartu SET kar_nokar = 'KP-TOLAK', kar_tgl = '2026-10-01' WHERE kar_id_mts = @p0", id)
+        Baca("ALTER TABLE rwgolru DROP CONSTRAINT IF EXISTS uji_tolak")
+        Baca("ALTER TABLE rwgolru ADD CONSTRAINT uji_tolak CHECK (gol_noskep <> 'KP-TOLAK') NOT VALID")
+        Masuk("h5_kp10", "198201012006041310", "0207", "020901")
+        Try
+            Using j As New Jawab(DialogResult.Yes)
+                Dim f = BukaKp()
+                Klik(f.btnTampil)
+                PilihCalon(f, "Calon Tolak Simpeg KP")
+                Klik(f.btnSimpeg)
+                Assert.Contains("Gagal menyimpan ke simpeg", j.Pesan)
+                Assert.Equal(5, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_id_mts = @p0", id).Rows(0)(0))
+                f.Close()
+            End Using
+        Finally
+            Baca("ALTER TABLE rwgolru DROP CONSTRAINT IF EXISTS uji_tolak")
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Rank since November 2015: up to the period (April or October) the service years are whole
     ''' years, one less than the calendar years between, and the months those left over.
