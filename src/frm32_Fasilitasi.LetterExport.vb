@@ -69,10 +69,11 @@ Partial Public Class frm32_Fasilitasi
                                 ' With the first data row at 10, rc - 9 numbers the rows 1, 2, 3…
                                 .Cells(rc, 1) = rc - 9
                                 dt = New System.Data.DataTable
-                                ' `& ""` turns the grid value into a string before escaping. The
-                                ' code reads dt(0) directly, so the NIP must match at least one
-                                ' dbpns row joined to refunkerdetil.
+                                ' `& ""` turns the grid value into a string before escaping. A NIP
+                                ' with no dbpns row joined to refunkerdetil gets an empty row, so
+                                ' its record cells stay blank.
                                 SetTabel(dt, sp & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "'", "lima")
+                                If dt.Rows.Count = 0 Then dt.Rows.Add(dt.NewRow())
                                 If Not IsDBNull(myGrd.Item(3, i)) Then
                                     .Cells(rc, 2) = myGrd.Item(2, i).Value
                                 End If
@@ -149,6 +150,7 @@ Partial Public Class frm32_Fasilitasi
                             ' spouse columns null.
                             sp = "SELECT a.pns_pnsnam,a.pns_pnsnip,a.pns_pnssex,e.nm_gol,b.si_namasi,b.si_aktnik,b.si_tglnik,d.nminsduk FROM dbpns a LEFT JOIN istri b ON a.pns_pnsnip = b.si_pnsnip, refunkerdetil d, golru e WHERE a.pns_unitor = d.kdunker And a.pns_golru = e.kd_gol AND a.pns_pnsnip = '" & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "' ORDER BY si_tglnik DESC"
                             SetTabel(dt, sp, "delapan")
+                            If dt.Rows.Count = 0 Then dt.Rows.Add(dt.NewRow())
                             If Not IsDBNull(myGrd.Item(3, i)) Then
                                 .Cells(rc, 2) = myGrd.Item(2, i).Value
                             End If
@@ -231,6 +233,7 @@ Partial Public Class frm32_Fasilitasi
                             dt = New System.Data.DataTable
                             sp = "SELECT a.pns_pnsnam,a.pns_pnsnip,a.pns_pnssex,e.nm_gol,b.si_namasi,b.si_aktnik,b.si_tglnik,d.nminsduk FROM dbpns a LEFT JOIN istri b ON a.pns_pnsnip = b.si_pnsnip, refunkerdetil d, golru e WHERE a.pns_unitor = d.kdunker And a.pns_golru = e.kd_gol AND a.pns_pnsnip = '" & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "' ORDER BY si_tglnik DESC"
                             SetTabel(dt, sp, "delapan")
+                            If dt.Rows.Count = 0 Then dt.Rows.Add(dt.NewRow())
                             If Not IsDBNull(myGrd.Item(3, i)) Then
                                 .Cells(rc, 2) = myGrd.Item(2, i).Value
                             End If
@@ -306,9 +309,10 @@ Partial Public Class frm32_Fasilitasi
                             If myGrd("chk", i).Value = True Then
                                 .Cells(rc, 1) = rc - 9
                                 dt = New System.Data.DataTable
-                                ' The NIP comes from grid column 1. The query must return a row,
-                                ' since dt(0) is read below.
+                                ' The NIP comes from grid column 1. Without a joined record it
+                                ' gets an empty row, as for Karpeg.
                                 SetTabel(dt, sp & MySqlHelper.EscapeString(myGrd.Item(1, i).Value & "") & "'", "lima")
+                                If dt.Rows.Count = 0 Then dt.Rows.Add(dt.NewRow())
                                 If Not IsDBNull(myGrd.Item(2, i).Value) Then
                                     .Cells(rc, 2) = myGrd.Item(2, i).Value.ToString
                                 End If
