@@ -7,8 +7,9 @@ dotnet build tests/SIPINTER.Tests/SIPINTER.Tests.vbproj -nologo -v q || exit 1
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 log=$(mktemp)
 for run in 1 2; do
-    timeout 900 xvfb-run -a mono "$runner" tests/SIPINTER.Tests/bin/Debug/net48/SIPINTER.Tests.dll -parallel none -noshadow 2>&1 | tee "$log"
-    # A run that ends without its summary died in native code (libgdiplus under Mono): once more.
+    xvfb-run -a timeout -k 10 900 mono "$runner" tests/SIPINTER.Tests/bin/Debug/net48/SIPINTER.Tests.dll -parallel none -noshadow 2>&1 | tee "$log"
+    # A run that ends without its summary died in native code (libgdiplus under Mono), or hung
+    # there until the timeout killed it: once more.
     grep -q 'Total: [0-9]*, Errors' "$log" && break
     echo "the test runner stopped without a summary; running again"
 done
