@@ -202,9 +202,8 @@ Partial Public Class frm21_Cuti
             EGrid.Columns(21).Visible = False
             EGrid.Columns(22).Visible = False
             EGrid.Columns(4).HeaderText = "JABATAN"
-            ' Set last and sized as EGrid.Width - 1100, so the grid must be wider than 1100 plus
-            ' the column's minimum width. Otherwise the Width setter throws.
-            EGrid.Columns(4).Width = EGrid.Width - 1100
+            ' Set last and sized as EGrid.Width - 1100, at least the column's minimum width.
+            EGrid.Columns(4).Width = Math.Max(EGrid.Columns(4).MinimumWidth, EGrid.Width - 1100)
         End If
 
         GridColor(myGrd, Color.FromArgb(50, 103, 158), Color.FromArgb(198, 214, 232), Color.SteelBlue)

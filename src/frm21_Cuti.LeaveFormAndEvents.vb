@@ -59,7 +59,7 @@ Partial Public Class frm21_Cuti
         SetGridPos(pRight, grdDetil)
         ' Column 4 takes the width left after 1100 pixels, so a grid 1500 wide gives it 400.
         ' Columns exist only once rows are loaded.
-        If grdDetil.RowCount <> 0 Then grdDetil.Columns(4).Width = grdDetil.Width - 1100
+        If grdDetil.RowCount <> 0 Then grdDetil.Columns(4).Width = Math.Max(grdDetil.Columns(4).MinimumWidth, grdDetil.Width - 1100)
     End Sub
     Private Sub btnTampil_Click(sender As Object, e As EventArgs) Handles btnTampil.Click
         Me.Cursor = Cursors.WaitCursor

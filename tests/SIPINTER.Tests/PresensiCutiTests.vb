@@ -105,6 +105,17 @@ Public Class CutiTests
         Tutup(f)
     End Sub
 
+    ''' <summary>The leave grid narrowed below the width its columns take keeps the position column at its minimum.</summary>
+    <Fact> Public Sub LeaveGridIsNarrowed()
+        Bersihkan()
+        Usul("800/G4/09", 2)
+        Dim f = Buka("g4_cuti9", "0203")
+        Assert.Equal(1, f.grdDetil.RowCount)
+        f.Width = 900
+        Assert.Equal(f.grdDetil.Columns(4).MinimumWidth, f.grdDetil.Columns(4).Width)
+        Tutup(f)
+    End Sub
+
     <Fact> Public Sub LeaveRowAddedEditedAndDeleted()
         Bersihkan()
         Dim id = Usul("800/G4/03")
