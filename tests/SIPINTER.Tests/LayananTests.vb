@@ -303,6 +303,18 @@ Public Class LayananTests
         Klik(f.btnUs)
     End Sub
 
+    ''' <summary>A batch sent to the BKD with one nominee for award 202 at the given status.</summary>
+    Private Sub Terkirim(ByVal nip As String, ByVal nama As String, ByVal nomor As String, ByVal stat As Integer)
+        Pegawai(nip, nama)
+        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES (@p0, CURRENT_DATE, '076', 2, @p1) RETURNING usul_id", nomor, Unit).Rows(0)(0)
+        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat) VALUES (@p0, @p1, @p2, '076', '202', @p3)", id, nip, nama, stat)
+    End Sub
+
+    ''' <summary>Picks the nominee's row in the detail grid.</summary>
+    Private Sub Pilih(ByVal f As SIPINTER.frm23_Penghargaan, ByVal nama As String)
+        f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = nama).Cells(2)
+    End Sub
+
     <Fact> Public Sub HargaBatchWithNomineeIsPrintedAndSent()
         Masuk("g5_har1", "198101012006041511", "0209")
         Pegawai("197001012000031531", "Calon Satya")
@@ -383,15 +395,13 @@ Public Class LayananTests
             Dim f = BukaHarga()
             Klik(f.btnTampil)
             Assert.Equal(2, f.grdDetil.RowCount)
-            Dim baris = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Tolak")
-            f.grdDetil.CurrentCell = baris.Cells(2)
+            Pilih(f, "Calon Tolak")
             Assert.Equal("Calon Tolak", f.txtU2.Text)
             f.sa7.Text = "Berkas tidak lengkap"
             Klik(f.btnTolak)
             Assert.Equal("Berkas tidak lengkap", Baca("SELECT kar_ket FROM mts_kartu WHERE kar_nip = '197001012000031535' AND kar_stat = 4").Rows(0)(0))
 
-            baris = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Selesai")
-            f.grdDetil.CurrentCell = baris.Cells(2)
+            Pilih(f, "Calon Selesai")
             f.txNo.Text = "SLKS/202/1"
             f.dtNo.Value = New Date(2024, 8, 17)
             Klik(f.btnSelesai)
@@ -400,8 +410,7 @@ Public Class LayananTests
             Assert.Equal("SLKS/202/1", t.Rows(0)("kar_nokar"))
 
             Klik(f.btnTampil) : Klik(f.btnTampil)
-            baris = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Selesai")
-            f.grdDetil.CurrentCell = baris.Cells(2)
+            Pilih(f, "Calon Selesai")
             Klik(f.btnSimpeg)
             Assert.Equal(6, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_nip = '197001012000031536'").Rows(0)(0))
             Dim h = Baca("SELECT har_jnshar, har_tahun, har_nosk, har_tglsk FROM rwharga WHERE har_pnsnip = '197001012000031536'")
@@ -431,16 +440,15 @@ Public Class LayananTests
 
     ''' <summary>The DRH is stored under code 50 on upload, so the file lookup finds it and keeps its box ticked.</summary>
     <Fact> Public Sub HargaDrhFileIsFoundUnderItsUploadCode()
-        Pegawai("197001012000031593", "Calon Berkas")
+        Terkirim("197001012000031593", "Calon Berkas", "H5/HAR/1", 2)
+        Baca("UPDATE mts_kartu SET kar_sa5 = '1' WHERE kar_nip = '197001012000031593'")
         Baca("DELETE FROM efiling WHERE pns_pnsnip = '197001012000031593'")
         Baca("INSERT INTO efiling (pns_pnsnip, idjendok, nmfile) VALUES ('197001012000031593', '50', '197001012000031593_50.pdf')")
-        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H5/HAR/1', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
-        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat, kar_sa5) VALUES (@p0, '197001012000031593', 'Calon Berkas', '076', '202', 2, '1')", id)
         Masuk("h5_har1", "198101012006041593", "0209", "020901")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaHarga()
             Klik(f.btnTampil)
-            f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Berkas").Cells(2)
+            Pilih(f, "Calon Berkas")
             Klik(f.btnDownload)
             Assert.True(f.Chk4.Checked)
             Klik(f.PicX)
@@ -449,14 +457,12 @@ Public Class LayananTests
 
     ''' <summary>Finishing with a number but the date picker left at today asks for the certificate date.</summary>
     <Fact> Public Sub HargaFinishNeedsTheCertificateDate()
-        Pegawai("197001012000031594", "Calon Tanpa Tanggal")
-        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H5/HAR/2', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
-        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat) VALUES (@p0, '197001012000031594', 'Calon Tanpa Tanggal', '076', '202', 2)", id)
+        Terkirim("197001012000031594", "Calon Tanpa Tanggal", "H5/HAR/2", 2)
         Masuk("h5_har2", "198101012006041594", "0209", "020901")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaHarga()
             Klik(f.btnTampil)
-            f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Tanpa Tanggal").Cells(2)
+            Pilih(f, "Calon Tanpa Tanggal")
             f.txNo.Text = "SLKS/H5/2"
             Klik(f.btnSelesai)
             Assert.Contains(j.Pesan, Function(s) s.Contains("Nomor & Tgl Sertifikat wajib diisi"))
@@ -503,9 +509,8 @@ Public Class LayananTests
 
     ''' <summary>An award whose history row the database refuses stays finished, so it can be collected again.</summary>
     <Fact> Public Sub HargaRefusedHistoryLeavesTheAwardFinished()
-        Pegawai("197001012000031596", "Calon Tolak Simpeg")
-        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H5/HAR/4', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
-        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat, kar_nokar, kar_tgl) VALUES (@p0, '197001012000031596', 'Calon Tolak Simpeg', '076', '202', 5, 'SLKS-TOLAK', '2024-08-17')", id)
+        Terkirim("197001012000031596", "Calon Tolak Simpeg", "H5/HAR/4", 5)
+        Baca("UPDATE mts_kartu SET kar_nokar = 'SLKS-TOLAK', kar_tgl = '2024-08-17' WHERE kar_nip = '197001012000031596'")
         Baca("ALTER TABLE rwharga DROP CONSTRAINT IF EXISTS uji_tolak")
         Baca("ALTER TABLE rwharga ADD CONSTRAINT uji_tolak CHECK (har_nosk <> 'SLKS-TOLAK') NOT VALID")
         Masuk("h5_har4", "198101012006041596", "0209", "020901")
@@ -513,7 +518,7 @@ Public Class LayananTests
             Using j As New Jawab(DialogResult.Yes)
                 Dim f = BukaHarga()
                 Klik(f.btnTampil)
-                f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Tolak Simpeg").Cells(2)
+                Pilih(f, "Calon Tolak Simpeg")
                 Klik(f.btnSimpeg)
                 Assert.Contains("Gagal menyimpan ke simpeg", j.Pesan)
                 Assert.Equal(5, Baca("SELECT kar_stat FROM mts_kartu WHERE kar_nip = '197001012000031596'").Rows(0)(0))
@@ -725,15 +730,14 @@ Public Class LayananTests
 
     ''' <summary>A collected award is refused a second time, so it keeps one history row.</summary>
     <Fact> Public Sub HargaCollectedTwiceKeepsOneHistoryRow()
-        Pegawai("197001012000031591", "Calon Dua Kali")
-        Dim id = Baca("INSERT INTO mts_usul (usul_nosk, usul_tglsk, usul_idjenis, usul_stat, usul_idunitor) VALUES ('H2/HAR/1', CURRENT_DATE, '076', 2, @p0) RETURNING usul_id", Unit).Rows(0)(0)
-        Baca("INSERT INTO mts_kartu (kar_id_mts, kar_nip, kar_nama, kar_jns, kar_tipe, kar_stat, kar_nokar, kar_tgl) VALUES (@p0, '197001012000031591', 'Calon Dua Kali', '076', '202', 5, 'SLKS/H2/1', '2024-08-17')", id)
+        Terkirim("197001012000031591", "Calon Dua Kali", "H2/HAR/1", 5)
+        Baca("UPDATE mts_kartu SET kar_nokar = 'SLKS/H2/1', kar_tgl = '2024-08-17' WHERE kar_nip = '197001012000031591'")
         Masuk("h2_har", "198101012006041591", "0209", "020901")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaHarga()
             Klik(f.btnTampil)
             For Each kali In {1, 2}
-                f.grdDetil.CurrentCell = f.grdDetil.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "Calon Dua Kali").Cells(2)
+                Pilih(f, "Calon Dua Kali")
                 Klik(f.btnSimpeg)
                 Klik(f.btnTampil) : Klik(f.btnTampil)
             Next
