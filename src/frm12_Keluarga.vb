@@ -187,6 +187,7 @@ Public Class frm12_Keluarga
         grdPar.DataSource = tParents
         For a = 0 To 10
             If IsDBNull(grdPar.Item(a, tParents.Rows.Count - 1).Value) = True Then
+                tPar(a).Text = ""
             Else
                 tPar(a).Text = grdPar.Item(a, tParents.Rows.Count - 1).Value
             End If
@@ -208,6 +209,7 @@ Public Class frm12_Keluarga
         End If
         If IsDate(grdPar.Item(14, tParents.Rows.Count - 1).Value) Then
             dtPar.Value = DateValue(grdPar.Item(14, tParents.Rows.Count - 1).Value)
+        Else : dtPar.Value = Now
         End If
         SetHeadPar()
     End Sub
@@ -236,6 +238,7 @@ Public Class frm12_Keluarga
         End If
         If IsDate(grdPar.Item(14, r).Value) Then
             dtPar.Value = DateValue(grdPar.Item(14, r).Value)
+        Else : dtPar.Value = Now
         End If
     End Sub
 
@@ -369,6 +372,7 @@ Public Class frm12_Keluarga
 
         For a = 0 To 8
             If IsDBNull(grdIstri.Item(a, tIstri.Rows.Count - 1).Value) = True Then
+                tIs(a).Text = ""
             Else
                 tIs(a).Text = grdIstri.Item(a, tIstri.Rows.Count - 1).Value
             End If
@@ -376,22 +380,26 @@ Public Class frm12_Keluarga
 
         If IsDBNull(grdIstri.Item(15, tIstri.Rows.Count - 1).Value) = False Then
             tIs(9).Text = grdIstri.Item(15, tIstri.Rows.Count - 1).Value
+        Else : tIs(9).Text = ""
         End If
 
         If IsDBNull(grdIstri.Item(9, tIstri.Rows.Count - 1).Value) = False Then
             cbI0.Text = grdIstri.Item(9, tIstri.Rows.Count - 1).Value
+        Else : cbI0.Text = ""
         End If
 
         If IsDate(grdIstri.Item(12, tIstri.Rows.Count - 1).Value) = True Then
             dtI0.Value = DateValue(grdIstri.Item(12, tIstri.Rows.Count - 1).Value)
+        Else : dtI0.Value = Now
         End If
 
         If IsDate(grdIstri.Item(13, tIstri.Rows.Count - 1).Value) = True Then
             dtI1.Value = DateValue(grdIstri.Item(13, tIstri.Rows.Count - 1).Value)
+        Else : dtI1.Value = Now
         End If
 
 
-        If grdIstri.Item(10, tIstri.Rows.Count - 1).Value = "" Then
+        If IsDBNull(grdIstri.Item(10, tIstri.Rows.Count - 1).Value) OrElse grdIstri.Item(10, tIstri.Rows.Count - 1).Value = "" Then
             cbI1.Text = "Suami/Istri"
             pKet.Visible = False
         Else
@@ -399,12 +407,14 @@ Public Class frm12_Keluarga
             cbI1.Text = grdIstri.Item(10, tIstri.Rows.Count - 1).Value
             If IsDate(grdIstri.Item(14, tIstri.Rows.Count - 1).Value) = True Then
                 dtI2.Value = DateValue(grdIstri.Item(14, tIstri.Rows.Count - 1).Value)
+            Else : dtI2.Value = Now
             End If
         End If
 
         ' 11 -> tKabLhr
         If IsDBNull(grdIstri.Item(11, tIstri.Rows.Count - 1).Value) = False Then
             tKabLhr.Text = grdIstri.Item(11, tIstri.Rows.Count - 1).Value
+        Else : tKabLhr.Text = ""
         End If
 
         SetHeadIs()
@@ -420,27 +430,32 @@ Public Class frm12_Keluarga
         For a = 0 To 8
             If IsDBNull(grdIstri.Item(a, r).Value) = False Then
                 tIs(a).Text = grdIstri.Item(a, r).Value
+            Else : tIs(a).Text = ""
             End If
         Next
 
         If IsDBNull(grdIstri.Item(15, r).Value) = False Then
             tIs(9).Text = grdIstri.Item(15, r).Value
+        Else : tIs(9).Text = ""
         End If
 
         If IsDBNull(grdIstri.Item(9, r).Value) = False Then
             cbI0.Text = grdIstri.Item(9, r).Value
+        Else : cbI0.Text = ""
         End If
 
         If IsDate(grdIstri.Item(12, r).Value) = True Then
             dtI0.Value = DateValue(grdIstri.Item(12, r).Value)
+        Else : dtI0.Value = Now
         End If
 
         If IsDate(grdIstri.Item(13, r).Value) = True Then
             dtI1.Value = DateValue(grdIstri.Item(13, r).Value)
+        Else : dtI1.Value = Now
         End If
 
 
-        If grdIstri.Item(10, r).Value = "" Then
+        If IsDBNull(grdIstri.Item(10, r).Value) OrElse grdIstri.Item(10, r).Value = "" Then
             cbI1.Text = "Suami/Istri"
             pKet.Visible = False
         Else
@@ -448,12 +463,14 @@ Public Class frm12_Keluarga
             cbI1.Text = grdIstri.Item(10, r).Value
             If IsDate(grdIstri.Item(14, r).Value) = True Then
                 dtI2.Value = DateValue(grdIstri.Item(14, r).Value)
+            Else : dtI2.Value = Now
             End If
         End If
 
         ' 11 -> tKabLhr
         If IsDBNull(grdIstri.Item(11, r).Value) = False Then
             tKabLhr.Text = grdIstri.Item(11, r).Value
+        Else : tKabLhr.Text = ""
         End If
     End Sub
 

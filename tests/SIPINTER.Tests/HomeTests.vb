@@ -563,6 +563,45 @@ Public Class KeluargaTests
         Tutup(f)
     End Sub
 
+    <Fact> Public Sub SpouseWithNullFieldsShownEmptied()
+        Dim f = Buka12()
+        Baca("INSERT INTO istri (si_pnsnip, si_namasi, si_ktp, si_posisi, si_job, si_kablhr, si_tgllhr, si_iznrai) VALUES (@p0, 'Ibu Satu', '3399000000000001', 1, 'SWASTA', '3399', '1975-02-03', '')", Nip)
+        Baca("INSERT INTO istri (si_pnsnip, si_namasi, si_posisi, si_iznrai) VALUES (@p0, 'Ibu Dua', 2, NULL)", Nip)
+        Tutup(f)
+        f = Buka12Lagi()
+        Assert.Equal({"Ibu Dua", "Suami/Istri"}, {f.tIs2.Text, f.cbI1.Text})
+        SelKlik(f.grdIstri, 2, 0, "OnCellContentClick")
+        Klik(f.bI1)
+        Klik(f.bI3)
+        Assert.Equal({"Ibu Dua", "", "", ""}, {f.tIs2.Text, f.tIs4.Text, f.cbI0.Text, f.tKabLhr.Text})
+        Assert.NotEqual(New Date(1975, 2, 3), f.dtI0.Value.Date)
+        SelKlik(f.grdIstri, 2, 0, "OnCellContentClick")
+        SelKlik(f.grdIstri, 2, 1, "OnCellContentClick")
+        Assert.Equal({"Ibu Dua", "", "", ""}, {f.tIs2.Text, f.tIs4.Text, f.cbI0.Text, f.tKabLhr.Text})
+        Klik(f.bI1)
+        Klik(f.bI2)
+        Dim r = Baca("SELECT si_ktp, si_tgllhr FROM istri WHERE si_pnsnip = @p0 AND si_posisi = 2", Nip).Rows(0)
+        Assert.Equal("", r(0))
+        Assert.NotEqual(New Date(1975, 2, 3), CDate(r(1)))
+        Tutup(f)
+    End Sub
+
+    <Fact> Public Sub ParentShownWithoutTheOtherParentsValues()
+        Dim f = Buka12()
+        SelKlik(f.grdPar, 2, 0, "OnCellContentClick")
+        Klik(f.btnPar0)
+        f.tPar2.Text = "Budi Uji"
+        f.tPar5.Text = "3399000000000002"
+        f.dtPar.Value = New Date(1945, 1, 2)
+        Klik(f.btnPar1)
+        Assert.Equal({"IBU", "", ""}, {f.cbPar1.Text, f.tPar2.Text, f.tPar5.Text})
+        Assert.NotEqual(New Date(1945, 1, 2), f.dtPar.Value.Date)
+        SelKlik(f.grdPar, 2, 0, "OnCellContentClick")
+        SelKlik(f.grdPar, 2, 1, "OnCellContentClick")
+        Assert.NotEqual(New Date(1945, 1, 2), f.dtPar.Value.Date)
+        Tutup(f)
+    End Sub
+
     Private Function Buka12Lagi() As frm12_Keluarga
         Using j As New Jawab
             Buka(Menu.lbl12)
