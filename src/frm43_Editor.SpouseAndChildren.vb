@@ -30,7 +30,7 @@ Partial Public Class frm43_Editor
                                        "si_pen = @p7, " & _
                                        "si_updtby = @p8, " & _
                                        "si_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
-                    "WHERE si_id = " & Int(tIs(0).Text)
+                    "WHERE si_id = " & Val(tIs(0).Text)
                 nilai = {tIs(1).Text, tIs(2).Text, tIs(4).Text, tIs(6).Text, tIs(7).Text, cbI0.Text, tKabLhr.Text, tIs(9).Text, Pengguna(1)}
             Else
                 ins = "UPDATE istri SET si_nip = @p0, si_namasi = @p1, si_ktp = @p2, si_posisi = " & Int(tIs(5).Text) & ", " & _
@@ -46,7 +46,7 @@ Partial Public Class frm43_Editor
                                        "si_pen = @p9, " & _
                                        "si_updtby = @p10, " & _
                                        "si_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
-                    "WHERE si_id = " & Int(tIs(0).Text)
+                    "WHERE si_id = " & Val(tIs(0).Text)
                 nilai = {tIs(1).Text, tIs(2).Text, tIs(4).Text, tIs(6).Text, tIs(7).Text, tIs(8).Text, cbI0.Text, cbI1.Text, tKabLhr.Text, tIs(9).Text, Pengguna(1)}
             End If
 
@@ -70,7 +70,7 @@ Partial Public Class frm43_Editor
     Private Sub bI4_Click(sender As System.Object, e As System.EventArgs) Handles bI4.Click
         If MsgBox("Anda akan menghapus data istri a.n. " & tIs2.Text & " ?", _
            vbQuestion + vbOKCancel, "KONFIRMASI PENHAPUSAN !") = vbOK Then
-            If EksekusiPG("DELETE FROM istri WHERE si_id = " & Int(tIs0.Text), "Hapus data suami/istri NIP " & tKey.Text) Then
+            If EksekusiPG("DELETE FROM istri WHERE si_id = " & Val(tIs0.Text), "Hapus data suami/istri NIP " & tKey.Text) Then
                 MsgBox("Hapus data suami/istri berhasil", MsgBoxStyle.Information, "BERHASIL")
             Else
                 MsgBox("Hapus data suami/istri gagal", MsgBoxStyle.Information, "GAGAL")
@@ -156,6 +156,8 @@ Partial Public Class frm43_Editor
         tAnak = New DataTable
         SetTabelPG(tAnak, s, Xnip)
         If tAnak.Rows.Count = 0 Then
+            setBindingAnak(False)
+            KosongAnak()
             lblAnak.Text = "Data Anak Tidak ada!"
             grdAnak.DataSource = Nothing
         Else
@@ -232,7 +234,7 @@ Partial Public Class frm43_Editor
                        "ank_pen = @p7, " & _
                        "ank_updtby = @p8, " & _
                        "ank_updtdt = '" & Format(DateValue(Now), "yyyy-MM-dd") & "' " & _
-               "WHERE ank_id = " & Int(tAnak5.Text)
+               "WHERE ank_id = " & Val(tAnak5.Text)
             nilai = {tAnk(4).Text, tAnk(0).Text, tAnk(1).Text, Mid(cAnak1.Text, 1, 1), cAnak3.Text, cAnak4.Text, nipmo, tAnk(6).Text, Pengguna(1)}
         End If
         Eksekusi(ins, nilai)
@@ -246,7 +248,7 @@ Partial Public Class frm43_Editor
 
     Private Sub bA4_Click(sender As System.Object, e As System.EventArgs) Handles bA4.Click
         If MsgBox("Anda akan menghapus data anak a.n. " & tAnak0.Text & " ?", vbQuestion + vbOKCancel, "KONFIRMASI PENHAPUSAN !") = vbOK Then
-            Eksekusi("DELETE FROM anak WHERE ank_id = " & Int(tAnak5.Text))
+            Eksekusi("DELETE FROM anak WHERE ank_id = " & Val(tAnak5.Text))
             TombolAnak(False) : KunciAnak(True) : TampilAnak(tKey.Text)
         End If
     End Sub

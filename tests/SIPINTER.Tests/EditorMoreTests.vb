@@ -551,4 +551,28 @@ Public Class EditorMoreTests
         End Using
     End Sub
 
+    <Fact> Public Sub ChildAndSpouseEmptyForAnEmployeeWithout()
+        Const Lain As String = "198404042009041017"
+        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        Using j As New Jawab(DialogResult.OK)
+            Dim f = Buka("h2_ankkosong", "198602022010041623")
+            Baca("INSERT INTO anak (ank_pnsnip, ank_anknam, ank_temlhr, ank_tgllhr, ank_anksex, ank_status) VALUES (@p0, 'Anak Lama', '0001', '2012-09-10', 'P', '1')", Nip)
+            Klik(f.PicL2)
+            Assert.Equal("Anak Lama", f.tAnak0.Text)
+            f.tKey.Text = Lain
+            Klik(f.PicL2)
+            Assert.Equal("", f.tAnak0.Text)
+            Klik(f.bA1)
+            f.tAnak0.Text = "Anak Baru" : f.tAnak1.Text = "0001" : f.cAnak1.Text = "Perempuan" : f.cAnak2.SelectedIndex = 0
+            Klik(f.bA2)
+            Klik(f.bA4)
+            Klik(f.bI1) : f.tIs5.Text = "1" : Klik(f.bI2)
+            Klik(f.bI4)
+            Assert.Equal("Anak Lama", Baca("SELECT ank_anknam FROM anak WHERE ank_pnsnip = @p0", Nip).Rows(0)(0))
+            Tutup()
+        End Using
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+    End Sub
+
 End Class
