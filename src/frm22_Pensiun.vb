@@ -314,12 +314,12 @@ Public Class frm22_Pensiun
                     With xTbl
                         MYt(1).Text = .Rows(0)(0) 'nip
                         MYt(2).Text = FullName(.Rows(0)(1), .Rows(0)(2), .Rows(0)(3))
-                        MYt(3).Text = .Rows(0)(4) 'tempat lahir
+                        MYt(3).Text = .Rows(0)(4).ToString 'tempat lahir
                         dtU2.Value = DateValue(.Rows(0)(5)) 'tgl lahir
-                        MYt(4).Text = .Rows(0)(6) 'jabatan
-                        MYt(16).Text = .Rows(0)(7) 'unit kerja
+                        MYt(4).Text = .Rows(0)(6).ToString 'jabatan
+                        MYt(16).Text = .Rows(0)(7).ToString 'unit kerja
                         MYt(5).Text = .Rows(0)(8) & " (" & .Rows(0)(9) & ")" 'pangkat
-                        MYt(6).Text = .Rows(0)(21) 'gapok
+                        MYt(6).Text = .Rows(0)(21).ToString 'gapok
                         MYt(7).Text = Desimal(.Rows(0)(10)) 'thkerja
                         MYt(8).Text = Desimal(.Rows(0)(11)) 'blnkerja
                         MYt(11).Text = "0" 'spn mkth 
@@ -328,8 +328,8 @@ Public Class frm22_Pensiun
                         MYt(14).Text = .Rows(0)(15) & ", " & (.Rows(0)(16)) & " Kec. " & .Rows(0)(17) & " Kab. " & .Rows(0)(18) & " Prov. " & .Rows(0)(19) 'Alamat skrg
                         dtU0.Value = DateValue(.Rows(0)(14)) 'cpns
                         MYt(21).Text = .Rows(0)(22) 'unitor
-                        MYt(22).Text = .Rows(0)(23) 'jabfun
-                        MYt(23).Text = .Rows(0)(24) 'kodesl
+                        MYt(22).Text = .Rows(0)(23).ToString 'jabfun
+                        MYt(23).Text = .Rows(0)(24).ToString 'kodesl
                     End With
                 Else
                     MsgBox("Data tidak ada, Cek pengetikan NIP dan isian alamat PNS pada data lainnya", MsgBoxStyle.Information)

@@ -579,11 +579,11 @@ Public Class frm24_Fasilitasi
                     With tPNS
                         MYt(1).Text = .Rows(0).Item("a")
                         MYt(2).Text = .Rows(0).Item("b")
-                        MYt(3).Text = .Rows(0).Item("c")
+                        MYt(3).Text = .Rows(0).Item("c").ToString
                         ' txtU5 gets the unit name (e) and txtU4 the unit code (d). Only txtU5 is
                         ' saved, as kar_unor.
-                        MYt(5).Text = .Rows(0).Item("e")
-                        MYt(4).Text = .Rows(0).Item("d")
+                        MYt(5).Text = .Rows(0).Item("e").ToString
+                        MYt(4).Text = .Rows(0).Item("d").ToString
                         ' Golongan is shown as the pangkat name followed by the code in brackets.
                         MYt(6).Text = .Rows(0).Item("f") & " (" & .Rows(0).Item("g") & ")"
                         ' A missing TMT golongan leaves txtU7 empty instead of failing the
@@ -706,7 +706,9 @@ Public Class frm24_Fasilitasi
                 MyQ = "SELECT a.pns_pnsnam,a.pns_karpeg FROM dbpns a WHERE a.pns_pnsnip = '" & Kutip(txtU1.Text) & "'"
                 SetTabelPG(tDbPNS, MyQ)
                 ' Column 1 is the card or Taspen number. Only an empty value allows the request.
-                If Trim(tDbPNS.Rows(0).Item(1).ToString) = "" Then
+                If tDbPNS.Rows.Count = 0 Then
+                    MsgBox("Data tidak ada, Cek pengetikan NIP", MsgBoxStyle.Information)
+                ElseIf Trim(tDbPNS.Rows(0).Item(1).ToString) = "" Then
                     proses = True
                 Else
                     MsgBox("Sudah memiliki Karpeg dengan Nomor: " & tDbPNS.Rows(0).Item(1).ToString, vbInformation, tDbPNS.Rows(0).Item(1).ToString)
@@ -715,7 +717,9 @@ Public Class frm24_Fasilitasi
                 tDbPNS = New DataTable
                 MyQ = "SELECT a.pns_pnsnam,a.pns_taspen FROM dbpns a WHERE a.pns_pnsnip = '" & Kutip(txtU1.Text) & "'"
                 SetTabelPG(tDbPNS, MyQ)
-                If Trim(tDbPNS.Rows(0).Item(1).ToString) = "" Then
+                If tDbPNS.Rows.Count = 0 Then
+                    MsgBox("Data tidak ada, Cek pengetikan NIP", MsgBoxStyle.Information)
+                ElseIf Trim(tDbPNS.Rows(0).Item(1).ToString) = "" Then
                     proses = True
                 Else
                     MsgBox("Sudah memiliki Taspen dengan Nomor: " & tDbPNS.Rows(0).Item(1).ToString, vbInformation, tDbPNS.Rows(0).Item(1).ToString)
@@ -790,7 +794,7 @@ Public Class frm24_Fasilitasi
                 eCPNS = "" : ePNS = "" : ePrajab = "" : eKonv = "" : eSPMT = "" : eGol = ""
             Else
                 Select Case cb1.Text
-                    Case "Usul Karis/Karsu"
+                    Case "Usul Karis", "Usul Karsu"
                         If sa(0).Text = "1" Then
                             myChk(0).Checked = True
                             eCPNS = "/" & Mid(txtU1.Text, 1, 4) & "/" & txtU1.Text & "/" & txtU1.Text & "_02.pdf"

@@ -283,6 +283,26 @@ Public Class LayananTests
         End Using
     End Sub
 
+    ''' <summary>frm22: an employee whose position is empty in the database is looked up in full, with his retirement age.</summary>
+    <Fact> Public Sub PensiunLookupOfAnEmployeeWithoutPosition()
+        Masuk("h3_pen2", "198101012006041532", "0208")
+        Pegawai("196608082000031532", "Pensiunan Tanpa Jabatan")
+        Baca("UPDATE dbpns SET pns_namjab = NULL WHERE pns_pnsnip = '196608082000031532'")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaPensiun()
+            Klik(f.BtnT)
+            f.txt1.Text = "H3/PEN/2"
+            f.cb0.SelectedValue = "0901"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = "196608082000031532"
+            Klik(f.btnUr)
+            Assert.Equal("Dinas Uji", f.txtU16.Text)
+            Assert.Equal("58", f.txtU24.Text)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
 #End Region
 
 #Region "frm23_Penghargaan"
@@ -621,6 +641,69 @@ Public Class LayananTests
             Klik(f.BtnB)
             Klik(f.BtnH)
             Assert.Contains(j.Pesan, Function(s) s = "Data tidak ada")
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>Files of a Karis row: only what its own flags name is opened, not the files of an employee looked up before.</summary>
+    <Fact> Public Sub FasilitasiKarisOpensOnlyItsOwnFiles()
+        Masuk("h3_fas1", "198101012006041531", "0210")
+        Pegawai("198505052010011531", "Pegawai Tanpa Berkas")
+        Pegawai("198505052010011532", "Pegawai Berkas")
+        Baca("INSERT INTO istri (si_pnsnip, si_namasi, si_posisi, si_tgllhr, si_tglnik) VALUES ('198505052010011531', 'Istri Uji', 1, '1988-05-05', '2012-06-06')")
+        Baca("DELETE FROM efile_log_file WHERE pns_pnsnip = '198505052010011532'")
+        Baca("INSERT INTO efile_log_file (pns_pnsnip, idjendok) VALUES ('198505052010011532', '02')")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            UsulKartu(f, "H3/FAS/1", "072", "198505052010011531")
+            Klik(f.btnUt)
+            f.txtU1.Text = "198505052010011532"
+            Klik(f.btnUr)
+            Klik(f.btnUb)
+            Assert.Equal("198505052010011531", f.txtU1.Text)
+            Klik(f.btnFile)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>Karpeg for a NIP changed after the lookup to one with no employee record: refused with a message, nothing saved.</summary>
+    <Fact> Public Sub FasilitasiKarpegForAnUnknownNip()
+        Masuk("h3_fas2", "198101012006041532", "0210")
+        Pegawai("198505052010011533", "Calon Karpeg")
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = '198505052010011599'")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            Klik(f.BtnT)
+            f.txt1.Text = "H3/FAS/2"
+            f.cb1.SelectedValue = "074"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = "198505052010011533"
+            Klik(f.btnUr)
+            f.txtU1.Text = "198505052010011599"
+            Klik(f.btnUs)
+            Assert.Contains(j.Pesan, Function(s) s.Contains("Data tidak ada"))
+            Assert.Equal(0, Baca("SELECT 1 FROM mts_kartu WHERE kar_nip = '198505052010011599'").Rows.Count)
+            Klik(f.PicX)
+        End Using
+    End Sub
+
+    ''' <summary>An employee whose position is empty in the database is looked up in full.</summary>
+    <Fact> Public Sub FasilitasiLookupOfAnEmployeeWithoutPosition()
+        Masuk("h3_fas3", "198101012006041533", "0210")
+        Pegawai("198505052010011534", "Pegawai Tanpa Jabatan")
+        Baca("UPDATE dbpns SET pns_namjab = NULL WHERE pns_pnsnip = '198505052010011534'")
+        Using j As New Jawab(DialogResult.Yes)
+            Dim f = BukaFasilitasi()
+            Klik(f.BtnT)
+            f.txt1.Text = "H3/FAS/3"
+            f.cb1.SelectedValue = "074"
+            Klik(f.BtnS)
+            Klik(f.btnUt)
+            f.txtU1.Text = "198505052010011534"
+            Klik(f.btnUr)
+            Assert.Equal("Dinas Uji", f.txtU5.Text)
+            Assert.Equal("Penata (III/c)", f.txtU6.Text)
             Klik(f.PicX)
         End Using
     End Sub
