@@ -332,7 +332,7 @@ Public Class frm52_IzinGelar
     End Sub
 
     Private Sub BtPBB6_Click(sender As Object, e As EventArgs) Handles BtPBB6.Click
-        If tabelIzin.Rows.Count = 0 Then
+        If grd.RowCount = 0 Then
             MsgBox("Data tidak ada !", MsgBoxStyle.Information, "CETAK IZIN BELAJAR GAGAL")
         Else
             InsertMdb()

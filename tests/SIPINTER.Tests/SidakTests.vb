@@ -703,6 +703,24 @@ Public Class SidakTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>Printing while the name search shows no request says so instead of failing on the missing grid row.</summary>
+    <Fact> Public Sub GelarPrintWithNoShownRequestSaysSo()
+        UnitUji()
+        Pegawai("197702022006041228", "Pegawai Gelar Kosong", "97701", "4000")
+        Usul("197702022006041228", "Pegawai Gelar Kosong", "1", 5, "G7S1")
+        Using j As New Jawab(DialogResult.OK)
+            BukaGelar("g7_gl8", "197701012005011228")
+            Dim f = Gelar()
+            Try
+                f.txtNama.Text = "Tidak Ada Nama Ini"
+                Klik(f.BtPBB6)
+                Assert.Contains("Data tidak ada !", j.Pesan)
+            Finally
+                Tutup(f, f.PicX)
+            End Try
+        End Using
+    End Sub
 #End Region
 
 End Class
