@@ -662,6 +662,7 @@ Public Class LayananTests
             Klik(f.btnUb)
             Assert.Equal("198505052010011531", f.txtU1.Text)
             Klik(f.btnFile)
+            Assert.False(f.Chk0.Checked)
             Klik(f.PicX)
         End Using
     End Sub
