@@ -243,7 +243,7 @@ Partial Public Class frm23_Penghargaan
         If statU.Text = "1" Then
             If MsgBox("Konvirmasi data : " & txt1.Text & " akan dihapus ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "KONVIRMASI PENGHAPUSAN") = MsgBoxResult.Yes Then
                 Eksekusi("DELETE FROM mts_usul WHERE usul_id = " & txt0.Text)
-                Eksekusi("DELETE FROM mts_kartu WHERE kar_id_mts = " & txt0.Text)
+                Eksekusi("DELETE FROM mts_kartu WHERE kar_id_mts = @p0", CInt(txt0.Text))
             End If
         ElseIf statU.Text = "" Then
             MsgBox("Data tidak ada")
