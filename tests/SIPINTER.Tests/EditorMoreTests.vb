@@ -9,6 +9,18 @@ Public Class EditorMoreTests
         Return BukaEditor(Nip, id, nipUser, kode)
     End Function
 
+    ''' <summary>A second employee without histories, whom a test switches the editor to; HapusLain removes him.</summary>
+    Private Const Lain As String = "198404042009041017"
+
+    Private Shared Sub BuatLain()
+        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+    End Sub
+
+    Private Shared Sub HapusLain()
+        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
+        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+    End Sub
+
     <Fact> Public Sub EducationAddedEditedCancelledAndDeleted()
         Using j As New Jawab(DialogResult.Yes)
             Dim f = Buka("g16_dik", "198601012010041601", "011001", "011002", "011003")
@@ -443,9 +455,8 @@ Public Class EditorMoreTests
     End Sub
 
     <Fact> Public Sub ExtraDutyEditForAnEmployeeWithoutDutiesLeavesThePreviousOnesRow()
-        Const Lain As String = "198404042009041017"
         BuatTugas()
-        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        BuatLain()
         Using j As New Jawab(DialogResult.Yes)
             Dim f = Buka("h4_tgslain", "198601012010041633", "010702")
             Baca("INSERT INTO rwtgstam (tgs_id, tgs_pnsnip, tgs_jnsmts, tgs_kdtgs, tgs_nmtgs, tgs_nosk, tgs_tmttgs) SELECT COALESCE(MAX(tgs_id), 0) + 1, @p0, 'Pengangkatan Pertama', '02916', 'Kepala Sekolah Uji', 'SK-TGS-9', '2021-01-04' FROM rwtgstam", Nip)
@@ -459,8 +470,7 @@ Public Class EditorMoreTests
             Assert.Equal("SK-TGS-9", Baca("SELECT tgs_nosk FROM rwtgstam WHERE tgs_pnsnip = @p0", Nip).Rows(0)(0))
             Tutup()
         End Using
-        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
-        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+        HapusLain()
     End Sub
 
     <Fact> Public Sub OlderExtraDutyEditLeavesTheMainRecord()
@@ -498,8 +508,7 @@ Public Class EditorMoreTests
     End Sub
 
     <Fact> Public Sub TechnicalTrainingFieldsEmptyForAnEmployeeWithout()
-        Const Lain As String = "198404042009041017"
-        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        BuatLain()
         Using j As New Jawab(DialogResult.Yes)
             Dim f = Buka("h1_tekkosong", "198701012011041510")
             Baca("INSERT INTO rwdiklattek (lat_nip, lat_jns, lat_namlat, lat_jam, lat_tglsttp) VALUES (@p0, 'Teknis', 'Diklat Arsip', 40, '2018-06-30')", Nip)
@@ -510,13 +519,11 @@ Public Class EditorMoreTests
             Assert.Equal({"", ""}, {f.tLatTek1.Text, f.tLatTek5.Text})
             Tutup()
         End Using
-        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
-        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+        HapusLain()
     End Sub
 
     <Fact> Public Sub RankEditForAnEmployeeWithoutRanksLeavesThePreviousOnesRow()
-        Const Lain As String = "198404042009041017"
-        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        BuatLain()
         Using j As New Jawab(DialogResult.Yes)
             Dim f = Buka("h1_gollain", "198701012011041511", "010402")
             Baca("INSERT INTO rwgolru (gol_pnsnip, gol_kodgol, gol_noskep, gol_tmtgol, gol_mkth, gol_mkbl) VALUES (@p0, '32', 'SK-KP-32', '2016-04-01', 4, 0)", Nip)
@@ -531,8 +538,7 @@ Public Class EditorMoreTests
             Assert.Equal("SK-KP-32", Baca("SELECT gol_noskep FROM rwgolru WHERE gol_pnsnip = @p0", Nip).Rows(0)(0))
             Tutup()
         End Using
-        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
-        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+        HapusLain()
     End Sub
 
     <Fact> Public Sub OlderWorkUnitAddLeavesTheCurrentUnit()
@@ -552,8 +558,7 @@ Public Class EditorMoreTests
     End Sub
 
     <Fact> Public Sub ChildAndSpouseEmptyForAnEmployeeWithout()
-        Const Lain As String = "198404042009041017"
-        BuatPegawai(Lain, "Pegawai Lain", New Date(1984, 4, 4), New Date(2009, 4, 1), "15", "1500")
+        BuatLain()
         Using j As New Jawab(DialogResult.OK)
             Dim f = Buka("h2_ankkosong", "198602022010041623")
             Baca("INSERT INTO anak (ank_pnsnip, ank_anknam, ank_temlhr, ank_tgllhr, ank_anksex, ank_status) VALUES (@p0, 'Anak Lama', '0001', '2012-09-10', 'P', '1')", Nip)
@@ -571,8 +576,7 @@ Public Class EditorMoreTests
             Assert.Equal("Anak Lama", Baca("SELECT ank_anknam FROM anak WHERE ank_pnsnip = @p0", Nip).Rows(0)(0))
             Tutup()
         End Using
-        Baca("DELETE FROM ortu WHERE par_pnsnip = @p0", Lain)
-        Baca("DELETE FROM dbpns WHERE pns_pnsnip = @p0", Lain)
+        HapusLain()
     End Sub
 
 End Class

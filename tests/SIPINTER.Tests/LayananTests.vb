@@ -52,6 +52,13 @@ Public Class LayananTests
 
     ''' <summary>A new pension batch with one retiree, as the user makes it.</summary>
     Private Function UsulPensiun(ByVal f As SIPINTER.frm22_Pensiun, ByVal nosk As String, ByVal nip As String) As Integer
+        CariPensiun(f, nosk, nip)
+        Klik(f.btnUs)
+        Return CInt(Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = @p0", nosk).Rows(0)(0))
+    End Function
+
+    ''' <summary>A new pension batch with the retiree looked up in it, not yet saved.</summary>
+    Private Sub CariPensiun(ByVal f As SIPINTER.frm22_Pensiun, ByVal nosk As String, ByVal nip As String)
         Klik(f.BtnT)
         f.txt1.Text = nosk
         f.cb0.SelectedValue = "0901"
@@ -59,9 +66,7 @@ Public Class LayananTests
         Klik(f.btnUt)
         f.txtU1.Text = nip
         Klik(f.btnUr)
-        Klik(f.btnUs)
-        Return CInt(Baca("SELECT usul_id FROM mts_usul WHERE usul_nosk = @p0", nosk).Rows(0)(0))
-    End Function
+    End Sub
 
     <Fact> Public Sub PensiunBatchIsAddedEditedAndDeleted()
         Masuk("g5_pen1", "198101012006041501", "0208")
@@ -290,13 +295,7 @@ Public Class LayananTests
         Baca("UPDATE dbpns SET pns_namjab = NULL WHERE pns_pnsnip = '196608082000031532'")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaPensiun()
-            Klik(f.BtnT)
-            f.txt1.Text = "H3/PEN/2"
-            f.cb0.SelectedValue = "0901"
-            Klik(f.BtnS)
-            Klik(f.btnUt)
-            f.txtU1.Text = "196608082000031532"
-            Klik(f.btnUr)
+            CariPensiun(f, "H3/PEN/2", "196608082000031532")
             Assert.Equal("Dinas Uji", f.txtU16.Text)
             Assert.Equal("58", f.txtU24.Text)
             Klik(f.PicX)
@@ -557,6 +556,13 @@ Public Class LayananTests
     End Function
 
     Private Function UsulKartu(ByVal f As SIPINTER.frm24_Fasilitasi, ByVal nosk As String, ByVal jenis As String, ByVal nip As String) As Integer
+        Dim id = CariKartu(f, nosk, jenis, nip)
+        Klik(f.btnUs)
+        Return id
+    End Function
+
+    ''' <summary>A new batch of the type jenis with the employee looked up in it, not yet saved; returns the batch id.</summary>
+    Private Function CariKartu(ByVal f As SIPINTER.frm24_Fasilitasi, ByVal nosk As String, ByVal jenis As String, ByVal nip As String) As Integer
         Klik(f.BtnT)
         f.txt1.Text = nosk
         f.cb1.SelectedValue = jenis
@@ -565,7 +571,6 @@ Public Class LayananTests
         Klik(f.btnUt)
         f.txtU1.Text = nip
         Klik(f.btnUr)
-        Klik(f.btnUs)
         Return id
     End Function
 
@@ -674,13 +679,7 @@ Public Class LayananTests
         Baca("DELETE FROM dbpns WHERE pns_pnsnip = '198505052010011599'")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaFasilitasi()
-            Klik(f.BtnT)
-            f.txt1.Text = "H3/FAS/2"
-            f.cb1.SelectedValue = "074"
-            Klik(f.BtnS)
-            Klik(f.btnUt)
-            f.txtU1.Text = "198505052010011533"
-            Klik(f.btnUr)
+            CariKartu(f, "H3/FAS/2", "074", "198505052010011533")
             f.txtU1.Text = "198505052010011599"
             Klik(f.btnUs)
             Assert.Contains(j.Pesan, Function(s) s.Contains("Data tidak ada"))
@@ -696,13 +695,7 @@ Public Class LayananTests
         Baca("UPDATE dbpns SET pns_namjab = NULL WHERE pns_pnsnip = '198505052010011534'")
         Using j As New Jawab(DialogResult.Yes)
             Dim f = BukaFasilitasi()
-            Klik(f.BtnT)
-            f.txt1.Text = "H3/FAS/3"
-            f.cb1.SelectedValue = "074"
-            Klik(f.BtnS)
-            Klik(f.btnUt)
-            f.txtU1.Text = "198505052010011534"
-            Klik(f.btnUr)
+            CariKartu(f, "H3/FAS/3", "074", "198505052010011534")
             Assert.Equal("Dinas Uji", f.txtU5.Text)
             Assert.Equal("Penata (III/c)", f.txtU6.Text)
             Klik(f.PicX)
